@@ -1,0 +1,53 @@
+Partial Class ReportViewer
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents bup As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents buq As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents bur As System.Windows.Forms.ToolStrip
+    Friend WithEvents bus As System.Windows.Forms.ToolStripButton
+    Friend WithEvents but As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents buu As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents buv As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents buw As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents bux As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents buy As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents buz As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents bva As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvb As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bvc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bve As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bvf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvg As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bvh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvj As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvk As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bvl As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvm As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvn As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bvo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvp As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvq As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bvr As ExtRTB.TextRuler
+    Friend WithEvents bvs As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents bvt As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents bvu As DevExpress.XtraEditors.ColorEdit
+    Friend WithEvents bvv As System.Windows.Forms.ToolStripContainer
+    Friend WithEvents bvw As System.Windows.Forms.StatusStrip
+    Private WithEvents bvx As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents bvy As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents bvz As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents bwa As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents bwb As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents bwc As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents bwd As System.Windows.Forms.MenuStrip
+    Friend WithEvents bwe As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bwf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bwg As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bwh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bwi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bwj As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents bwk As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents bwl As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class ReportViewer
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents BreakStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowNothingStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StaySeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ShowAllStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowAllOnceStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowAllNoFavoriteStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowAllTwiceStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClockSeparatorStay As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SingleLineClockStay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RotateMenuSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RotateLeft As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RotateLeft2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RotateRight As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RotateMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RotateOf180 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RotateFlip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordProtectSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PasswordProtect As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordRemove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordChange As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordShow As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasswordMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScrollDirection As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ScrollDirectionSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExtraMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ConversionToolStrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents ConvertBtn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ConvertBackBtn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveBtn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents NextSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintBtn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintPreviewBtn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ZoomSeparator As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,57 @@
+Partial Class TemplateModifier
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents EditTemplateValueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RemoveTemplateValueToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClearAllTemplateValuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowReplacePanelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowGoToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FoldUnfoldAllTemplateValuesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CopyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Toolbar As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnSeparator1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Panel1 As Stepi.UI.ExtendedPanel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape2 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents LineShape3 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents sep1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnHelp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblTopLblGoTo As System.Windows.Forms.Label
+    Friend WithEvents lblBottomLblFindText As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents Panel3 As Stepi.UI.ExtendedPanel
+    Friend WithEvents lblTopLblFindText As System.Windows.Forms.Label
+    Friend WithEvents lblTopLblReplaceText As System.Windows.Forms.Label
+    Friend WithEvents lblBottomLblReplaceText As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents Toolbar2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnFindNext As System.Windows.Forms.ToolStripButton
+    Friend WithEvents sep2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnFindReplace As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnReplace As System.Windows.Forms.ToolStripButton
+    Friend WithEvents sep3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnCloseFindBar As System.Windows.Forms.ToolStripButton
+    Private WithEvents StatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents StatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents StatusLabel4 As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents StatusLabel3 As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents StatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Private WithEvents StatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents cmdClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Panel4 As Stepi.UI.ExtendedPanel
+    Friend WithEvents cmdInsertTemplateReplacementList As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents chkPressingControlShowsReplacementList As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents Label8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+End Class
