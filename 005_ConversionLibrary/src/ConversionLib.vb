@@ -27,6 +27,43 @@ Public MustInherit Class ConversionLib
     End Property
     Public Shared Result As String
     Public Shared ShowAsE, ResultIs0 As Boolean
+    ' Scientific formats for 0 to 15 decimal places: E shows a capital exponent mark (ShowAsE), the others a small one.
+    ' Each ends in a five-character exponent that FormatOutput splits off before trimming zeros.
+    Private Const EFormatString As String = "{0:0E+000}"
+    Private Const EFormatString1 As String = "{0:0.0E+000}"
+    Private Const EFormatString2 As String = "{0:0.00E+000}"
+    Private Const EFormatString3 As String = "{0:0.000E+000}"
+    Private Const EFormatString4 As String = "{0:0.0000E+000}"
+    Private Const EFormatString5 As String = "{0:0.00000E+000}"
+    Private Const EFormatString6 As String = "{0:0.000000E+000}"
+    Private Const EFormatString7 As String = "{0:0.0000000E+000}"
+    Private Const EFormatString8 As String = "{0:0.00000000E+000}"
+    Private Const EFormatString9 As String = "{0:0.000000000E+000}"
+    Private Const EFormatString10 As String = "{0:0.0000000000E+000}"
+    Private Const EFormatString11 As String = "{0:0.00000000000E+000}"
+    Private Const EFormatString12 As String = "{0:0.000000000000E+000}"
+    Private Const EFormatString13 As String = "{0:0.0000000000000E+000}"
+    Private Const EFormatString14 As String = "{0:0.00000000000000E+000}"
+    Private Const EFormatString15 As String = "{0:0.000000000000000E+000}"
+    Private Const FormatString As String = "{0:0e+000}"
+    Private Const FormatString1 As String = "{0:0.0e+000}"
+    Private Const FormatString2 As String = "{0:0.00e+000}"
+    Private Const FormatString3 As String = "{0:0.000e+000}"
+    Private Const FormatString4 As String = "{0:0.0000e+000}"
+    Private Const FormatString5 As String = "{0:0.00000e+000}"
+    Private Const FormatString6 As String = "{0:0.000000e+000}"
+    Private Const FormatString7 As String = "{0:0.0000000e+000}"
+    Private Const FormatString8 As String = "{0:0.00000000e+000}"
+    Private Const FormatString9 As String = "{0:0.000000000e+000}"
+    Private Const FormatString10 As String = "{0:0.0000000000e+000}"
+    Private Const FormatString11 As String = "{0:0.00000000000e+000}"
+    Private Const FormatString12 As String = "{0:0.000000000000e+000}"
+    Private Const FormatString13 As String = "{0:0.0000000000000e+000}"
+    Private Const FormatString14 As String = "{0:0.00000000000000e+000}"
+    Private Const FormatString15 As String = "{0:0.000000000000000e+000}"
+    ' Number formats: whole numbers with digit grouping, and grouped numbers that always show a fraction.
+    Private Const FormatString16 As String = "#,##0"
+    Private Const FormatString17 As String = "#,##0.0##############"
     Private Conv As ConvInfo = New ConvInfo
     ''' <summary>
     ''' Removes every space. For example, "1 000 000" becomes "1000000". s must not be Nothing. A
