@@ -17,6 +17,15 @@ Public Module AppUtilities
     Private kryp As KryptonManager = New KryptonManager()
 
     ''' <summary>
+    ''' The host the conversions report to: the main screen.
+    ''' </summary>
+    Private host As UCPluginBase.Interfaces.IHost
+
+    Public Sub SetHost(ByVal _host As UCPluginBase.Interfaces.IHost)
+        host = _host
+    End Sub
+
+    ''' <summary>
     '''   Unsets the *ReadOnly* attribute of the file specified, 
     '''   and any exception will be caught and ignored.
     ''' </summary>

@@ -58,6 +58,11 @@ Public Structure ConversionRequest
     Public Sub SetTarget(target As Object)
         _target = target
     End Sub
+    Public ReadOnly Property TargetUnit As Object
+        Get
+            Return GetTarget()
+        End Get
+    End Property
     Public Function GetTag() As Object
         Return _tag
     End Function
@@ -138,6 +143,33 @@ Public NotInheritable Class StatePair
     Public Function GetSecondState() As UCPluginBase.State
         Return secondState
     End Function
+    ''' <summary>
+    ''' Keeps the state last selected, opened or saved, against which the main screen is compared.
+    ''' </summary>
+    Public Sub Store(state As UCPluginBase.State)
+        SetFirstState(state)
+    End Sub
+    Public Sub auv(state As UCPluginBase.State)
+        Store(state)
+    End Sub
+    Public Sub Clear()
+        ResetFirstState()
+        secondState = Nothing
+    End Sub
+    Public Sub Reset()
+        Clear()
+    End Sub
+    ''' <summary>
+    ''' Whether the main screen's value, units or conversion differ from the state kept by Store.
+    ''' </summary>
+    Public ReadOnly Property HasChanges As Boolean
+        Get
+            With My.Forms.frmMainScreen
+                SetSecondState(New UCPluginBase.State(.GetButtonEditor1().Text, .GetChoiceBox2().SelectedItem, .GetChoiceBox1().SelectedItem, DateSource.GetConversion(), Nothing))
+            End With
+            Return IsDifferent()
+        End Get
+    End Property
 
 End Class
 #End Region

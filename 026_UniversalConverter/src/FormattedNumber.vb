@@ -63,6 +63,10 @@ Public Structure FormattedNumber
 
     End Function
 
+    Public Function FormatPlain(ByVal decimals As Integer) As String
+        Return FormatRounded(decimals)
+    End Function
+
     Public Function FormatScientific(ByVal decimals As Integer) As String
         ApplyRounding(decimals)
         BuildScientificText()
@@ -86,6 +90,12 @@ Public Structure FormattedNumber
     Public Function GetUnit() As ConversionRequest
         Return _unit
     End Function
+
+    Public ReadOnly Property Conversion As ConversionRequest
+        Get
+            Return GetUnit()
+        End Get
+    End Property
 
 #Region "Zero-Checking"
     Public Function IsZero() As Boolean

@@ -227,6 +227,14 @@ Partial Public Module HistoryManager
         End With
     End Sub
 
+    ''' <summary>
+    ''' Up goes to the older entry, Down to the newer one.
+    ''' </summary>
+    Public Enum NavigationDirection
+        Up = -1
+        Down = 1
+    End Enum
+
     Public Sub Navigate(ByVal mainScreen As Universal_Converter.frmMainScreen, ByVal direction As NavigationDirection)
         ' There is no bounds check, so callers depend on UpdateNavigationState having disabled the
         ' controls at either end.

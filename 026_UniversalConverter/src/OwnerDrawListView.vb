@@ -257,6 +257,8 @@ Partial Public NotInheritable Class OwnerDrawListView
     ''' </summary>
     Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
         MyBase.OnHandleCreated(e)
+        ' The header is a native window of its own only on Windows.
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then Exit Sub
         ListViewPointer = NativeMethods.SendMessage(Handle, NativeMethods.WindowMessage.GETHEADER, 0, IntPtr.Zero)
         ListViewNativeWindow = New HeaderSubclass(ListViewPointer, Me)
     End Sub

@@ -68,6 +68,10 @@ Public NotInheritable Class RecentFileHistory
         maxEntries = value
     End Sub
 
+    Public Sub SetMaxCount(ByVal value As Integer)
+        SetMaxEntries(value)
+    End Sub
+
     Public Function GetItemClickHandler() As EventHandler
         Return itemClickHandler
     End Function
@@ -95,6 +99,21 @@ Public NotInheritable Class RecentFileHistory
 #End Region
 
 #Region "Methods - Recent Files"
+
+    Public Sub Refresh()
+        RebuildMenu()
+    End Sub
+
+    Public Sub AddFile(ByVal file As String, ByVal filePath As String)
+        AddRecentFile(file, filePath)
+    End Sub
+
+    ''' <summary>
+    ''' AddRecentFile has written the file already; this shows it in the menu, newest first.
+    ''' </summary>
+    Public Sub SaveFileHistory()
+        RebuildMenu()
+    End Sub
 
     ''' <summary>
     ''' Sets all recent files in menu item

@@ -24,6 +24,14 @@ Namespace BusinessLevel
         _ThemeXML = value
     End Sub
 
+    Public Function GetSkinFile() As String
+        Return GetThemeXml()
+    End Function
+
+    Public Function GetSkinStyle() As String
+        Return GetDevXStyleName()
+    End Function
+
     Public Function GetDevXStyleName() As String
         Return _DevXStyleName
     End Function

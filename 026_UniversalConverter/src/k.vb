@@ -1,0 +1,18 @@
+''' <summary>
+''' Runs the current conversion on what the main screen holds.
+''' </summary>
+Public Module k
+
+    ''' <summary>
+    ''' Reads the value and the two units from the main screen, has the current conversion convert
+    ''' them with the main screen as its host, and returns the result. A result that is an error
+    ''' message is flagged, so it stays out of the history.
+    ''' </summary>
+    Public Function fv(ByVal ucMain As frmMainScreen) As FormattedNumber
+        Dim request As New ConversionRequest(DateSource.hp(), ucMain.GetButtonEditor1().Text, ucMain.GetChoiceBox2().SelectedItem, ucMain.GetChoiceBox1().SelectedItem)
+        Dim hasError As Boolean = False
+        Dim result As String = request.GetConverter().Convert(ucMain, request.GetSource(), request.GetTarget(), request.GetTag(), request.GetArguments(), hasError)
+        Return New FormattedNumber(If(result, String.Empty), request, hasError)
+    End Function
+
+End Module
