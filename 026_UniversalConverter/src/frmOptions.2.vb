@@ -39,7 +39,7 @@ Partial Public Class frmOptions
 
     End Sub
 
-    Private Sub OnSaveClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnSaveClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton65.Click
         ' A blank or whitespace-only symbol stops the save before any setting is written, so
         ' nothing is half-saved.
         If String.IsNullOrWhiteSpace(GetScientificSymbolEdit().Text) Then
@@ -85,7 +85,7 @@ Partial Public Class frmOptions
         GetTimer05().Enabled = True
     End Sub
 
-    Private Sub OnResetClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnResetClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton64.Click
         If XtraMessageBox.Show("You cannot undo this step. All your settings will be replaced by the default values." & vbNewLine & "" & vbNewLine & _
                                 "Do you want to continue?", "Restore Defaults", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
 
@@ -171,7 +171,7 @@ Partial Public Class frmOptions
         GetComboBox57().SelectedItem = DateSource.GetSettings().GetF12().Name
     End Sub
 
-    Private Sub OnChooseFontClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnChooseFontClicked(sender As System.Object, e As System.EventArgs) Handles Button18.Click
         If GetFontDialog17().ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             GetButton18().Font = GetFontDialog17().Font
         End If
@@ -184,12 +184,12 @@ Partial Public Class frmOptions
         LoadControlsFromSettings()
     End Sub
 
-    Private Sub OnHideClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnHideClicked(sender As System.Object, e As System.EventArgs) Handles Timer05.Tick
         GetPictureBox67().Visible = False
         GetTimer05().Enabled = False
     End Sub
 
-    Private Sub OnNavigationSelected(sender As Object, e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub OnNavigationSelected(sender As Object, e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView66.AfterSelect
         ' Matches on the node caption text exactly as written, including "Elipsis". Any other text
         ' shows the general panel.
         Select Case GetTreeView66().SelectedNode.Text
@@ -223,7 +223,7 @@ Partial Public Class frmOptions
         End Select
     End Sub
 
-    Private Sub OnResetGeneralClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnResetGeneralClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton44.Click
         If XtraMessageBox.Show("Are you sure you want to reset the Special Characters to the default settings?", "Restore Defaults", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
 
         ' Each reset handler changes only the controls, then clicks GetSimpleButton65, so the new
@@ -236,7 +236,7 @@ Partial Public Class frmOptions
 
     End Sub
 
-    Private Sub OnClearRecentClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnClearRecentClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton60.Click
         If XtraMessageBox.Show("Are you sure you want to reset the General options to the default settings?", "Restore Defaults", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
 
         GetCheckEdit61().Checked = False
@@ -244,7 +244,7 @@ Partial Public Class frmOptions
         GetSimpleButton65().PerformClick()
     End Sub
 
-    Private Sub OnResetFontClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnResetFontClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton58.Click
         If XtraMessageBox.Show("Are you sure you want to reset the Message Font to the default setting?", "Restore Defaults", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
 
         ' The default result font is Verdana 9 pt bold.
@@ -253,7 +253,7 @@ Partial Public Class frmOptions
     End Sub
 
 
-    Private Sub OnResetAllFieldsClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnResetAllFieldsClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton45.Click
 
         If XtraMessageBox.Show("Are you sure you want to reset the Special Characters to the default settings?", "Restore Defaults", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
 
@@ -275,7 +275,7 @@ Partial Public Class frmOptions
         GetSimpleButton65().PerformClick()
     End Sub
 
-    Private Sub OnResetThemeClicked(sender As System.Object, e As System.EventArgs)
+    Private Sub OnResetThemeClicked(sender As System.Object, e As System.EventArgs) Handles SimpleButton59.Click
         If XtraMessageBox.Show("Are you sure you want to reset the Title Based Dialog to the default settings?", "Restore Defaults", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then Exit Sub
 
         ' Defaults are update checks on, theme "ThemeX2" and 8 recent files.
@@ -295,7 +295,7 @@ Partial Public Class frmOptions
         End If
     End Sub
 
-    Private Sub OnFlushSettings(sender As Object, e As EventArgs)
+    Private Sub OnFlushSettings(sender As Object, e As EventArgs) Handles SimpleButton73.Click
         DateSource.GetSettings().SaveSettingsDialog()
     End Sub
 End Class

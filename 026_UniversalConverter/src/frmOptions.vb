@@ -32,6 +32,8 @@ Partial Public Class frmOptions
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call.
+        ' The older names are bound to the controls InitializeComponent creates.
+        treeItems = TreeView66 : cmbTheme = ThemeComboBox : nudNumOfRecentFiles = NumOfRecentFilesSpin : btnImportSettings = ImportSettingsButton
         treeItems.SelectedNode = treeItems.Nodes(0)
     End Sub
 
