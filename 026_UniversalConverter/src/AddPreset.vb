@@ -1,6 +1,8 @@
 Public Class AddPreset
 
-    Private _modifierWin As New TemplateModifier
+    Private _modifierWin As frmTemplateEditor
+    ' TemplateManager reads the chosen file under this name.
+    Friend txtTemplateFile As ComponentFactory.Krypton.Toolkit.KryptonTextBox
 
 
     Sub New()
@@ -8,16 +10,17 @@ Public Class AddPreset
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        txtTemplateFile = tbFileName
 
 
 
     End Sub
 
-    Public Property ModifierWin() As TemplateModifier
+    Public Property ModifierWin() As frmTemplateEditor
         Get
             Return _modifierWin
         End Get
-        Set(ByVal value As TemplateModifier)
+        Set(ByVal value As frmTemplateEditor)
             _modifierWin = value
         End Set
     End Property
@@ -55,13 +58,13 @@ Public Class AddPreset
         ' buttons afterwards.
         Me.Close()
         If radCurrent.Checked Then
-            importLevel(Me.ModifierWin, Me, ImportModel.FromCurrent)
+            TemplateManager.RunTemplateCommand(Me.ModifierWin, Me, TemplateCommand.SaveAs)
         ElseIf radNewDoc.Checked Then
-            importLevel(Me.ModifierWin, Me, ImportModel.NewDocument)
+            TemplateManager.RunTemplateCommand(Me.ModifierWin, Me, TemplateCommand.SaveAsUserTemplate)
         Else
             ' Any state other than the two above lands here, which within the shared radio group
             ' means radImport.
-            importLevel(Me.ModifierWin, Me, ImportModel.FromFile)
+            TemplateManager.RunTemplateCommand(Me.ModifierWin, Me, TemplateCommand.SaveDefault)
         End If
 
     End Sub

@@ -3,8 +3,23 @@ Partial Public Class ReportViewer
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    ' The names the template preview (TemplateManager.PreviewTemplate) uses for the editor and its
+    ' buttons.
+    Friend ToolStripButtonOpen, ToolStripButtonSave, ToolStripButtonAbout, ToolStripButtonHelp As ToolStripItem
+    Friend TxtReportText As RichTextBox
+
     Public Sub New()
         InitializeComponent()
+        ToolStripButtonOpen = _buttonOpenFile : ToolStripButtonSave = _buttonSaveFile : ToolStripButtonAbout = _buttonAbout
+        ToolStripButtonHelp = _menuHelpExtRTB_Help : TxtReportText = _rtb
+    End Sub
+
+    ''' <summary>
+    ''' Shows the given RTF in the editor.
+    ''' </summary>
+    Public Sub LoadRtf(ByVal rtf As String)
+        _rtb.Clear()
+        _rtb.Rtf = rtf
     End Sub
 
     'The form overrides dispose to clean up the component list.

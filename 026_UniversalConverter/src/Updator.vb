@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Net
 Imports System.Threading
 
-Public Class Updator
+Public Class frmUpdator
 
     Dim strLocalhost As String = String.Empty
     Dim thrDownload As Thread = Nothing
