@@ -10,8 +10,11 @@ Partial Public Class ReportViewer
 
     Public Sub New()
         InitializeComponent()
-        ToolStripButtonOpen = _buttonOpenFile : ToolStripButtonSave = _buttonSaveFile : ToolStripButtonAbout = _buttonAbout
-        ToolStripButtonHelp = _menuHelpExtRTB_Help : TxtReportText = _rtb
+        ToolStripButtonOpen = _buttonOpenFile
+        ToolStripButtonSave = _buttonSaveFile
+        ToolStripButtonAbout = _buttonAbout
+        ToolStripButtonHelp = _menuHelpExtRTB_Help
+        TxtReportText = _rtb
     End Sub
 
     ''' <summary>

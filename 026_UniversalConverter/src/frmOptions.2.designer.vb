@@ -133,35 +133,97 @@ Partial Class frmOptions
     Friend WithEvents PictureBox67 As System.Windows.Forms.PictureBox
     Friend WithEvents Label68 As System.Windows.Forms.Label
 
-    Private Function GetButton18() As System.Windows.Forms.Button : Return Button18 : End Function
-    Private Function GetCheckEdit61() As DevExpress.XtraEditors.CheckEdit : Return CheckEdit61 : End Function
-    Private Function GetCheckEdit71() As DevExpress.XtraEditors.CheckEdit : Return CheckEdit71 : End Function
-    Private Function GetComboBox46() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox46 : End Function
-    Private Function GetComboBox47() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox47 : End Function
-    Private Function GetComboBox48() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox48 : End Function
-    Private Function GetComboBox49() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox49 : End Function
-    Private Function GetComboBox50() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox50 : End Function
-    Private Function GetComboBox51() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox51 : End Function
-    Private Function GetComboBox52() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox52 : End Function
-    Private Function GetComboBox53() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox53 : End Function
-    Private Function GetComboBox54() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox54 : End Function
-    Private Function GetComboBox55() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox55 : End Function
-    Private Function GetComboBox56() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox56 : End Function
-    Private Function GetComboBox57() As DevExpress.XtraEditors.ComboBoxEdit : Return ComboBox57 : End Function
-    Private Function GetFontDialog17() As System.Windows.Forms.FontDialog : Return FontDialog17 : End Function
-    Private Function GetPanel09() As System.Windows.Forms.Panel : Return Panel09 : End Function
-    Private Function GetPictureBox67() As System.Windows.Forms.PictureBox : Return PictureBox67 : End Function
-    Private Function GetScientificSymbolEdit() As DevExpress.XtraEditors.TextEdit : Return TextEdit72 : End Function
-    Private Function GetScrollHost02() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost02 : End Function
-    Private Function GetScrollHost06() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost06 : End Function
-    Private Function GetScrollHost11() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost11 : End Function
-    Private Function GetScrollHost13() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost13 : End Function
-    Private Function GetScrollHost15() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost15 : End Function
-    Private Function GetScrollHost20() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost20 : End Function
-    Private Function GetScrollHost36() As DevExpress.XtraEditors.XtraScrollableControl : Return ScrollHost36 : End Function
-    Private Function GetSimpleButton65() As DevExpress.XtraEditors.SimpleButton : Return SimpleButton65 : End Function
-    Private Function GetSpinEdit43() As DevExpress.XtraEditors.SpinEdit : Return SpinEdit43 : End Function
-    Private Function GetTimer05() As System.Windows.Forms.Timer : Return Timer05 : End Function
-    Private Function GetTreeView66() As System.Windows.Forms.TreeView : Return TreeView66 : End Function
-    Private Function GetZeroResultCheckEdit() As DevExpress.XtraEditors.CheckEdit : Return CheckEdit62 : End Function
+    Private Function GetButton18() As System.Windows.Forms.Button
+        Return Button18
+    End Function
+    Private Function GetCheckEdit61() As DevExpress.XtraEditors.CheckEdit
+        Return CheckEdit61
+    End Function
+    Private Function GetCheckEdit71() As DevExpress.XtraEditors.CheckEdit
+        Return CheckEdit71
+    End Function
+    Private Function GetComboBox46() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox46
+    End Function
+    Private Function GetComboBox47() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox47
+    End Function
+    Private Function GetComboBox48() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox48
+    End Function
+    Private Function GetComboBox49() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox49
+    End Function
+    Private Function GetComboBox50() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox50
+    End Function
+    Private Function GetComboBox51() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox51
+    End Function
+    Private Function GetComboBox52() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox52
+    End Function
+    Private Function GetComboBox53() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox53
+    End Function
+    Private Function GetComboBox54() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox54
+    End Function
+    Private Function GetComboBox55() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox55
+    End Function
+    Private Function GetComboBox56() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox56
+    End Function
+    Private Function GetComboBox57() As DevExpress.XtraEditors.ComboBoxEdit
+        Return ComboBox57
+    End Function
+    Private Function GetFontDialog17() As System.Windows.Forms.FontDialog
+        Return FontDialog17
+    End Function
+    Private Function GetPanel09() As System.Windows.Forms.Panel
+        Return Panel09
+    End Function
+    Private Function GetPictureBox67() As System.Windows.Forms.PictureBox
+        Return PictureBox67
+    End Function
+    Private Function GetScientificSymbolEdit() As DevExpress.XtraEditors.TextEdit
+        Return TextEdit72
+    End Function
+    Private Function GetScrollHost02() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost02
+    End Function
+    Private Function GetScrollHost06() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost06
+    End Function
+    Private Function GetScrollHost11() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost11
+    End Function
+    Private Function GetScrollHost13() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost13
+    End Function
+    Private Function GetScrollHost15() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost15
+    End Function
+    Private Function GetScrollHost20() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost20
+    End Function
+    Private Function GetScrollHost36() As DevExpress.XtraEditors.XtraScrollableControl
+        Return ScrollHost36
+    End Function
+    Private Function GetSimpleButton65() As DevExpress.XtraEditors.SimpleButton
+        Return SimpleButton65
+    End Function
+    Private Function GetSpinEdit43() As DevExpress.XtraEditors.SpinEdit
+        Return SpinEdit43
+    End Function
+    Private Function GetTimer05() As System.Windows.Forms.Timer
+        Return Timer05
+    End Function
+    Private Function GetTreeView66() As System.Windows.Forms.TreeView
+        Return TreeView66
+    End Function
+    Private Function GetZeroResultCheckEdit() As DevExpress.XtraEditors.CheckEdit
+        Return CheckEdit62
+    End Function
 End Class

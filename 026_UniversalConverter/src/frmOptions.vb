@@ -33,7 +33,10 @@ Partial Public Class frmOptions
 
         'Add any initialization after the InitializeComponent() call.
         ' The older names are bound to the controls InitializeComponent creates.
-        treeItems = TreeView66 : cmbTheme = ThemeComboBox : nudNumOfRecentFiles = NumOfRecentFilesSpin : btnImportSettings = ImportSettingsButton
+        treeItems = TreeView66
+        cmbTheme = ThemeComboBox
+        nudNumOfRecentFiles = NumOfRecentFilesSpin
+        btnImportSettings = ImportSettingsButton
         treeItems.SelectedNode = treeItems.Nodes(0)
     End Sub
 
