@@ -428,10 +428,10 @@ Namespace Conversions
             End Get
         End Property
 
-        Public Sub BeforeSave(ByRef State As State, Optional Host As IHost = Nothing) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
+        Public Sub BeforeSave(ByRef State As State, Host As IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
         End Sub
 
-        Public Sub AfterOpen(State As State, Optional Host As IHost = Nothing) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
+        Public Sub AfterOpen(State As State, Host As IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
         End Sub
 
         Public ReadOnly Property NeedsInternet As Boolean Implements UCPluginBase.Interfaces.IConversion.NeedsInternet

@@ -238,7 +238,7 @@ Namespace Conversions
         End Get
     End Property
 
-    Public Function DefineOtherArgs() As String()
+    Public Function DefineOtherArgs() As String() Implements UCPluginBase.Interfaces.IConversion.DefineOtherArgs
 
     End Function
 
