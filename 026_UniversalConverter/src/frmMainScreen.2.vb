@@ -32,10 +32,142 @@ Partial Public Class frmMainScreen
 
 #End Region
 
+#Region "-accessors-"
+
+    Private Sub SetConversionData(ByVal value As ConversionData)
+        ConversionData = value
+    End Sub
+
+    Private Sub SetHintTooltip(ByVal value As ToolTip)
+        HintTooltip = value
+    End Sub
+
+    ' Each accessor returns the control InitializeComponent creates for that role. Where the
+    ' name differs, the target is the item with the same place in the menus or toolbar: the
+    ' F2, F7 and F9 shortcut items, the Next and Save As items, and the drop-down's Open,
+    ' Help and quick-select entries.
+    Friend Function GetActionButton1() As SimpleButton : Return ActionButton1 : End Function
+    Friend Function GetActionButton2() As SimpleButton : Return ActionButton2 : End Function
+    Friend Function GetActionButton3() As SimpleButton : Return ActionButton3 : End Function
+    Friend Function GetButtonEditor1() As PlainCalcEdit : Return ButtonEditor1 : End Function
+    Friend Function GetChoiceBox1() As ComboBoxEdit : Return ChoiceBox1 : End Function
+    Friend Function GetChoiceBox2() As ComboBoxEdit : Return ChoiceBox2 : End Function
+    Friend Function GetConversionCombo() As ComboBoxEdit : Return ConversionCombo : End Function
+    Friend Function GetCountSpinner() As SpinEdit : Return CountSpinner : End Function
+    Friend Function GetFirstCheckBox() As CheckEdit : Return FirstCheckBox : End Function
+    Friend Function GetSecondCheckBox() As CheckEdit : Return SecondCheckBox : End Function
+    Friend Function GetThirdCheckBox() As CheckEdit : Return ThirdCheckBox : End Function
+    Friend Function GetOutputMemo() As MemoEdit : Return OutputMemo : End Function
+    Friend Function GetInputMemo() As MemoEdit : Return InputMemo : End Function
+    Friend Function GetMainTabs() As DevExpress.XtraTab.XtraTabControl : Return MainTabs : End Function
+    Friend Function GetOutputTabPage() As DevExpress.XtraTab.XtraTabPage : Return OutputTabPage : End Function
+    Friend Function GetTemplateList() As ListBoxControl : Return TemplateList : End Function
+    Friend Function GetSecondaryButton() As SimpleButton : Return SecondaryButton : End Function
+    Friend Function GetProgressBar1() As MarqueeProgressBarControl : Return ProgressBar1 : End Function
+    Friend Function GetMainMenuStrip() As MenuStrip : Return MainMenuBar : End Function
+    Friend Function GetToolStrip() As ToolStrip : Return ToolStrip : End Function
+    Friend Function GetStatusStrip1() As StatusStrip : Return StatusStrip1 : End Function
+    Friend Function GetToolbarButton1() As ToolStripButton : Return ToolbarButton1 : End Function
+    Friend Function GetToolbarButton2() As ToolStripButton : Return ToolbarButton2 : End Function
+    Friend Function GetToolbarButton3() As ToolStripButton : Return ToolbarButton3 : End Function
+    Friend Function GetToolbarButton4() As ToolStripButton : Return ToolbarButton4 : End Function
+    Friend Function GetToolbarButton5() As ToolStripButton : Return ToolbarButton5 : End Function
+    Friend Function GetToolbarButton6() As ToolStripButton : Return ToolbarButton6 : End Function
+    Friend Function GetToolbarButton7() As ToolStripButton : Return ToolbarButton7 : End Function
+    Friend Function GetToolButton1() As ToolStripButton : Return ToolButton1 : End Function
+    Friend Function GetToolButton2() As ToolStripButton : Return ToolButton2 : End Function
+    Friend Function GetToolbarSeparator4() As ToolStripSeparator : Return ToolbarSeparator4 : End Function
+    Friend Function GetQuickSelectButton() As ToolStripLabel : Return ToolLabel1 : End Function
+    Friend Function GetNewMenuItem() As ToolStripMenuItem : Return NewMenuItem : End Function
+    Friend Function GetMenuItem72() As ToolStripMenuItem : Return MenuItem72 : End Function
+    Friend Function GetSliderItem() As ToolStripMenuItem : Return MenuItem82 : End Function
+    Friend Function GetMenuItem23() As ToolStripMenuItem : Return MenuItem23 : End Function
+    Friend Function GetMenuItem25() As ToolStripMenuItem : Return MenuItem222 : End Function
+    Friend Function GetEditMenuItem() As ToolStripMenuItem : Return MenuItem222 : End Function
+    Friend Function GetMenuItem24() As ToolStripMenuItem : Return MenuItem24 : End Function
+    Friend Function GetMenuItem29() As ToolStripMenuItem : Return MenuItem29 : End Function
+    Friend Function GetMenuItem30() As ToolStripMenuItem : Return MenuItem30 : End Function
+    Friend Function GetMenuItem31() As ToolStripMenuItem : Return MenuItem31 : End Function
+    Friend Function GetOpenMenuItem() As ToolStripMenuItem : Return CheckableMenuItem2 : End Function
+    Friend Function GetCheckableMenuItem3() As ToolStripMenuItem : Return CheckableMenuItem3 : End Function
+    Friend Function GetCheckableMenuItem4() As ToolStripMenuItem : Return CheckableMenuItem4 : End Function
+    Friend Function GetMenuItem192() As ToolStripMenuItem : Return MenuItem192 : End Function
+    Friend Function GetMenuItem202() As ToolStripMenuItem : Return MenuItem202 : End Function
+    Friend Function GetMenuItem21() As ToolStripMenuItem : Return MenuItem21 : End Function
+    Friend Function GetMenuItem1() As ToolStripMenuItem : Return MenuItem1 : End Function
+    Friend Function GetMenuItem28() As ToolStripMenuItem : Return MenuItem28 : End Function
+    Friend Function GetHelpMenuItem() As ToolStripMenuItem : Return CheckableMenuItem5 : End Function
+    Friend Function GetMenuItem32() As ToolStripMenuItem : Return MenuItem32 : End Function
+    Friend Function GetMenuItem102() As ToolStripMenuItem : Return MenuItem102 : End Function
+    Friend Function GetMenuItem112() As ToolStripMenuItem : Return MenuItem11 : End Function
+    Friend Function GetMenuItem122() As ToolStripMenuItem : Return MenuItem122 : End Function
+    Friend Function GetMenuItem132() As ToolStripMenuItem : Return MenuItem132 : End Function
+    Friend Function GetMenuItem14() As ToolStripMenuItem : Return MenuItem14 : End Function
+    Friend Function GetMenuItem152() As ToolStripMenuItem : Return MenuItem152 : End Function
+    Friend Function GetMenuItem16() As ToolStripMenuItem : Return MenuItemF7 : End Function
+    Friend Function GetMenuItem17() As ToolStripMenuItem : Return MenuItem17 : End Function
+    Friend Function GetMenuItem18() As ToolStripMenuItem : Return MenuItemF9 : End Function
+    Friend Function GetMenuItem19() As ToolStripMenuItem : Return MenuItem19 : End Function
+    Friend Function GetMenuItem20() As ToolStripMenuItem : Return MenuItem20 : End Function
+    Friend Function GetMenuItem212() As ToolStripMenuItem : Return MenuItem212 : End Function
+
+#End Region
+
+#Region "-host-"
+
+    Private Sub ShowHostFeedback(ByVal message As String, ByVal title As String, ByVal type As IHost.FeedbackType) Implements IHost.ShowFeedback
+        Dim icon As MessageBoxIcon = MessageBoxIcon.Error
+        If type = IHost.FeedbackType.Warning Then icon = MessageBoxIcon.Warning
+        If type = IHost.FeedbackType.Information OrElse type = IHost.FeedbackType.ConversionPerformed Then icon = MessageBoxIcon.Information
+        XtraMessageBox.Show(message, title, MessageBoxButtons.OK, icon)
+    End Sub
+
+    Private Sub ShowInvalidEntryError(ByVal conversion As IConversion) Implements IHost.ShowInvalidEntryError
+        XtraMessageBox.Show("The value entered is not valid for this conversion.", conversion.Name, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+    End Sub
+
+    Private ReadOnly Property InvalidEntryErrorMessage As String Implements IHost.InvalidEntryErrorMessage
+        Get
+            Return "Invalid entry"
+        End Get
+    End Property
+
+    Private ReadOnly Property TryAgainLaterMessage As String Implements IHost.TryAgainLaterMessage
+        Get
+            Return "Please try again later."
+        End Get
+    End Property
+
+#End Region
+
+#Region "-form events-"
+
+    Private Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        AppUtilities.CopyDefaultFiles()
+    End Sub
+
+    ''' <summary>
+    ''' The screen starts in its reset state. This runs once the form is visible, so the focus set
+    ''' by the reset takes effect.
+    ''' </summary>
+    Private Sub OnShown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        AppUtilities.ResetMainScreen(Me)
+    End Sub
+
+    ''' <summary>
+    ''' The view choices made on the main screen are kept in the settings file.
+    ''' </summary>
+    Private Sub OnFormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        UCSettings.ReadSettingsFromScreen(Me, DateSource.GetSettings())
+        DateSource.GetSettings().SaveToFile(Me, String.Empty)
+    End Sub
+
+#End Region
+
 #Region "-Click methods-"
 
 
-    Private Sub OpenConversionSelector(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenConversionSelector(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton3.Click
         Dim ci As New frmSelectConversion
         ConversionManager.SetSelectConversionForm(ci)
         ci.ShowDialog()
@@ -47,14 +179,14 @@ Partial Public Class frmMainScreen
     ''' Both selections are read before either is set, because setting one first would lose its old
     ''' value.
     ''' </summary>
-    Private Sub SwapComboSelections(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SwapComboSelections(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton1.Click
         Dim detemp As Object = ChoiceBox2.SelectedItem
         Dim retemp As Object = ChoiceBox1.SelectedItem
         ChoiceBox2.SelectedItem = retemp
         ChoiceBox1.SelectedItem = detemp
     End Sub
 
-    Private Sub ApplyPluginLayout(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ApplyPluginLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton2.Click
         ConversionManager.RunConversion(Me)
     End Sub
 
@@ -95,7 +227,7 @@ Partial Public Class frmMainScreen
         tssMain.Text = StringTable.GetString(-1266326248) & DateSource.Decimals.ToString() & StringTable.GetString(-1266326257)
     End Sub
 
-    Private Sub RefreshMainScreen(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetButton.Click
+    Private Sub RefreshMainScreen(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetButton.Click, MenuItem242.Click
         ' Bracketed by the IntPtr.Zero call below. Keep the pair together around any change to the
         ' reset.
         DateSource.LockWindowUpdate(Me.Handle)
@@ -103,27 +235,27 @@ Partial Public Class frmMainScreen
         DateSource.LockWindowUpdate(IntPtr.Zero)
     End Sub
 
-    Private Sub ShowAboutBox(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowAboutBox(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
         Dim p As New frmAboutUC
         p.ShowDialog()
     End Sub
 
-    Private Sub ShowReportViewer(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowReportViewer(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem92.Click
         Dim a As New frmReportViewer
         a.ShowDialog()
     End Sub
 
-    Private Sub ShowTemplateEditor(ByVal sender As Object, ByVal e As System.EventArgs) Handles TemplateButton.Click
+    Private Sub ShowTemplateEditor(ByVal sender As Object, ByVal e As System.EventArgs) Handles TemplateButton.Click, MenuItem10.Click
         Dim t As New frmTemplateEditor
 
         t.ShowDialog()
     End Sub
 
-    Private Sub OpenConversionPlugin(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenConversionPlugin(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem6.Click, ToolbarButton2.Click
         UCConversion.OpenConversion(Me)
     End Sub
 
-    Private Sub LaunchConversionPlugin(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LaunchConversionPlugin(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem72.Click, ToolbarButton3.Click
         ' ChoiceBox2 is passed before ChoiceBox1, in the same order as the other two State
         ' constructions.
         Dim c As New UCConversion(New UCPluginBase.State(ButtonEditor1.Text, ChoiceBox2.SelectedItem, ChoiceBox1.SelectedItem, DateSource.CurrentPlugin, Nothing), Me)
@@ -131,7 +263,7 @@ Partial Public Class frmMainScreen
     End Sub
 
 
-    Private Sub LaunchConversionPluginAsNew(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LaunchConversionPluginAsNew(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem82.Click
         ' Decimals is taken from the spin box before saving, which LaunchConversionPlugin does not
         ' do. The True argument is the only other difference between them.
         DateSource.Decimals = CInt(DecimalsSpin.Value)
@@ -141,35 +273,35 @@ Partial Public Class frmMainScreen
 
     End Sub
 
-    Private Sub ClickRunButton(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ClickRunButton(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem232.Click, ToolbarButton4.Click
         ' Goes through PerformClick so the same handlers run as for a real click.
         ActionButton2.PerformClick()
     End Sub
 
-    Private Sub MoveItemUp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MoveItemUp(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem23.Click, ToolButton1.Click
         DateSource.LockWindowUpdate(Me.Handle)
         HistoryManager.Navigate(Me, HistoryManager.NavigationDirection.Up)
         DateSource.LockWindowUpdate(IntPtr.Zero)
     End Sub
 
-    Private Sub MoveItemDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub MoveItemDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem222.Click, ToolButton2.Click
         DateSource.LockWindowUpdate(Me.Handle)
         HistoryManager.Navigate(Me, HistoryManager.NavigationDirection.Down)
         DateSource.LockWindowUpdate(IntPtr.Zero)
     End Sub
 
-    Private Sub ResetListOrder(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetListOrder(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem24.Click, ToolbarButton5.Click
         DateSource.LockWindowUpdate(Me.Handle)
         HistoryManager.RestoreStack(Me)
         DateSource.LockWindowUpdate(IntPtr.Zero)
     End Sub
 
-    Private Sub ShowConversionInfo(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowConversionInfo(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem62.Click, ToolbarButton6.Click
         Dim i As New frmConversionInfo
         i.ShowDialog()
     End Sub
 
-    Private Sub OpenUserGuide(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenUserGuide(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem12.Click, ToolbarButton7.Click
         Try
             ' The guide is looked up next to the executable. Any failure to start it shows the
             ' same message.
@@ -179,7 +311,7 @@ Partial Public Class frmMainScreen
         End Try
     End Sub
 
-    Private Sub InstallLicense(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub InstallLicense(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem13.Click
         Dim proEdition As LicenseInfo
         Dim bin As String = String.Format(StringTable.GetString(-1266321538), IO.Directory.GetParent(My.Computer.FileSystem.SpecialDirectories.AllUsersApplicationData))
 
@@ -202,7 +334,8 @@ Partial Public Class frmMainScreen
         End If
     End Sub
 
-    Private Sub RunMenuCommand(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunMenuCommand(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem102.Click, MenuItem11.Click, MenuItem122.Click, MenuItem132.Click, MenuItem14.Click, MenuItem152.Click, _
+        MenuItemF7.Click, MenuItem17.Click, MenuItemF9.Click, MenuItem19.Click, MenuItem20.Click, MenuItem212.Click
         ' CType throws InvalidCastException for any other sender, so wire this only to menu items.
         ' The item's text is passed as the conversion name.
         Dim item As ToolStripMenuItem = CType(sender, ToolStripMenuItem)
@@ -210,20 +343,20 @@ Partial Public Class frmMainScreen
         ConversionManager.SelectConversion(Me, item.Text)
     End Sub
 
-    Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ExitApplication(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem26.Click
         Me.Close()
     End Sub
 
-    Private Sub ToggleToolbarVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleToolbarVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem29.Click
         ' Visibility follows the item's checked state at the time of the click.
         ToolStrip.Visible = MenuItem29.Checked
     End Sub
 
-    Private Sub ToggleSecondStripVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleSecondStripVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem30.Click
         StatusStrip1.Visible = MenuItem30.Checked
     End Sub
 
-    Private Sub LockToolStripGrips(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LockToolStripGrips(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem31.Click
         ' Only Checked hides the grips. Unchecked and Indeterminate both show them on all three
         ' strips.
         If MenuItem31.CheckState = CheckState.Checked Then
@@ -241,7 +374,7 @@ Partial Public Class frmMainScreen
     ''' The save prompt appears only with pending changes, a current plugin and AllowsSave. The
     ''' reset below runs whatever the answer, so declining discards the changes.
     ''' </summary>
-    Private Sub ResetConversion(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseItem.Click
+    Private Sub ResetConversion(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseItem.Click, MenuItem5.Click, ToolbarButton1.Click
         If DateSource.ChangeTracker.HasChanges Then
             If Not DateSource.CurrentPlugin Is Nothing Then
                 If DateSource.CurrentPlugin.AllowsSave Then
@@ -268,22 +401,22 @@ Partial Public Class frmMainScreen
         DateSource.LockWindowUpdate(IntPtr.Zero)
     End Sub
 
-    Private Sub ShowConversionRequest(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowConversionRequest(ByVal sender As Object, ByVal e As System.EventArgs) Handles WindowMenuItem.Click
         Dim frm As New frmConversionRequest
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowFeatureRequest(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowFeatureRequest(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem52.Click
         Dim frm As New frmFeatureRequest
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowMyNotes(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowMyNotes(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem7.Click
         Dim frm As New frmMyNotes
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowUpdater(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowUpdater(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem142.Click
         Dim frm As New frmUpdator()
         ' Set before ShowDialog so the updater knows it was opened from inside the program.
         frm.InProgram = True
@@ -299,27 +432,27 @@ Partial Public Class frmMainScreen
         End Try
     End Sub
 
-    Private Sub ShowWhatsNew(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowWhatsNew(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem172.Click
         Dim frm As New frmWhatsNew
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowBugReport(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowBugReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem15.Click
         Dim frm As New frmBugReport
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowFeedback(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowFeedback(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem16.Click
         Dim frm As New frmFeedback
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowOptions(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowOptions(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
         Dim frm As New frmOptions()
         frm.ShowDialog()
     End Sub
 
-    Private Sub OpenSupportLink(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenSupportLink(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem272.Click
         Try
             System.Diagnostics.Process.Start(StringTable.GetString(-1266411147))
         Catch ex As Exception
@@ -327,12 +460,12 @@ Partial Public Class frmMainScreen
         End Try
     End Sub
 
-    Private Sub ShowOnlineSearch(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowOnlineSearch(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem262.Click
         Dim frm As New frmSearchUCOnline()
         frm.ShowDialog()
     End Sub
 
-    Private Sub ShowOptionsNode(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowOptionsNode(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem22.Click
         Dim opt As New frmOptions()
         ' Nodes(0) throws if a level is empty. A key that matches no node gives Nothing, which
         ' leaves no node selected. The node is chosen before the dialog opens.

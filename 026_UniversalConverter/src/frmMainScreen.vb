@@ -74,6 +74,21 @@ Partial Public Class frmMainScreen
         ' This call is required by the Windows Form Designer.
         Me.InitializeComponent()
 
+        ' The descriptive names are bound to the controls InitializeComponent creates. Being
+        ' WithEvents fields, this also attaches their Handles clauses.
+        ResultBox = OutputMemo
+        DecimalsSpin = CountSpinner
+        MixedFractionCheck = FirstCheckBox
+        ScientificNotationCheck = SecondCheckBox
+        ThousandSeparatorsCheck = ThirdCheckBox
+        RoundOffButton = RunButton
+        ResetButton = RefreshButton
+        MainMenuStrip = MainMenuBar
+        CloseItem = NewMenuItem
+        ForumItem = WebsiteMenuItem
+        LanguageBox = NotesEditor
+        DetectLanguageButton = PrimaryButton
+
         ' Settings are read from DateSource below, so wait until it reports not busy. DoEvents
         ' keeps the UI thread pumping messages meanwhile. If IsBusy never clears, the constructor
         ' does not return.

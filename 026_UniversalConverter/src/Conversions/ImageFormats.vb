@@ -226,13 +226,13 @@ Namespace Conversions
                 "Selecting types are as easy as performing this conversion and pressing the available button at the bottom of the tool to save to location."
             ToolTip.Items.Add(TitleItem)
             ToolTip.Items.Add(Items)
-            My.Forms.MainForm.sle_From.SuperTip = ToolTip
+            My.Forms.frmMainScreen.ChoiceBox2.SuperTip = ToolTip
             ' The path box is disabled, so a path only arrives through the picker.
-            My.Forms.MainForm.txt_Input.Enabled = False
-            My.Forms.MainForm.sle_From.Properties.Buttons(0).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close
+            My.Forms.frmMainScreen.ButtonEditor1.Enabled = False
+            My.Forms.frmMainScreen.ChoiceBox2.Properties.Buttons(0).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Close
             ' This is paired with the RemoveHandler in DeInitialize. Without that removal, a
             ' second Initialize would attach the picker twice and open two dialogues per click.
-            AddHandler My.Forms.MainForm.sle_From.ButtonClick, AddressOf OnPickButtonClick
+            AddHandler My.Forms.frmMainScreen.ChoiceBox2.ButtonClick, AddressOf OnPickButtonClick
         End Sub
 
         ''' <summary>
@@ -241,9 +241,9 @@ Namespace Conversions
         Public Sub OnPickButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
             Dim FromFile As String = GetImageInFileFromFS()
             If FromFile <> String.Empty Then
-                My.Forms.MainForm.txt_Input.Text = FromFile
+                My.Forms.frmMainScreen.ButtonEditor1.Text = FromFile
                 ' This label is fixed and does not change with the picked format.
-                My.Forms.MainForm.sle_From.Text = "Bitmap Image (Automatic)"
+                My.Forms.frmMainScreen.ChoiceBox2.Text = "Bitmap Image (Automatic)"
             End If
         End Sub
 
@@ -308,7 +308,7 @@ Namespace Conversions
         End Property
 
         Public Sub DeInitialize(ByRef e As Interfaces.IHost) Implements Interfaces.IConversion.DeInitialize
-            RemoveHandler My.Forms.MainForm.sle_From.ButtonClick, AddressOf OnPickButtonClick
+            RemoveHandler My.Forms.frmMainScreen.ChoiceBox2.ButtonClick, AddressOf OnPickButtonClick
         End Sub
 
     End Class

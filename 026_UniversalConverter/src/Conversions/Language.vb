@@ -45,7 +45,7 @@ Namespace Conversions
                 Return "Miscellaneous Error"
             End Try
             Try
-                My.Forms.MainForm.UseWaitCursor = True
+                My.Forms.frmMainScreen.UseWaitCursor = True
                 ' Enum.Parse needs each list string to match a Translator.Language member name
                 ' exactly. A mismatch throws and lands in the catch below, as do service failures.
                 Dim Translated As String = tran.Translate(English, System.Enum.Parse(GetType(Translator.Language), Froms), System.Enum.Parse(GetType(Translator.Language), Tos))
@@ -56,7 +56,7 @@ Namespace Conversions
                 WasHandled = True
                 Return "Oops something went wrong."
             Finally
-                My.Forms.MainForm.UseWaitCursor = False
+                My.Forms.frmMainScreen.UseWaitCursor = False
             End Try
         End Function
 
@@ -93,13 +93,13 @@ Namespace Conversions
         ''' steps.
         ''' </summary>
         Public Sub Initialize(ByRef e As Interfaces.IHost) Implements Interfaces.IConversion.Initialize
-            My.Forms.MainForm.txt_Input_To.Visible = True
-            My.Forms.MainForm.txt_Input_To.BringToFront()
-            My.Forms.MainForm.txt_Input_Middle.Enabled = False
-            My.Forms.MainForm.btn_Extra.Visible = True
+            My.Forms.frmMainScreen.LanguageBox.Visible = True
+            My.Forms.frmMainScreen.LanguageBox.BringToFront()
+            My.Forms.frmMainScreen.ButtonEditor1.Enabled = False
+            My.Forms.frmMainScreen.DetectLanguageButton.Visible = True
             ' This is paired with the RemoveHandler in DeInitialize. Without that removal, a
             ' repeat Initialize would run detection twice per click.
-            AddHandler My.Forms.MainForm.btn_Extra.Click, AddressOf OnTranslateClick
+            AddHandler My.Forms.frmMainScreen.DetectLanguageButton.Click, AddressOf OnTranslateClick
             activeHost = e
         End Sub
 
@@ -117,14 +117,14 @@ Namespace Conversions
 
         ''' <summary>
         ''' This replaces the host checks because OverrideDefaultValidation is True. Both language
-        ''' selections and the txt_Input_To box must be filled.
+        ''' selections and the LanguageBox must be filled.
         ''' </summary>
         Public Function PerformValidation(ByVal e As Interfaces.IHost) As Boolean Implements Interfaces.IConversion.PerformValidation
-            If My.Forms.MainForm.sle_From.SelectedItem Is Nothing OrElse My.Forms.MainForm.sle_To.SelectedItem Is Nothing Then
+            If My.Forms.frmMainScreen.ChoiceBox2.SelectedItem Is Nothing OrElse My.Forms.frmMainScreen.ChoiceBox1.SelectedItem Is Nothing Then
                 MessageBoxes.ShowInvalidInputWarning()
                 Return False
             End If
-            If String.IsNullOrWhiteSpace(My.Forms.MainForm.txt_Input_To.Text) Then
+            If String.IsNullOrWhiteSpace(My.Forms.frmMainScreen.LanguageBox.Text) Then
                 e.ShowFeedback("Please provide some input in the box above." & System.Environment.NewLine &
                                "Entering text in there that you want to translate.", "Please provide some input", Interfaces.IHost.FeedbackType.AnErrorOccured)
                 Return False
@@ -175,29 +175,29 @@ Namespace Conversions
         End Property
 
         Public Sub DeInitialize(ByRef e As Interfaces.IHost) Implements Interfaces.IConversion.DeInitialize
-            My.Forms.MainForm.txt_Input_To.SendToBack()
-            My.Forms.MainForm.txt_Input_To.Visible = False
-            My.Forms.MainForm.txt_Input_Middle.Enabled = True
-            My.Forms.MainForm.btn_Extra.Visible = False
+            My.Forms.frmMainScreen.LanguageBox.SendToBack()
+            My.Forms.frmMainScreen.LanguageBox.Visible = False
+            My.Forms.frmMainScreen.ButtonEditor1.Enabled = True
+            My.Forms.frmMainScreen.DetectLanguageButton.Visible = False
             ' Clears the text so that the next plugin starts with an empty box.
-            My.Forms.MainForm.txt_Input_To.Text = String.Empty
-            RemoveHandler My.Forms.MainForm.btn_Extra.Click, AddressOf OnTranslateClick
+            My.Forms.frmMainScreen.LanguageBox.Text = String.Empty
+            RemoveHandler My.Forms.frmMainScreen.DetectLanguageButton.Click, AddressOf OnTranslateClick
         End Sub
 
         ''' <summary>
-        ''' Detects the language of txt_Input_To and selects it as the source.
+        ''' Detects the language of LanguageBox and selects it as the source.
         ''' </summary>
         Public Sub OnTranslateClick(ByVal sender As Object, ByVal e As System.EventArgs)
-            If String.IsNullOrWhiteSpace(My.Forms.MainForm.txt_Input_To.Text) Then
+            If String.IsNullOrWhiteSpace(My.Forms.frmMainScreen.LanguageBox.Text) Then
                 activeHost.ShowFeedback("Please type something to translate into the textbox above.", "Language Recognised", Interfaces.IHost.FeedbackType.AnErrorOccured)
             Else
-                My.Forms.MainForm.UseWaitCursor = True
-                Dim DetectedLanguage As String = tran.DetectLanguage(My.Forms.MainForm.txt_Input_To.Text)
-                My.Forms.MainForm.UseWaitCursor = False
+                My.Forms.frmMainScreen.UseWaitCursor = True
+                Dim DetectedLanguage As String = tran.DetectLanguage(My.Forms.frmMainScreen.LanguageBox.Text)
+                My.Forms.frmMainScreen.UseWaitCursor = False
                 ' The detected name is only applied when it is one of the listed choices.
                 ' Otherwise nothing is shown.
-                If My.Forms.MainForm.sle_From.Properties.Items.Contains(DetectedLanguage) Then
-                    My.Forms.MainForm.sle_From.Text = DetectedLanguage
+                If My.Forms.frmMainScreen.ChoiceBox2.Properties.Items.Contains(DetectedLanguage) Then
+                    My.Forms.frmMainScreen.ChoiceBox2.Text = DetectedLanguage
                     activeHost.ShowFeedback("Language Recognised:" & System.Environment.NewLine & DetectedLanguage, "Language Recognised", Interfaces.IHost.FeedbackType.ConversionPerformed)
                 End If
             End If
