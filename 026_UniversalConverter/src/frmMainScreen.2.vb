@@ -46,70 +46,198 @@ Partial Public Class frmMainScreen
     ' name differs, the target is the item with the same place in the menus or toolbar: the
     ' F2, F7 and F9 shortcut items, the Next and Save As items, and the drop-down's Open,
     ' Help and quick-select entries.
-    Friend Function GetActionButton1() As SimpleButton : Return ActionButton1 : End Function
-    Friend Function GetActionButton2() As SimpleButton : Return ActionButton2 : End Function
-    Friend Function GetActionButton3() As SimpleButton : Return ActionButton3 : End Function
-    Friend Function GetButtonEditor1() As PlainCalcEdit : Return ButtonEditor1 : End Function
-    Friend Function GetChoiceBox1() As ComboBoxEdit : Return ChoiceBox1 : End Function
-    Friend Function GetChoiceBox2() As ComboBoxEdit : Return ChoiceBox2 : End Function
-    Friend Function GetConversionCombo() As ComboBoxEdit : Return ConversionCombo : End Function
-    Friend Function GetCountSpinner() As SpinEdit : Return CountSpinner : End Function
-    Friend Function GetFirstCheckBox() As CheckEdit : Return FirstCheckBox : End Function
-    Friend Function GetSecondCheckBox() As CheckEdit : Return SecondCheckBox : End Function
-    Friend Function GetThirdCheckBox() As CheckEdit : Return ThirdCheckBox : End Function
-    Friend Function GetOutputMemo() As MemoEdit : Return OutputMemo : End Function
-    Friend Function GetInputMemo() As MemoEdit : Return InputMemo : End Function
-    Friend Function GetMainTabs() As DevExpress.XtraTab.XtraTabControl : Return MainTabs : End Function
-    Friend Function GetOutputTabPage() As DevExpress.XtraTab.XtraTabPage : Return OutputTabPage : End Function
-    Friend Function GetTemplateList() As ListBoxControl : Return TemplateList : End Function
-    Friend Function GetSecondaryButton() As SimpleButton : Return SecondaryButton : End Function
-    Friend Function GetProgressBar1() As MarqueeProgressBarControl : Return ProgressBar1 : End Function
-    Friend Function GetMainMenuStrip() As MenuStrip : Return MainMenuBar : End Function
-    Friend Function GetToolStrip() As ToolStrip : Return ToolStrip : End Function
-    Friend Function GetStatusStrip1() As StatusStrip : Return StatusStrip1 : End Function
-    Friend Function GetToolbarButton1() As ToolStripButton : Return ToolbarButton1 : End Function
-    Friend Function GetToolbarButton2() As ToolStripButton : Return ToolbarButton2 : End Function
-    Friend Function GetToolbarButton3() As ToolStripButton : Return ToolbarButton3 : End Function
-    Friend Function GetToolbarButton4() As ToolStripButton : Return ToolbarButton4 : End Function
-    Friend Function GetToolbarButton5() As ToolStripButton : Return ToolbarButton5 : End Function
-    Friend Function GetToolbarButton6() As ToolStripButton : Return ToolbarButton6 : End Function
-    Friend Function GetToolbarButton7() As ToolStripButton : Return ToolbarButton7 : End Function
-    Friend Function GetToolButton1() As ToolStripButton : Return ToolButton1 : End Function
-    Friend Function GetToolButton2() As ToolStripButton : Return ToolButton2 : End Function
-    Friend Function GetToolbarSeparator4() As ToolStripSeparator : Return ToolbarSeparator4 : End Function
-    Friend Function GetQuickSelectButton() As ToolStripLabel : Return ToolLabel1 : End Function
-    Friend Function GetNewMenuItem() As ToolStripMenuItem : Return NewMenuItem : End Function
-    Friend Function GetMenuItem72() As ToolStripMenuItem : Return MenuItem72 : End Function
-    Friend Function GetSliderItem() As ToolStripMenuItem : Return MenuItem82 : End Function
-    Friend Function GetMenuItem23() As ToolStripMenuItem : Return MenuItem23 : End Function
-    Friend Function GetMenuItem25() As ToolStripMenuItem : Return MenuItem222 : End Function
-    Friend Function GetEditMenuItem() As ToolStripMenuItem : Return MenuItem222 : End Function
-    Friend Function GetMenuItem24() As ToolStripMenuItem : Return MenuItem24 : End Function
-    Friend Function GetMenuItem29() As ToolStripMenuItem : Return MenuItem29 : End Function
-    Friend Function GetMenuItem30() As ToolStripMenuItem : Return MenuItem30 : End Function
-    Friend Function GetMenuItem31() As ToolStripMenuItem : Return MenuItem31 : End Function
-    Friend Function GetOpenMenuItem() As ToolStripMenuItem : Return CheckableMenuItem2 : End Function
-    Friend Function GetCheckableMenuItem3() As ToolStripMenuItem : Return CheckableMenuItem3 : End Function
-    Friend Function GetCheckableMenuItem4() As ToolStripMenuItem : Return CheckableMenuItem4 : End Function
-    Friend Function GetMenuItem192() As ToolStripMenuItem : Return MenuItem192 : End Function
-    Friend Function GetMenuItem202() As ToolStripMenuItem : Return MenuItem202 : End Function
-    Friend Function GetMenuItem21() As ToolStripMenuItem : Return MenuItem21 : End Function
-    Friend Function GetMenuItem1() As ToolStripMenuItem : Return MenuItem1 : End Function
-    Friend Function GetMenuItem28() As ToolStripMenuItem : Return MenuItem28 : End Function
-    Friend Function GetHelpMenuItem() As ToolStripMenuItem : Return CheckableMenuItem5 : End Function
-    Friend Function GetMenuItem32() As ToolStripMenuItem : Return MenuItem32 : End Function
-    Friend Function GetMenuItem102() As ToolStripMenuItem : Return MenuItem102 : End Function
-    Friend Function GetMenuItem112() As ToolStripMenuItem : Return MenuItem11 : End Function
-    Friend Function GetMenuItem122() As ToolStripMenuItem : Return MenuItem122 : End Function
-    Friend Function GetMenuItem132() As ToolStripMenuItem : Return MenuItem132 : End Function
-    Friend Function GetMenuItem14() As ToolStripMenuItem : Return MenuItem14 : End Function
-    Friend Function GetMenuItem152() As ToolStripMenuItem : Return MenuItem152 : End Function
-    Friend Function GetMenuItem16() As ToolStripMenuItem : Return MenuItemF7 : End Function
-    Friend Function GetMenuItem17() As ToolStripMenuItem : Return MenuItem17 : End Function
-    Friend Function GetMenuItem18() As ToolStripMenuItem : Return MenuItemF9 : End Function
-    Friend Function GetMenuItem19() As ToolStripMenuItem : Return MenuItem19 : End Function
-    Friend Function GetMenuItem20() As ToolStripMenuItem : Return MenuItem20 : End Function
-    Friend Function GetMenuItem212() As ToolStripMenuItem : Return MenuItem212 : End Function
+    Friend Function GetActionButton1() As SimpleButton
+        Return ActionButton1
+    End Function
+    Friend Function GetActionButton2() As SimpleButton
+        Return ActionButton2
+    End Function
+    Friend Function GetActionButton3() As SimpleButton
+        Return ActionButton3
+    End Function
+    Friend Function GetButtonEditor1() As PlainCalcEdit
+        Return ButtonEditor1
+    End Function
+    Friend Function GetChoiceBox1() As ComboBoxEdit
+        Return ChoiceBox1
+    End Function
+    Friend Function GetChoiceBox2() As ComboBoxEdit
+        Return ChoiceBox2
+    End Function
+    Friend Function GetConversionCombo() As ComboBoxEdit
+        Return ConversionCombo
+    End Function
+    Friend Function GetCountSpinner() As SpinEdit
+        Return CountSpinner
+    End Function
+    Friend Function GetFirstCheckBox() As CheckEdit
+        Return FirstCheckBox
+    End Function
+    Friend Function GetSecondCheckBox() As CheckEdit
+        Return SecondCheckBox
+    End Function
+    Friend Function GetThirdCheckBox() As CheckEdit
+        Return ThirdCheckBox
+    End Function
+    Friend Function GetOutputMemo() As MemoEdit
+        Return OutputMemo
+    End Function
+    Friend Function GetInputMemo() As MemoEdit
+        Return InputMemo
+    End Function
+    Friend Function GetMainTabs() As DevExpress.XtraTab.XtraTabControl
+        Return MainTabs
+    End Function
+    Friend Function GetOutputTabPage() As DevExpress.XtraTab.XtraTabPage
+        Return OutputTabPage
+    End Function
+    Friend Function GetTemplateList() As ListBoxControl
+        Return TemplateList
+    End Function
+    Friend Function GetSecondaryButton() As SimpleButton
+        Return SecondaryButton
+    End Function
+    Friend Function GetProgressBar1() As MarqueeProgressBarControl
+        Return ProgressBar1
+    End Function
+    Friend Function GetMainMenuStrip() As MenuStrip
+        Return MainMenuBar
+    End Function
+    Friend Function GetToolStrip() As ToolStrip
+        Return ToolStrip
+    End Function
+    Friend Function GetStatusStrip1() As StatusStrip
+        Return StatusStrip1
+    End Function
+    Friend Function GetToolbarButton1() As ToolStripButton
+        Return ToolbarButton1
+    End Function
+    Friend Function GetToolbarButton2() As ToolStripButton
+        Return ToolbarButton2
+    End Function
+    Friend Function GetToolbarButton3() As ToolStripButton
+        Return ToolbarButton3
+    End Function
+    Friend Function GetToolbarButton4() As ToolStripButton
+        Return ToolbarButton4
+    End Function
+    Friend Function GetToolbarButton5() As ToolStripButton
+        Return ToolbarButton5
+    End Function
+    Friend Function GetToolbarButton6() As ToolStripButton
+        Return ToolbarButton6
+    End Function
+    Friend Function GetToolbarButton7() As ToolStripButton
+        Return ToolbarButton7
+    End Function
+    Friend Function GetToolButton1() As ToolStripButton
+        Return ToolButton1
+    End Function
+    Friend Function GetToolButton2() As ToolStripButton
+        Return ToolButton2
+    End Function
+    Friend Function GetToolbarSeparator4() As ToolStripSeparator
+        Return ToolbarSeparator4
+    End Function
+    Friend Function GetQuickSelectButton() As ToolStripLabel
+        Return ToolLabel1
+    End Function
+    Friend Function GetNewMenuItem() As ToolStripMenuItem
+        Return NewMenuItem
+    End Function
+    Friend Function GetMenuItem72() As ToolStripMenuItem
+        Return MenuItem72
+    End Function
+    Friend Function GetSliderItem() As ToolStripMenuItem
+        Return MenuItem82
+    End Function
+    Friend Function GetMenuItem23() As ToolStripMenuItem
+        Return MenuItem23
+    End Function
+    Friend Function GetMenuItem25() As ToolStripMenuItem
+        Return MenuItem222
+    End Function
+    Friend Function GetEditMenuItem() As ToolStripMenuItem
+        Return MenuItem222
+    End Function
+    Friend Function GetMenuItem24() As ToolStripMenuItem
+        Return MenuItem24
+    End Function
+    Friend Function GetMenuItem29() As ToolStripMenuItem
+        Return MenuItem29
+    End Function
+    Friend Function GetMenuItem30() As ToolStripMenuItem
+        Return MenuItem30
+    End Function
+    Friend Function GetMenuItem31() As ToolStripMenuItem
+        Return MenuItem31
+    End Function
+    Friend Function GetOpenMenuItem() As ToolStripMenuItem
+        Return CheckableMenuItem2
+    End Function
+    Friend Function GetCheckableMenuItem3() As ToolStripMenuItem
+        Return CheckableMenuItem3
+    End Function
+    Friend Function GetCheckableMenuItem4() As ToolStripMenuItem
+        Return CheckableMenuItem4
+    End Function
+    Friend Function GetMenuItem192() As ToolStripMenuItem
+        Return MenuItem192
+    End Function
+    Friend Function GetMenuItem202() As ToolStripMenuItem
+        Return MenuItem202
+    End Function
+    Friend Function GetMenuItem21() As ToolStripMenuItem
+        Return MenuItem21
+    End Function
+    Friend Function GetMenuItem1() As ToolStripMenuItem
+        Return MenuItem1
+    End Function
+    Friend Function GetMenuItem28() As ToolStripMenuItem
+        Return MenuItem28
+    End Function
+    Friend Function GetHelpMenuItem() As ToolStripMenuItem
+        Return CheckableMenuItem5
+    End Function
+    Friend Function GetMenuItem32() As ToolStripMenuItem
+        Return MenuItem32
+    End Function
+    Friend Function GetMenuItem102() As ToolStripMenuItem
+        Return MenuItem102
+    End Function
+    Friend Function GetMenuItem112() As ToolStripMenuItem
+        Return MenuItem11
+    End Function
+    Friend Function GetMenuItem122() As ToolStripMenuItem
+        Return MenuItem122
+    End Function
+    Friend Function GetMenuItem132() As ToolStripMenuItem
+        Return MenuItem132
+    End Function
+    Friend Function GetMenuItem14() As ToolStripMenuItem
+        Return MenuItem14
+    End Function
+    Friend Function GetMenuItem152() As ToolStripMenuItem
+        Return MenuItem152
+    End Function
+    Friend Function GetMenuItem16() As ToolStripMenuItem
+        Return MenuItemF7
+    End Function
+    Friend Function GetMenuItem17() As ToolStripMenuItem
+        Return MenuItem17
+    End Function
+    Friend Function GetMenuItem18() As ToolStripMenuItem
+        Return MenuItemF9
+    End Function
+    Friend Function GetMenuItem19() As ToolStripMenuItem
+        Return MenuItem19
+    End Function
+    Friend Function GetMenuItem20() As ToolStripMenuItem
+        Return MenuItem20
+    End Function
+    Friend Function GetMenuItem212() As ToolStripMenuItem
+        Return MenuItem212
+    End Function
 
 #End Region
 
