@@ -6,7 +6,7 @@ Imports Zayko.Finance
 ''' <summary>
 ''' Currency calculator and information provider
 ''' </summary>
-Public Class Currency
+Partial Public Class Currency
     Inherits ConversionLib
 
     ''' <summary>
