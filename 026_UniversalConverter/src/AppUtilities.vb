@@ -751,12 +751,14 @@ Public Module AppUtilities
         Dim ThemeX2wd2 As New KryptonPalette()
         Dim currentTheme As Universal_Converter.BusinessLevel.UCTheme = Universal_Converter.BusinessLevel.UCTheme.LoadTheme(themeLocation)
 
+        ' A missing theme file leaves the current theme as it is.
+        If currentTheme Is Nothing Then
+            Exit Sub
+        End If
+
         ' A theme that is not a DevExpress custom theme gets the Krypton palette and the
         ' DevExpress skin, is stored as current, and returns at the Exit Sub further down.
         If currentTheme.GetDevXCustomTheme = False Then
-            If currentTheme Is Nothing Then
-                Exit Sub
-            End If
             ' The XML is encoded as ASCII, so any non-ASCII character reaches the palette as '?'.
             ThemeX2wd2.Import(New System.Text.ASCIIEncoding().GetBytes(NormalizeNewlines(currentTheme.GetThemeXml)))
             SetGlobalPalette(ThemeX2wd2)
