@@ -2,6 +2,32 @@ Imports CPLStrucs, ConversionLibrary, System.Math
 
 Public Class Acceleration
     Inherits ConversionLib
+    ' The conversion's name, its description and the unit names shown in both lists and used as the endings of results.
+    Private Const conv As String = "Acceleration"
+    Private Const conversiondescription As String = "This conversion converts units of acceleration." & vbCrLf & vbCrLf & "There are 21 different units that are listed on the right panel."
+    Private Const latestUpdate As String = "Unknown"
+    Private Const meterpersecondsquared As String = "Metre per second squared"
+    Private Const centimeterspersecondsquared As String = "Centimetre per second squared"
+    Private Const decimeterspersecondsquared As String = "Decimetre per second squared"
+    Private Const millimeterspersecondsquared As String = "Millimetre per second squared"
+    Private Const inchpersecondsquared As String = "Inch per second squared"
+    Private Const footpersecondsquared As String = "Foot per second squared"
+    Private Const galileoCalileiPointer As String = "Galileo"
+    Private Const xGaL As String = "Gal"
+    Private Const kilometerperhourpersecond As String = "Kilometre per hour per second"
+    Private Const kilometerperminutepersecond As String = "Kilometre per minute per second"
+    Private Const kilometerpersecondsquared As String = "Kilometre per second squared"
+    Private Const milepersecondsquared As String = "Mile per second squared"
+    Private Const hectometerpersecondsquared As String = "Hectometre per second squared"
+    Private Const knotpersecond As String = "Knot per second"
+    Private Const feetperminutepersecond As String = "Foot per minute per second"
+    Private Const feetpersecondsquared As String = "Feet per second squared"
+    Private Const gForce As String = "G-force"
+    Private Const inchesperminutesquared As String = "Inch per minute squared"
+    Private Const yardperminutesquared As String = "Yard per minute squared"
+    Private Const yardpersecondsquared As String = "Yard per second squared"
+    Private Const leoPerSecondSquared As String = "Leo"
+    Private Const standardgravity As String = "Standard gravity"
     ''' <summary>
     ''' Builds the converter window for this plug-in. It fills both unit lists and resets every
     ''' input and result control to a starting state.
