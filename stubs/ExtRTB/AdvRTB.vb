@@ -1,0 +1,211 @@
+' Stand-in for ExtRTB.AdvRTB: a RichTextBox with the selection, list, spacing, script, position and printing members the program uses.
+' What a Windows Forms RichTextBox can't show (justified text, numbered lists, line spacing) is kept as given.
+Imports System.Drawing.Printing
+
+Namespace ExtRTB
+    Public Class AdvRTB
+        Inherits RichTextBox
+
+        Public Enum RichTextAlign
+            Left
+            Right
+            Center
+            Justify
+        End Enum
+
+        Public Class CharStyle
+            Public Property Bold As Boolean
+            Public Property Italic As Boolean
+            Public Property Underline As Boolean
+            Public Property Strikeout As Boolean
+            Public Property Link As Boolean
+        End Class
+
+        Public Class ParaLineSpacing
+            Public Enum LineSpacingStyle
+                [Single]
+                OneAndHalf
+                [Double]
+                AtLeast
+                Exact
+                MultipleLines
+            End Enum
+            Public Property SpacingStyle As LineSpacingStyle
+            Public Property ExactSpacing As Integer
+        End Class
+
+        Public Class ParaListStyle
+            Public Enum ListType
+                None
+                NoList = None
+                Bullet
+                Bulleted = Bullet
+                Bulleted_DiamondSym
+                Bulleted_RightArrow
+                Bulleted_SquareSym
+                Bulleted_TickSym
+                SquareList
+                Symbol
+                Arabic
+                Number = Arabic
+                Numbered = Arabic
+                Numbers = Arabic
+                Lower_case_Alphabet
+                Upper_case_Alphabet
+                Alphabet_Uppercase = Upper_case_Alphabet
+                Lower_case_roman_numerals
+                Upper_case_roman_numerals
+                Roman_Uppercase = Upper_case_roman_numerals
+            End Enum
+
+            Public Enum ListStyle
+                None
+                NoBullet
+                NumberAndParenthesis
+                NumberInParenthesis
+                Period
+                Plain
+            End Enum
+
+            Public Property [Type] As ListType
+            Public Property Style As ListStyle
+            Public Property BulletCharCode As Short
+            Public Property NumberingStart As Short
+        End Class
+
+        Private listStyle As New ParaListStyle
+        Private justified As Boolean
+        Private printFrom As Integer
+
+        Public Property PrinterSettings As PrinterSettings
+        Public Property SelectionLineSpacing As ParaLineSpacing
+        Public Property SelectionSpaceAfter As Integer
+        Public Property SelectionSpaceBefore As Integer
+
+        Public Shadows Property SelectionAlignment As RichTextAlign
+            Get
+                If justified Then Return RichTextAlign.Justify
+                Select Case MyBase.SelectionAlignment
+                    Case HorizontalAlignment.Right : Return RichTextAlign.Right
+                    Case HorizontalAlignment.Center : Return RichTextAlign.Center
+                    Case Else : Return RichTextAlign.Left
+                End Select
+            End Get
+            Set(value As RichTextAlign)
+                justified = value = RichTextAlign.Justify
+                MyBase.SelectionAlignment = If(value = RichTextAlign.Right, HorizontalAlignment.Right, If(value = RichTextAlign.Center, HorizontalAlignment.Center, HorizontalAlignment.Left))
+            End Set
+        End Property
+
+        Public Property SelectionCharStyle As CharStyle
+            Get
+                Dim style = If(SelectionFont Is Nothing, FontStyle.Regular, SelectionFont.Style)
+                Return New CharStyle With {.Bold = style.HasFlag(FontStyle.Bold), .Italic = style.HasFlag(FontStyle.Italic),
+                                           .Underline = style.HasFlag(FontStyle.Underline), .Strikeout = style.HasFlag(FontStyle.Strikeout)}
+            End Get
+            Set(value As CharStyle)
+                Dim style = If(value.Bold, FontStyle.Bold, 0) Or If(value.Italic, FontStyle.Italic, 0) Or
+                            If(value.Underline, FontStyle.Underline, 0) Or If(value.Strikeout, FontStyle.Strikeout, 0)
+                SelectionFont = New Font(If(SelectionFont, Font), CType(style, FontStyle))
+            End Set
+        End Property
+
+        Public Property SelectionFont2 As Font
+            Get
+                Return If(SelectionFont, Font)
+            End Get
+            Set(value As Font)
+                SelectionFont = value
+            End Set
+        End Property
+
+        Public Property SelectionColor2 As Color
+            Get
+                Return SelectionColor
+            End Get
+            Set(value As Color)
+                SelectionColor = value
+            End Set
+        End Property
+
+        Public Property SelectionBackColor2 As Color
+            Get
+                Return SelectionBackColor
+            End Get
+            Set(value As Color)
+                SelectionBackColor = value
+            End Set
+        End Property
+
+        ' Any list shows as bullets, the only list a RichTextBox draws.
+        Public Property SelectionListType As ParaListStyle
+            Get
+                Return If(SelectionBullet, listStyle, New ParaListStyle)
+            End Get
+            Set(value As ParaListStyle)
+                listStyle = value
+                SelectionBullet = value.Type <> ParaListStyle.ListType.None
+            End Set
+        End Property
+
+        Public Property SelectionSuperScript As Boolean
+            Get
+                Return SelectionCharOffset > 0
+            End Get
+            Set(value As Boolean)
+                SelectionCharOffset = If(value, CInt(Font.Height / 3), 0)
+            End Set
+        End Property
+
+        Public Property SelectionSubScript As Boolean
+            Get
+                Return SelectionCharOffset < 0
+            End Get
+            Set(value As Boolean)
+                SelectionCharOffset = If(value, -CInt(Font.Height / 3), 0)
+            End Set
+        End Property
+
+        ' Line and column of the caret, counted from 1.
+        Public Function GetLinePosition() As Integer
+            Return GetLineFromCharIndex(SelectionStart) + 1
+        End Function
+
+        Public Function GetColumnPosition() As Integer
+            Return SelectionStart - GetFirstCharIndexOfCurrentLine() + 1
+        End Function
+
+        Public Sub GoToLineAndColumn(line As Integer, column As Integer)
+            Dim first = GetFirstCharIndexFromLine(Math.Max(0, line - 1))
+            If first < 0 Then first = TextLength
+            SelectionStart = Math.Min(TextLength, first + Math.Max(0, column - 1))
+            SelectionLength = 0
+        End Sub
+
+        Public Sub UpdateObjects()
+            Invalidate()
+        End Sub
+
+        ' Prints the text, page after page, in the box's font.
+        Public ReadOnly Property PrintDocument As PrintDocument
+            Get
+                If document Is Nothing Then
+                    document = New PrintDocument
+                    AddHandler document.BeginPrint, Sub() printFrom = 0
+                    AddHandler document.PrintPage, AddressOf PrintPage
+                End If
+                Return document
+            End Get
+        End Property
+        Private document As PrintDocument
+
+        Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
+            Dim fitted, lines As Integer
+            Dim rest = Text.Substring(printFrom)
+            e.Graphics.MeasureString(rest, Font, e.MarginBounds.Size, StringFormat.GenericDefault, fitted, lines)
+            e.Graphics.DrawString(rest.Substring(0, fitted), Font, Brushes.Black, e.MarginBounds, StringFormat.GenericDefault)
+            printFrom += Math.Max(fitted, 1)
+            e.HasMorePages = printFrom < TextLength
+        End Sub
+    End Class
+End Namespace

@@ -1,0 +1,23 @@
+' Stand-in for NetSpell.SpellChecker: the event data of the spelling events the program handles.
+Namespace NetSpell.SpellChecker
+    Public Class SpellingEventArgs
+        Inherits EventArgs
+        Public Sub New(word As String, wordIndex As Integer, textIndex As Integer)
+            Me.Word = word
+            Me.WordIndex = wordIndex
+            Me.TextIndex = textIndex
+        End Sub
+        Public ReadOnly Property Word As String
+        Public ReadOnly Property WordIndex As Integer
+        Public ReadOnly Property TextIndex As Integer
+    End Class
+
+    Public Class ReplaceWordEventArgs
+        Inherits SpellingEventArgs
+        Public Sub New(replacementWord As String, word As String, wordIndex As Integer, textIndex As Integer)
+            MyBase.New(word, wordIndex, textIndex)
+            Me.ReplacementWord = replacementWord
+        End Sub
+        Public ReadOnly Property ReplacementWord As String
+    End Class
+End Namespace
