@@ -1,6 +1,8 @@
 Option Strict On
 Option Explicit On
 
+Namespace Global
+
 '''<summary>
 '''  A strongly-typed resource module, for looking up localized strings, etc.
 '''</summary>
@@ -18,7 +20,7 @@ Friend Module Resources2
     '''</summary>
     Friend Function GetResourceManager() As Global.System.Resources.ResourceManager
         If Object.ReferenceEquals(resourceMan, Nothing) Then
-            Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(StringTable.ns(-1266369026), GetType(Resources2).Assembly)
+            Dim temp As Global.System.Resources.ResourceManager = New BlankResourceManager(StringTable.ns(-1266369026), GetType(Resources2).Assembly)
             resourceMan = temp
         End If
         Return resourceMan
@@ -1470,4 +1472,26 @@ Friend Module Resources2
         Dim obj As Object = GetResourceManager().GetObject(StringTable.ns(-1266376432), resourceCulture)
         Return CType(obj, System.Drawing.Bitmap)
     End Function
+
+    '''<summary>
+    '''  A ResourceManager that gives a blank 16x16 placeholder for an image it does not hold.
+    '''</summary>
+    Private Class BlankResourceManager
+        Inherits Global.System.Resources.ResourceManager
+
+        Friend Sub New(ByVal baseName As String, ByVal assembly As Global.System.Reflection.Assembly)
+            MyBase.New(baseName, assembly)
+        End Sub
+
+        Public Overrides Function GetObject(ByVal name As String, ByVal culture As Global.System.Globalization.CultureInfo) As Object
+            Try
+                Return If(MyBase.GetObject(name, culture), New System.Drawing.Bitmap(16, 16))
+            Catch ex As Global.System.Resources.MissingManifestResourceException
+                Return New System.Drawing.Bitmap(16, 16)
+            End Try
+        End Function
+    End Class
+
 End Module
+
+End Namespace

@@ -43,7 +43,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.api.unitapp.example/Requests.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/Requests.asmx")>  _
         Public ReadOnly Property Universal_Converter_UCRequests_Requests() As String
             Get
                 Return CType(Me("Universal_Converter_UCRequests_Requests"),String)
@@ -53,7 +53,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.api.unitapp.example/ErrorReporting.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/ErrorReporting.asmx")>  _
         Public ReadOnly Property Universal_Converter_UCErrorReporting_ErrorReporting() As String
             Get
                 Return CType(Me("Universal_Converter_UCErrorReporting_ErrorReporting"),String)
@@ -63,7 +63,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://www.api.unitapp.example/Feedback.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/Feedback.asmx")>  _
         Public ReadOnly Property Universal_Converter_UCFeedback_Feedback() As String
             Get
                 Return CType(Me("Universal_Converter_UCFeedback_Feedback"),String)
@@ -73,7 +73,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://api.unitapp.example/fileversion.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/fileversion.asmx")>  _
         Public ReadOnly Property Universal_Converter_UCFileVersion_FileVersion() As String
             Get
                 Return CType(Me("Universal_Converter_UCFileVersion_FileVersion"),String)
@@ -83,7 +83,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("http://online.unitapp.example/Search.asmx")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/Search.asmx")>  _
         Public ReadOnly Property Universal_Converter_UCOnline_Search() As String
             Get
                 Return CType(Me("Universal_Converter_UCOnline_Search"),String)
