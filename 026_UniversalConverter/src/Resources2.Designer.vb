@@ -1,8 +1,6 @@
 Option Strict On
 Option Explicit On
 
-Namespace Global
-
 '''<summary>
 '''  A strongly-typed resource module, for looking up localized strings, etc.
 '''</summary>
@@ -1493,5 +1491,3 @@ Friend Module Resources2
     End Class
 
 End Module
-
-End Namespace

@@ -80,7 +80,7 @@ Partial Class frmMyNotes
         'tsbRefresh
         '
         Me.tsbRefresh.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbRefresh.Image = Global.Resources2.GetBitmap013()
+        Me.tsbRefresh.Image = Global.Universal_Converter.Resources2.GetBitmap013()
         Me.tsbRefresh.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbRefresh.Name = "tsbRefresh"
         Me.tsbRefresh.Size = New System.Drawing.Size(23, 22)
@@ -99,7 +99,7 @@ Partial Class frmMyNotes
         'tsbNew
         '
         Me.tsbNew.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbNew.Image = Global.Resources2.GetBitmap068()
+        Me.tsbNew.Image = Global.Universal_Converter.Resources2.GetBitmap068()
         Me.tsbNew.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbNew.Name = "tsbNew"
         Me.tsbNew.Size = New System.Drawing.Size(23, 22)
@@ -113,7 +113,7 @@ Partial Class frmMyNotes
         'tsbSave
         '
         Me.tsbSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbSave.Image = Global.Resources2.GetBitmap066()
+        Me.tsbSave.Image = Global.Universal_Converter.Resources2.GetBitmap066()
         Me.tsbSave.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbSave.Name = "tsbSave"
         Me.tsbSave.Size = New System.Drawing.Size(23, 22)
@@ -122,7 +122,7 @@ Partial Class frmMyNotes
         'tsbDelete
         '
         Me.tsbDelete.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbDelete.Image = Global.Resources2.GetBitmap056()
+        Me.tsbDelete.Image = Global.Universal_Converter.Resources2.GetBitmap056()
         Me.tsbDelete.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbDelete.Name = "tsbDelete"
         Me.tsbDelete.Size = New System.Drawing.Size(23, 22)
@@ -131,7 +131,7 @@ Partial Class frmMyNotes
         'tsbRename
         '
         Me.tsbRename.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbRename.Image = Global.Resources2.GetBitmap073()
+        Me.tsbRename.Image = Global.Universal_Converter.Resources2.GetBitmap073()
         Me.tsbRename.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbRename.Name = "tsbRename"
         Me.tsbRename.Size = New System.Drawing.Size(23, 22)
@@ -140,7 +140,7 @@ Partial Class frmMyNotes
         'tsbCut
         '
         Me.tsbCut.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCut.Image = Global.Resources2.GetBitmap158()
+        Me.tsbCut.Image = Global.Universal_Converter.Resources2.GetBitmap158()
         Me.tsbCut.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbCut.Name = "tsbCut"
         Me.tsbCut.Size = New System.Drawing.Size(23, 22)
@@ -149,7 +149,7 @@ Partial Class frmMyNotes
         'tsbCopy
         '
         Me.tsbCopy.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbCopy.Image = Global.Resources2.GetBitmap072()
+        Me.tsbCopy.Image = Global.Universal_Converter.Resources2.GetBitmap072()
         Me.tsbCopy.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbCopy.Name = "tsbCopy"
         Me.tsbCopy.Size = New System.Drawing.Size(23, 22)
@@ -158,7 +158,7 @@ Partial Class frmMyNotes
         'tsbPaste
         '
         Me.tsbPaste.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbPaste.Image = Global.Resources2.GetBitmap045()
+        Me.tsbPaste.Image = Global.Universal_Converter.Resources2.GetBitmap045()
         Me.tsbPaste.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.tsbPaste.Name = "tsbPaste"
         Me.tsbPaste.Size = New System.Drawing.Size(23, 22)
