@@ -32,6 +32,18 @@ Partial Public NotInheritable Class ArticleForm
             Case MessageKind.CurrentVersion
                 lblMain.Text = "Upgrade Version"
                 CType(tbMainDesc, TextEdit).Text = "Update Code Format : VERSION/ServicePack/build number"
+            Case MessageKind.RepeatedHalfSymbol
+                lblMain.Text = "Roman Numerals"
+                CType(tbMainDesc, TextEdit).Text = "V, L and D may each appear only once in a Roman numeral."
+            Case MessageKind.TooManyRepeats
+                lblMain.Text = "Roman Numerals"
+                CType(tbMainDesc, TextEdit).Text = "A symbol may not be repeated more than three times in a row."
+            Case MessageKind.InvalidSubtraction
+                lblMain.Text = "Roman Numerals"
+                CType(tbMainDesc, TextEdit).Text = "Only I, X and C may be subtracted, and only from the next two larger symbols (e.g. IV, IX, XL, XC, CD, CM)."
+            Case MessageKind.WrongOrder
+                lblMain.Text = "Roman Numerals"
+                CType(tbMainDesc, TextEdit).Text = "The symbols must run from the largest value to the smallest."
         End Select
         ' Leaves no text selected in the read-only memo after it is filled.
         CType(tbMainDesc, TextEdit).DeselectAll()
@@ -46,6 +58,10 @@ Partial Public NotInheritable Class ArticleForm
         UpgradeBuildCode = 3
         UpgradeFormat = 4
         CurrentVersion = 5
+        RepeatedHalfSymbol = 6
+        TooManyRepeats = 7
+        InvalidSubtraction = 8
+        WrongOrder = 9
     End Enum
 
     Private Sub lnkMainArticle_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMainArticle.LinkClicked

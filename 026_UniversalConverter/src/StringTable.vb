@@ -22,3 +22,21 @@ Friend NotInheritable Class bt
         Return StringTable.ns(id)
     End Function
 End Class
+
+''' <summary>
+''' The text a conversion returns after an unexpected failure, under the names some conversions use;
+''' the others read it as StringTable.ns(-1266328834).
+''' </summary>
+Friend Module ConversionErrorText
+    Friend ReadOnly Property UC_STRING_ERROR As String
+        Get
+            Return StringTable.ns(-1266328834)
+        End Get
+    End Property
+
+    Friend ReadOnly Property GeneralErrorMessage As String
+        Get
+            Return UC_STRING_ERROR
+        End Get
+    End Property
+End Module
