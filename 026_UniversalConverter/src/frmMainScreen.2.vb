@@ -609,9 +609,9 @@ Partial Public Class frmMainScreen
     Private Sub ShowThreadExceptionDialog(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
         ' Invoke runs the dialog on the UI thread and blocks the calling thread until it closes.
         If Me.InvokeRequired Then
-            Me.Invoke(New ExceptionInvokeHandler(AddressOf ShowThreadExceptionDialog), New Object() {sender, e})
+            Me.Invoke(New System.Threading.ThreadExceptionEventHandler(AddressOf ShowThreadExceptionDialog), New Object() {sender, e})
         Else
-            Dim exHost As New ExceptionDialog(e.Exception)
+            Dim exHost As New ExceptionDialog2(e.Exception)
             exHost.ShowDialog()
         End If
     End Sub
@@ -619,7 +619,7 @@ Partial Public Class frmMainScreen
     Private Sub ShowUnhandledException(ByVal sender As Object, ByVal e As System.UnhandledExceptionEventArgs)
         ' ExceptionObject is typed Object, and the cast assumes it is an Exception. Unlike the
         ' thread handler, this one shows the dialog on whichever thread raised the event.
-        Dim ExHost As New ExceptionDialog(CType(e.ExceptionObject, Exception))
+        Dim ExHost As New ExceptionDialog2(CType(e.ExceptionObject, Exception))
         ExHost.ShowDialog()
     End Sub
 

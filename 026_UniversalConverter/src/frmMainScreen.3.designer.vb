@@ -50,7 +50,7 @@ Partial Class frmMainScreen
     Friend WithEvents QuickSelectSeparator As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AddRemoveQuickSelectItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MainPanel As DevExpress.XtraEditors.PanelControl
-    Friend WithEvents DataBox As ButtonEditor
+    Friend WithEvents DataBox As PlainCalcEdit
     Friend WithEvents Step4Label As System.Windows.Forms.Label
     Friend WithEvents InvertButton As DevExpress.XtraEditors.SimpleButton
     Friend WithEvents Step3Label As System.Windows.Forms.Label
