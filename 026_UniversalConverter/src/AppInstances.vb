@@ -17,9 +17,17 @@ Public Module AppInstances
         Public Function agj() As frmMainScreen
             Return GetMainScreenForm()
         End Function
-        Public ReadOnly Property Form1 As frmMainScreen
+        ''' <summary>
+        ''' The main screen under its older name, whose rndbinary is the mixed-fraction check box.
+        ''' </summary>
+        Public ReadOnly Property Form1 As FormInstances
             Get
-                Return GetMainScreenForm()
+                Return Me
+            End Get
+        End Property
+        Public ReadOnly Property rndbinary As DevExpress.XtraEditors.CheckEdit
+            Get
+                Return GetMainScreenForm().GetFirstCheckBox()
             End Get
         End Property
     End Class

@@ -288,7 +288,7 @@ Partial Public NotInheritable Class AssociationList
     Public Overrides Function ToString() As String
         ' A new builder on each call keeps repeated calls from piling up text.
         rawdata = New Text.StringBuilder()
-        For Each val In vals
+        For Each val As String In vals
             ' Spaces and "|" at each entry's ends are removed before the separator is appended.
             rawdata.Append(val.Trim(" "c, "|"c) & StringTable.GetString(-1266389968))
         Next

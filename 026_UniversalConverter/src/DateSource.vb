@@ -253,7 +253,7 @@ Public NotInheritable Class DateSource
     Public Shared Function GetFileHistory() As RecentFileHistory
         If _fileHistory Is Nothing Then
             _fileHistory = New RecentFileHistory(GetSettings().GetNumOfRecentFiles())
-            _fileHistory.SetHistoryMenu(My.Forms.frmMainScreen.GetMenuItem252())
+            _fileHistory.SetHistoryMenu(My.Forms.frmMainScreen.MenuItem252)
             _fileHistory.SetHistoryFilePath(GetApplicationSettingsLocation)
             _fileHistory.SetItemClickHandler(AddressOf OpenRecentFile)
         End If
