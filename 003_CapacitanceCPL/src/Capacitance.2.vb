@@ -129,7 +129,7 @@ Partial Public Class Capacitance
             ' 1e9 SI farads times 1.0004902402 international farads per SI farad.
             amount *= 1000490240.2
             result = FormatOutput(amount, secondConv, True)
-        ElseIf firstConv = "Abfarad" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Abfarad" And secondConv = "Guassian" Then
             amount *= 898755224010000000000.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Abfarad" And secondConv = "Gigafarad" Then
@@ -214,7 +214,7 @@ ctf:
             ' 0.01 times 1.0004902402 gives 0.010004902402. The label shown is "Farad
             ' (International)" rather than the key "Farad Int".
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Centifarad" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Centifarad" And secondConv = "Guassian" Then
             amount *= 8987552240.1
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Centifarad" And secondConv = "Gigafarad" Then
@@ -297,7 +297,7 @@ cov:
             ' in the fint block (1 / 0.99951 ≈ 1.00049024).
             amount *= 1.0004902402
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Coulomb/volt" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Coulomb/volt" And secondConv = "Guassian" Then
             amount *= 898755224010.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Coulomb/volt" And secondConv = "Gigafarad" Then
@@ -376,7 +376,7 @@ df:
             ' 0.1 times 1.0004902402 international farads per SI farad.
             amount *= 0.10004902402
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Decifarad" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Decifarad" And secondConv = "Guassian" Then
             amount *= 89875522401.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Decifarad" And secondConv = "Gigafarad" Then
@@ -455,7 +455,7 @@ dkf:
             ' 10 times 1.0004902402 gives 10.004902402.
             amount *= 10.004902402
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Dekafarad" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Dekafarad" And secondConv = "Guassian" Then
             amount *= 8987552240100.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Dekafarad" And secondConv = "Gigafarad" Then
@@ -535,7 +535,7 @@ emu:
         ElseIf firstConv = "Electromagnetic unit" And secondConv = "Farad Int" Then
             amount *= 1000490240.2
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Electromagnetic unit" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Electromagnetic unit" And secondConv = "Guassian" Then
             amount *= 898755224010000000000.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Electromagnetic unit" And secondConv = "Gigafarad" Then
@@ -616,7 +616,7 @@ esu:
             ' 1.11265e-12 times 1.0004902402 ≈ 1.1131954658e-12 international farads.
             amount *= 1.1131954658E-12
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Electrostatic unit" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Electrostatic unit" And secondConv = "Guassian" Then
             ' Electrostatic unit and the Gaussian target are the same size, so the amount is
             ' unchanged.
             result = FormatOutput(amount, secondConv, True)
@@ -700,7 +700,7 @@ fsi:
             ' 1 SI farad is 1 / 0.99951 ≈ 1.0004902402 international farads.
             amount *= 1.0004902402
             result = FormatOutput(amount, "Farad (International)", True)
-        ElseIf firstConv = "Farad SI" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Farad SI" And secondConv = "Guassian" Then
             amount *= 898755224010.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Farad SI" And secondConv = "Gigafarad" Then
@@ -783,7 +783,7 @@ fint:
             ' A round trip gives 0.99951 × 1.0004902402 ≈ 1, not exactly 1.
             amount *= 0.99951
             result = FormatOutput(amount, "F", True)
-        ElseIf firstConv = "Farad Int" And secondConv = "Gaussian" Then
+        ElseIf firstConv = "Farad Int" And secondConv = "Guassian" Then
             amount *= 898314833950.0
             result = FormatOutput(amount, secondConv, True)
         ElseIf firstConv = "Farad Int" And secondConv = "Gigafarad" Then

@@ -92,12 +92,12 @@ Partial Public Class Capacitance
     Public Shared Function GetConv(ByVal text As String) As String
         Dim convto As String = ""
 
-        ' Only these two exact captions are renamed. Any other text passes through unchanged,
-        ' including "Farad (International)" from the From list and an empty string.
+        ' Only these three exact captions are renamed. Any other text passes through unchanged,
+        ' including an empty string.
         Select Case text
             Case "Farad (SI) (F)"
                 convto = "Farad SI"
-            Case "Farad (Int)"
+            Case "Farad (Int)", "Farad (International)"
                 convto = "Farad Int"
             Case Else
                 convto = text

@@ -1,0 +1,79 @@
+Imports ConversionLibrary
+
+' Each part's Convert on two unit pairs, with the unit names first passed through GetConv as the window does.
+Public Class ConvertTests
+    ' 2 x 30.48 = 60.96; Galileo maps to Gal, whose block turns 0.5 into 0.5 x 98066.5 = 49033.25.
+    <Theory>
+    <InlineData(2.0, "Foot per second squared", "Centimetre per second squared", "{0} 60.96 Centimetre per second squared")>
+    <InlineData(0.5, "Galileo", "Metre per second squared", "{0} 49033.25 Metre per second squared")>
+    Public Sub Acceleration(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, AccelerationCPL.Acceleration.Convert(amount, AccelerationCPL.Acceleration.GetConv(fromUnit), AccelerationCPL.Acceleration.GetConv(toUnit)))
+    End Sub
+
+    ' 3 cF x 10000 = 30000 uF; electrostatic unit and Gaussian are the same size; 2 x 0.99951 = 1.99902 C/V.
+    <Theory>
+    <InlineData(3.0, "Centifarad", "Microfarad", "{0} 30000 Microfarad")>
+    <InlineData(5.0, "Electrostatic unit", "Guassian", "{0} 5 Guassian")>
+    <InlineData(2.0, "Farad (International)", "Coulomb/volt", "{0} 1.99902 Coulomb/volt")>
+    Public Sub Capacitance(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, CapacitanceCPL.Capacitance.Convert(amount, CapacitanceCPL.Capacitance.GetConv(fromUnit), CapacitanceCPL.Capacitance.GetConv(toUnit)))
+    End Sub
+
+    ' Units from ShowInformation's list: 16 of the first x 1/8 = 2 of the second; 2 of the third x 8192 (8 x 1024) = 16384 of the first.
+    <Theory>
+    <InlineData(16.0, 0, 1, "2")>
+    <InlineData(2.0, 2, 0, "16384")>
+    Public Sub ComputerBase2(amount As Double, fromIndex As Integer, toIndex As Integer, expected As String)
+        UseFormat(False, False, 10)
+        Dim units() As String = ComputerBase2CPL.ComputerBase2.ShowInformation().convOptions
+        Assert.NotEqual("", ComputerBase2CPL.ComputerBase2.Convert(amount, ComputerBase2CPL.ComputerBase2.GetConv(units(fromIndex)), ComputerBase2CPL.ComputerBase2.GetConv(units(toIndex))))
+        Assert.Equal(expected, ConversionLib.Result)
+    End Sub
+
+    ' 5 x 21600 = 108000; 3 x 376.99112 = 1130.97336.
+    <Theory>
+    <InlineData(5.0, "Hertz", "Radial/Minute", "{0} 108000 Radial/Minute")>
+    <InlineData(3.0, "Radial", "Kilohertz", "{0} 1130.97336 Kilohertz")>
+    Public Sub Frequency(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, FrequencyCPL.Frequency.Convert(amount, FrequencyCPL.Frequency.GetConv(fromUnit), FrequencyCPL.Frequency.GetConv(toUnit)))
+    End Sub
+
+    ' 8 x 1.609344 = 12.874752; 30 x 1.2009499 = 36.028497.
+    <Theory>
+    <InlineData(8.0, "Litres/100 km", "Litres/100 miles", "{0} 12.874752 L/100 mi")>
+    <InlineData(30.0, "Miles/Gallon (US)", "Miles/Gallon (UK)", "{0} 36.028497 Mi/Gal (UK)")>
+    Public Sub FuelConsumption(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, FuelConsumptionCPL.FuelConsumption.Convert(amount, FuelConsumptionCPL.FuelConsumption.GetConv(fromUnit), FuelConsumptionCPL.FuelConsumption.GetConv(toUnit)))
+    End Sub
+
+    ' 25 x 0.1 = 2.5; 4 x 10 = 40.
+    <Theory>
+    <InlineData(25.0, "Millimeter (mm)", "Centimeter (cm)", "{0} 2.5 centimeter (cm)")>
+    <InlineData(4.0, "Centimeter (cm)", "Millimeter (mm)", "{0} 40 millimeter (mm)")>
+    Public Sub Length(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, LengthCPL.Length.Convert(amount, LengthCPL.Length.GetConv(fromUnit), LengthCPL.Length.GetConv(toUnit)))
+    End Sub
+
+    ' 4 x 10 = 40; 25 x 0.1 = 2.5.
+    <Theory>
+    <InlineData(4.0, "Meter/Second", "Decimeter/Second", "{0} 40 Decimeter/Second")>
+    <InlineData(25.0, "Decimeter/Second", "Meter/Second", "{0} 2.5 Meter/Second")>
+    Public Sub Speed(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, SpeedCPL.Speed.Convert(amount, SpeedCPL.Speed.GetConv(fromUnit), SpeedCPL.Speed.GetConv(toUnit)))
+    End Sub
+
+    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g.
+    <Theory>
+    <InlineData(10.0, "Pounds", "Kilograms", "{0} 4.5359237 Kilogram(s)")>
+    <InlineData(2.5, "Kilograms", "Grams", "{0} 2500 Gram(s)")>
+    Public Sub Weight(amount As Double, fromUnit As String, toUnit As String, expected As String)
+        UseFormat(False, False, 10)
+        Assert.Equal(expected, WeightCPL.Weight.Convert(amount, WeightCPL.Weight.GetConv(fromUnit), WeightCPL.Weight.GetConv(toUnit)))
+    End Sub
+End Class

@@ -1,0 +1,39 @@
+Imports ConversionLibrary
+
+Public Class FormatOutputTests
+    ' Plain mode: the fraction is rounded to RoundingNumber places (midpoints to even, as its comment says) and grouping commas are dropped.
+    <Theory>
+    <InlineData(1234.5678, 2, "{0} 1234.57 m")>
+    <InlineData(2.125, 2, "{0} 2.12 m")>
+    <InlineData(5.0, 2, "{0} 5 m")>
+    Public Sub PlainModeRoundsAndDropsGrouping(amount As Double, rounding As Integer, expected As String)
+        UseFormat(False, False, rounding)
+        Assert.Equal(expected, ConversionLib.FormatOutput(amount, "m"))
+    End Sub
+
+    <Fact>
+    Public Sub NoSpaceJoinsNumberAndEnding()
+        UseFormat(False, False, 2)
+        Assert.Equal("{0} 1.5m", ConversionLib.FormatOutput(1.5, "m", False))
+        Assert.Equal("1.5", ConversionLib.Result)
+    End Sub
+
+    ' Separator mode with no decimal places: 1234567.891 rounds to 1234568 and is grouped in threes.
+    <Fact>
+    Public Sub ThousandSeparatorGroupsDigits()
+        UseFormat(False, True, 0)
+        Assert.Equal("{0} 1,234,568 m", ConversionLib.FormatOutput(1234567.891, "m"))
+        Assert.False(ConversionLib.ResultIs0)
+    End Sub
+
+    ' Scientific: 12345 at 2 places is 1.23E+004; zeros before the exponent are trimmed (1.500 -> 1.5, 1.00 -> 1);
+    ' ShowAsE picks the capital E; the separator setting makes no difference.
+    <Theory>
+    <InlineData(12345.0, 2, True, False, "{0} 1.23E+004 m")>
+    <InlineData(1500.0, 3, False, False, "{0} 1.5e+003 m")>
+    <InlineData(1000.0, 2, False, True, "{0} 1e+003 m")>
+    Public Sub ScientificFormatsAndTrims(amount As Double, rounding As Integer, showAsE As Boolean, thousandSeparator As Boolean, expected As String)
+        UseFormat(True, thousandSeparator, rounding, showAsE)
+        Assert.Equal(expected, ConversionLib.FormatOutput(amount, "m"))
+    End Sub
+End Class
