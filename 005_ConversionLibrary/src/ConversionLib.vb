@@ -194,7 +194,7 @@ Public MustInherit Class ConversionLib
         ElseIf Scientific = False And ThousandSeparator = True Then
             ' Splits the number into whole and fraction text. When no "." appears, the
             ' FormatString16 path at the end of this branch is used instead.
-            Dim s() As String = amount.ToString("0.".PadLeft(rnum + 2, "0"c)).Split("."c)
+            Dim s() As String = amount.ToString("0.".PadRight(rnum + 2, "0"c)).Split("."c)
             If s.Length = 2 Then
                 If s(1) <> 0 Then
                     ' The fraction is rounded on its own, with midpoints rounded away from zero.
@@ -207,7 +207,7 @@ Public MustInherit Class ConversionLib
                         Return res
                     End If
                     Dim d As Double = Double.Parse(s(1))
-                    s(1) = d.ToString("0.".PadLeft(2 + rnum, "0"c))
+                    s(1) = d.ToString("0.".PadRight(2 + rnum, "0"c))
                     ' Drops the leading "0." so that only the fraction digits remain.
                     s(1) = s(1).Substring(2)
                     s(1) = s(1).TrimEnd(New Char() {"0"c})
@@ -236,18 +236,18 @@ Public MustInherit Class ConversionLib
                     Dim three, goneThru As String
                     three = String.Empty
                     goneThru = String.Empty
-                    ' Builds digit groups of three from the right, joined with ".". For whole
-                    ' "1234567", LNo is 3 and the passes give "567", then "234.567", then
-                    ' "1.234.567".
+                    ' Builds digit groups of three from the right, joined with ",". For whole
+                    ' "1234567", LNo is 3 and the passes give "567", then "234,567", then
+                    ' "1,234,567".
                     For i As Integer = 1 To CInt(Math.Ceiling(whole.Length / 3.0))
                         If i <> 1 Then
                             If i <> LNo Then
                                 three = whole.Substring(whole.Length - 3, 3)
-                                goneThru = three & "." & goneThru
+                                goneThru = three & "," & goneThru
                                 whole = whole.Substring(0, whole.Length - 3)
                             Else
                                 three = whole
-                                goneThru = three & "." & goneThru
+                                goneThru = three & "," & goneThru
                             End If
                         Else
                             ' A whole part under three digits needs no grouping, so the result is

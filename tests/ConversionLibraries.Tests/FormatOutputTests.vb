@@ -18,11 +18,15 @@ Public Class FormatOutputTests
         Assert.Equal("1.5", ConversionLib.Result)
     End Sub
 
-    ' Separator mode with no decimal places: 1234567.891 rounds to 1234568 and is grouped in threes.
-    <Fact>
-    Public Sub ThousandSeparatorGroupsDigits()
-        UseFormat(False, True, 0)
-        Assert.Equal("{0} 1,234,568 m", ConversionLib.FormatOutput(1234567.891, "m"))
+    ' Separator mode: the whole part is grouped in threes and the fraction keeps RoundingNumber places
+    ' (1234567.891 -> 1234568 at 0 places, 1234567.891 -> 1,234,567.89 at 2, 12.5 stays 12.5).
+    <Theory>
+    <InlineData(1234567.891, 0, "{0} 1,234,568 m")>
+    <InlineData(1234567.891, 2, "{0} 1,234,567.89 m")>
+    <InlineData(12.5, 2, "{0} 12.5 m")>
+    Public Sub ThousandSeparatorGroupsDigits(amount As Double, rounding As Integer, expected As String)
+        UseFormat(False, True, rounding)
+        Assert.Equal(expected, ConversionLib.FormatOutput(amount, "m"))
         Assert.False(ConversionLib.ResultIs0)
     End Sub
 
