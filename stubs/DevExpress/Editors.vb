@@ -41,7 +41,7 @@ Namespace DevExpress.XtraEditors
 
     Public Class LabelControl
         Inherits Label
-        Public Shadows ReadOnly Property Appearance As New AppearanceObject
+        Public ReadOnly Property Appearance As New AppearanceObject
         Private sizeMode As LabelAutoSizeMode
 
         Public Property AutoSizeMode As LabelAutoSizeMode

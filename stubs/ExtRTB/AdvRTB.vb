@@ -137,10 +137,10 @@ Namespace ExtRTB
             End Set
         End Property
 
-        ' Any list shows as bullets, the only list a RichTextBox draws.
+        ' Any list shows as bullets, the only list a RichTextBox draws; the list style is kept as given.
         Public Property SelectionListType As ParaListStyle
             Get
-                Return If(SelectionBullet, listStyle, New ParaListStyle)
+                Return listStyle
             End Get
             Set(value As ParaListStyle)
                 listStyle = value
