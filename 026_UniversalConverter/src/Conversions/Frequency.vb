@@ -58,7 +58,7 @@ Public NotInheritable Class Frequency
             ' ns(-1266297269) use exactly the same factors, so these four units convert into one
             ' another with the value unchanged. Example: 2 to ns(-1266296993) gives 2 × 1296000 =
             ' 2592000.
-            Case StringTable.ns(-1266296967)
+            Case StringTable.ns(-1266297314)
                 If fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297314) Then
                     ' The value is returned as it is. CStr formats with the current culture and
                     ' switches to exponent form for very large or very small magnitudes, e.g.
