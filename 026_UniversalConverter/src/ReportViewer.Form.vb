@@ -171,4 +171,6 @@ Partial Public Class ReportViewer
     Friend WithEvents _dlgOpenFile As System.Windows.Forms.OpenFileDialog
     Friend WithEvents _dlgFontColor As System.Windows.Forms.ColorDialog
     Friend WithEvents _dlgFont As System.Windows.Forms.FontDialog
+    ' InitializeComponent sets its font but does not create it.
+    Friend WithEvents _labelTitle As New System.Windows.Forms.Label
 End Class

@@ -94,10 +94,10 @@ Public Class frmUpdator
     End Sub
 
     Private Sub Updator_SetupDownloaded() Handles Me.SetupDownloaded
-        SetControlPropertyValue(btnInstall, "Enabled", True)
-        SetControlPropertyValue(Me, "Text", "Universal Converter - Setup Downloaded")
-        SetControlPropertyValue(lblDownload, "Text", "The setup file has been successfully downloaded to your system. You can run the setup file now by clicking the button below.")
-        SetControlPropertyValue(btnCancel, "Enabled", False)
+        UI.SetProperty(btnInstall, "Enabled", True)
+        UI.SetProperty(Me, "Text", "Universal Converter - Setup Downloaded")
+        UI.SetProperty(lblDownload, "Text", "The setup file has been successfully downloaded to your system. You can run the setup file now by clicking the button below.")
+        UI.SetProperty(btnCancel, "Enabled", False)
     End Sub
 
     Private Sub Updator_UpdateAvailable() Handles Me.UpdateAvailable
@@ -120,21 +120,21 @@ Public Class frmUpdator
     End Sub
 
     Private Sub Updator_ErrorUpdating() Handles Me.ErrorUpdating
-        InvokeControlMember(pnlError, "Visible")
-        SetControlPropertyValue(Me, "Text", "Universal Converter - Error checking for update")
+        UI.CallMethod(pnlError, "BringToFront")
+        UI.SetProperty(Me, "Text", "Universal Converter - Error checking for update")
 
 
     End Sub
 
     Private Sub SetProgress(ByVal e As Integer)
-        SetControlPropertyValue(progressMain, "EditValue", e)
-        SetControlPropertyValue(Me, "Text", "Universal Converter - Downloading Updates (" + e.ToString + "%)")
+        UI.SetProperty(progressMain, "EditValue", e)
+        UI.SetProperty(Me, "Text", "Universal Converter - Downloading Updates (" + e.ToString + "%)")
     End Sub
 
     Private Sub GetNewVersion()
         Dim downloadedVersion As System.Version = Nothing
         Try
-            downloadedVersion = New System.Version(GetAssemblyValue(ASSEMBLY_VERSION))
+            downloadedVersion = AppUtilities.GetAppVersion()
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show("A version error has been detected. Setup is unable to evaluate which version number is large, so the updating will be cancelled.")
             RaiseEvent NoUpdates()
@@ -173,7 +173,7 @@ Public Class frmUpdator
     End Sub
 
     Private Sub Updator_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        EnableVisualStyles()
+        Application.EnableVisualStyles()
         Me.Activate()
 
     End Sub
