@@ -16,6 +16,9 @@ Public Class frmSearchUCOnline
 
         ' InitializeComponent must run first; every control touched below is created there.
         Me.InitializeComponent()
+        ' The template and plug-in grids take page-change handlers through Add…Handler.
+        Me.TemplatesGrid.AddPageChangedHandler(AddressOf OnTemplatesPageChanged)
+        Me.PluginsGrid.AddPageChangedHandler(AddressOf OnPluginsPageChanged)
 
         'Configure search object.
         Me.SearchObj = New UCOnline.Search
@@ -454,7 +457,7 @@ Public Class frmSearchUCOnline
     ''' </summary>
     ''' <param name="newPage">New page to load up.</param>
     ''' <remarks></remarks>
-    Public Sub OnTemplatesPageChanged(ByVal newPage As Integer) Handles TemplatesGrid.PageChangedHandler
+    Public Sub OnTemplatesPageChanged(ByVal newPage As Integer)
         Me.cmbTemplatesPage.SelectedItem = newPage.ToString()
     End Sub
 
@@ -548,7 +551,7 @@ Public Class frmSearchUCOnline
     ''' </summary>
     ''' <param name="newPage">Page to change to.</param>
     ''' <remarks></remarks>
-    Public Sub OnPluginsPageChanged(ByVal newPage As Integer) Handles PluginsGrid.PageChangedHandler
+    Public Sub OnPluginsPageChanged(ByVal newPage As Integer)
         Me.cmbPluginsPage.SelectedItem = newPage.ToString()
     End Sub
 
