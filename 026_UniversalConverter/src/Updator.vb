@@ -14,6 +14,19 @@ Public Class frmUpdator
     Public Event NoUpdates()
     Public Event ErrorUpdating()
     Public InProgram As Boolean = False
+
+    ' The names the update check (Utils.CheckForUpdates) uses for the update-available panel and its text.
+    Friend ReadOnly Property pnlUpdate As DevExpress.XtraEditors.GroupControl
+        Get
+            Return pnlSuccess
+        End Get
+    End Property
+
+    Friend ReadOnly Property lblUpdateInfo As Label
+        Get
+            Return Label4
+        End Get
+    End Property
     Dim wcDownload As WebClient
 
     Private Sub DisplayError()

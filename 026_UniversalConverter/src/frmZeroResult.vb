@@ -2,6 +2,13 @@
 ''' This form is loaded showing to the user the options he has when the result of a conversion is 0.
 ''' </summary>
 Public Class frmZeroResult
+    ' The main screen whose precision and answer this dialog changes.
+    Private ReadOnly Property mainFormInput As frmMainScreen
+        Get
+            Return AppInstances.GetFormInstances().GetMainScreenForm()
+        End Get
+    End Property
+
     Public Sub Recalculate(ByVal userOption As RoundingChoice)
         If userOption = RoundingChoice.RoundUp Then
             ' The new precision is written to the main form and to DateSource before
