@@ -19,9 +19,9 @@ Public Class ImportExport
     Private Sub btnOkay_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOkay.Click
         ' Both options share radio group 0, so anything but Export runs Import.
         If radExport.Checked Then
-            ExportSettings()
+            DateSource.GetSettings().SaveSettingsDialog()
         Else
-            ImportSettings()
+            BusinessLevel.UCSettings.OpenSettingsDialog()
         End If
         Me.Close()
     End Sub
