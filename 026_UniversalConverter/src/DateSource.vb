@@ -146,6 +146,31 @@ Public NotInheritable Class DateSource
         End Get
     End Property
 
+    ''' <summary>The result the zero-result dialog recalculates.</summary>
+    Public Shared ReadOnly Property Calculation As FormattedNumber
+        Get
+            Return GetFormattedNumber()
+        End Get
+    End Property
+    Public Shared ReadOnly Property ConvertCalculator As Calculator
+        Get
+            Return New Calculator
+        End Get
+    End Property
+    ''' <summary>Formats a result again with the current number of decimals.</summary>
+    Public NotInheritable Class Calculator
+        Public Function ConvertCalculator(ByVal number As FormattedNumber) As String
+            Return number.FormatRounded(Decimals)
+        End Function
+    End Class
+
+    ''' <summary>The settings the zero-result dialog changes.</summary>
+    Public Shared ReadOnly Property mainFormNAndB As BusinessLevel.UCSettings
+        Get
+            Return GetSettings()
+        End Get
+    End Property
+
     ''' <summary>The number of decimals the results are rounded to.</summary>
     Public Shared Property Decimals As Integer
         Get

@@ -261,6 +261,14 @@ Public NotInheritable Class UCSettings
             Return GetShowZeroResultDialog()
         End Get
     End Property
+    Public Property DisplayResultWhenZero As Boolean
+        Get
+            Return GetShowZeroResultDialog()
+        End Get
+        Set(ByVal value As Boolean)
+            SetShowZeroResultDialog(value)
+        End Set
+    End Property
     Public Function GetCheckForUpdates() As Boolean
         Return _CheckForUpdates
     End Function
@@ -429,6 +437,13 @@ Public NotInheritable Class UCSettings
             mainForm.GetMenuItem30().Checked = .GetShowStatusStrip()
             mainForm.GetStatusStrip1().Visible = .GetShowStatusStrip()
         End With
+    End Sub
+
+    ''' <summary>
+    ''' Puts these settings' default values back on the main screen.
+    ''' </summary>
+    Public Sub MainFormSetDefaultValues(ByVal mainForm As frmMainScreen, ByVal fileName As String)
+        ApplySettingsToScreen(mainForm, Me)
     End Sub
 
     Public Shared Sub ReadSettingsFromScreen(ByVal mainForm As frmMainScreen, ByVal settings As UCSettings)
