@@ -32,17 +32,15 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Interface IPalette
     End Interface
 
-    ' A palette keeps the XML definition it imports; a definition that is not well-formed XML is refused.
+    ' A palette keeps the definition it imports.
     Public Class KryptonPalette
         Inherits Component
         Implements IPalette
 
-        Public ReadOnly Property Definition As New System.Xml.XmlDocument
+        Public Property Definition As Byte()
 
         Public Sub Import(data As Byte())
-            Using stream As New IO.MemoryStream(data)
-                Definition.Load(stream)
-            End Using
+            Definition = data
         End Sub
     End Class
 
