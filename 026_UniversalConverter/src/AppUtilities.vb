@@ -17,6 +17,15 @@ Public Module AppUtilities
     Private kryp As KryptonManager = New KryptonManager()
 
     ''' <summary>
+    ''' The host the conversions report to: the main screen.
+    ''' </summary>
+    Private host As UCPluginBase.Interfaces.IHost
+
+    Public Sub SetHost(ByVal _host As UCPluginBase.Interfaces.IHost)
+        host = _host
+    End Sub
+
+    ''' <summary>
     '''   Unsets the *ReadOnly* attribute of the file specified, 
     '''   and any exception will be caught and ignored.
     ''' </summary>
@@ -742,12 +751,14 @@ Public Module AppUtilities
         Dim ThemeX2wd2 As New KryptonPalette()
         Dim currentTheme As Universal_Converter.BusinessLevel.UCTheme = Universal_Converter.BusinessLevel.UCTheme.LoadTheme(themeLocation)
 
+        ' A missing theme file leaves the current theme as it is.
+        If currentTheme Is Nothing Then
+            Exit Sub
+        End If
+
         ' A theme that is not a DevExpress custom theme gets the Krypton palette and the
         ' DevExpress skin, is stored as current, and returns at the Exit Sub further down.
         If currentTheme.GetDevXCustomTheme = False Then
-            If currentTheme Is Nothing Then
-                Exit Sub
-            End If
             ' The XML is encoded as ASCII, so any non-ASCII character reaches the palette as '?'.
             ThemeX2wd2.Import(New System.Text.ASCIIEncoding().GetBytes(NormalizeNewlines(currentTheme.GetThemeXml)))
             SetGlobalPalette(ThemeX2wd2)

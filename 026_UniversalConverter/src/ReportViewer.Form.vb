@@ -3,8 +3,26 @@ Partial Public Class ReportViewer
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    ' The names the template preview (TemplateManager.PreviewTemplate) uses for the editor and its
+    ' buttons.
+    Friend ToolStripButtonOpen, ToolStripButtonSave, ToolStripButtonAbout, ToolStripButtonHelp As ToolStripItem
+    Friend TxtReportText As RichTextBox
+
     Public Sub New()
         InitializeComponent()
+        ToolStripButtonOpen = _buttonOpenFile
+        ToolStripButtonSave = _buttonSaveFile
+        ToolStripButtonAbout = _buttonAbout
+        ToolStripButtonHelp = _menuHelpExtRTB_Help
+        TxtReportText = _rtb
+    End Sub
+
+    ''' <summary>
+    ''' Shows the given RTF in the editor.
+    ''' </summary>
+    Public Sub LoadRtf(ByVal rtf As String)
+        _rtb.Clear()
+        _rtb.Rtf = rtf
     End Sub
 
     'The form overrides dispose to clean up the component list.
@@ -153,4 +171,6 @@ Partial Public Class ReportViewer
     Friend WithEvents _dlgOpenFile As System.Windows.Forms.OpenFileDialog
     Friend WithEvents _dlgFontColor As System.Windows.Forms.ColorDialog
     Friend WithEvents _dlgFont As System.Windows.Forms.FontDialog
+    ' InitializeComponent sets its font but does not create it.
+    Friend WithEvents _labelTitle As New System.Windows.Forms.Label
 End Class
