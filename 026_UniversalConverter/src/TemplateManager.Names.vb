@@ -4,8 +4,8 @@
 ''' </summary>
 Partial Module TemplateManager
 
-    'Carpeta de las plantillas del usuario
-    Friend ReadOnly DEFAILT_TEMPLATE_FOLDER As String = IO.Path.Combine(DateSource.GetWorkingDirectoryLocation, "Templates")
+    'Carpeta de las plantillas: la carpeta de trabajo, donde se copian las de NoOpen
+    Friend ReadOnly DEFAILT_TEMPLATE_FOLDER As String = DateSource.GetWorkingDirectoryLocation
     'Plantilla inicial, junto al archivo de configuracion
     Friend Const ARCHIVO_INICIAL As String = "Template.rtf"
     'Nombre que elige la plantilla inicial
