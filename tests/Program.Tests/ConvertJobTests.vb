@@ -1,0 +1,81 @@
+Imports System.Windows.Forms
+Imports Universal_Converter
+
+''' <summary>
+''' The convert job as the program joins it: the main screen is the host, the conversion is chosen
+''' through ConversionManager, and the convert button runs it.
+''' </summary>
+Public Class ConvertJobTests
+
+    ''' <summary>
+    ''' Starts as the splash screen does, with the theme and the default settings shipped beside the
+    ''' program, then shows the main screen and chooses the conversion. Under the test host the
+    ''' program folder is the host's, which has no default files to copy, so the message the start
+    ''' shows about them is closed.
+    ''' </summary>
+    Private Shared Function OpenMainScreen(ByVal conversion As String) As frmMainScreen
+        BusinessLevel.UCSettings.ApplyTheme()
+        DateSource.SetToCurrent(New BinaryFileStore(Of BusinessLevel.UCSettings)().Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DefaultSettings.uct")))
+        Dim main As frmMainScreen = AppInstances.GetFormInstances().GetMainScreenForm()
+        WhileClosingOtherWindows(main, Sub() main.Show())
+        Application.DoEvents()
+        ConversionManager.SelectConversion(main, conversion)
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Runs the action; each window it opens besides the main screen is closed after a while, and
+    ''' its caption returned.
+    ''' </summary>
+    Private Shared Function WhileClosingOtherWindows(ByVal main As frmMainScreen, ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim closer As New Timer With {.Interval = 300}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f IsNot main Then
+                                            shown.Add(f.Text)
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        action()
+        closer.Stop()
+        Return shown
+    End Function
+
+    ''' <summary>
+    ''' Enters the value and the units and clicks the convert button.
+    ''' </summary>
+    Private Shared Function Convert(ByVal main As frmMainScreen, ByVal value As String, ByVal fromUnit As String, ByVal toUnit As String) As List(Of String)
+        main.GetButtonEditor1().Text = value
+        main.GetChoiceBox2().SelectedItem = fromUnit
+        main.GetChoiceBox1().SelectedItem = toUnit
+        Return WhileClosingOtherWindows(main, Sub() main.GetActionButton2().PerformClick())
+    End Function
+
+    <Fact>
+    Public Sub ConvertButtonPublishesTheResult()
+        Dim main As frmMainScreen = OpenMainScreen("Length")
+        Try
+            Dim shown As List(Of String) = Convert(main, "2", "Feet", "Millimeters")
+            Assert.Empty(shown)
+            Assert.Equal("6.096 Millimeters", main.GetOutputMemo().Text)
+        Finally
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ValueThatIsNoNumberIsReportedAndNotConverted()
+        Dim main As frmMainScreen = OpenMainScreen("Length")
+        Try
+            Dim shown As List(Of String) = Convert(main, "two", "Feet", "Millimeters")
+            Assert.Equal(New String() {"Length"}, shown)
+            Assert.DoesNotContain("Millimeters", main.GetOutputMemo().Text)
+        Finally
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+End Class
