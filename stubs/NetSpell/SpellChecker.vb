@@ -2,20 +2,18 @@
 Namespace NetSpell.SpellChecker
     Public Class SpellingEventArgs
         Inherits EventArgs
-        Public Sub New(word As String, wordIndex As Integer, textIndex As Integer)
+        Public Sub New(word As String, textIndex As Integer)
             Me.Word = word
-            Me.WordIndex = wordIndex
             Me.TextIndex = textIndex
         End Sub
         Public ReadOnly Property Word As String
-        Public ReadOnly Property WordIndex As Integer
         Public ReadOnly Property TextIndex As Integer
     End Class
 
     Public Class ReplaceWordEventArgs
         Inherits SpellingEventArgs
-        Public Sub New(replacementWord As String, word As String, wordIndex As Integer, textIndex As Integer)
-            MyBase.New(word, wordIndex, textIndex)
+        Public Sub New(replacementWord As String, word As String, textIndex As Integer)
+            MyBase.New(word, textIndex)
             Me.ReplacementWord = replacementWord
         End Sub
         Public ReadOnly Property ReplacementWord As String
