@@ -143,15 +143,6 @@ Namespace DevExpress.XtraEditors.Controls
                 Return list.Count
             End Get
         End Property
-
-        Default Public Property Item(index As Integer) As Object
-            Get
-                Return list(index)
-            End Get
-            Set(value As Object)
-                list(index) = value
-            End Set
-        End Property
     End Class
 End Namespace
 

@@ -45,7 +45,6 @@ Namespace DevExpress.Utils
 
     Public Class FormatInfo
         Public Property FormatType As FormatType
-        Public Property FormatString As String = ""
     End Class
 
     Public Class AppearanceOptions
