@@ -159,4 +159,13 @@ Public Class frmConversionInfo
         '-- Dispose of the paint arguments --
         e.Dispose()
     End Sub
+
+    ' The information box and the options list, as AppUtilities.ShowConversionInfo fills them.
+    Friend Function GetInformationMemo() As DevExpress.XtraEditors.MemoEdit
+        Return tbInformation
+    End Function
+
+    Friend Function GetOptionsList() As DevExpress.XtraEditors.ListBoxControl
+        Return lstOptions
+    End Function
 End Class

@@ -94,4 +94,13 @@ Public Class frmSelectConversion
     Private Sub ConversionTypeList_MouseDoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstConversionTypes.DoubleClick
         FinishDialog()
     End Sub
+
+    ' The category tabs and the list that ConversionManager fills.
+    Friend Function GetConversionTypesTab() As DevExpress.XtraTab.XtraTabControl
+        Return tabConversionTypes
+    End Function
+
+    Friend Function GetConversionList() As OwnerDrawListView
+        Return lstConversionTypes
+    End Function
 End Class

@@ -13,16 +13,16 @@ Public Class frmZeroResult
         If userOption = RoundingChoice.RoundUp Then
             ' The new precision is written to the main form and to DateSource before
             ' recalculating, so the conversion uses it.
-            mainFormInput.cbUnitsFrom.Value = nudRounding.Value
+            mainFormInput.GetCountSpinner().Value = nudRounding.Value
             DateSource.ConversionAccuracy = Convert.ToInt32(nudRounding.Value)
-            mainFormInput.tbAns.Text = DateSource.ConvertCalculator.ConvertCalculator(DateSource.Calculation)
+            ConversionManager.RunConversion(mainFormInput)
         End If
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Checking the box turns this dialog off for later zero results.
-        DateSource.mainFormNAndB.DisplayResultWhenZero = Not chkDontShow.Checked
-        DateSource.mainFormNAndB.MainFormSetDefaultValues(mainFormInput, String.Empty)
+        DateSource.GetSettings().SetShowZeroResultDialog(Not chkDontShow.Checked)
+        BusinessLevel.UCSettings.ApplySettingsToScreen(mainFormInput, DateSource.GetSettings())
 
         If radRoundHigher.Checked Then Recalculate(RoundingChoice.RoundUp)
 
@@ -45,7 +45,7 @@ Public Class frmZeroResult
         radNothing.Checked = True
         ' The spinner only offers a precision above the current one, capped at 15, so the
         ' recalculated answer is rounded more finely.
-        Me.nudRounding.Properties.MinValue = mainFormInput.cbUnitsFrom.Value + 1
+        Me.nudRounding.Properties.MinValue = mainFormInput.GetCountSpinner().Value + 1
         Me.nudRounding.Properties.MaxValue = New Decimal(15)
     End Sub
 
