@@ -15,14 +15,14 @@ Public Class frmZeroResult
             ' recalculating, so the conversion uses it.
             mainFormInput.GetCountSpinner().Value = nudRounding.Value
             DateSource.ConversionAccuracy = Convert.ToInt32(nudRounding.Value)
-            ConversionManager.RunConversion(mainFormInput)
+            mainFormInput.GetOutputMemo().Text = DateSource.ConvertCalculator.ConvertCalculator(DateSource.Calculation)
         End If
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         ' Checking the box turns this dialog off for later zero results.
-        DateSource.GetSettings().SetShowZeroResultDialog(Not chkDontShow.Checked)
-        BusinessLevel.UCSettings.ApplySettingsToScreen(mainFormInput, DateSource.GetSettings())
+        DateSource.mainFormNAndB.DisplayResultWhenZero = Not chkDontShow.Checked
+        DateSource.mainFormNAndB.MainFormSetDefaultValues(mainFormInput, String.Empty)
 
         If radRoundHigher.Checked Then Recalculate(RoundingChoice.RoundUp)
 

@@ -1,16 +1,17 @@
 ''' <summary>
-''' The texts of the online search.
+''' The texts of the online search. The sort entries read as SortStyle names once ", " is taken out
+''' (frmSearchUCOnline parses them).
 ''' </summary>
 Public Module tr
 
-    Public Const ThumbnailsXLarge As String = "Extra large thumbnails"
-    Public Const ThumbnailsLarge As String = "Large thumbnails"
-    Public Const ThumbnailsMedium As String = "Medium thumbnails"
-    Public Const ThumbnailsSmall As String = "Small thumbnails"
-    Public Const ThumbnailsTile As String = "Tiles"
-    Public Const ThumbnailsDetails As String = "Details"
-    Public Const NameAscending As String = "Name (A-Z)"
-    Public Const NameDescending As String = "Name (Z-A)"
+    Public Const ThumbnailsXLarge As String = "Description, Descending"
+    Public Const ThumbnailsLarge As String = "Description, Ascending"
+    Public Const ThumbnailsMedium As String = "Date, Descending"
+    Public Const ThumbnailsSmall As String = "Date, Ascending"
+    Public Const ThumbnailsTile As String = "Type, Descending"
+    Public Const ThumbnailsDetails As String = "Type, Ascending"
+    Public Const NameAscending As String = "Name, Ascending"
+    Public Const NameDescending As String = "Name, Descending"
     Public Const ConversionFunctions As String = "Conversion plug-ins"
     Public Const CombinationFunctions As String = "Combination plug-ins"
     Public Const AllFunctions As String = "All plug-ins"
