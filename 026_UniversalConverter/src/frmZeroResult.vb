@@ -13,9 +13,9 @@ Public Class frmZeroResult
         If userOption = RoundingChoice.RoundUp Then
             ' The new precision is written to the main form and to DateSource before
             ' recalculating, so the conversion uses it.
-            mainFormInput.cbUnitsFrom.Value = nudRounding.Value
+            mainFormInput.GetCountSpinner().Value = nudRounding.Value
             DateSource.ConversionAccuracy = Convert.ToInt32(nudRounding.Value)
-            mainFormInput.tbAns.Text = DateSource.ConvertCalculator.ConvertCalculator(DateSource.Calculation)
+            mainFormInput.GetOutputMemo().Text = DateSource.ConvertCalculator.ConvertCalculator(DateSource.Calculation)
         End If
     End Sub
 
@@ -45,7 +45,7 @@ Public Class frmZeroResult
         radNothing.Checked = True
         ' The spinner only offers a precision above the current one, capped at 15, so the
         ' recalculated answer is rounded more finely.
-        Me.nudRounding.Properties.MinValue = mainFormInput.cbUnitsFrom.Value + 1
+        Me.nudRounding.Properties.MinValue = mainFormInput.GetCountSpinner().Value + 1
         Me.nudRounding.Properties.MaxValue = New Decimal(15)
     End Sub
 
