@@ -271,9 +271,11 @@ Partial Public Class frmMainScreen
 #Region "-form events-"
 
     ''' <summary>
-    ''' The recent-files menu is filled from the saved history when the screen loads.
+    ''' While the program loads, the default files reach the working folder and the recent-files
+    ''' menu is filled from the saved history.
     ''' </summary>
     Private Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        AppUtilities.CopyDefaultFiles()
         DateSource.GetFileHistory().Refresh()
     End Sub
 
