@@ -37,15 +37,6 @@ Public Enum NavigationAction
 End Enum
 
 ''' <summary>
-''' How the conversion selector lists the conversions.
-''' </summary>
-Public Enum SelectionMode
-    AZView
-    ListView
-    NewFormatView
-End Enum
-
-''' <summary>
 ''' How TextUtilities shortens a text.
 ''' </summary>
 Public Enum TruncateMode
