@@ -54,25 +54,39 @@ Public Class ConvertJobTests
         Return WhileClosingOtherWindows(main, Sub() main.GetActionButton2().PerformClick())
     End Function
 
+    ''' <summary>
+    ''' The result is the conversion's own (2 x 0.1666666666667 Inches per Feet), rounded to the 4
+    ''' decimals of the default settings, and it enters the history.
+    ''' </summary>
     <Fact>
-    Public Sub ConvertButtonPublishesTheResult()
+    Public Sub ConvertButtonPublishesTheRoundedResult()
         Dim main As frmMainScreen = OpenMainScreen("Length")
         Try
-            Dim shown As List(Of String) = Convert(main, "2", "Feet", "Millimeters")
+            Dim entries As Integer = HistoryManager.GetHistoryStack().Count
+            Dim shown As List(Of String) = Convert(main, "2", "Feet", "Inches")
             Assert.Empty(shown)
-            Assert.Equal("6.096 Millimeters", main.GetOutputMemo().Text)
+            Assert.Equal("0.3333 Inches", main.GetOutputMemo().Text)
+            Assert.Equal(entries + 1, HistoryManager.GetHistoryStack().Count)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try
     End Sub
 
-    <Fact>
-    Public Sub ValueThatIsNoNumberIsReportedAndNotConverted()
+    ''' <summary>
+    ''' A value that is no number (the conversion reports it) or no unit to convert from (the host's
+    ''' check reports it) gives a message, no result and no history entry.
+    ''' </summary>
+    <Theory>
+    <InlineData("two", "Feet")>
+    <InlineData("2", Nothing)>
+    Public Sub InvalidEntryIsReportedAndNotConverted(ByVal value As String, ByVal fromUnit As String)
         Dim main As frmMainScreen = OpenMainScreen("Length")
         Try
-            Dim shown As List(Of String) = Convert(main, "two", "Feet", "Millimeters")
+            Dim entries As Integer = HistoryManager.GetHistoryStack().Count
+            Dim shown As List(Of String) = Convert(main, value, fromUnit, "Inches")
             Assert.Equal(New String() {"Length"}, shown)
-            Assert.DoesNotContain("Millimeters", main.GetOutputMemo().Text)
+            Assert.DoesNotContain("Inches", main.GetOutputMemo().Text)
+            Assert.Equal(entries, HistoryManager.GetHistoryStack().Count)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try
