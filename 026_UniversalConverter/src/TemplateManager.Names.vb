@@ -6,8 +6,8 @@ Partial Module TemplateManager
 
     'Carpeta de las plantillas: la carpeta de trabajo, donde se copian las de NoOpen
     Friend ReadOnly DEFAILT_TEMPLATE_FOLDER As String = DateSource.GetWorkingDirectoryLocation
-    'Plantilla inicial, junto al archivo de configuracion
-    Friend Const ARCHIVO_INICIAL As String = "Template.rtf"
+    'Plantilla inicial: la que se copia de NoOpen a la carpeta de trabajo
+    Friend ReadOnly ARCHIVO_INICIAL As String = IO.Path.Combine(DEFAILT_TEMPLATE_FOLDER, "Conversion Report.rtf")
     'Nombre que elige la plantilla inicial
     Friend Const SISTEMA_AYUDA As String = "template"
 
