@@ -370,7 +370,7 @@ Partial Class frmMainScreen
         Me.FirstTabPage.Controls.Add(Me.OutputMemo)
         Me.FirstTabPage.Name = "XtraTabPage1"
         Me.FirstTabPage.Size = New System.Drawing.Size(713, 96)
-        Me.FirstTabPage.Text = "Error Messages"
+        Me.FirstTabPage.Text = "Welcome"
         '
         'ContentPanel
         '
@@ -561,7 +561,7 @@ Partial Class frmMainScreen
         Me.InputTabPage.Controls.Add(Me.SecondLabel)
         Me.InputTabPage.Name = "xtpOutput"
         Me.InputTabPage.Size = New System.Drawing.Size(713, 96)
-        Me.InputTabPage.Text = "Output Setup"
+        Me.InputTabPage.Text = "Standard Open"
         '
         'SourceCombo
         '
@@ -648,7 +648,7 @@ Partial Class frmMainScreen
         Me.SecondTabPage.Controls.Add(Me.TemplateList)
         Me.SecondTabPage.Name = "XtraTabPage2"
         Me.SecondTabPage.Size = New System.Drawing.Size(713, 96)
-        Me.SecondTabPage.Text = "Raw File List"
+        Me.SecondTabPage.Text = "Guided Open"
         '
         'TemplateList
         '

@@ -28,6 +28,28 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
+        ' All pages, hidden ones too; the Windows Forms tab control holds the visible ones.
+        Public Shadows ReadOnly Property TabPages As XtraTabPageCollection
+
+        Public Sub New()
+            TabPages = New XtraTabPageCollection(Me)
+        End Sub
+
+        ' Shows a visible page at its place among the visible pages, or takes a hidden one out.
+        Friend Sub Place(page As XtraTabPage)
+            Dim shown = MyBase.TabPages
+            If Not page.PageVisible OrElse page.Owner IsNot Me Then
+                shown.Remove(page)
+            ElseIf Not shown.Contains(page) Then
+                Dim at = 0
+                For Each other In TabPages
+                    If other Is page Then Exit For
+                    If other.PageVisible Then at += 1
+                Next
+                shown.Insert(at, page)
+            End If
+        End Sub
+
         Public Property SelectedTabPage As XtraTabPage
             Get
                 Return TryCast(SelectedTab, XtraTabPage)
@@ -49,29 +71,56 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 
-    ' A hidden page leaves its tab control and comes back at its place when shown again.
+    Public Class XtraTabPageCollection
+        Inherits Collections.ObjectModel.Collection(Of XtraTabPage)
+        Private ReadOnly owner As XtraTabControl
+
+        Friend Sub New(owner As XtraTabControl)
+            Me.owner = owner
+        End Sub
+
+        Public Sub AddRange(pages As XtraTabPage())
+            For Each page In pages
+                Add(page)
+            Next
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As XtraTabPage)
+            MyBase.InsertItem(index, item)
+            item.Owner = owner
+            owner.Place(item)
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            Dim page = Me(index)
+            page.Owner = Nothing
+            owner.Place(page)
+            MyBase.RemoveItem(index)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            While Count > 0
+                RemoveItem(Count - 1)
+            End While
+        End Sub
+    End Class
+
+    ' A hidden page stays in its control's TabPages but leaves the Windows Forms tabs until shown again.
     Public Class XtraTabPage
         Inherits TabPage
 
         Public ReadOnly Property Appearance As New PageAppearance
         Public Property ShowCloseButton As DefaultBoolean
-        Private hiddenFrom As TabControl
-        Private hiddenAt As Integer
+        Friend Owner As XtraTabControl
+        Private visible As Boolean = True
 
         Public Property PageVisible As Boolean
             Get
-                Return hiddenFrom Is Nothing
+                Return visible
             End Get
             Set(value As Boolean)
-                Dim tabs = TryCast(Parent, TabControl)
-                If Not value AndAlso hiddenFrom Is Nothing AndAlso tabs IsNot Nothing Then
-                    hiddenFrom = tabs
-                    hiddenAt = tabs.TabPages.IndexOf(Me)
-                    tabs.TabPages.Remove(Me)
-                ElseIf value AndAlso hiddenFrom IsNot Nothing Then
-                    hiddenFrom.TabPages.Insert(Math.Min(hiddenAt, hiddenFrom.TabPages.Count), Me)
-                    hiddenFrom = Nothing
-                End If
+                visible = value
+                If Owner IsNot Nothing Then Owner.Place(Me)
             End Set
         End Property
     End Class
