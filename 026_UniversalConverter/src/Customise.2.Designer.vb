@@ -1375,5 +1375,76 @@ Partial Class Customise
 
     End Sub
 
+    Friend KryptonPanel7 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend CheckEdit1 As DevExpress.XtraEditors.CheckEdit
+    Friend CheckEdit12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnResetToDefaultSettings As DevExpress.XtraEditors.SimpleButton
+    Friend cboStartUpPage As DevExpress.XtraEditors.ComboBoxEdit
+    Friend NumStartNumPad As DevExpress.XtraEditors.SpinEdit
+    Friend Label130 As System.Windows.Forms.Label
+    Friend Timer4 As System.Windows.Forms.Timer
+    Friend KryptonPanel10 As System.Windows.Forms.Panel
+    Friend btnSaveSettings As DevExpress.XtraEditors.SimpleButton
+    Friend btnCancelSettings As DevExpress.XtraEditors.SimpleButton
+    Friend KryptonPanel9 As System.Windows.Forms.Panel
+    Friend Label51 As System.Windows.Forms.Label
+    Friend txtBugs As DevExpress.XtraEditors.MemoEdit
+    Friend KryptonPanel2 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend btnOther As DevExpress.XtraEditors.SimpleButton
+    Friend Label017 As System.Windows.Forms.Label
+    Friend Label014 As System.Windows.Forms.Label
+    Friend Label013 As System.Windows.Forms.Label
+    Friend Label012 As System.Windows.Forms.Label
+    Friend cboTempOvenTemp As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboFractionDecimal As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboSpeed As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboVolumeInchesMillimeters As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboArea As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboLength As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboWeight As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboTemperature As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboAcceleration As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboCurrency As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboFuel As DevExpress.XtraEditors.ComboBoxEdit
+    Friend cboAngles As DevExpress.XtraEditors.ComboBoxEdit
+    Friend KryptonPanel3 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend btnGenerateNewColors As DevExpress.XtraEditors.SimpleButton
+    Friend Button3 As System.Windows.Forms.Button
+    Friend Button2 As System.Windows.Forms.Button
+    Friend KryptonPanel13 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend KryptonPanel14 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend TextBox7 As System.Windows.Forms.TextBox
+    Friend Label44 As System.Windows.Forms.Label
+    Friend KryptonPanel8 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend KryptonPanel4 As DevExpress.XtraEditors.CheckEdit
+    Friend KryptonPanel12 As System.Windows.Forms.Panel
+    Friend CheckEdit11 As DevExpress.XtraEditors.CheckEdit
+    Friend Label54 As System.Windows.Forms.Label
+    Friend Label52 As System.Windows.Forms.Label
+    Friend Label47 As System.Windows.Forms.Label
+    Friend Label46 As System.Windows.Forms.Label
+    Friend Label45 As System.Windows.Forms.Label
+    Friend KryptonTextBox1 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend btnUpdateForThisVersion As DevExpress.XtraEditors.SimpleButton
+    Friend CheckEdit10 As DevExpress.XtraEditors.CheckEdit
+    Friend CheckEdit4 As DevExpress.XtraEditors.CheckEdit
+    Friend KryptonGroupBox1 As System.Windows.Forms.GroupBox
+    Friend txtVersion_install As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend Label4444 As System.Windows.Forms.Label
+    Friend Label44444 As System.Windows.Forms.Label
+    Friend NumBackupCardDays As DevExpress.XtraEditors.SpinEdit
+    Friend KryptonPanel5 As DevExpress.XtraEditors.XtraScrollableControl
+    Friend Label7866 As System.Windows.Forms.Label
+    Friend Label667 As System.Windows.Forms.Label
+    Friend Label668 As System.Windows.Forms.Label
+    Friend btnOKSettings As DevExpress.XtraEditors.SimpleButton
+    Friend CheckEdit9 As DevExpress.XtraEditors.CheckEdit
+    Friend CheckEdit3 As DevExpress.XtraEditors.CheckEdit
+    Friend ToolTip1 As System.Windows.Forms.ToolTip
+    Friend KryptonPanel1 As System.Windows.Forms.Panel
+    Friend btnOK As DevExpress.XtraEditors.SimpleButton
+    Friend treatOptions As System.Windows.Forms.TreeView
+    Friend PictureBox3 As System.Windows.Forms.PictureBox
+    Friend Label711 As System.Windows.Forms.Label
 
 End Class

@@ -5,6 +5,19 @@ Partial Class Customise
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        ' The names Customise.vb uses are bound to the controls InitializeComponent creates.
+        tvCustomise = treatOptions
+        pnlGeneral = KryptonPanel7
+        ckMinimally = CheckEdit4
+        tbFontLexia = txtVersion_install
+        num_FontLexia = NumBackupCardDays
+        num_OpacityOnMinimize = Label4444
+        tb_OpacityOnMinimize = Label44444
+        rbStartuptab = CheckEdit1
+        tbStartupTab = NumStartNumPad
+        cbStartupTab = cboStartUpPage
+        rbRememberTab = CheckEdit12
+        btApply = btnOK
     End Sub
 
     'Form overrides dispose to clean up the component list.
@@ -122,5 +135,38 @@ Partial Class Customise
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents chkCheckForUpdates As DevExpress.XtraEditors.CheckEdit
     Friend WithEvents tbMain As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents tvCustomise As System.Windows.Forms.TreeView
+    Friend pnlGeneral As DevExpress.XtraEditors.XtraScrollableControl
+    Friend WithEvents ckMinimally As DevExpress.XtraEditors.CheckEdit
+    Friend tbFontLexia As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend num_FontLexia As DevExpress.XtraEditors.SpinEdit
+    Friend num_OpacityOnMinimize As System.Windows.Forms.Label
+    Friend tb_OpacityOnMinimize As System.Windows.Forms.Label
+    Friend rbStartuptab As DevExpress.XtraEditors.CheckEdit
+    Friend tbStartupTab As DevExpress.XtraEditors.SpinEdit
+    Friend cbStartupTab As DevExpress.XtraEditors.ComboBoxEdit
+    Friend rbRememberTab As DevExpress.XtraEditors.CheckEdit
+    Friend btApply As DevExpress.XtraEditors.SimpleButton
+    ' No created control starts btCloseCustomise, btRevertTabOrder, btRevert, btRevertHotkey or btRevertReading,
+    ' and no node's text selects the panels but General: their names are declared only.
+    Friend pnlConversion As System.Windows.Forms.Panel
+    Friend pnlCurrency As System.Windows.Forms.Panel
+    Friend pnlOpenFormat As System.Windows.Forms.Panel
+    Friend pnlReading As System.Windows.Forms.Panel
+    Friend pnlTabOrder As System.Windows.Forms.Panel
+    Friend pnlHotkeys As System.Windows.Forms.Panel
+    Friend pnlSaveformat As System.Windows.Forms.Panel
+    Friend pnlUpdateFiletypes As System.Windows.Forms.Panel
+    Friend kbUpdateFiletypes As System.Windows.Forms.Button
+    Friend rbCustomTabOrder As DevExpress.XtraEditors.CheckEdit
+    Friend rbDefaultTabOrder As DevExpress.XtraEditors.CheckEdit
+    Friend lbDragTab As System.Windows.Forms.Label
+    Friend lbTabPreview As System.Windows.Forms.Label
+    Friend kpLanguageEdit As Object
+    Friend cbHotkeys As List(Of DevExpress.XtraEditors.ComboBoxEdit)
+    Friend ckClipboardMonitoring As DevExpress.XtraEditors.CheckEdit
+    Friend ckNewDocAutomatic As DevExpress.XtraEditors.CheckEdit
+    Friend ckEnterMoveToNext As DevExpress.XtraEditors.CheckEdit
+    Friend tbSpeedLexia As ComponentFactory.Krypton.Toolkit.KryptonTextBox
 
 End Class

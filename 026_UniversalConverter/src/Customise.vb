@@ -7,7 +7,7 @@ Partial Public Class Customise
 	''' <summary>
 	''' Font and opacity controls for minimal mode stay editable only while ckMinimally is checked.
 	''' </summary>
-	Private Sub appcheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub appcheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load, ckMinimally.CheckedChanged
 		tbFontLexia.Enabled = ckMinimally.Checked
 		num_FontLexia.Enabled = ckMinimally.Checked
 		num_OpacityOnMinimize.Enabled = ckMinimally.Checked
@@ -30,7 +30,7 @@ Partial Public Class Customise
     ''' The panel is chosen by the node's exact text, so renaming a node needs its Case renamed too;
     ''' any unmatched text shows General.
     ''' </summary>
-    Private Sub tvCustomise_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs)
+    Private Sub tvCustomise_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvCustomise.AfterSelect
 		Dim selected As String
 		selected = tvCustomise.SelectedNode.Text
 		Select Case selected
@@ -60,7 +60,7 @@ Partial Public Class Customise
 	''' Each revert sets its controls first and then triggers Apply, so the defaults go through the
 	''' same save path as user edits.
 	''' </summary>
-	Private Sub btDefaultSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btDefaultSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnResetToDefaultSettings.Click
 		rbStartuptab.CheckState = CheckState.Checked
 		tbStartupTab.Value = 6
 		cbStartupTab.SelectedItem = "search"
