@@ -48,19 +48,19 @@ Partial Public Class Help
             Dim techDriveList As String = String.Empty
             Dim techDriveListS As String
 
-            .Text = Replace(.Text, "^DieCUUC^", UConverter_Prog.MainBlank.UCCurrVers)
+            .Text = Replace(.Text, "^DieCUUC^", AppUtilities.GetVersionString())
 
             .Text = Replace(.Text, "^DieCUUaPP^", My.Application.Info.DirectoryPath)
             ' Working set is shown as a raw byte count, unlike the memory values below that go
-            ' through ByteSize.
+            ' through FormatByteSize.
             .Text = Replace(.Text, "^DieCUUaPWDP^", My.Application.Info.WorkingSet.ToString)
 
             .Text = Replace(.Text, "^DieAaCaSNn^", My.Computer.Name)
             .Text = Replace(.Text, "^DieAaCaSOFNn^", My.Computer.Info.OSFullName)
-            .Text = Replace(.Text, "^DieAaCaSAPMn^", ByteSize(My.Computer.Info.AvailablePhysicalMemory))
-            .Text = Replace(.Text, "^DieAaCaSAVMn^", ByteSize(My.Computer.Info.AvailableVirtualMemory.ToString))
-            .Text = Replace(.Text, "^DieAaCaSTPMn^", ByteSize(My.Computer.Info.TotalPhysicalMemory.ToString))
-            .Text = Replace(.Text, "^DieAaCaSTVMn^", ByteSize(My.Computer.Info.TotalVirtualMemory.ToString))
+            .Text = Replace(.Text, "^DieAaCaSAPMn^", FormatByteSize(My.Computer.Info.AvailablePhysicalMemory))
+            .Text = Replace(.Text, "^DieAaCaSAVMn^", FormatByteSize(My.Computer.Info.AvailableVirtualMemory.ToString))
+            .Text = Replace(.Text, "^DieAaCaSTPMn^", FormatByteSize(My.Computer.Info.TotalPhysicalMemory.ToString))
+            .Text = Replace(.Text, "^DieAaCaSTVMn^", FormatByteSize(My.Computer.Info.TotalVirtualMemory.ToString))
             .Text = Replace(.Text, "^DieAaCaSOPn^", My.Computer.Info.OSPlatform)
             .Text = Replace(.Text, "^DieAaCaSOVn^", My.Computer.Info.OSVersion)
             .Text = Replace(.Text, "^DieAaCaSIUICn^", My.Computer.Info.InstalledUICulture.Name)
@@ -151,7 +151,7 @@ Partial Public Class Help
                                               CStr(Now.Hour), CStr(Now.Minute), Now.Day, Now.Month, Now.Year)
         ' The labels repeat every template value and re-query it, rather than reading the
         ' filled text.
-        Me.lblUCVersion.Text = UConverter_Prog.MainBlank.UCCurrVers
+        Me.lblUCVersion.Text = AppUtilities.GetVersionString()
 
         Me.lblDirPath.Text = My.Application.Info.DirectoryPath
         ' Raw bytes, as in the template.
@@ -159,10 +159,10 @@ Partial Public Class Help
 
         Me.lblOSName.Text = My.Computer.Name
         Me.lblOSFullName.Text = My.Computer.Info.OSFullName
-        Me.lblAPM.Text = ByteSize(My.Computer.Info.AvailablePhysicalMemory)
-        Me.lblAVM.Text = ByteSize(My.Computer.Info.AvailableVirtualMemory)
-        Me.lblTPM.Text = ByteSize(My.Computer.Info.TotalPhysicalMemory)
-        Me.lblTVM.Text = ByteSize(My.Computer.Info.TotalVirtualMemory)
+        Me.lblAPM.Text = FormatByteSize(My.Computer.Info.AvailablePhysicalMemory)
+        Me.lblAVM.Text = FormatByteSize(My.Computer.Info.AvailableVirtualMemory)
+        Me.lblTPM.Text = FormatByteSize(My.Computer.Info.TotalPhysicalMemory)
+        Me.lblTVM.Text = FormatByteSize(My.Computer.Info.TotalVirtualMemory)
         Me.lblPlatform.Text = My.Computer.Info.OSPlatform
         Me.lblVersion.Text = My.Computer.Info.OSVersion
         Me.lblLanguage.Text = My.Computer.Info.InstalledUICulture.Name

@@ -649,6 +649,8 @@ Partial Class Help
         'imgMain
         '
         Me.imgMain.ImageStream = CType(resources.GetObject(bt.ant(865398808)), System.Windows.Forms.ImageListStreamer)
+        ' The strip's images are not to be had (a resource can hold no image list here): five blank placeholders.
+        Me.imgMain.Images.AddRange(Enumerable.Repeat(Of Image)(New Bitmap(16, 16), 5).ToArray())
         Me.imgMain.TransparentColor = System.Drawing.Color.Transparent
         Me.imgMain.Images.SetKeyName(0, bt.ant(865398786))
         Me.imgMain.Images.SetKeyName(1, bt.ant(865398835))

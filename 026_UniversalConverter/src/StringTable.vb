@@ -23,6 +23,13 @@ Friend NotInheritable Class bt
     End Function
 End Class
 
+''' <summary>The same hidden-string table under the name the help window's designer uses.</summary>
+Friend NotInheritable Class EncodedStrings
+    Friend Shared Function Decode(ByVal id As Integer) As String
+        Return StringTable.ns(id)
+    End Function
+End Class
+
 ''' <summary>
 ''' The text a conversion returns after an unexpected failure, under the names some conversions use;
 ''' the others read it as StringTable.ns(-1266328834).
