@@ -169,7 +169,7 @@ Partial Public Class ReportViewer
     ''' Shows the save as dialog.
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SaveAs(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveAs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFileSaveAs.Click
         SaveAs_Function()
     End Sub
 
@@ -177,7 +177,7 @@ Partial Public Class ReportViewer
     ''' Closes the form.
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFileExit.Click
         If RichTextBox1.Modified Then
             Dim Result As Integer
             Result = XtraMessageBox.Show("Save Changes?", "Save Changes?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -195,7 +195,7 @@ Partial Public Class ReportViewer
 
 #Region "Edit"
 
-    Private Sub SelectAll(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectAll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuEditSelectAll.Click, _menuTableRowInsert.Click
         ' Select all the text.
         Try
             RichTextBox1.SelectAll()
@@ -206,7 +206,7 @@ Partial Public Class ReportViewer
     End Sub
 
 
-    Private Sub CopyClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuEditCopy.Click, _buttonCopy.Click, _menuDeleteTableCell.Click
         ' Copy the selected text to the Clipboard.
         Try
             RichTextBox1.Copy()
@@ -216,7 +216,7 @@ Partial Public Class ReportViewer
         End Try
     End Sub
 
-    Private Sub CutClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CutClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuEditCut.Click, _buttonCut.Click, _menuInsertTableCell.Click
         ' Cut the selected text to the clipboard.
         Try
             RichTextBox1.Cut()
@@ -226,7 +226,7 @@ Partial Public Class ReportViewer
         End Try
     End Sub
 
-    Private Sub PasteClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PasteClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuEditPaste.Click, _buttonPaste.Click, _menuSplitTableCells.Click
         ' Paste selected text.
         Try
             RichTextBox1.Paste()
@@ -270,7 +270,7 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub Bold_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Bold_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_BoldText.Click
 
         ' The branch follows the toolbar button's checked state, not the actual style of the
         ' selected text. Italic and underline are copied from their buttons, so one click rewrites
@@ -302,7 +302,7 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub Italic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Italic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_ItalicText.Click
 
         ' Same rule as bold: the italic button decides the branch and the bold and underline
         ' buttons supply the other two flags.
@@ -331,7 +331,7 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub Underline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Underline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_UnderlineText.Click
 
         ' Same rule as bold: the underline button decides the branch and the bold and italic
         ' buttons supply the other two flags.
@@ -401,13 +401,13 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub UndoClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UndoClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuEditUndo.Click, _buttonUndo.Click
         ' Undo the last operation.
         RichTextBox1.Undo()
         UpdateControls()
     End Sub
 
-    Private Sub RedoClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RedoClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuEditRedo.Click, _buttonRedo.Click
         ' Redo the last operation.
         RichTextBox1.Redo()
         UpdateControls()
@@ -503,7 +503,7 @@ Partial Public Class ReportViewer
 
 #Region "Print Functions"
 
-    Private Sub PrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _buttonPrintPreview.Click
         Dim pp As New PreviewScreen
         pp.PrintDialog = MainPrintDialog
         pp.Document = RichTextBox1.PrintDocument
@@ -514,7 +514,7 @@ Partial Public Class ReportViewer
         pp.ShowDialog()
     End Sub
 
-    Private Sub Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _buttonPrint.Click
         ' Show the print dialog and, if the user clicks OK,
         ' print the contents of the RichTextPrintCtrl.
 
@@ -540,7 +540,7 @@ Partial Public Class ReportViewer
 
 #Region "advanced options"
 
-    Private Sub Insrt(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Insrt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _buttonInsertImage.Click, _menuInsertImage.Click, _menuInsertImageFromFile.Click
 
         Dim builder As FB.FilterBuilder = New FB.FilterBuilder()
         'Add a group to a grouped selection list in the form of a submenu
@@ -598,7 +598,7 @@ Partial Public Class ReportViewer
 
 #Region "Unsorted"
 
-    Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFileSave.Click, _buttonSaveFile.Click
 
         ' These wrappers forward with Me as sender, so the target handlers must not depend on
         ' which control raised the event.
@@ -606,37 +606,37 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub NewMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NewMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFileNew.Click, _buttonNewFile.Click
 
         NewFile(Me, e)
 
     End Sub
 
-    Private Sub OpenMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFileOpen.Click, _buttonOpenFile.Click
 
-        OpenFile(Me, e)
+        OpenFile_Function()
 
     End Sub
 
-    Private Sub BoldMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BoldMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFormatBookmark.Click, _menuMergeRight.Click
 
         Bold_click(Me, e)
 
     End Sub
 
-    Private Sub ItalicMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ItalicMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFormatBookmarkNext.Click, _menuTableDeleteRow.Click
 
         Italic_Click(Me, e)
 
     End Sub
 
-    Private Sub UnderlineMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UnderlineMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFormatBookmarkPrevious.Click, _menuTableDelete.Click
 
         Underline_Click(Me, e)
 
     End Sub
 
-    Private Sub FontMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FontMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _menuFormatFont.Click, _menuTableSplit.Click, _buttonNewFormat.Click
 
         Font_Change(Me, e)
 
@@ -650,7 +650,7 @@ Partial Public Class ReportViewer
     ''' Alignment is passed as bare numbers; each handler pairs its number with the button pair it
     ''' checks, so change them together.
     ''' </summary>
-    Private Sub AlignButtons(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlignButtons(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_AlignLeft.Click, _menuFormatAlignLeft.Click
 
         ' Left alignment is set on every click and both branches are identical, so this button
         ' never toggles off.
@@ -679,7 +679,7 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub AlignButtons2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlignButtons2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_AlignJustify.Click, _menuFormatAlignJustify.Click
 
         ' Justify toggles: a second click returns to the value and buttons used for left
         ' alignment.
@@ -710,7 +710,7 @@ Partial Public Class ReportViewer
 
     End Sub
 
-    Private Sub AlignButtons3(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AlignButtons3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_AlignCenter.Click, _menuFormatAlignCenter.Click
 
         ' Center toggles the same way: a second click returns to left alignment.
         If AlignButtonCenter.Checked = False Then

@@ -7,6 +7,15 @@ Partial Public Class ReportViewer
     ' buttons.
     Friend ToolStripButtonOpen, ToolStripButtonSave, ToolStripButtonAbout, ToolStripButtonHelp As ToolStripItem
     Friend TxtReportText As RichTextBox
+    ' The names the editor code (ReportViewer.2.vb) uses for the editor, its dialogs, the font boxes
+    ' and the buttons and menu items it keeps checked; no list buttons are created.
+    Friend RichTextBox1 As ExtRTB.AdvRTB
+    Friend OpenFiles As OpenFileDialog
+    Friend FontDialog1 As FontDialog
+    Friend MainPrintDialog As New PrintDialog
+    Friend fonts, fontsized As DevExpress.XtraEditors.ComboBoxEdit
+    Friend ModButtonBold, ModButtonItalic, ModButtonUnderline, AlignButtonLeft, AlignButtonCenter, AlignButtonRight, AlignButtonJustify, ListButtonBullet, ListButtonNumbers As ToolStripButton
+    Friend ModButtonBold1, ModButtonItalic2, ModButtonUnderLine3, RichTextBoxButtonBold, RichTextBoxButtonItalic, RichTextBoxButtonUnderline, AlignButtonLeft1, AlignButtonCenter2, AlignButtonRight3, AlignButtonJustify4 As ToolStripMenuItem
 
     Public Sub New()
         InitializeComponent()
@@ -15,6 +24,66 @@ Partial Public Class ReportViewer
         ToolStripButtonAbout = _buttonAbout
         ToolStripButtonHelp = _menuHelpExtRTB_Help
         TxtReportText = _rtb
+        RichTextBox1 = _rtb
+        OpenFiles = _dlgOpenFile
+        FontDialog1 = _dlgFont
+        fonts = _fontName
+        fontsized = _fontSize
+        ModButtonBold = _button_BoldText
+        ModButtonItalic = _button_ItalicText
+        ModButtonUnderline = _button_UnderlineText
+        ModButtonBold1 = _menuFormatBookmark
+        ModButtonItalic2 = _menuFormatBookmarkNext
+        ModButtonUnderLine3 = _menuFormatBookmarkPrevious
+        RichTextBoxButtonBold = _menuMergeRight
+        RichTextBoxButtonItalic = _menuTableDeleteRow
+        RichTextBoxButtonUnderline = _menuTableDelete
+        AlignButtonLeft = _button_AlignLeft
+        AlignButtonCenter = _button_AlignCenter
+        AlignButtonRight = _button_AlignRight
+        AlignButtonJustify = _button_AlignJustify
+        AlignButtonLeft1 = _menuFormatAlignLeft
+        AlignButtonCenter2 = _menuFormatAlignCenter
+        AlignButtonRight3 = _menuFormatAlignRight
+        AlignButtonJustify4 = _menuFormatAlignJustify
+    End Sub
+
+    Private Sub NewFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        RichTextBox1.Clear()
+        filename = String.Empty
+        RichTextBox1.Modified = False
+        Me.Text = My.Resources.TITLE_TEXT
+    End Sub
+
+    Private Sub SaveAs_Function()
+        If _dlgSaveFile.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso _dlgSaveFile.FileName <> String.Empty Then
+            filename = _dlgSaveFile.FileName
+            SaveFile(Me, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Function GetPlainText(ByVal box As RichTextBox) As String
+        Return String.Join(Environment.NewLine, box.Lines)
+    End Function
+
+    ''' <summary>
+    ''' Enables undo and redo as the editor allows.
+    ''' </summary>
+    Private Sub UpdateControls() Handles _rtb.TextChanged
+        _buttonUndo.Enabled = _rtb.CanUndo
+        _menuEditUndo.Enabled = _rtb.CanUndo
+        _buttonRedo.Enabled = _rtb.CanRedo
+        _menuEditRedo.Enabled = _rtb.CanRedo
+    End Sub
+
+    ''' <summary>
+    ''' Checks the bold, italic and underline buttons by the style of the selected text.
+    ''' </summary>
+    Sub SelectChanged()
+        Dim style As ExtRTB.AdvRTB.CharStyle = RichTextBox1.SelectionCharStyle
+        ModButtonBold.Checked = style.Bold : ModButtonBold1.Checked = style.Bold : RichTextBoxButtonBold.Checked = style.Bold
+        ModButtonItalic.Checked = style.Italic : ModButtonItalic2.Checked = style.Italic : RichTextBoxButtonItalic.Checked = style.Italic
+        ModButtonUnderline.Checked = style.Underline : ModButtonUnderLine3.Checked = style.Underline : RichTextBoxButtonUnderline.Checked = style.Underline
     End Sub
 
     ''' <summary>

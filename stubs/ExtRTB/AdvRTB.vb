@@ -6,8 +6,9 @@ Namespace ExtRTB
     Public Class AdvRTB
         Inherits RichTextBox
 
+        ' Numbered from 1, as the callers set alignment by number.
         Public Enum RichTextAlign
-            Left
+            Left = 1
             Right
             Center
             Justify
