@@ -5,6 +5,21 @@ Imports CPLStrucs
 Public Class ImageFormats
     Inherits ConversionLib
 
+    ''' <summary>
+    ''' Builds the converter window: the source is an image file chosen with the from box's
+    ''' ellipsis button, the target one of the formats that Convert writes.
+    ''' </summary>
+    Public Shared Function FormatConversion() As UCWindow
+        Dim window As New UCWindow(True)
+        window.type = "Image Formats"
+        window.tslConversion.Text = window.type
+        window.tssMain.Text = window.type
+        window.cmbTo.Items.AddRange(ShowInformation().convOptions)
+        window.cmbTo.SelectedIndex = 0
+        window.fromBoxButtonStyle = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis
+        Return window
+    End Function
+
     Public Shared Function ShowInformation() As ConvInfo
         Dim returnInfo As New ConvInfo
         Dim convInfo As String

@@ -14,6 +14,17 @@ Public Module AppInstances
         Public Sub SetMainScreenForm(ByVal form As frmMainScreen)
             My.Forms.frmMainScreen = form
         End Sub
+        ''' <summary>
+        ''' The forms' default instances under the older name SingletonClass, whose main form is UniversalConverter.
+        ''' </summary>
+        Public Shared ReadOnly Property getInstance As FormInstances
+            Get
+                Return forms
+            End Get
+        End Property
+        Public Function GetMainForm() As UniversalConverter
+            Return My.Forms.UniversalConverter
+        End Function
         Public Function agj() As frmMainScreen
             Return GetMainScreenForm()
         End Function

@@ -46,7 +46,7 @@ Partial Public Class ConversionSelect
     ''' </summary>
     Public Shared Event ConversionSelected()
     Public Sub AfterConversionSelect() Handles Me.ConversionSelected
-        Call Con.SetControlsAndLabelStandards()
+        Call SetControlsAndLabelStandards()
     End Sub
 
     ''' <summary>

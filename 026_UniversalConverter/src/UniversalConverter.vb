@@ -248,6 +248,87 @@ Partial Public Class UniversalConverter
     Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CustomiseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents RevertState As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents ExtraValueBox As System.Windows.Forms.TextBox
+    Friend WithEvents ExtraValueLabel As System.Windows.Forms.Label
+    Friend WithEvents MenuOptions_RadioButton_AppModes_EnableOffline As System.Windows.Forms.ToolStripMenuItem
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.cpn = New System.ComponentModel.Container()
+        Me.mstMain = New System.Windows.Forms.MenuStrip With {.Dock = DockStyle.Top}
+        Me.MenuOptions_RadioButton_AppModes_EnableOffline = New System.Windows.Forms.ToolStripMenuItem With {.CheckOnClick = True}
+        Me.mstMain.Items.Add(Me.MenuOptions_RadioButton_AppModes_EnableOffline)
+        Me.cmbFrom = New DevExpress.XtraEditors.ComboBoxEdit With {.Location = New Point(12, 32), .Size = New Size(200, 21)}
+        Me.cmbTo = New DevExpress.XtraEditors.ComboBoxEdit With {.Location = New Point(224, 32), .Size = New Size(200, 21)}
+        Me.tbAmount1 = New DevExpress.XtraEditors.CalcEdit With {.Location = New Point(12, 60), .Size = New Size(200, 21)}
+        Me.tbAmount2 = New System.Windows.Forms.TextBox With {.Location = New Point(224, 60), .Size = New Size(200, 21)}
+        Me.ExtraValueLabel = New System.Windows.Forms.Label With {.Location = New Point(12, 88), .AutoSize = True, .Enabled = False}
+        Me.ExtraValueBox = New System.Windows.Forms.TextBox With {.Location = New Point(120, 88), .Size = New Size(92, 21), .Enabled = False}
+        Me.chkInvert = New DevExpress.XtraEditors.CheckEdit With {.Location = New Point(224, 88), .AutoSize = True}
+        Me.chkMixed = New DevExpress.XtraEditors.CheckEdit With {.Location = New Point(320, 88), .AutoSize = True, .Visible = False}
+        Me.btnCalc = New DevExpress.XtraEditors.SimpleButton With {.Location = New Point(12, 116), .Size = New Size(100, 24)}
+        Me.RevertState = New DevExpress.XtraEditors.SimpleButton With {.Location = New Point(124, 116), .Size = New Size(100, 24)}
+        Me.tbResult = New DevExpress.XtraEditors.MemoEdit With {.Location = New Point(12, 148), .Size = New Size(412, 60)}
+        Me.grpInfoLanguage = New DevExpress.XtraEditors.PanelControl With {.Location = New Point(12, 216), .Size = New Size(412, 100), .Visible = False}
+        Me.tbTranslation = New DevExpress.XtraEditors.MemoEdit With {.Location = New Point(7, 7), .Size = New Size(300, 86)}
+        Me.btnClear = New DevExpress.XtraEditors.SimpleButton With {.Location = New Point(311, 7), .Size = New Size(94, 24)}
+        Me.grpInfoLanguage.Controls.AddRange(New Control() {Me.tbTranslation, Me.btnClear})
+        Me.grpWorldTime = New DevExpress.XtraEditors.PanelControl With {.Location = New Point(12, 216), .Size = New Size(412, 100), .Visible = False}
+        Me.lblWorldTimeInstruc = New System.Windows.Forms.Label With {.Location = New Point(7, 19), .AutoSize = True}
+        Me.dateWorldTime = New DevExpress.XtraEditors.DateEdit With {.Location = New Point(7, 12), .Size = New Size(150, 21), .Visible = False}
+        Me.timeWorldTime = New DevExpress.XtraEditors.TimeEdit With {.Location = New Point(163, 12), .Size = New Size(100, 21), .Visible = False}
+        Me.btnConvert = New DevExpress.XtraEditors.SimpleButton With {.Location = New Point(311, 36), .Size = New Size(94, 24)}
+        Me.grpWorldTime.Controls.AddRange(New Control() {Me.lblWorldTimeInstruc, Me.dateWorldTime, Me.timeWorldTime, Me.btnConvert})
+        Me.Controls.AddRange(New Control() {Me.cmbFrom, Me.cmbTo, Me.tbAmount1, Me.tbAmount2, Me.ExtraValueLabel, Me.ExtraValueBox, Me.chkInvert, Me.chkMixed, Me.btnCalc, Me.RevertState, Me.tbResult, Me.grpInfoLanguage, Me.grpWorldTime, Me.mstMain})
+        Me.MainMenuStrip = Me.mstMain
+        SrcBox = tbAmount2 : NumericUpDown1 = tbAmount1 : SourceTypeBox = cmbFrom : TargetBox = cmbTo : sftPath = tbTranslation : RefreshUpDown = btnCalc
+        MixedFracCheck = chkMixed : DatePicker = dateWorldTime : TimePicker = timeWorldTime : DateLabel = lblWorldTimeInstruc : SetDateButton = btnConvert
+        changeFirstSelect = cmbFrom : changeSecondSelect = cmbTo : changeFirstText = tbAmount1 : changeSecondText = tbAmount2 : changeSecondValueText = tbResult
+        Me.ClientSize = New Size(436, 328)
+        Me.Name = "UniversalConverter"
+    End Sub
 #End Region
+
+    ' The names the handlers of UniversalConverter.3.vb use for this form's controls and state (bound in InitializeComponent).
+    Private SrcBox As TextBox, NumericUpDown1 As DevExpress.XtraEditors.CalcEdit, SourceTypeBox, TargetBox As DevExpress.XtraEditors.ComboBoxEdit
+    Private sftPath As DevExpress.XtraEditors.MemoEdit, RefreshUpDown, SetDateButton As DevExpress.XtraEditors.SimpleButton, MixedFracCheck As DevExpress.XtraEditors.CheckEdit
+    Private DatePicker As DevExpress.XtraEditors.DateEdit, TimePicker As DevExpress.XtraEditors.TimeEdit, DateLabel As Label
+    Private ReadOnly Property CurrentCategory As String
+        Get
+            Return currentConversionType
+        End Get
+    End Property
+    Dim CancelConversion As Boolean, LastActiveCategory, LastSourceValue, LastTargetFilename, LastSaveAsFilename As String
+    Private Const queryExit As String = "Are you sure you want to exit?", queryReturnState As String = "Do you want to return to the last conversion first?"
+    Private Const captTitle As String = "Universal Converter", captErrLangDetect As String = "Language detection", msgFailtureLangDetect As String = "The language could not be detected."
+    ' The names ConversionInfo uses for this form's controls (bound in InitializeComponent), and the values it records here.
+    Friend changeFirstSelect, changeSecondSelect As DevExpress.XtraEditors.ComboBoxEdit, changeFirstText As DevExpress.XtraEditors.CalcEdit, changeSecondText As TextBox, changeSecondValueText As DevExpress.XtraEditors.MemoEdit
+    Public NoInternet As Boolean, currentConversionName, changeFirstSelectText, changeFirstTextText, changeSecondSelectText As String
+
+    Private Sub UniversalConverter_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ucForm = Me
+    End Sub
+
+    Private Sub UniversalConverter_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = CheckBeforeExit()
+    End Sub
+
+    ''' <summary>
+    ''' Raises the form's KeyDown for a function key, as pressing it does.
+    ''' </summary>
+    Private Sub PressKey(ByVal key As Keys)
+        OnKeyDown(New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>
+    ''' Saves a picture of the form in the application folder.
+    ''' </summary>
+    Private Sub Screenshot()
+        Using picture As New Bitmap(Width, Height)
+            DrawToBitmap(picture, New Rectangle(Point.Empty, Size))
+            picture.Save(strAppFolder & "Screenshot.png", Imaging.ImageFormat.Png)
+        End Using
+    End Sub
 
 End Class

@@ -414,6 +414,14 @@ Namespace DevExpress.XtraEditors
 
     Public Class DateEdit
         Inherits DateTimePicker
+        Public Property DateTime As Date
+            Get
+                Return Value
+            End Get
+            Set(value As Date)
+                Me.Value = value
+            End Set
+        End Property
     End Class
 
     Public Class TimeEdit
@@ -422,6 +430,14 @@ Namespace DevExpress.XtraEditors
             Format = DateTimePickerFormat.Time
             ShowUpDown = True
         End Sub
+        Public Property Time As Date
+            Get
+                Return Value
+            End Get
+            Set(value As Date)
+                Me.Value = value
+            End Set
+        End Property
     End Class
 
     Public Class PictureEdit
