@@ -1,6 +1,9 @@
 Imports System.Windows.Forms
 Imports Universal_Converter
 
+' Windows Forms under Mono runs one window system for the process: no two tests may open windows at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The convert job as the program joins it: the main screen is the host, the conversion is chosen
 ''' through ConversionManager, and the convert button runs it.
