@@ -271,12 +271,13 @@ Partial Public Class frmMainScreen
 #Region "-form events-"
 
     ''' <summary>
-    ''' While the program loads, the default files reach the working folder and the recent-files
-    ''' menu is filled from the saved history.
+    ''' While the program loads, the default files reach the working folder, the recent-files
+    ''' menu is filled from the saved history and the report tab lists the templates found there.
     ''' </summary>
     Private Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         AppUtilities.CopyDefaultFiles()
         DateSource.GetFileHistory().Refresh()
+        TemplateManager.RefreshTemplateList(SourceCombo)
     End Sub
 
     ''' <summary>
@@ -376,6 +377,18 @@ Partial Public Class frmMainScreen
     Private Sub ShowReportViewer(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem92.Click
         Dim a As New frmReportViewer
         a.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The report tab's button fills the chosen template (the initial one when none is chosen)
+    ''' with the last conversion under the report name given, and shows the report.
+    ''' </summary>
+    Private Sub GenerateReport(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
+        Dim report As String = TemplateManager.ReadTemplateFile(Me, ResultTextBox.Text, SourceCombo.Text)
+        If report = String.Empty Then Exit Sub
+        Dim viewer As New frmReportViewer
+        viewer.LoadRtf(report)
+        viewer.ShowDialog()
     End Sub
 
     Private Sub ShowTemplateEditor(ByVal sender As Object, ByVal e As System.EventArgs) Handles TemplateButton.Click, MenuItem10.Click

@@ -94,11 +94,11 @@ Partial Public Class frmOptions
     'Resets the settings values back to default and saves them to the file.
     Public Sub ResetValues()
 
-        ' The source is the Batch folder under the startup path. The target is the parent of the
-        ' per-user application data folder, and True allows an existing file to be overwritten.
+        ' The source is the default settings file beside the program, the target the user's
+        ' settings file that LoadSettings reads, and True allows it to be overwritten.
         My.Computer.FileSystem.CopyFile(System.Windows.Forms.Application.StartupPath _
-          & "\Batch\*.ucsettings", My.Computer.FileSystem.GetParentPath(My.Computer.FileSystem. _
-          SpecialDirectories.CurrentUserApplicationData) & "\*.ucsettings", True)
+          & My.Resources.SettingsPathDefault, My.Computer.FileSystem.GetParentPath(My.Computer.FileSystem. _
+          SpecialDirectories.CurrentUserApplicationData) & My.Resources.SettingsFileName, True)
 
         ' LoadSettings runs after the copy. The controls and theme are refreshed only after that.
         UCSettings.LoadSettings(My.Forms.frmMainScreen)
