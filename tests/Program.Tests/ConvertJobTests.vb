@@ -5,6 +5,7 @@ Imports Universal_Converter
 ''' The convert job as the program joins it: the main screen is the host, the conversion is chosen
 ''' through ConversionManager, and the convert button runs it.
 ''' </summary>
+<Collection("Main screen")>
 Public Class ConvertJobTests
 
     ''' <summary>
@@ -13,7 +14,7 @@ Public Class ConvertJobTests
     ''' program folder is the host's, which has no default files to copy, so the message the start
     ''' shows about them is closed.
     ''' </summary>
-    Private Shared Function OpenMainScreen(ByVal conversion As String) As frmMainScreen
+    Friend Shared Function OpenMainScreen(ByVal conversion As String) As frmMainScreen
         BusinessLevel.UCSettings.ApplyTheme()
         DateSource.SetToCurrent(New BinaryFileStore(Of BusinessLevel.UCSettings)().Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DefaultSettings.uct")))
         Dim main As frmMainScreen = AppInstances.GetFormInstances().GetMainScreenForm()
@@ -27,7 +28,7 @@ Public Class ConvertJobTests
     ''' Runs the action; each window it opens besides the main screen is closed after a while, and
     ''' its caption returned.
     ''' </summary>
-    Private Shared Function WhileClosingOtherWindows(ByVal main As frmMainScreen, ByVal action As Action) As List(Of String)
+    Friend Shared Function WhileClosingOtherWindows(ByVal main As frmMainScreen, ByVal action As Action) As List(Of String)
         Dim shown As New List(Of String)
         Dim closer As New Timer With {.Interval = 300}
         AddHandler closer.Tick, Sub()
@@ -47,7 +48,7 @@ Public Class ConvertJobTests
     ''' <summary>
     ''' Enters the value and the units and clicks the convert button.
     ''' </summary>
-    Private Shared Function Convert(ByVal main As frmMainScreen, ByVal value As String, ByVal fromUnit As String, ByVal toUnit As String) As List(Of String)
+    Friend Shared Function Convert(ByVal main As frmMainScreen, ByVal value As String, ByVal fromUnit As String, ByVal toUnit As String) As List(Of String)
         main.GetButtonEditor1().Text = value
         main.GetChoiceBox2().SelectedItem = fromUnit
         main.GetChoiceBox1().SelectedItem = toUnit

@@ -1,0 +1,88 @@
+Imports System.Windows.Forms
+Imports Universal_Converter
+Imports Universal_Converter.BusinessLevel
+
+''' <summary>
+''' The main screen's file, history and report jobs, driven as ConvertJobTests drives the convert job.
+''' </summary>
+<Collection("Main screen")>
+Public Class MainScreenJobTests
+
+    ''' <summary>
+    ''' A saved conversion, opened after New has emptied the screen, brings back its value, units and
+    ''' result.
+    ''' </summary>
+    <Fact>
+    Public Sub SavedConversionOpensAgain()
+        Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "h14-saved.ucf")
+        Try
+            ConvertJobTests.Convert(main, "4", "Feet", "Inches")
+            Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() saved.SaveToFile(file, main, True))
+            main.GetToolbarButton1().PerformClick()
+            Assert.Equal(String.Empty, main.GetOutputMemo().Text)
+
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() UCConversion.LoadFromFile(file, main, True))
+            Assert.Equal("4", main.GetButtonEditor1().Text)
+            Assert.Equal("Feet", main.GetChoiceBox2().SelectedItem)
+            Assert.Equal("Inches", main.GetChoiceBox1().SelectedItem)
+            Assert.Equal("0.6667 Inches", main.GetOutputMemo().Text)
+        Finally
+            IO.File.Delete(file)
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Previous brings the older conversion back onto the screen, next the newer one.
+    ''' </summary>
+    <Fact>
+    Public Sub PreviousAndNextRestoreTheHistory()
+        Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
+        Try
+            ConvertJobTests.Convert(main, "6", "Feet", "Inches")
+            ConvertJobTests.Convert(main, "8", "Feet", "Inches")
+            main.GetToolButton1().PerformClick()
+            Assert.Equal("6", main.GetButtonEditor1().Text)
+            Assert.Equal("1 Inches", main.GetOutputMemo().Text)
+            main.GetToolButton2().PerformClick()
+            Assert.Equal("8", main.GetButtonEditor1().Text)
+            Assert.Equal("1.3333 Inches", main.GetOutputMemo().Text)
+        Finally
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The report tab's button fills the initial template (copied to the working folder at start;
+    ''' the test host has no NoOpen folder beside it) with the report name and the last conversion.
+    ''' </summary>
+    <Fact>
+    Public Sub ReportButtonFillsTheTemplate()
+        Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
+        Try
+            IO.Directory.CreateDirectory(DateSource.GetWorkingDirectoryLocation)
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NoOpen", "Conversion Report.rtf"), IO.Path.Combine(DateSource.GetWorkingDirectoryLocation, "Conversion Report.rtf"), True)
+            ConvertJobTests.Convert(main, "5", "Feet", "Inches")
+            main.ResultTextBox.Text = "Trip"
+            main.GetMainTabs().SelectedTabPage = main.InputTabPage
+
+            Dim report As String = String.Empty
+            Dim reader As New Timer With {.Interval = 100}
+            AddHandler reader.Tick, Sub()
+                                        For Each viewer As ReportViewer In Application.OpenForms.OfType(Of ReportViewer)()
+                                            report = viewer.TxtReportText.Text
+                                        Next
+                                    End Sub
+            reader.Start()
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() main.GetSecondaryButton().PerformClick())
+            reader.Stop()
+            Assert.Contains("Trip", report)
+            Assert.Contains("Length: 5 Feet = 0.8333 Inches", report)
+        Finally
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+End Class
