@@ -1,6 +1,6 @@
 Public Class AddPreset
 
-    Private _modifierWin As frmTemplateEditor
+    Private _modifierWin As New TemplateModifier
     ' TemplateManager reads the chosen file under this name.
     Friend txtTemplateFile As ComponentFactory.Krypton.Toolkit.KryptonTextBox
 
@@ -16,11 +16,11 @@ Public Class AddPreset
 
     End Sub
 
-    Public Property ModifierWin() As frmTemplateEditor
+    Public Property ModifierWin() As TemplateModifier
         Get
             Return _modifierWin
         End Get
-        Set(ByVal value As frmTemplateEditor)
+        Set(ByVal value As TemplateModifier)
             _modifierWin = value
         End Set
     End Property

@@ -34,7 +34,7 @@ Partial Public Class TemplateModifier
     ''' Asks before discarding unsaved changes. Declining exits early and keeps the document,
     ''' templateFile and the title as they were.
     ''' </summary>
-    Private Sub NewToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub NewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
         If ExtendedRichTextBox1.Modified = True Then
             Dim ans As Integer = CInt(XtraMessageBox.Show(bt.ant(865362350), bt.ant(865358389), MessageBoxButtons.YesNo, MessageBoxIcon.Question))
             ' 6 is the integer value of DialogResult.Yes.
@@ -61,7 +61,7 @@ Partial Public Class TemplateModifier
     ''' Writes the current RTF over templateFile. If the write throws, Modified is never cleared, so
     ''' New and Close still ask before discarding.
     ''' </summary>
-    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Dim sw As New IO.StreamWriter(templateFile)
         sw.Write(ExtendedRichTextBox1.Rtf)
         sw.Close()
@@ -78,7 +78,7 @@ Partial Public Class TemplateModifier
     ''' 7 is DialogResult.No and cancels the close. Yes closes without saving, discarding the
     ''' changes.
     ''' </summary>
-    Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CloseToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles btnClose.Click
         If ExtendedRichTextBox1.Modified = True Then
             Dim ans As Integer = CInt(XtraMessageBox.Show(bt.ant(865362249), bt.ant(865362611), MessageBoxButtons.YesNo, MessageBoxIcon.Question))
             If ans = 7 Then Exit Sub
@@ -92,7 +92,7 @@ Partial Public Class TemplateModifier
     ''' A failure shows a warning instead of propagating. UpdateEditorState runs only when the
     ''' action succeeded.
     ''' </summary>
-    Private Sub SelectAllToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SelectAllToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectAllToolStripMenuItem.Click
         Try
             ExtendedRichTextBox1.SelectAll()
             UpdateEditorState()
@@ -105,7 +105,7 @@ Partial Public Class TemplateModifier
     ''' Clipboard failures are reported in a message box; the editor state is refreshed only after a
     ''' successful copy.
     ''' </summary>
-    Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CopyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopyToolStripMenuItem.Click
         Try
             ExtendedRichTextBox1.Copy()
             UpdateEditorState()
@@ -114,7 +114,7 @@ Partial Public Class TemplateModifier
         End Try
     End Sub
 
-    Private Sub CutToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub CutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CutToolStripMenuItem.Click
         Try
             ExtendedRichTextBox1.Cut()
             UpdateEditorState()
@@ -126,7 +126,7 @@ Partial Public Class TemplateModifier
     ''' <summary>
     ''' A failed paste leaves the document as it was and shows a warning.
     ''' </summary>
-    Private Sub PasteToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PasteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasteToolStripMenuItem.Click
         Try
             ExtendedRichTextBox1.Paste()
             UpdateEditorState()
@@ -138,12 +138,12 @@ Partial Public Class TemplateModifier
     ''' <summary>
     ''' No exception handling here, unlike the clipboard actions.
     ''' </summary>
-    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub UndoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UndoToolStripMenuItem.Click
         ExtendedRichTextBox1.Undo()
         UpdateEditorState()
     End Sub
 
-    Private Sub RedoToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RedoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RedoToolStripMenuItem.Click
         ExtendedRichTextBox1.Redo()
         UpdateEditorState()
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class TemplateModifier
     ''' ToolStripMenuItem18 to 21 mirror Left, Center, Right and Justify, so both menus show the
     ''' same alignment.
     ''' </summary>
-    Private Sub AlignLeftToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AlignLeftToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlignLeftToolStripMenuItem.Click, ToolStripMenuItem18.Click
         ExtendedRichTextBox1.SelectionAlignment = AdvRTB.RichTextAlign.Left
         If AlignLeftToolStripMenuItem.Checked = False Then
             AlignLeftToolStripMenuItem.Checked = True
@@ -178,11 +178,11 @@ Partial Public Class TemplateModifier
     End Sub
 
     ''' <summary>
-    ''' Wired to ToolStripMenuItem21.Click, but it tests and sets JustifyToolStripMenuItem. A second
+    ''' Wired to ToolStripMenuItem21.Click and JustifyToolStripMenuItem.Click; it tests and sets JustifyToolStripMenuItem. A second
     ''' click on a checked Justify returns the paragraph to Left, so exactly one alignment stays
     ''' checked in each menu.
     ''' </summary>
-    Private Sub JustifyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem21.Click
+    Private Sub JustifyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem21.Click, JustifyToolStripMenuItem.Click
         If JustifyToolStripMenuItem.Checked = False Then
             ExtendedRichTextBox1.SelectionAlignment = AdvRTB.RichTextAlign.Justify
             AlignLeftToolStripMenuItem.Checked = False
@@ -211,7 +211,7 @@ Partial Public Class TemplateModifier
     ''' A second click on a checked Center falls back to Left rather than leaving no alignment
     ''' checked.
     ''' </summary>
-    Private Sub CenterToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub CenterToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles CenterToolStripMenuItem1.Click, ToolStripMenuItem19.Click
         If CenterToolStripMenuItem1.Checked = False Then
             ExtendedRichTextBox1.SelectionAlignment = AdvRTB.RichTextAlign.Center
             CenterToolStripMenuItem1.Checked = True
@@ -239,7 +239,7 @@ Partial Public Class TemplateModifier
     ''' <summary>
     ''' A second click on a checked Right falls back to Left, as Center and Justify do.
     ''' </summary>
-    Private Sub AlignRightToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AlignRightToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AlignRightToolStripMenuItem.Click, ToolStripMenuItem20.Click
         If AlignRightToolStripMenuItem.Checked = False Then
             ExtendedRichTextBox1.SelectionAlignment = AdvRTB.RichTextAlign.Right
             AlignRightToolStripMenuItem.Checked = True
@@ -285,7 +285,7 @@ Partial Public Class TemplateModifier
         UpdateEditorState()
     End Sub
 
-    Private Sub ColorToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ColorToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ColorToolStripMenuItem.Click, ButtonColorMenuItem.Click
         ' The dialog starts from the control's ForeColor, not the selection's colour. Cancel
         ' leaves the selection unchanged.
         ColorDialog2.Color = ExtendedRichTextBox1.ForeColor
@@ -300,7 +300,7 @@ Partial Public Class TemplateModifier
     ''' are copied from ToolStripMenuItem14 and 15, so their check marks overwrite whatever the
     ''' selection had.
     ''' </summary>
-    Private Sub BoldToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BoldToolStripMenuItem.Click
+    Private Sub BoldToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BoldToolStripMenuItem.Click, ToolStripMenuItem13.Click, ToolStripMenuItem16.Click
         If BoldToolStripMenuItem.Checked = False Then
             Dim style As ExtRTB.AdvRTB.CharStyle
             style = CType(ExtendedRichTextBox1.SelectionCharStyle, ExtRTB.AdvRTB.CharStyle)
