@@ -90,8 +90,8 @@ Partial Module TemplateManager
 
         For Each fiName In aryFi
             ' The Contains check keeps one entry per trimmed name.
-            If Not alName.Contains(fiName.Name.Substring(0, fiName.Name.Length - 5)) Then
-                alName.Add(fiName.Name.Substring(0, fiName.Name.Length - 5))
+            If Not alName.Contains(fiName.Name.Substring(0, fiName.Name.Length - 4)) Then
+                alName.Add(fiName.Name.Substring(0, fiName.Name.Length - 4))
             End If
         Next
 
@@ -163,9 +163,9 @@ Partial Module TemplateManager
 
         Try
             Dim newFileInfo As New IO.FileInfo(fileName)
-            ' A file name shorter than five characters makes Substring throw, and the empty catch
+            ' A file name shorter than four characters makes Substring throw, and the empty catch
             ' swallows it. The combo then keeps whatever selection it had.
-            formedit.cboTemplates.SelectedItem = newFileInfo.Name.Substring(0, newFileInfo.Name.Length - 5)
+            formedit.cboTemplates.SelectedItem = newFileInfo.Name.Substring(0, newFileInfo.Name.Length - 4)
         Catch excp As Exception
             'Selection failed... Never mind. We tried.
         End Try
@@ -441,7 +441,7 @@ Partial Module TemplateManager
 
         RefreshTemplateList(frmEdit.cboTemplates)
         Try
-            frmEdit.cboTemplates.SelectedItem = fiName.Name.Substring(0, fiName.Name.Length - 5)
+            frmEdit.cboTemplates.SelectedItem = fiName.Name.Substring(0, fiName.Name.Length - 4)
             ' A bare file name is passed, and LoadTemplate combines it with the template folder.
             LoadTemplate(frmEdit, fiName.Name)
         Catch excp As Exception
@@ -517,7 +517,7 @@ Partial Module TemplateManager
         RefreshTemplateList(formEdit.cboTemplates)
         Try
             Dim newFileInfo As New IO.FileInfo(newFileName)
-            formEdit.cboTemplates.SelectedItem = newFileInfo.Name.Substring(0, newFileInfo.Name.Length - 5)
+            formEdit.cboTemplates.SelectedItem = newFileInfo.Name.Substring(0, newFileInfo.Name.Length - 4)
             ' Reloading from disk makes the editor show exactly what was written.
             LoadTemplate(formEdit, newFileName)
         Catch ex As Exception

@@ -5,6 +5,7 @@ Imports Universal_Converter
 ''' The convert job as the program joins it: the main screen is the host, the conversion is chosen
 ''' through ConversionManager, and the convert button runs it.
 ''' </summary>
+<Collection("Main screen")>
 Public Class ConvertJobTests
 
     ''' <summary>
