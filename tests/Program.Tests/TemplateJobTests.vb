@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Universal_Converter
 
 ''' <summary>
-''' The template job as the main screen opens it: its template button shows the template editor,
+''' The template job as the main screen opens it: its template menu item shows the template editor,
 ''' where a new template is named in the add popup, saved, opened again from the list and deleted,
 ''' all through TemplateManager.
 ''' </summary>
