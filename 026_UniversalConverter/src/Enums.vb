@@ -8,15 +8,6 @@ Public Enum TemplateCommand
 End Enum
 
 ''' <summary>
-''' What a new preset starts from.
-''' </summary>
-Public Enum ImportModel
-    NewDocument
-    FromCurrent
-    FromFile
-End Enum
-
-''' <summary>
 ''' The page buttons of the template search results.
 ''' </summary>
 Public Enum NavigationCommand

@@ -1,10 +1,12 @@
 ''' <summary>
-''' Sends a conversion request (name, details and e-mail) through the requests service.
+''' Sends a conversion request (name, details and e-mail) through the requests service;
+''' frmFeatureRequest sends a feature request the same way.
 ''' </summary>
 Public Class frmConversionRequest
     Inherits Form
 
     Private WithEvents req As New UCRequests.Requests()
+    Protected RequestType As UCRequests.RequestType = UCRequests.RequestType.Conversion
     Friend txtName As New TextBox With {.Dock = DockStyle.Top}
     Friend txtDetails As New TextBox With {.Dock = DockStyle.Fill, .Multiline = True}
     Friend txtEmail As New TextBox With {.Dock = DockStyle.Top}
@@ -17,7 +19,7 @@ Public Class frmConversionRequest
 
     Private Sub btnSend_Click(sender As Object, e As EventArgs) Handles btnSend.Click
         btnSend.Enabled = False
-        req.PerformRequestAsync("Universal Converter", UCRequests.RequestType.Conversion, txtName.Text, txtDetails.Text, txtEmail.Text)
+        req.PerformRequestAsync("Universal Converter", RequestType, txtName.Text, txtDetails.Text, txtEmail.Text)
     End Sub
 
     Private Sub req_PerformRequestCompleted(ByVal sender As Object, ByVal e As UCRequests.PerformRequestCompletedEventArgs) Handles req.PerformRequestCompleted

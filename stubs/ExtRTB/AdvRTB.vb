@@ -1,4 +1,4 @@
-' Stand-in for ExtRTB.AdvRTB: a RichTextBox with the selection, list, spacing, script, position and printing members the program uses.
+' Stand-in for ExtRTB.AdvRTB: a RichTextBox with the selection, list, spacing, script and printing members the program uses.
 ' What a Windows Forms RichTextBox can't show (justified text, numbered lists, line spacing) is kept as given.
 Imports System.Drawing.Printing
 
@@ -120,24 +120,6 @@ Namespace ExtRTB
             End Set
         End Property
 
-        Public Property SelectionColor2 As Color
-            Get
-                Return SelectionColor
-            End Get
-            Set(value As Color)
-                SelectionColor = value
-            End Set
-        End Property
-
-        Public Property SelectionBackColor2 As Color
-            Get
-                Return SelectionBackColor
-            End Get
-            Set(value As Color)
-                SelectionBackColor = value
-            End Set
-        End Property
-
         ' Any list shows as bullets, the only list a RichTextBox draws; the list style is kept as given.
         Public Property SelectionListType As ParaListStyle
             Get
@@ -166,26 +148,6 @@ Namespace ExtRTB
                 SelectionCharOffset = If(value, -CInt(Font.Height / 3), 0)
             End Set
         End Property
-
-        ' Line and column of the caret, counted from 1.
-        Public Function GetLinePosition() As Integer
-            Return GetLineFromCharIndex(SelectionStart) + 1
-        End Function
-
-        Public Function GetColumnPosition() As Integer
-            Return SelectionStart - GetFirstCharIndexOfCurrentLine() + 1
-        End Function
-
-        Public Sub GoToLineAndColumn(line As Integer, column As Integer)
-            Dim first = GetFirstCharIndexFromLine(Math.Max(0, line - 1))
-            If first < 0 Then first = TextLength
-            SelectionStart = Math.Min(TextLength, first + Math.Max(0, column - 1))
-            SelectionLength = 0
-        End Sub
-
-        Public Sub UpdateObjects()
-            Invalidate()
-        End Sub
 
         ' Prints the text, page after page, in the box's font.
         Public ReadOnly Property PrintDocument As PrintDocument

@@ -1,12 +1,7 @@
-' Stand-in for ExtRTB.TextRuler: a strip with a millimetre scale, holding the margins, indents and tab positions the program sets and reads.
+' Stand-in for ExtRTB.TextRuler: a strip with a millimetre scale, holding the margins and indents the program sets.
 Namespace ExtRTB
     Public Class TextRuler
         Inherits Control
-
-        Public Class TabEventArgs
-            Inherits EventArgs
-            Public Property Position As Integer
-        End Class
 
         Public Property LeftMargin As Integer
         Public Property RightMargin As Integer
@@ -14,21 +9,6 @@ Namespace ExtRTB
         Public Property LeftIndent As Integer
         Public Property LeftHangingIndent As Integer
         Public Property RightIndent As Integer
-        Public ReadOnly Property TabPositionsInPixels As New List(Of Integer)
-
-        Public ReadOnly Property DotsPerMillimeter As Single
-            Get
-                Using g = CreateGraphics()
-                    Return g.DpiX / 25.4F
-                End Using
-            End Get
-        End Property
-
-        Public Sub SetTabPositionsInPixels(positions As Integer())
-            TabPositionsInPixels.Clear()
-            If positions IsNot Nothing Then TabPositionsInPixels.AddRange(positions)
-            Invalidate()
-        End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
@@ -38,9 +18,6 @@ Namespace ExtRTB
                 Dim tick = If(i Mod 10 = 0, Height \ 2, If(i Mod 5 = 0, Height \ 3, Height \ 5))
                 e.Graphics.DrawLine(SystemPens.ControlText, x, Height - tick, x, Height)
                 If i Mod 10 = 0 AndAlso i > 0 Then e.Graphics.DrawString((i \ 10).ToString(), Font, SystemBrushes.ControlText, x + 1, 0)
-            Next
-            For Each position In TabPositionsInPixels
-                e.Graphics.DrawLine(SystemPens.Highlight, position, 0, position, Height)
             Next
         End Sub
     End Class

@@ -15,7 +15,7 @@ Public Class MainScreenJobTests
     <Fact>
     Public Sub SavedConversionOpensAgain()
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "h14-saved.ucf")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "saved-conversion.ucf")
         Try
             ConvertJobTests.Convert(main, "4", "Feet", "Inches")
             Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
