@@ -15,16 +15,10 @@ Namespace DevExpress.XtraEditors.Controls
         Ellipsis
         DropDown
         Combo
-        Plus
-        Minus
         Redo
         Undo
         OK
         Delete
-        SpinUp
-        SpinDown
-        SpinRight
-        SpinLeft
         Clear
     End Enum
 
@@ -33,10 +27,6 @@ Namespace DevExpress.XtraEditors.Controls
         NoBorder
         Simple
         Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
 
     Public Enum CheckStyles

@@ -14,7 +14,6 @@ Namespace DevExpress.Utils
         None
         Numeric
         DateTime
-        Custom
     End Enum
 
     Public Enum HorzAlignment
@@ -107,9 +106,6 @@ End Namespace
 Namespace DevExpress.LookAndFeel
     Public Enum LookAndFeelStyle
         Flat
-        UltraFlat
-        Style3D
-        Office2003
         Skin
     End Enum
 

@@ -25,9 +25,7 @@ Namespace ExtRTB
         Public Class ParaLineSpacing
             Public Enum LineSpacingStyle
                 [Single]
-                OneAndHalf
                 [Double]
-                AtLeast
                 Exact
                 MultipleLines
             End Enum
@@ -39,33 +37,14 @@ Namespace ExtRTB
             Public Enum ListType
                 None
                 NoList = None
-                Bullet
-                Bulleted = Bullet
-                Bulleted_DiamondSym
-                Bulleted_RightArrow
-                Bulleted_SquareSym
-                Bulleted_TickSym
-                SquareList
                 Symbol
                 Arabic
-                Number = Arabic
-                Numbered = Arabic
                 Numbers = Arabic
-                Lower_case_Alphabet
-                Upper_case_Alphabet
-                Alphabet_Uppercase = Upper_case_Alphabet
-                Lower_case_roman_numerals
-                Upper_case_roman_numerals
-                Roman_Uppercase = Upper_case_roman_numerals
             End Enum
 
             Public Enum ListStyle
                 None
                 NoBullet
-                NumberAndParenthesis
-                NumberInParenthesis
-                Period
-                Plain
             End Enum
 
             Public Property [Type] As ListType

@@ -6,17 +6,14 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Enum PaletteMode
         [Global]
         Inherit
-        ProfessionalSystem
     End Enum
 
     Public Enum InputControlStyle
         Standalone
-        Ribbon
     End Enum
 
     Public Enum LabelStyle
         NormalControl
-        TitleControl
     End Enum
 
     Public Enum PaletteBackStyle
