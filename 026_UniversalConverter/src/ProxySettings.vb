@@ -1,17 +1,15 @@
 ''' <summary>
-''' The proxy that downloads go through; none is set, so downloads go direct.
+''' The proxy that downloads go through: the one the settings hold (UCSettings.ProxyAddress and
+''' ProxyPort); none is set, so downloads go direct.
 ''' </summary>
 Public Module ProxySettings
 
-    Private proxyServer As String = String.Empty
-    Private proxyPort As Integer
-
     Public Function GetProxyServer() As String
-        Return proxyServer
+        Return BusinessLevel.UCSettings.ProxyAddress
     End Function
 
     Public Function GetProxyPort() As Integer
-        Return proxyPort
+        Return BusinessLevel.UCSettings.ProxyPort
     End Function
 
 End Module

@@ -16,10 +16,7 @@ Namespace FB
             PNG
             TIFF
             RichTextFormat
-            Rtf
-            Text
             TextFiles
-            Word
         End Enum
 
         Private ReadOnly entries As New List(Of String)
@@ -62,9 +59,8 @@ Namespace FB
                 Case Filters.JPEG : Return "JPEG Files"
                 Case Filters.PNG : Return "PNG Files"
                 Case Filters.TIFF : Return "TIFF Files"
-                Case Filters.RichTextFormat, Filters.Rtf : Return "Rich Text Format"
-                Case Filters.Text, Filters.TextFiles : Return "Text Files"
-                Case Else : Return "Word Documents"
+                Case Filters.RichTextFormat : Return "Rich Text Format"
+                Case Else : Return "Text Files"
             End Select
         End Function
 
@@ -80,9 +76,8 @@ Namespace FB
                 Case Filters.JPEG : Return {"jpg", "jpeg"}
                 Case Filters.PNG : Return {"png"}
                 Case Filters.TIFF : Return {"tiff", "tif"}
-                Case Filters.RichTextFormat, Filters.Rtf : Return {"rtf"}
-                Case Filters.Text, Filters.TextFiles : Return {"txt"}
-                Case Else : Return {"doc"}
+                Case Filters.RichTextFormat : Return {"rtf"}
+                Case Else : Return {"txt"}
             End Select
         End Function
     End Class

@@ -10,12 +10,9 @@ namespace TService.Google.API.Translate
 {
     public class TranslateClient
     {
-        private readonly string referrer;
-
-        /// <param name="referrer">The site the calls are made for.</param>
+        /// <param name="referrer">The site the calls are made for; no outside host is called, so it goes unused.</param>
         public TranslateClient(string referrer)
         {
-            this.referrer = referrer;
         }
 
         /// <summary>The code of the language the text is written in, or "" when none is found.</summary>
