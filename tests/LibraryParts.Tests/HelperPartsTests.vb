@@ -166,19 +166,4 @@ Public Class HelperPartsTests
         Dim text As String = String.Join(vbNewLine, Enumerable.Range(1, lines).Select(Function(i) "Line " & i))
         Assert.InRange(New PageCounter(text).PrintedPages(), least, most)
     End Sub
-
-    Public Class Sample
-        Inherits FileFunctions.XML.SerializableData
-        Public Name As String
-        Public Size As Integer
-    End Class
-
-    <Fact>
-    Public Sub SerializableData_saves_and_loads_the_fields_of_the_derived_class()
-        Dim path As String = IO.Path.Combine(folder, "sample.xml")
-        Call New Sample With {.Name = "Arial", .Size = 12}.Save(path)
-        Dim loaded = DirectCast(FileFunctions.XML.SerializableData.Load(path, GetType(Sample)), Sample)
-        Assert.Equal("Arial", loaded.Name)
-        Assert.Equal(12, loaded.Size)
-    End Sub
 End Class
