@@ -19,7 +19,7 @@ Public Class ConvertJobTests
     ''' </summary>
     Friend Shared Function OpenMainScreen(ByVal conversion As String) As frmMainScreen
         BusinessLevel.UCSettings.ApplyTheme()
-        DateSource.SetToCurrent(New BinaryFileStore(Of BusinessLevel.UCSettings)().Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DefaultSettings.uct")))
+        DateSource.SetToCurrent(New BinaryFileStore(Of BusinessLevel.UCSettings)().Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ConvertJobTests).Assembly.Location), "DefaultSettings.uct")))
         Dim main As frmMainScreen = AppInstances.GetFormInstances().GetMainScreenForm()
         WhileClosingOtherWindows(main, Sub() main.Show())
         Application.DoEvents()

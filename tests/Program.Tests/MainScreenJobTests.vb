@@ -63,7 +63,7 @@ Public Class MainScreenJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
         Try
             IO.Directory.CreateDirectory(DateSource.GetWorkingDirectoryLocation)
-            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NoOpen", "Conversion Report.rtf"), IO.Path.Combine(DateSource.GetWorkingDirectoryLocation, "Conversion Report.rtf"), True)
+            IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MainScreenJobTests).Assembly.Location), "NoOpen", "Conversion Report.rtf"), IO.Path.Combine(DateSource.GetWorkingDirectoryLocation, "Conversion Report.rtf"), True)
             ConvertJobTests.Convert(main, "5", "Feet", "Inches")
             main.ResultTextBox.Text = "Trip"
             main.GetMainTabs().SelectedTabPage = main.InputTabPage

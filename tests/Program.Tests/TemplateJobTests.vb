@@ -12,7 +12,7 @@ Public Class TemplateJobTests
     <Fact>
     Public Sub TemplateEditorSavesOpensAndDeletesATemplate()
         BusinessLevel.UCSettings.ApplyTheme()
-        DateSource.SetToCurrent(New BinaryFileStore(Of BusinessLevel.UCSettings)().Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DefaultSettings.uct")))
+        DateSource.SetToCurrent(New BinaryFileStore(Of BusinessLevel.UCSettings)().Load(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(TemplateJobTests).Assembly.Location), "DefaultSettings.uct")))
         Dim main As frmMainScreen = AppInstances.GetFormInstances().GetMainScreenForm()
         Dim name As String = "Test " & Guid.NewGuid().ToString("N")
         Dim reopened As String = Nothing

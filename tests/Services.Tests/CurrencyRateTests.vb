@@ -4,7 +4,7 @@ Public Class CurrencyRateTests
     ' free port, for a rate; the answer comes from the stand-in's rate table (per US dollar).
     <Fact>
     Public Sub ConversionRateComesFromTheServersRateTable()
-        Dim dir As String = AppContext.BaseDirectory
+        Dim dir As String = Path.GetDirectoryName(GetType(CurrencyRateTests).Assembly.Location)
         Do Until File.Exists(Path.Combine(dir, "stubs", "UCServices", "server.py"))
             dir = Path.GetDirectoryName(dir.TrimEnd(Path.DirectorySeparatorChar))
         Loop
