@@ -89,7 +89,7 @@ Public Structure ConversionRequest
         If left.GetSource() <> right.GetSource() Then
             result = False
         End If
-        If left.GetArguments() IsNot right.GetArguments() Then
+        If Not StructuralComparisons.StructuralEqualityComparer.Equals(left.GetArguments(), right.GetArguments()) Then
             result = False
         End If
         Return result
@@ -108,7 +108,7 @@ Public Structure ConversionRequest
         If left.GetSource() <> right.GetSource() Then
             result = True
         End If
-        If left.GetArguments() IsNot right.GetArguments() Then
+        If Not StructuralComparisons.StructuralEqualityComparer.Equals(left.GetArguments(), right.GetArguments()) Then
             result = True
         End If
         Return result

@@ -117,10 +117,8 @@ Module ConversionManager
             'Skip conversions that need internet access when the user disabled them
             If DateSource.gq().bgg() AndAlso convr.NeedsInternet Then Continue For
 
-            ' Names of 22 characters or more are left out. The length is measured before trimming,
-            ' so " Length " counts as 8, not 6. A built-in and a plugin with the same name are
-            ' both listed.
-            If convr.Name.Length < 22 AndAlso Not String.IsNullOrEmpty(convr.Name) Then
+            ' A built-in and a plugin with the same name are both listed.
+            If Not String.IsNullOrEmpty(convr.Name) Then
                 allConversions.Add(convr.Name.Trim)
             End If
         Next
@@ -136,7 +134,7 @@ Module ConversionManager
                 'Skip conversions that need internet access when the user disabled them
                 If DateSource.gq().bgg() AndAlso .NeedsInternet Then Continue For
 
-                If .Name.Length < 22 AndAlso Not String.IsNullOrEmpty(.Name) Then
+                If Not String.IsNullOrEmpty(.Name) Then
                     allConversions.Add(.Name.Trim)
                 End If
             End With

@@ -132,7 +132,7 @@ Public Structure FormattedNumber
         If CStr(d_number).Contains("E") Then
 
             _scientifical = CStr(d_number).Replace("E", "[E]").Replace("+", "")
-            Dim parts() As String = _scientifical.Split("E"c)
+            Dim parts() As String = _scientifical.Split(New String() {"[E]"}, StringSplitOptions.None)
 
             If parts.Length = 2 Then
 

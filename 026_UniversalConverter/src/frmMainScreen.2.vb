@@ -271,10 +271,12 @@ Partial Public Class frmMainScreen
 #Region "-form events-"
 
     ''' <summary>
-    ''' While the program loads, the default files reach the working folder, the recent-files
-    ''' menu is filled from the saved history and the report tab lists the templates found there.
+    ''' While the program loads, the quick-select combo lists the conversions, the default files
+    ''' reach the working folder, the recent-files menu is filled from the saved history and the
+    ''' report tab lists the templates found there.
     ''' </summary>
     Private Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ConversionCombo.Properties.Items.AddRange(ConversionManager.GetConversionNames())
         AppUtilities.CopyDefaultFiles()
         DateSource.GetFileHistory().Refresh()
         TemplateManager.RefreshTemplateList(SourceCombo)
@@ -307,6 +309,16 @@ Partial Public Class frmMainScreen
         ci.ShowDialog()
         ' After the selector closes, Enter triggers ActionButton2.
         Me.AcceptButton = ActionButton2
+    End Sub
+
+    ''' <summary>
+    ''' Loads the conversion picked in the quick-select combo. Loading resets the screen, which
+    ''' clears the combo's selection again.
+    ''' </summary>
+    Private Sub QuickSelectConversion(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConversionCombo.SelectedIndexChanged
+        If ConversionCombo.SelectedItem IsNot Nothing Then
+            ConversionManager.SelectConversion(Me, ConversionCombo.SelectedItem)
+        End If
     End Sub
 
     ''' <summary>

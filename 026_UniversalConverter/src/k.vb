@@ -4,12 +4,13 @@
 Public Module k
 
     ''' <summary>
-    ''' Reads the value and the two units from the main screen, has the current conversion convert
+    ''' Reads the value (the language box's text while the value box is disabled), the two units
+    ''' and the mixed-fraction check box from the main screen, has the current conversion convert
     ''' them with the main screen as its host, and returns the result. A result that is an error
     ''' message is flagged, so it stays out of the history.
     ''' </summary>
     Public Function fv(ByVal ucMain As frmMainScreen) As FormattedNumber
-        Dim request As New ConversionRequest(DateSource.hp(), ucMain.GetButtonEditor1().Text, ucMain.GetChoiceBox2().SelectedItem, ucMain.GetChoiceBox1().SelectedItem)
+        Dim request As New ConversionRequest(DateSource.hp(), If(ucMain.GetButtonEditor1().Enabled, ucMain.GetButtonEditor1().Text, ucMain.LanguageBox.Text), ucMain.GetChoiceBox2().SelectedItem, ucMain.GetChoiceBox1().SelectedItem, New Object() {ucMain.GetFirstCheckBox().Checked})
         Dim hasError As Boolean = False
         Dim result As String = request.GetConverter().Convert(ucMain, request.GetSource(), request.GetTarget(), request.GetTag(), request.GetArguments(), hasError)
         Return New FormattedNumber(If(result, String.Empty), request, hasError)
