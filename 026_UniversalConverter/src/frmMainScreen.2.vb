@@ -436,6 +436,13 @@ Partial Public Class frmMainScreen
         DateSource.LockWindowUpdate(IntPtr.Zero)
     End Sub
 
+    Private Sub OpenHistoryEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles TemplateList.DoubleClick
+        If TemplateList.SelectedItem Is Nothing Then Exit Sub
+        DateSource.LockWindowUpdate(Me.Handle)
+        HistoryManager.NavigateToIndex(Me, HistoryManager.FindPathIndex(CStr(TemplateList.SelectedItem)))
+        DateSource.LockWindowUpdate(IntPtr.Zero)
+    End Sub
+
     Private Sub ResetListOrder(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem24.Click, ToolbarButton5.Click
         DateSource.LockWindowUpdate(Me.Handle)
         HistoryManager.RestoreStack(Me)
@@ -537,6 +544,8 @@ Partial Public Class frmMainScreen
         DateSource.LockWindowUpdate(Me.Handle)
         AppUtilities.ResetMainScreen(Me)
         AppUtilities.SetWindowTitle(String.Empty, Me)
+        DateSource.SetFileName(String.Empty)
+        DateSource.SetFileNameWithOutPath(String.Empty)
         ' Cleared after the screen reset, so the emptied screen starts with no pending changes.
         DateSource.ChangeTracker.Reset()
 
