@@ -739,6 +739,35 @@ Partial Public Class ReportViewer
 
     End Sub
 
+    Private Sub AlignButtons4(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _button_AlignRight.Click, _menuFormatAlignRight.Click
+
+        ' Right toggles as center does: a second click returns to left alignment.
+        If AlignButtonRight.Checked = False Then
+            RichTextBox1.SelectionAlignment = 2
+            AlignButtonRight.Checked = True
+            AlignButtonLeft.Checked = False
+            AlignButtonCenter.Checked = False
+            AlignButtonJustify.Checked = False
+            AlignButtonLeft1.Checked = False
+            AlignButtonCenter2.Checked = False
+            AlignButtonRight3.Checked = True
+            AlignButtonJustify4.Checked = False
+        Else
+            RichTextBox1.SelectionAlignment = 1
+            AlignButtonLeft.Checked = True
+            AlignButtonCenter.Checked = False
+            AlignButtonRight.Checked = False
+            AlignButtonJustify.Checked = False
+            AlignButtonLeft1.Checked = True
+            AlignButtonCenter2.Checked = False
+            AlignButtonRight3.Checked = False
+            AlignButtonJustify4.Checked = False
+        End If
+
+        UpdateControls()
+
+    End Sub
+
 #End Region
 
 End Class

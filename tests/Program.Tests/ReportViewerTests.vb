@@ -22,4 +22,23 @@ Public Class ReportViewerTests
             Assert.True(viewer._menuMergeRight.Checked)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The right-align button right-aligns the selected text and checks the right-align pair; the
+    ''' menu item, clicked again, returns to left as centre does.
+    ''' </summary>
+    <Fact>
+    Public Sub RightAlignTogglesWithLeft()
+        Using viewer As New ReportViewer
+            viewer.Show()
+            viewer.TxtReportText.Text = "Report"
+            viewer.TxtReportText.SelectAll()
+            viewer._button_AlignRight.PerformClick()
+            Assert.Equal(HorizontalAlignment.Right, viewer.TxtReportText.SelectionAlignment)
+            Assert.True(viewer._menuFormatAlignRight.Checked)
+            viewer._menuFormatAlignRight.PerformClick()
+            Assert.Equal(HorizontalAlignment.Left, viewer.TxtReportText.SelectionAlignment)
+            Assert.True(viewer._button_AlignLeft.Checked)
+        End Using
+    End Sub
 End Class
