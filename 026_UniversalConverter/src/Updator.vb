@@ -156,8 +156,9 @@ Public Class frmUpdator
         Dim wClient As New WebClient
         Dim newVersion As System.Version
         Try
-            Dim reader As New StreamReader(wClient.OpenRead("http://www.vendor.example/updates/version/universalconvert.txt"))
-            newVersion = New System.Version(reader.ReadToEnd())
+            Using reader As New StreamReader(wClient.OpenRead(My.Settings.UpdateVersionUrl))
+                newVersion = New System.Version(reader.ReadToEnd())
+            End Using
         Catch ex As Exception
             RaiseEvent ErrorUpdating()
             Exit Sub

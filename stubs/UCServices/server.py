@@ -1,8 +1,9 @@
 #!/usr/bin/env python3
 # Stand-in for the maker's web services, which can't be had: it answers the program's SOAP
 # clients on this machine. Requests, feedback, error and bug reports are stored as JSON lines in
-# the store folder; file versions, currency rates and the online items are read from data.json.
-# Usage: python3 server.py [port] [store folder]   (port 8731 by default, as in the settings)
+# the store folder; file versions, currency rates and the online items are read from data.json,
+# the update check's version text (a GET of the file name) from its versions.
+# Usage: python3 server.py [port] [store folder] [data file]   (port 8731 by default, as in the settings)
 import datetime, json, os, sys
 import xml.etree.ElementTree as ET
 from http.server import BaseHTTPRequestHandler, ThreadingHTTPServer
@@ -10,7 +11,7 @@ from xml.sax.saxutils import escape
 
 SOAP = 'http://schemas.xmlsoap.org/soap/envelope/'
 HERE = os.path.dirname(os.path.abspath(__file__))
-DATA = json.load(open(os.path.join(HERE, 'data.json')))
+DATA = json.load(open(sys.argv[3] if len(sys.argv) > 3 else os.path.join(HERE, 'data.json')))
 STORED = ('PerformRequest', 'SendFeedback', 'SendErrorReport', 'SendBugReport')
 # The XML namespace of each result type's fields, as the client classes declare it.
 TYPES = {'Themes': ('ThemeSearchResult', 'http://online.toolsuite.example/',
@@ -76,6 +77,17 @@ class Handler(BaseHTTPRequestHandler):
                  '</soap:Body></soap:Envelope>' % (SOAP, result)).encode('utf-8')
         self.send_response(status)
         self.send_header('Content-Type', 'text/xml; charset=utf-8')
+        self.send_header('Content-Length', str(len(reply)))
+        self.end_headers()
+        self.wfile.write(reply)
+
+    def do_GET(self):
+        name = self.path.rsplit('/', 1)[-1]
+        if name not in DATA['versions']:
+            return self.send_error(404)
+        reply = DATA['versions'][name].encode('utf-8')
+        self.send_response(200)
+        self.send_header('Content-Type', 'text/plain; charset=utf-8')
         self.send_header('Content-Length', str(len(reply)))
         self.end_headers()
         self.wfile.write(reply)

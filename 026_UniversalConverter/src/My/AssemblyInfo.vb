@@ -19,6 +19,7 @@ Imports System.Runtime.InteropServices
 
 ' The tests reach the program's modules, which are Friend.
 <Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Program.Tests")>
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Services.Tests")>
 
 ' Version information for an assembly consists of the following four values:
 '

@@ -89,6 +89,15 @@ Namespace My
                 Return CType(Me("Universal_Converter_UCOnline_Search"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/updates/version/universalconvert.txt")>  _
+        Public ReadOnly Property UpdateVersionUrl() As String
+            Get
+                Return CType(Me("UpdateVersionUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
