@@ -118,7 +118,7 @@ Partial Public Class TemplateModifier
         UpdateEditorState()
     End Sub
 
-    Private Sub RichTextBoxMain_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub RichTextBoxMain_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         SelectChanged()
         UpdateEditorState()
     End Sub
