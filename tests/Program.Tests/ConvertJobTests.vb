@@ -28,23 +28,34 @@ Public Class ConvertJobTests
     End Function
 
     ''' <summary>
-    ''' Runs the action; each window it opens besides the main screen is closed after a while, and
-    ''' its caption returned.
+    ''' Runs the action; each window it opens besides the main screen is handed once to the job, if
+    ''' one is given, which works in it and tells whether it took it; the others are closed after a
+    ''' while, and their captions returned.
     ''' </summary>
-    Friend Shared Function WhileClosingOtherWindows(ByVal main As frmMainScreen, ByVal action As Action) As List(Of String)
+    Friend Shared Function WhileClosingOtherWindows(ByVal main As frmMainScreen, ByVal action As Action, Optional ByVal job As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim shown As New List(Of String)
-        Dim closer As New Timer With {.Interval = 300}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                        If f IsNot main Then
-                                            shown.Add(f.Text)
-                                            f.Close()
-                                        End If
-                                    Next
-                                End Sub
-        closer.Start()
+        Dim handled As New List(Of Form)
+        Dim look As EventHandler = Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If f IsNot main AndAlso Not handled.Contains(f) Then
+                                               handled.Add(f)
+                                               If job Is Nothing OrElse Not job(f) Then
+                                                   shown.Add(f.Text)
+                                                   f.Close()
+                                               End If
+                                           End If
+                                       Next
+                                   End Sub
+        ' Two timers: while a window the job opened waits in one of them, the other still ticks.
+        Dim closers As Timer() = {New Timer With {.Interval = 300}, New Timer With {.Interval = 300}}
+        For Each closer As Timer In closers
+            AddHandler closer.Tick, look
+            closer.Start()
+        Next
         action()
-        closer.Stop()
+        For Each closer As Timer In closers
+            closer.Stop()
+        Next
         Return shown
     End Function
 

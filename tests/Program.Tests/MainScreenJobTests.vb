@@ -35,6 +35,30 @@ Public Class MainScreenJobTests
     End Sub
 
     ''' <summary>
+    ''' A saved conversion file is listed in the recent-files menu, and its item opens it again.
+    ''' The menu is the one the file history was given (the main screen's first instance).
+    ''' </summary>
+    <Fact>
+    Public Sub RecentFilesMenuReopensASavedFile()
+        Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ucf")
+        Try
+            ConvertJobTests.Convert(main, "3", "Feet", "Inches")
+            Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() saved.SaveToFile(file, main, True))
+            main.GetToolbarButton1().PerformClick()
+
+            Dim recent As ToolStripItem = DateSource.GetFileHistory().GetHistoryMenu().DropDownItems.Cast(Of ToolStripItem)().First(Function(item) file.Equals(item.Tag))
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() recent.PerformClick())
+            Assert.Equal("3", main.GetButtonEditor1().Text)
+            Assert.Equal("0.5 Inches", main.GetOutputMemo().Text)
+        Finally
+            IO.File.Delete(file)
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Previous brings the older conversion back onto the screen, next the newer one.
     ''' </summary>
     <Fact>
