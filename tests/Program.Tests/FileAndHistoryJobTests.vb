@@ -18,10 +18,7 @@ Public Class FileAndHistoryJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "first-conversion.ucf")
         Try
-            ConvertJobTests.Convert(main, "12", "Feet", "Inches")
-            Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
-            ConvertJobTests.WhileClosingOtherWindows(main, Sub() saved.SaveToFile(file, main, True))
-            main.GetToolbarButton1().PerformClick()
+            MainScreenJobTests.SaveAndStartNew(main, "12", file)
             ConversionManager.SelectConversion(main, "Length")
             ConvertJobTests.Convert(main, "9", "Feet", "Inches")
             ConvertJobTests.WhileClosingOtherWindows(main, Sub() main.GetToolbarButton3().PerformClick())

@@ -9,6 +9,17 @@ Imports Universal_Converter.BusinessLevel
 Public Class MainScreenJobTests
 
     ''' <summary>
+    ''' Converts the value from feet to inches, saves the conversion to the file as the save
+    ''' command does, then empties the screen with New.
+    ''' </summary>
+    Friend Shared Sub SaveAndStartNew(ByVal main As frmMainScreen, ByVal value As String, ByVal file As String)
+        ConvertJobTests.Convert(main, value, "Feet", "Inches")
+        Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
+        ConvertJobTests.WhileClosingOtherWindows(main, Sub() saved.SaveToFile(file, main, True))
+        main.GetToolbarButton1().PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' A saved conversion, opened after New has emptied the screen, brings back its value, units and
     ''' result.
     ''' </summary>
@@ -17,10 +28,7 @@ Public Class MainScreenJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "saved-conversion.ucf")
         Try
-            ConvertJobTests.Convert(main, "4", "Feet", "Inches")
-            Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
-            ConvertJobTests.WhileClosingOtherWindows(main, Sub() saved.SaveToFile(file, main, True))
-            main.GetToolbarButton1().PerformClick()
+            SaveAndStartNew(main, "4", file)
             Assert.Equal(String.Empty, main.GetOutputMemo().Text)
 
             ConvertJobTests.WhileClosingOtherWindows(main, Sub() UCConversion.LoadFromFile(file, main, True))
@@ -43,10 +51,7 @@ Public Class MainScreenJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ucf")
         Try
-            ConvertJobTests.Convert(main, "3", "Feet", "Inches")
-            Dim saved As New UCConversion(New UCPluginBase.State(main.GetButtonEditor1().Text, main.GetChoiceBox2().SelectedItem, main.GetChoiceBox1().SelectedItem, DateSource.CurrentPlugin, Nothing), main)
-            ConvertJobTests.WhileClosingOtherWindows(main, Sub() saved.SaveToFile(file, main, True))
-            main.GetToolbarButton1().PerformClick()
+            SaveAndStartNew(main, "3", file)
 
             Dim recent As ToolStripItem = DateSource.GetFileHistory().GetHistoryMenu().DropDownItems.Cast(Of ToolStripItem)().First(Function(item) file.Equals(item.Tag))
             ConvertJobTests.WhileClosingOtherWindows(main, Sub() recent.PerformClick())
