@@ -51,7 +51,7 @@ Public Class frmUpdator
         AddHandler wcDownload.DownloadProgressChanged, AddressOf DownloadProgress
         AddHandler wcDownload.DownloadFileCompleted, AddressOf DownloadCompleted
         Try
-            wcDownload.DownloadFileAsync(New Uri("http://www.vendor.example/updates/download/UniversalConvertSetup.exe"), strLocalhost & "\UniversalConvertSetup.exe")
+            wcDownload.DownloadFileAsync(New Uri(My.Settings.UpdateSetupUrl), strLocalhost & "\UniversalConvertSetup.exe")
 
         Catch ex As Exception
             RaiseEvent ErrorUpdating()

@@ -2,7 +2,8 @@
 # Stand-in for the maker's web services, which can't be had: it answers the program's SOAP
 # clients on this machine. Requests, feedback, error and bug reports are stored as JSON lines in
 # the store folder; file versions, currency rates and the online items are read from data.json,
-# the update check's version text (a GET of the file name) from its versions.
+# the update check's version text and the update's placeholder setup (a GET of the file name)
+# from its versions and downloads.
 # Usage: python3 server.py [port] [store folder] [data file]   (port 8731 by default, as in the settings)
 import datetime, json, os, sys
 import xml.etree.ElementTree as ET
@@ -83,11 +84,12 @@ class Handler(BaseHTTPRequestHandler):
 
     def do_GET(self):
         name = self.path.rsplit('/', 1)[-1]
-        if name not in DATA['versions']:
+        files = dict(DATA['versions'], **DATA['downloads'])
+        if name not in files:
             return self.send_error(404)
-        reply = DATA['versions'][name].encode('utf-8')
+        reply = files[name].encode('utf-8')
         self.send_response(200)
-        self.send_header('Content-Type', 'text/plain; charset=utf-8')
+        self.send_header('Content-Type', 'text/plain; charset=utf-8' if name in DATA['versions'] else 'application/octet-stream')
         self.send_header('Content-Length', str(len(reply)))
         self.end_headers()
         self.wfile.write(reply)

@@ -98,6 +98,15 @@ Namespace My
                 Return CType(Me("UpdateVersionUrl"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8731/updates/download/UniversalConvertSetup.exe")>  _
+        Public ReadOnly Property UpdateSetupUrl() As String
+            Get
+                Return CType(Me("UpdateSetupUrl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
