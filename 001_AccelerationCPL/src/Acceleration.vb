@@ -330,7 +330,7 @@ cm:     If firstConv = centimeterspersecondsquared And secondConv = centimetersp
             amount *= 0.00001
             output = FormatOutput(amount, feetpersecondsquared, True)
         ElseIf firstConv = centimeterspersecondsquared And secondConv = gForce Then
-            amount *= 0.001
+            amount *= 0.01
             output = FormatOutput(amount, gForce, True)
         ElseIf firstConv = centimeterspersecondsquared And secondConv = inchesperminutesquared Then
             amount *= 1.3421617752
@@ -520,7 +520,7 @@ ins:    If firstConv = inchpersecondsquared And secondConv = inchpersecondsquare
             amount *= 393.7007874
             output = FormatOutput(amount, knotpersecond, True)
         ElseIf firstConv = inchpersecondsquared And secondConv = feetperminutepersecond Then
-            amount *= 0.36
+            amount *= 36
             output = FormatOutput(amount, feetperminutepersecond, True)
         ElseIf firstConv = inchpersecondsquared And secondConv = feetpersecondsquared Then
             amount *= 0.01
