@@ -68,7 +68,7 @@ Public Class FractionDecimal
                     End If
                 ElseIf firstConv = "Decimal" And secondConv = "Fraction" Then
                     If IsNumeric(amount) Then
-                        result = "Conversion Result: " & vbCrLf & vbCrLf & DecimalToFraction(CDbl(amount)).TrimStart("0"c).Trim()
+                        result = "Conversion Result: " & vbCrLf & vbCrLf & If(CDbl(amount) = 0, "0", DecimalToFraction(CDbl(amount)).TrimStart("0"c).Trim())
                     Else
                         Return "Invalid entry"
                     End If
