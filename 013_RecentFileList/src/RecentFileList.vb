@@ -10,11 +10,15 @@ Public Class RecentFileList
             If MessageBox.Show("Clear all list items?", "Recent File List", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 Try
                     Try
-                        ' The list files are tried in turn: Recent.txt, then Recent.rlp, then
-                        ' Recent plus the FileAssociate extension. Each later file is tried only
-                        ' when the delete before it throws, so at most one file is removed per
-                        ' clear.
-                        My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.txt")
+                        ' The list files are tried in turn: Recent.txt (Recent.rlp once associated),
+                        ' then Recent.rlp, then Recent plus the FileAssociate extension. Each later
+                        ' file is tried only when the delete before it throws, so at most one file
+                        ' is removed per clear.
+                        If isAssociated Then
+                            My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.rlp")
+                        Else
+                            My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.txt")
+                        End If
                     Catch ex As Exception
                         Try
                             My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.rlp")
@@ -38,7 +42,11 @@ Public Class RecentFileList
         If DevExpress.XtraEditors.XtraMessageBox.Show("Clear all list items?", "Recent File List", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
             Try
                 Try
-                    My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.txt")
+                    If isAssociated Then
+                        My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.rlp")
+                    Else
+                        My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.txt")
+                    End If
                 Catch ex As Exception
                     Try
                         My.Computer.FileSystem.DeleteFile(Me.AppDataFolder & "\Recent.rlp")
@@ -280,6 +288,7 @@ Public Class RecentFileList
 
         Me.MenuItemName.DropDownItems.Add(Separator)
         Me.MenuItemName.DropDownItems.Add(ClearMenuItem)
+        Me.MenuItemName.Enabled = True
 
         ' The file chosen here must match the one LoadRecentList reads. Once associated, it is
         ' Recent.rlp. Otherwise it is Recent plus the FileAssociate extension, or Recent.txt when
