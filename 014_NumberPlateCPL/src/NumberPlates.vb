@@ -384,7 +384,7 @@ Public Class NumberPlates
         Convert &= vbNewLine & "Vehicle Registered Between: "
 
         'The next two numbers
-        If Not IsNumeric(amount.Substring(2, 1)) Then
+        If Not IsNumeric(amount.Substring(2, 1)) OrElse Not IsNumeric(amount.Substring(3, 1)) Then
             XtraMessageBox.Show("Invalid Number Plate!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return "Invalid Number Plate"
         End If

@@ -48,6 +48,7 @@ Public Class ConvertTests
     <Theory>
     <InlineData("AB12", "Error, please try again")>
     <InlineData("LD50 OEL", "Invalid Number Plate")>
+    <InlineData("LD2A OEL", "Invalid Number Plate")>
     <InlineData("QA51 OEL", "Invalid Number Plate")>
     Public Sub NumberPlate_rejects_bad_plates(plate As String, expected As String)
         Dim result As String = Nothing
