@@ -59,10 +59,9 @@ Public Module FoldersAndDrives
                 For Each folder As String In My.Computer.FileSystem.GetDirectories(directory)
                     cmb.Items.Add(folder)
                 Next
-                ' The index counts all items, including earlier ones. With the default of 1 and
-                ' only one item, this throws and the function returns False even though the folder
-                ' was added.
-                cmb.SelectedIndex = selectedI
+                ' The index counts all items, including earlier ones. An index past the last item
+                ' selects the last item, and an empty list leaves nothing selected.
+                cmb.SelectedIndex = Math.Min(selectedI, cmb.Items.Count - 1)
                 Return True
             Catch ex As Exception
                 Return False
