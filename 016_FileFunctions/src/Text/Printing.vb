@@ -17,6 +17,8 @@ Public Module Printing
         printdiag.PrinterSettings = pSettings
         settings.PrinterSettings = pSettings
         print.DocumentName = docName
+        print.PrinterSettings = pSettings
+        print.DefaultPageSettings = settings
         If (printdialog = True) Then
             If printdiag.ShowDialog() = DialogResult.OK Then
                 ' Text is checked only after the user accepts the dialog. Nothing compares equal
@@ -51,6 +53,8 @@ Public Module Printing
         printdiag.PrinterSettings = pSettings
         settings.PrinterSettings = pSettings
         print.DocumentName = docName
+        print.PrinterSettings = pSettings
+        print.DefaultPageSettings = settings
         'change size
         If fontsize <> 0 Then
             Try
@@ -93,6 +97,8 @@ Public Module Printing
         printdiag.PrinterSettings = pSettings
         settings.PrinterSettings = pSettings
         print.DocumentName = docName
+        print.PrinterSettings = pSettings
+        print.DefaultPageSettings = settings
         'change font
         If font <> "" And fontsize <> 0 Then
             Try
@@ -150,6 +156,7 @@ Public Module Printing
         prev.Document.DefaultPageSettings = settings
         prev.ShowIcon = False
         prev.ShowDialog()
+        prev.Dispose()
     End Sub
     Public Sub PreviewText(ByVal textToPreview As String, ByVal fontsize As Single)
         Dim preview As TextPrintBackup   'textprint object
@@ -183,6 +190,7 @@ Public Module Printing
         prev.Document.DefaultPageSettings = settings
         prev.ShowIcon = False
         prev.ShowDialog()
+        prev.Dispose()
     End Sub
 
 
@@ -220,6 +228,7 @@ Public Module Printing
         prev.Document.DefaultPageSettings = settings
         prev.ShowIcon = False
         prev.ShowDialog()
+        prev.Dispose()
     End Sub
 
     Public Sub SetupText(ByVal textToSetup As String)
