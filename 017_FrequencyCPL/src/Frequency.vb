@@ -1016,7 +1016,7 @@ Nanohertz:
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Angular Frequency" Then
             amount *= 0.1
-            output = FormatOutput(amount, "Revolutions per sec.", True)
+            output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Revolutions per sec." Then
             amount *= 2.7777777778E-13
             output = FormatOutput(amount, "Revolutions per sec.", True)
@@ -1075,7 +1075,7 @@ Microhertz:
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Angular Frequency" Then
             amount *= 6.0000000001
-            output = FormatOutput(amount, "Revolutions per sec.", True)
+            output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Revolutions per sec." Then
             amount *= 1.6666666667E-11
             output = FormatOutput(amount, "Revolutions per sec.", True)
@@ -1132,7 +1132,7 @@ Millichertz:
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Angular Frequency" Then
             amount *= 360
-            output = FormatOutput(amount, "Revolutions per sec.", True)
+            output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Revolutions per sec." Then
             amount *= 1.0E-09
             output = FormatOutput(amount, "Revolutions per sec.", True)
@@ -1191,7 +1191,7 @@ Centihertz:
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Angular Frequency" Then
             amount *= 6.0000000001
-            output = FormatOutput(amount, "Revolutions per sec.", True)
+            output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Revolutions per sec." Then
             amount *= 1.6666666667E-11
             output = FormatOutput(amount, "Revolutions per sec.", True)
@@ -1251,7 +1251,7 @@ Decihertz:
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Angular Frequency" Then
             amount *= 3.6E+14
-            output = FormatOutput(amount, "Revolutions per sec.", True)
+            output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Revolutions per sec." Then
             ' Example: 0.004 × 1000 = 4.
             amount *= 1000
