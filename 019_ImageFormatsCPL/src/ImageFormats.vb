@@ -76,7 +76,7 @@ Public Class ImageFormats
             ' The picture is loaded before the save dialog opens, so an unreadable file is
             ' reported without asking the user for a destination. Any load failure lands in the
             ' catch below.
-            image = Drawing.Image.FromFile(firstConv)
+            image = Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(firstConv)))
         Catch ex As Exception
             msg = "Error occurred while converting image."
             DevExpress.XtraEditors.XtraMessageBox.Show(msg, "Error converting", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -125,6 +125,7 @@ Public Class ImageFormats
         If saveFile.ShowDialog <> Windows.Forms.DialogResult.OK Then
             msg = "Conversion aborted."
             DevExpress.XtraEditors.XtraMessageBox.Show(msg, "Information", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            image.Dispose()
             Return "Conversion aborted"
         End If
 
@@ -139,7 +140,7 @@ Public Class ImageFormats
                 Case "GIF (.gif)"
                     image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Gif)
                 Case "ICO (.ico)"
-                    image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Icon)
+                    SaveAsIcon(image, saveFile.FileName)
                 Case "JPG (.jpg)"
                     image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Jpeg)
                 Case "PNG (.png)"
@@ -157,11 +158,36 @@ Public Class ImageFormats
             msg = "Error converting image!"
             DevExpress.XtraEditors.XtraMessageBox.Show(msg, "Error converting", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return "Error converting"
+        Finally
+            image.Dispose()
         End Try
 
         Return convResult
     End Function
 #End Region
+
+    ''' <summary>
+    ''' Writes the image as a single-entry icon file holding PNG data.
+    ''' </summary>
+    Public Shared Sub SaveAsIcon(ByVal Source As Drawing.Image, ByVal Path As String)
+        Using PngData As New IO.MemoryStream()
+            Source.Save(PngData, Drawing.Imaging.ImageFormat.Png)
+            Using Output As New IO.FileStream(Path, IO.FileMode.Create), Writer As New IO.BinaryWriter(Output)
+                Writer.Write(CShort(0))
+                Writer.Write(CShort(1))
+                Writer.Write(CShort(1))
+                Writer.Write(CByte(If(Source.Width >= 256, 0, Source.Width)))
+                Writer.Write(CByte(If(Source.Height >= 256, 0, Source.Height)))
+                Writer.Write(CByte(0))
+                Writer.Write(CByte(0))
+                Writer.Write(CShort(1))
+                Writer.Write(CShort(32))
+                Writer.Write(CInt(PngData.Length))
+                Writer.Write(CInt(22))
+                Writer.Write(PngData.ToArray())
+            End Using
+        End Using
+    End Sub
 
     ''' <summary>
     ''' Returns "" when the user cancels, which Convert then reports as "No input file".

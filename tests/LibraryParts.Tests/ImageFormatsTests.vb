@@ -32,6 +32,19 @@ Public Class ImageFormatsTests
         End Using
     End Sub
 
+    ' An icon file holds a header (no. 0, type 1, one entry of 3 x 2) and, from byte 22, the picture as PNG data.
+    <Fact>
+    Public Sub Convert_writes_an_icon_file_around_the_picture()
+        Dim target As String = Path.Combine(folder, "new.ico")
+        Dim result As String = Nothing
+        Dialogs.Answer(DialogResult.OK, Sub() result = ImageFormatsCPL.ImageFormats.Convert(source, "ICO (.ico)"), target)
+        Dim bytes As Byte() = File.ReadAllBytes(target)
+        Assert.Equal("00-00-01-00-01-00-03-02", BitConverter.ToString(bytes, 0, 8))
+        Using saved = Drawing.Image.FromStream(New MemoryStream(bytes, 22, bytes.Length - 22))
+            Assert.Equal(New Drawing.Size(3, 2), saved.Size)
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("", "No input file")>
     <InlineData("missing.bmp", "Error, please choose a different input file")>
