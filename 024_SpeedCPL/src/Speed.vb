@@ -143,10 +143,10 @@ Meters:
     If firstConv = "Meter/Second" And secondConv = "Meter/Second" Then
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 0.03280839895
+      amount = amount * 3.6
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 0.3937007874
+      amount = amount * 2.2369362921
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Foot/Second" Then
       amount = amount * 0.036
@@ -164,7 +164,7 @@ Meters:
       amount = amount * 0.01
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 0.022369362921
+      amount = amount * 1000
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Centimeter/Second" Then
       amount = amount * 6.2137119224E-06
@@ -177,7 +177,7 @@ Meters:
       amount = amount * 3.335640952E-11
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 2.938669958E-05
+      amount = amount * 1000000.0
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     ' Each block ends with its own Return, so one call runs at most one block's tests. Keep this
@@ -187,10 +187,10 @@ Kilometers:
     If firstConv = "Kilometer/Hour" And secondConv = "Kilometer/Hour" Then
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Meter/Second" Then
-      amount = amount * 30.48
+      amount = amount * 0.27777777778
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Mile/Hour" Then
-      amount = amount * 13
+      amount = amount * 0.62137119224
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Foot/Second" Then
       amount = amount * 1.09728
@@ -228,7 +228,7 @@ Miles:
     If firstConv = "Mile/Hour" And secondConv = "Mile/Hour" Then
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Meter/Second" Then
-      amount = amount * 2.54
+      amount = amount * 0.44704
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Kilometer/Hour" Then
       amount = amount * 0.083333333333
@@ -269,7 +269,7 @@ Feet:
     If firstConv = "Foot/Second" And secondConv = "Foot/Second" Then
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Meter/Second" Then
-      amount = amount * 27.777777778
+      amount = amount * 0.3048
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Kilometer/Hour" Then
       amount = amount * 0.91134441529
@@ -310,7 +310,7 @@ Light:
     If firstConv = "Light Speed" And secondConv = "Light Speed" Then
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Meter/Second" Then
-      amount = amount * 100000
+      amount = amount * 299792458.0
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Kilometer/Hour" Then
       amount = amount * 3280.839895
@@ -351,7 +351,7 @@ Knots:
     If firstConv = "Knot" And secondConv = "Knot" Then
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Knot" And secondConv = "Meter/Second" Then
-      amount = amount * 51.444444444
+      amount = amount * 0.51444444444
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Kilometer/Hour" Then
       amount = amount * 1.6878098571
@@ -392,7 +392,7 @@ Machs:
     If firstConv = "Mach" And secondConv = "Mach" Then
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Mach" And secondConv = "Meter/Second" Then
-      amount = amount * 34029
+      amount = amount * 340.29
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Kilometer/Hour" Then
       amount = amount * 1116.4370079
@@ -425,6 +425,7 @@ Machs:
       amount = amount * 1.1350852595E-06
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Micron/Second" Then
+      amount = amount * 340290000.0
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -597,9 +598,9 @@ Dekameters:
     If firstConv = "Dekameter/Second" And secondConv = "Dekameter/Second" Then
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Meter/Second" Then
-      ' Double multiplication does not throw on overflow. An amount above about 6E297 times this
+      ' Double multiplication does not throw on overflow. A large enough amount times this
       ' factor passes Double.MaxValue and becomes Infinity, which is then handed to FormatOutput.
-      amount = amount * 29979245800.0
+      amount = amount * 10
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Kilometer/Hour" Then
       amount = amount * 983571056.43
@@ -642,7 +643,7 @@ Microns:
     If firstConv = "Micron/Second" And secondConv = "Micron/Second" Then
       return_value = FormatOutput(amount, "Micron/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Meter/Second" Then
-      amount = amount * 34029
+      amount = amount * 0.000001
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Kilometer/Hour" Then
       amount = amount * 1116.4370079
@@ -660,6 +661,7 @@ Microns:
       amount = amount * 661.47084234
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Mach" Then
+      amount = amount * 2.938669958E-09
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Inch/Second" Then
       amount = amount * 340.29

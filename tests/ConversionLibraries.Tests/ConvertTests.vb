@@ -59,9 +59,10 @@ Public Class ConvertTests
         Assert.Equal(expected, LengthCPL.Length.Convert(amount, LengthCPL.Length.GetConv(fromUnit), LengthCPL.Length.GetConv(toUnit)))
     End Sub
 
-    ' 4 x 10 = 40; 25 x 0.1 = 2.5.
+    ' 4 x 10 = 40; 25 x 0.1 = 2.5; 10 x 3.6 = 36.
     <Theory>
     <InlineData(4.0, "Meter/Second", "Decimeter/Second", "{0} 40 Decimeter/Second")>
+    <InlineData(10.0, "Meter/Second", "Kilometer/Hour", "{0} 36 Kilometer/Hour")>
     <InlineData(25.0, "Decimeter/Second", "Meter/Second", "{0} 2.5 Meter/Second")>
     Public Sub Speed(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
