@@ -161,15 +161,13 @@ Partial Public NotInheritable Class AssociationList
             Return
         End If
 
-        ' Only entries whose value part ends with the wildcard suffix match here. An entry added
-        ' by AddPattern with addWildcard False matches only if its registry value already ended
-        ' with that suffix.
+        ' Entries match whether or not their value part ends with the wildcard suffix.
         Dim wildext As String = If(ext.EndsWith(StringTable.GetString(-1266389930)), ext, ext & StringTable.GetString(-1266389930))
         Dim extStripped As String = If(ext.EndsWith(StringTable.GetString(-1266389930)), ext.Substring(0, ext.Length - 1), ext)
         Dim valOfInterest As String = String.Empty
         Dim classnameStripped As String = classname.Trim(" "c, "."c, "*"c)
         Dim val1 As String = wildext.Trim() & StringTable.GetString(-1266389938) & classnameStripped & StringTable.GetString(-1266389947) & classnameStripped
-        Dim val2 As String = wildext.Trim() & StringTable.GetString(-1266389938) & classnameStripped & StringTable.GetString(-1266389947) & classnameStripped
+        Dim val2 As String = extStripped.Trim() & StringTable.GetString(-1266389938) & classnameStripped & StringTable.GetString(-1266389947) & classnameStripped
         If vals.Contains(val1) Then
             vals.Remove(val1)
         ElseIf vals.Contains(val2) Then
@@ -263,15 +261,13 @@ Partial Public NotInheritable Class AssociationList
             Return False
         End If
 
-        ' Only entries whose value part ends with the wildcard suffix match here. An entry added
-        ' by AddPattern with addWildcard False matches only if its registry value already ended
-        ' with that suffix.
+        ' Entries match whether or not their value part ends with the wildcard suffix.
         Dim wildext As String = If(ext.EndsWith(StringTable.GetString(-1266389930)), ext, ext & StringTable.GetString(-1266389930))
         Dim extStripped As String = If(ext.EndsWith(StringTable.GetString(-1266389930)), ext.Substring(0, ext.Length - 1), ext)
         Dim valOfInterest As String = String.Empty
         Dim classnameStripped As String = classname.Trim(" "c, "."c, "*"c)
         Dim val1 As String = wildext.Trim() & StringTable.GetString(-1266389938) & classnameStripped & StringTable.GetString(-1266389947) & classnameStripped
-        Dim val2 As String = wildext.Trim() & StringTable.GetString(-1266389938) & classnameStripped & StringTable.GetString(-1266389947) & classnameStripped
+        Dim val2 As String = extStripped.Trim() & StringTable.GetString(-1266389938) & classnameStripped & StringTable.GetString(-1266389947) & classnameStripped
         If vals.Contains(val1) Then
             Return True
         ElseIf vals.Contains(val2) Then
@@ -492,7 +488,9 @@ Partial Public NotInheritable Class AssociationList
                 Try
                     ' Reads the key's unnamed default value; a missing key or value throws here,
                     ' and the description found so far is returned.
-                    myval = Registry.ClassesRoot.OpenSubKey(key).GetValue(String.Empty).ToString
+                    Using rk As RegistryKey = Registry.ClassesRoot.OpenSubKey(key)
+                        myval = rk.GetValue(String.Empty).ToString
+                    End Using
                 Catch ex As Exception
                     Return val
                 End Try
@@ -536,7 +534,9 @@ Partial Public NotInheritable Class AssociationList
                 Try
                     ' Reads the key's unnamed default value; a missing key or value throws here,
                     ' and the value found so far is returned.
-                    myval = Registry.ClassesRoot.OpenSubKey(key).GetValue(String.Empty).ToString
+                    Using rk As RegistryKey = Registry.ClassesRoot.OpenSubKey(key)
+                        myval = rk.GetValue(String.Empty).ToString
+                    End Using
                 Catch ex As Exception
                     Return val
                 End Try
