@@ -12,7 +12,7 @@ Public NotInheritable Class BinaryFileStore(Of T)
     End Sub
     Public Function Load(fileName As String) As T
         Dim value As T = Nothing
-        Dim stream As Stream = File.Open(fileName, FileMode.Open, FileAccess.ReadWrite, FileShare.Read)
+        Dim stream As Stream = File.Open(fileName, FileMode.Open, FileAccess.Read, FileShare.Read)
         Try
             Dim formatter As New BinaryFormatter
             value = CType(formatter.Deserialize(stream), T)
@@ -346,10 +346,13 @@ Public NotInheritable Class Translator
         If String.IsNullOrEmpty(text) Then Return text
         Dim sourceCode As String = GetLanguageCode(fromLanguage)
         Dim targetCode As String = GetLanguageCode(toLanguage)
-        Dim request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create(String.Concat(New String() {StringTable.ns(-1266325787), sourceCode, StringTable.ns(-1266325845), text.Replace(StringTable.ns(-1266325861), StringTable.ns(-1266325869)), StringTable.ns(-1266325877), sourceCode, StringTable.ns(-1266326150), targetCode})), System.Net.HttpWebRequest)
-        Dim response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
-        Dim reader As New System.IO.StreamReader(response.GetResponseStream())
-        Dim responseText As String = reader.ReadToEnd()
+        Dim request As System.Net.HttpWebRequest = CType(System.Net.WebRequest.Create(String.Concat(New String() {StringTable.ns(-1266325787), sourceCode, StringTable.ns(-1266325845), System.Uri.EscapeDataString(text).Replace(StringTable.ns(-1266325861), StringTable.ns(-1266325869)), StringTable.ns(-1266325877), sourceCode, StringTable.ns(-1266326150), targetCode})), System.Net.HttpWebRequest)
+        Dim responseText As String
+        Using response As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
+            Using reader As New System.IO.StreamReader(response.GetResponseStream())
+                responseText = reader.ReadToEnd()
+            End Using
+        End Using
         Dim startIndex As Integer = responseText.IndexOf(StringTable.ns(-1266326159))
         Dim fragment As String = responseText.Substring(startIndex)
         Dim endIndex As Integer = fragment.IndexOf(StringTable.ns(-1266326184))
