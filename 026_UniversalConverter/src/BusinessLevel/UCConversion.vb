@@ -256,6 +256,11 @@ Namespace BusinessLevel
                 RemoveHandler System.AppDomain.CurrentDomain.AssemblyResolve, AddressOf ResolvePlugins
             End Try
 
+            'Load The Undo Redo Hook.
+            If Not ApplyConversion(ObjectUCConversion, MainScreenObject) Then
+                Exit Sub
+            End If
+
             'Set the title bar.
             AppUtilities.SetWindowTitle(path, MainScreenObject)
 
@@ -264,11 +269,6 @@ Namespace BusinessLevel
             DateSource.SetFileNameWithOutPath(IO.Path.GetFileName(path))
             DateSource.GetFileHistory().AddFile(path, String.Empty)
             DateSource.GetFileHistory().SaveFileHistory()
-
-            'Load The Undo Redo Hook.
-            If Not ApplyConversion(ObjectUCConversion, MainScreenObject) Then
-                Exit Sub
-            End If
 
             'Load the UI, and plugin state, unless the plugin says that it wants to do this manually.
             If ObjectUCConversion.GetState().Conversion.OverrideDefaultOpen = True Then
