@@ -467,10 +467,11 @@ Public NotInheritable Class UCSettings
 
         'Save the function keys' assigned actions
         'If there are null spots in the function buttons' assigned actions assign a random conversion to them
+        Dim rng = New Random()
         For i = 0 To DateSource.FunctionKeys.Length - 1
             If DateSource.FunctionKeys(i) Is Nothing Then
-                Dim rand = New Random(). _
-                              Next(0, ConversionManager.GetConversions(True).Count - 1)
+                Dim rand = rng. _
+                              Next(0, ConversionManager.GetConversions(True).Count)
                 DateSource.FunctionKeys(i) = ConversionManager.GetConversions(True)(rand)
             End If
         Next
