@@ -329,7 +329,7 @@ Partial Class ConversionInfo
         Me.lbl25.Name = "lbl25"
         Me.lbl25.Size = New System.Drawing.Size(24, 15)
         Me.lbl25.TabIndex = 71
-        Me.lbl25.Text = "26:"
+        Me.lbl25.Text = "25:"
         '
         'lblConv24
         '
@@ -351,7 +351,7 @@ Partial Class ConversionInfo
         Me.lbl26.Name = "lbl26"
         Me.lbl26.Size = New System.Drawing.Size(24, 15)
         Me.lbl26.TabIndex = 79
-        Me.lbl26.Text = "25:"
+        Me.lbl26.Text = "26:"
         '
         'lblConv25
         '
@@ -439,7 +439,7 @@ Partial Class ConversionInfo
         Me.lbl20.Name = "lbl20"
         Me.lbl20.Size = New System.Drawing.Size(24, 15)
         Me.lbl20.TabIndex = 77
-        Me.lbl20.Text = "19:"
+        Me.lbl20.Text = "20:"
         '
         'lblConv21
         '
@@ -472,7 +472,7 @@ Partial Class ConversionInfo
         Me.lbl19.Name = "lbl19"
         Me.lbl19.Size = New System.Drawing.Size(24, 15)
         Me.lbl19.TabIndex = 75
-        Me.lbl19.Text = "18:"
+        Me.lbl19.Text = "19:"
         '
         'lblConv19
         '
@@ -494,7 +494,7 @@ Partial Class ConversionInfo
         Me.lbl18.Name = "lbl18"
         Me.lbl18.Size = New System.Drawing.Size(24, 15)
         Me.lbl18.TabIndex = 73
-        Me.lbl18.Text = "17:"
+        Me.lbl18.Text = "18:"
         '
         'lblConv18
         '
@@ -516,7 +516,7 @@ Partial Class ConversionInfo
         Me.lbl17.Name = "lbl17"
         Me.lbl17.Size = New System.Drawing.Size(24, 15)
         Me.lbl17.TabIndex = 71
-        Me.lbl17.Text = "16:"
+        Me.lbl17.Text = "17:"
         '
         'lblConv17
         '
@@ -538,7 +538,7 @@ Partial Class ConversionInfo
         Me.lbl16.Name = "lbl16"
         Me.lbl16.Size = New System.Drawing.Size(24, 15)
         Me.lbl16.TabIndex = 69
-        Me.lbl16.Text = "15:"
+        Me.lbl16.Text = "16:"
         '
         'lblConv16
         '
@@ -560,7 +560,7 @@ Partial Class ConversionInfo
         Me.lbl15.Name = "lbl15"
         Me.lbl15.Size = New System.Drawing.Size(24, 15)
         Me.lbl15.TabIndex = 67
-        Me.lbl15.Text = "14:"
+        Me.lbl15.Text = "15:"
         '
         'lblConv15
         '
@@ -582,7 +582,7 @@ Partial Class ConversionInfo
         Me.lbl14.Name = "lbl14"
         Me.lbl14.Size = New System.Drawing.Size(24, 15)
         Me.lbl14.TabIndex = 65
-        Me.lbl14.Text = "13:"
+        Me.lbl14.Text = "14:"
         '
         'lblConv14
         '
@@ -604,7 +604,7 @@ Partial Class ConversionInfo
         Me.lbl12.Name = "lbl12"
         Me.lbl12.Size = New System.Drawing.Size(24, 15)
         Me.lbl12.TabIndex = 63
-        Me.lbl12.Text = "11:"
+        Me.lbl12.Text = "12:"
         '
         'lblConv12
         '
@@ -626,7 +626,7 @@ Partial Class ConversionInfo
         Me.lbl11.Name = "lbl11"
         Me.lbl11.Size = New System.Drawing.Size(24, 15)
         Me.lbl11.TabIndex = 61
-        Me.lbl11.Text = "10:"
+        Me.lbl11.Text = "11:"
         '
         'lbl13
         '
@@ -637,7 +637,7 @@ Partial Class ConversionInfo
         Me.lbl13.Name = "lbl13"
         Me.lbl13.Size = New System.Drawing.Size(24, 15)
         Me.lbl13.TabIndex = 61
-        Me.lbl13.Text = "12:"
+        Me.lbl13.Text = "13:"
         '
         'lblConv11
         '
@@ -670,7 +670,7 @@ Partial Class ConversionInfo
         Me.lbl10.Name = "lbl10"
         Me.lbl10.Size = New System.Drawing.Size(24, 15)
         Me.lbl10.TabIndex = 59
-        Me.lbl10.Text = "09:"
+        Me.lbl10.Text = "10:"
         '
         'lblConv10
         '
