@@ -192,7 +192,7 @@ Public Class ConversionInfo
     End Sub
 
     Private Sub btnSubmitInformation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSubmitInformation.Click
-        Dim informationSubmitter As New InfoSubmitter
+        Using informationSubmitter As New InfoSubmitter
         With informationSubmitter
             .SubmitterFile = "InfoSub.exe"
             .SubmitterPath = ".\"
@@ -205,6 +205,7 @@ Public Class ConversionInfo
             ' Shown modally, so this handler returns only after the submit form is closed.
             .ShowDialog()
         End With
+        End Using
     End Sub
 
     Private Sub ConversionInfo_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
