@@ -101,7 +101,7 @@ Namespace Conversions
                     value *= 0.63661977237
                     Return value & " cgon"
                 End If
-                If input = "Radians" And output = "Centesimal_Minutes" Then
+                If input = "Radians" And output = "Centesimal_Degrees" Then
                     value *= 0.31830988618
                     Return value & " gon"
                 End If
@@ -157,7 +157,7 @@ Namespace Conversions
                     value *= 0.000625
                     Return value & " cgon"
                 End If
-                If input = "Degrees" And output = "Centesimal_Minutes" Then
+                If input = "Degrees" And output = "Centesimal_Degrees" Then
                     value *= 0.0003125
                     Return value & " gon"
                 End If
@@ -216,7 +216,7 @@ Namespace Conversions
                     value *= 0.01
                     Return value & " cgon"
                 End If
-                If input = "Gradians" And output = "Centesimal_Minutes" Then
+                If input = "Gradians" And output = "Centesimal_Degrees" Then
                     value *= 0.005
                     Return value & " gon"
                 End If
@@ -273,7 +273,7 @@ Namespace Conversions
                     value *= 0.011111111111
                     Return value & " cgon"
                 End If
-                If input = "Turns" And output = "Centesimal_Minutes" Then
+                If input = "Turns" And output = "Centesimal_Degrees" Then
                     value *= 0.0055555555556
                     Return value & " gon"
                 End If
@@ -331,7 +331,7 @@ Namespace Conversions
                     value *= 0.00018518518519
                     Return value & " cgon"
                 End If
-                If input = "Arcminute" And output = "Centesimal_Minutes" Then
+                If input = "Arcminute" And output = "Centesimal_Degrees" Then
                     value *= 0.000092592592594
                     Return value & " gon"
                 End If
@@ -389,7 +389,7 @@ Namespace Conversions
                     value *= 0.0000030864197531
                     Return value & " cgon"
                 End If
-                If input = "Arcsecond" And output = "Centesimal_Minutes" Then
+                If input = "Arcsecond" And output = "Centesimal_Degrees" Then
                     value *= 0.0000015432098765
                     Return value & " gon"
                 End If
@@ -445,7 +445,7 @@ Namespace Conversions
                     value *= 0.125
                     Return value & " cgon"
                 End If
-                If input = "Hours" And output = "Centesimal_Minutes" Then
+                If input = "Hours" And output = "Centesimal_Degrees" Then
                     value *= 0.0625
                     Return value & " gon"
                 End If
@@ -502,7 +502,7 @@ Namespace Conversions
                     value *= 0.25
                     Return value & " cgon"
                 End If
-                If input = "Quadrints" And output = "Centesimal_Minutes" Then
+                If input = "Quadrints" And output = "Centesimal_Degrees" Then
                     value *= 0.125
                     Return value & " gon"
                 End If
@@ -558,7 +558,7 @@ Namespace Conversions
                     value *= 0.4
                     Return value & " cgon"
                 End If
-                If input = "Sextants" And output = "Centesimal_Minutes" Then
+                If input = "Sextants" And output = "Centesimal_Degrees" Then
                     value *= 0.2
                     Return value & " gon"
                 End If
@@ -613,7 +613,7 @@ Namespace Conversions
                     value *= 0.5
                     Return value & " cgon"
                 End If
-                If input = "Quintants" And output = "Centesimal_Minutes" Then
+                If input = "Quintants" And output = "Centesimal_Degrees" Then
                     value *= 0.25
                     Return value & " gon"
                 End If
@@ -671,7 +671,7 @@ Namespace Conversions
                     value *= 0.66666666667
                     Return value & " cgon"
                 End If
-                If input = "Clicks" And output = "Centesimal_Minutes" Then
+                If input = "Clicks" And output = "Centesimal_Degrees" Then
                     value *= 0.33333333333
                     Return value & " gon"
                 End If
@@ -729,7 +729,7 @@ Namespace Conversions
                     value *= 1.5
                     Return value & " clicks"
                 End If
-                If input = "Centesimal_Minutes" And output = "Centesimal_Minutes" Then
+                If input = "Centesimal_Minutes" And output = "Centesimal_Degrees" Then
                     value *= 0.5
                     Return value & " gon"
                 End If
@@ -738,57 +738,57 @@ Namespace Conversions
                     Return value & " cgon"
                 End If
 
-            Case "Centesimal_Minutes"
-                If input = "Centesimal_Minutes" And output = "Centesimal_Minutes" Then Return value & " gon"
-                If input = "Centesimal_Minutes" And output = "Radians" Then
+            Case "Centesimal_Degrees"
+                If input = "Centesimal_Degrees" And output = "Centesimal_Degrees" Then Return value & " gon"
+                If input = "Centesimal_Degrees" And output = "Radians" Then
                     value *= 3.1415926536
                     Return value & " rad"
                 End If
-                If input = "Centesimal_Minutes" And output = "Degrees" Then
+                If input = "Centesimal_Degrees" And output = "Degrees" Then
                     value *= 3200
                     Return value & " °"
                 End If
-                If input = "Centesimal_Minutes" And output = "Gradians" Then
+                If input = "Centesimal_Degrees" And output = "Gradians" Then
                     value *= 200
                     Return value & " grad"
                 End If
-                If input = "Centesimal_Minutes" And output = "Turns" Then
+                If input = "Centesimal_Degrees" And output = "Turns" Then
                     value *= 180
                     Return value & " rev"
                 End If
-                If input = "Centesimal_Minutes" And output = "Arcminute" Then
+                If input = "Centesimal_Degrees" And output = "Arcminute" Then
                     value *= 10800
                     Return value & "'"
                 End If
-                If input = "Centesimal_Minutes" And output = "Arcsecond" Then
+                If input = "Centesimal_Degrees" And output = "Arcsecond" Then
                     value *= 648000
                     Return value & """"
                 End If
-                If input = "Centesimal_Minutes" And output = "Hours" Then
+                If input = "Centesimal_Degrees" And output = "Hours" Then
                     value *= 16
                     Return value & " h"
                 End If
-                If input = "Centesimal_Minutes" And output = "Quadrints" Then
+                If input = "Centesimal_Degrees" And output = "Quadrints" Then
                     value *= 8
                     Return value & " quad"
                 End If
-                If input = "Centesimal_Minutes" And output = "Sextants" Then
+                If input = "Centesimal_Degrees" And output = "Sextants" Then
                     value *= 5
                     Return value & " sex"
                 End If
-                If input = "Centesimal_Minutes" And output = "Quintants" Then
+                If input = "Centesimal_Degrees" And output = "Quintants" Then
                     value *= 4
                     Return value & " quint"
                 End If
-                If input = "Centesimal_Minutes" And output = "Clicks" Then
+                If input = "Centesimal_Degrees" And output = "Clicks" Then
                     value *= 3
                     Return value & " clicks"
                 End If
-                If input = "Centesimal_Minutes" And output = "Centesimal_Minutes" Then
+                If input = "Centesimal_Degrees" And output = "Centesimal_Minutes" Then
                     value *= 2
                     Return value & " cgon"
                 End If
-                If input = "Centesimal_Minutes" And output = "Centesimal_Seconds" Then
+                If input = "Centesimal_Degrees" And output = "Centesimal_Seconds" Then
                     value *= 0.5
                     Return value & " cgon"
                 End If
@@ -845,7 +845,7 @@ Namespace Conversions
                     value *= 4
                     Return value & " cgon"
                 End If
-                If input = "Centesimal_Seconds" And output = "Centesimal_Minutes" Then
+                If input = "Centesimal_Seconds" And output = "Centesimal_Degrees" Then
                     value *= 2
                     Return value & " gon"
                 End If
@@ -887,7 +887,7 @@ Namespace Conversions
         ' Each call builds a new array, so a caller may change the result without affecting the
         ' next call. The List keeps repeated entries, so every name here reaches the host exactly
         ' as written. Every name must also appear as a Case label in Convert.
-        Return New List(Of String)(New String() {"Radians", "Degrees", "Gradians", "Turns", "Arcminute", "Arcsecond", "Hours", "Quadrints", "Sextants", "Quintants", "Clicks", "Centesimal_Minutes", "Centesimal_Minutes", "Centesimal_Seconds"}).ToArray
+        Return New List(Of String)(New String() {"Radians", "Degrees", "Gradians", "Turns", "Arcminute", "Arcsecond", "Hours", "Quadrints", "Sextants", "Quintants", "Clicks", "Centesimal_Minutes", "Centesimal_Degrees", "Centesimal_Seconds"}).ToArray
     End Function
 
     Public Function GetConvertToList() As String() Implements IConversion.GetConvertToList
