@@ -266,7 +266,7 @@ Namespace Conversions
                   _value *= 25902068371
                   Return _value & StringTable.ns(-1266331812)
                ElseIf _to = StringTable.ns(-1266335716) Then
-                  _value *= 86400 - 0.000001
+                  _value *= 86400
                   Return _value & StringTable.ns(-1266325861) & _to
                ElseIf _to = StringTable.ns(-1266335741) Then
                   _value *= 1440
