@@ -1183,7 +1183,7 @@ FromUnit11:
                 Return [in] & StringTable.ns(-1266332187)
             End If
             If [on] = StringTable.ns(-1266331977) And [or] = StringTable.ns(-1266331964) Then
-                [in] = [in] * 8.9875522401E+17
+                [in] = [in] * 8.9875522401E+20
                 Return [in] & StringTable.ns(-1266325861) & [or].ToLower
             End If
             If [on] = StringTable.ns(-1266331977) And [or] = StringTable.ns(-1266331993) Then
@@ -1662,7 +1662,7 @@ FromUnit16:
                 Return [in] & StringTable.ns(-1266325861) & [or].ToLower
             End If
             If [on] = StringTable.ns(-1266332318) And [or] = StringTable.ns(-1266332146) Then
-                [in] = [in] * 898755.224
+                [in] = [in] * 898755.22401
                 Return [in] & StringTable.ns(-1266325861) & [or].ToLower
             End If
             If [on] = StringTable.ns(-1266332318) And [or] = StringTable.ns(-1266331913) Then
