@@ -45,11 +45,12 @@ Public NotInheritable Class Currency
         If looper3 = 0 Then
             Return 0 & " " & looper2
         End If
+        Dim serviceAgentProxy As CurrencyConvertor.CurrencyConvertorSoapClient = Nothing
         Try
             ' The parameterless client reads its endpoint and binding from the application's
             ' configuration under "CurrencyConvertor.CurrencyConvertorSoap". A new client is
             ' created for each conversion.
-            Dim serviceAgentProxy = New CurrencyConvertor.CurrencyConvertorSoapClient()
+            serviceAgentProxy = New CurrencyConvertor.CurrencyConvertorSoapClient()
             Dim x = New CurrencyConvertor.Currency
             ' bit turns each display name back into a code, and Enum.Parse needs that code to
             ' match an enum member name exactly. A name bit does not know gives an empty code,
@@ -58,9 +59,12 @@ Public NotInheritable Class Currency
 
             ' The result is amount times rate, followed by the target code. For example, 10 with a
             ' rate of 0.75 gives "7.5 EUR". CStr uses the current culture's decimal separator.
-            Return CStr(looper3 * factor) & " " & bit(looper2)
+            Dim result As String = CStr(looper3 * factor) & " " & bit(looper2)
+            serviceAgentProxy.Close()
+            Return result
 
         Catch ex3 As System.Exception
+            If serviceAgentProxy IsNot Nothing Then serviceAgentProxy.Abort()
             e.ShowFeedback("Error", "Currency conversions are not working at the moment. Check that you are connected to the internet, and make sure the web service is not down.", IHost.FeedbackType.[Error])
             [if] = True
             Return e.TryAgainLaterMessage
