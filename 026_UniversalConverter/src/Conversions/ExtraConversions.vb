@@ -56,7 +56,7 @@ Namespace Conversions
                 Case "dyn/cm"
                     base = 0.001
                 Case "Dyne/cm"
-                    base = 0.1
+                    base = 0.001
                 Case "poundals"
                     base = 5.443108491
                 Case "mdyn/cm"
@@ -74,7 +74,7 @@ Namespace Conversions
                 Case "dyn/cm"
                     Return number * base * 1000 & " dyn/cm"
                 Case "Dyne/cm"
-                    Return number * base * 10 & " Dyne/cm"
+                    Return number * base * 1000 & " Dyne/cm"
                 Case "poundals"
                     Return number * base * 0.18371855 & " pdl"
                 Case "mdyn/cm"
@@ -418,7 +418,7 @@ Namespace Conversions
             '' Now again a select case
             Select Case convertto
                 Case "Cubic kilometer per bar second"
-                    Return number * base & " km3/(bar*s)" & convertto.ToLower()
+                    Return number * base & " km3/(bar*s)"
                 Case "Litre per bar second"
                     Return number * base & " dm3/(bar*s)"
                 Case "Watt per meter-kelvin"
