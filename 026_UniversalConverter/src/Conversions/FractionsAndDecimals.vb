@@ -121,6 +121,7 @@ Namespace Conversions
 				Else
 					' Input with no '/' or with more than two gives one part or more than three,
 					' and falls here.
+					hasError = True
 					Return StringTable.ns(-1266292231)
 				End If
 
