@@ -100,8 +100,8 @@ Namespace Conversions
             sfd.Filter = FilterHandling.ToString
             If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Try
-                    ' Uses the same keys as the filter switch. The ImageFormat passed here decides
-                    ' the encoding, whatever extension the user typed.
+                    ' Uses the same keys as the filter switch. The format chosen here decides the
+                    ' encoding, whatever extension the user typed.
                     Select Case ConversionMethod
                         Case "BMP"
                             PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
@@ -110,7 +110,7 @@ Namespace Conversions
                         Case "GIF"
                             PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Gif)
                         Case "ICO"
-                            PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Icon)
+                            ImageFormatsCPL.ImageFormats.SaveAsIcon(PreviousImage, sfd.FileName)
                         Case "JPEG"
                             PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                         Case "PNG"
@@ -126,9 +126,12 @@ Namespace Conversions
                     e.ShowFeedback("There was trouble reading the image.", "File Error", Interfaces.IHost.FeedbackType.AnErrorOccured)
                     WasHandled = True
                     Return "A problem occured and information could not be retreived from that image."
+                Finally
+                    PreviousImage.Dispose()
                 End Try
             Else
                 ' A cancelled dialogue gives an empty result, still marked as handled.
+                PreviousImage.Dispose()
                 WasHandled = True
                 Return String.Empty
             End If
