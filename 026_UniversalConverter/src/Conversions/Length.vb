@@ -51,7 +51,7 @@ Public NotInheritable Class Length
         Catch ex2 As Exception
             MessageBoxes.ShowConversionError(Me, ex2)
             hasError = True
-            Return "There was an error converting this value. Please inspect the entered value and try again.\nPlease check if this is a bug."
+            Return "There was an error converting this value. Please inspect the entered value and try again." & vbCrLf & "Please check if this is a bug."
         End Try
         ' The outer Case picks the from-unit and the inner Ifs pick the to-unit. Each branch
         ' multiplies by one constant factor and returns at once, so at most one branch runs. In
