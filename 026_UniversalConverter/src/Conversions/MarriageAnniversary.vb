@@ -133,7 +133,7 @@ Namespace Conversions
                     ' CInt rounds rather than truncates, using banker's rounding, so "1.5" becomes
                     ' 2 and "2.5" also becomes 2. Fractional years therefore land on a nearby
                     ' whole-year entry rather than being rejected.
-                    If IsNumeric(inputValue) Then
+                    If IsNumeric(inputValue) AndAlso Math.Abs(CDbl(inputValue)) < Integer.MaxValue Then
                         Select Case CInt(inputValue)
                             ' Years 1 to 20 are each accepted. After 20, only multiples of five up
                             ' to 60 are listed, so 21 or 65 falls to Case Else and is reported as
