@@ -95,8 +95,9 @@ Public Class ConversionTests
     <Theory>
     <InlineData("AP85123", "Mpumalanga", "085", "085")>
     <InlineData("CA, 64123", "Northern Cape", "014", "ZF15")>
+    <InlineData("CA, 24123", "Northern Cape", "024", "ZF25")>
     Public Sub NumberPlates(plate As String, province As String, first As String, last As String)
-        Assert.Equal("Number plate not allocated." & vbCrLf & vbCrLf & "Found in " & province & vbCrLf & vbCrLf &
+        Assert.Equal("Number plate allocated." & vbCrLf & vbCrLf & "Found in " & province & vbCrLf & vbCrLf &
                      "Double check the number plate for accuracy." & vbCrLf & "Start: " & first & vbCrLf & "End: " & last, Run("NumberPlates", 0, 0, plate))
     End Sub
 

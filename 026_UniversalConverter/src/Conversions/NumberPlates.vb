@@ -49,7 +49,7 @@ Namespace Conversions
             temp = AppUtilities.RemoveIgnoreCaseMatches(temp)
             ' Every successful result begins with this text. The branches below only append to it,
             ' so the prefix stays on every province found.
-            Dim retval As String = "Number plate not allocated." & vbCrLf & vbCrLf
+            Dim retval As String = "Number plate allocated." & vbCrLf & vbCrLf
             ' ToUpper makes the letter match case-insensitive. Only the first character chooses
             ' the inner Select, and the second chooses the province.
             Select Case temp.Substring(0, 1).ToUpper
@@ -324,7 +324,7 @@ Namespace Conversions
                         hasError = True
                         Return "Error occured."
                     Else
-                        Dim secondpart1 As String = "0" & (CInt(temp.Substring(2, 1)) - 5)
+                        Dim secondpart1 As String = "0" & (CInt(temp.Substring(2, 1)) Mod 5)
                         secondpart1 &= temp.Substring(3, 1)
                         Dim secondpartmore As String = (CInt(secondpart1) + 1)
                         ' The parity of the value after it picks the End prefix. For example, 15
@@ -335,10 +335,10 @@ Namespace Conversions
                         Return retval
                     End If
                 Case "2", "3", "4", "6"
-                    ' Worked example for third character "6" and fourth "4": "0" & (6 - 5) gives
+                    ' Worked example for third character "6" and fourth "4": "0" & (6 Mod 5) gives
                     ' "01", then "014". CInt("014") = 14, so the next value is 15 and End becomes
                     ' "ZF15".
-                    Dim secondpart2 As String = "0" & (CInt(temp.Substring(2, 1)) - 5)
+                    Dim secondpart2 As String = "0" & (CInt(temp.Substring(2, 1)) Mod 5)
                     secondpart2 &= temp.Substring(3, 1)
                     ' This is built from the integer, so the leading zero of the Start value is
                     ' dropped. For example, "014" gives "15", not "015".
