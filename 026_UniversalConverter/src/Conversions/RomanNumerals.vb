@@ -71,7 +71,8 @@ Public NotInheritable Class RomanNumerals
                     If IsNumeric(inputText) Then
                         ' CInt rounds fractional input to the nearest even number on ties, e.g.
                         ' 2.5 becomes 2.
-                        Return RomanNumerals.ToRoman(CInt(inputText), hasError, host)
+                        ' Values far outside 0 to 3999 are clamped first so that ToRoman rejects them.
+                        Return RomanNumerals.ToRoman(CInt(Math.Min(Math.Max(CDbl(inputText), -1.0), 4000.0)), hasError, host)
                     Else
                         host.ShowFeedback(StringTable.ns(-1266307788), StringTable.ns(-1266323030), IHost.FeedbackType.Errors)
                         hasError = True
