@@ -71,7 +71,7 @@ Partial Class DocumentName
         Me.tbDocName.Name = "tbDocName"
         Me.tbDocName.Properties.Appearance.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold)
         Me.tbDocName.Properties.Appearance.Options.UseFont = True
-        Me.tbDocName.Properties.Mask.EditMask = "([a-z]|[A-Z]|[1-9]|\s)*"
+        Me.tbDocName.Properties.Mask.EditMask = "([a-z]|[A-Z]|[0-9]|\s)*"
         Me.tbDocName.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.tbDocName.Size = New System.Drawing.Size(149, 20)
         ToolTipItem2.Text = "For the document name, use letters and numbers only and no spaces."
