@@ -167,7 +167,7 @@ Public Structure FormattedNumber
 
         ' Val reads only a period as the decimal separator and stops at the first character it
         ' cannot read.
-        format = String.Format(format, Val(_scientifical))
+        format = String.Format(format, Val(_scientifical.Replace(CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator, ".")))
         parts = format.Split("E"c)
         mantissa = parts(0)
         exponent = parts(1)
@@ -225,8 +225,9 @@ Public Structure FormattedNumber
         End If
 
         dkp = noNK.Length
-        ' Fewer than three integer digits need no grouping, so the grouped text is not rebuilt.
+        ' Fewer than three integer digits need no grouping, so the rounded text is used as is.
         If Math.Floor(nnn.Length / 3) = 0 Then
+            _big_Seperated = _scientifical
             Return
         End If
         For i = 1 To Math.Floor(nnn.Length / 3)
@@ -253,7 +254,7 @@ Public Structure FormattedNumber
         xnk = xnk & CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator & noNK
         ' When the digit count is a multiple of three, the first group is empty and leaves a
         ' leading group separator, which the trim removes.
-        _big_Seperated = (nnn & CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator & xnk).Trim(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator.ToCharArray()).Trim("}"c).Trim(CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator.ToCharArray()).Replace("{" & CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, "{")
+        _big_Seperated = (nnn & CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator & xnk).Trim(CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator.ToCharArray()).Trim("}"c).Trim(CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator.ToCharArray()).Replace("{" & CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, "{").Replace(CultureInfo.CurrentCulture.NumberFormat.NegativeSign & CultureInfo.CurrentCulture.NumberFormat.NumberGroupSeparator, CultureInfo.CurrentCulture.NumberFormat.NegativeSign)
 
     End Sub
 #End Region
