@@ -382,7 +382,7 @@ Partial Class Help
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(152, 17)
         Me.Label6.TabIndex = 19
-        Me.Label6.Text = "\n Conversion Details"
+        Me.Label6.Text = "Conversion Details"
         '
         'Label7
         '
