@@ -121,6 +121,7 @@ Partial Public Class Help
         ' The results panel is pushed back so that the panel chosen below, or the welcome panel,
         ' can come to the front.
         pnlSearched.SendToBack()
+        Dim prevNode As TreeNode = Me.treeMain.SelectedNode
         Select Case s
             ' Each Case value here must equal the text of the matching node, because selecting the
             ' node raises AfterSelect and SetNode then picks the panel by that text. A value
@@ -197,7 +198,9 @@ Partial Public Class Help
             ' is shown.
             Case Else
                 Me.pnlWelcome.BringToFront()
+                prevNode = Nothing
         End Select
+        If prevNode IsNot Nothing AndAlso Me.treeMain.SelectedNode Is prevNode Then SetNode()
         Me.Refresh()
     End Sub
 
