@@ -66,9 +66,10 @@ Partial Public Class Help
 
     Private Sub btnPrintTechnicalInfo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPrintTechnicalInfo.Click
         ' The formatted text is printed from a separate copy, not from the control on screen.
-        Dim TempRTB As New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox
-        TempRTB.Rtf = rtbTechnicalInformation.Rtf
-        PrintArticle(bt.ant(865350590), TempRTB)
+        Using TempRTB As New ComponentFactory.Krypton.Toolkit.KryptonRichTextBox
+            TempRTB.Rtf = rtbTechnicalInformation.Rtf
+            PrintArticle(bt.ant(865350590), TempRTB)
+        End Using
     End Sub
 
 #End Region
