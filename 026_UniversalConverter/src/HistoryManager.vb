@@ -61,9 +61,9 @@ Partial Public Module HistoryManager
         Dim entries As List(Of FormattedNumber) = historyStack.ToList()
         Dim current As FormattedNumber = Nothing
         For Each entry As FormattedNumber In entries
-            ' Only the original text is compared. If several entries match, the last one in
+            ' The unit and the original text are compared. If several entries match, the last one in
             ' newest-first order, which is the oldest, is removed.
-            If entry.GetOriginalText() = DateSource.hr().GetOriginalText() Then
+            If entry.GetUnit() = DateSource.hr().GetUnit() AndAlso entry.GetOriginalText() = DateSource.hr().GetOriginalText() Then
                 current = entry
             End If
         Next
