@@ -28,9 +28,9 @@ Public NotInheritable Class MathFunctions
     End Function
 
     Public Function Floor(ByVal dValue As Double) As Double
-        ' Going through Decimal makes NaN, infinities and magnitudes above about 7.9e28 throw
-        ' OverflowException.
-        Return CDbl(Math.Floor(CDec(dValue)))
+        ' Working on the Double directly passes NaN and infinities through and keeps large
+        ' magnitudes exact.
+        Return Math.Floor(dValue)
     End Function
 
     ''' <summary>
