@@ -10,7 +10,7 @@ Public Class MyNotes
     Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
         ' An empty lastSelected means the text has no file yet, so a name is asked for first.
         If lastSelected = String.Empty Then
-            Dim frm As New NoteName()
+            Using frm As New NoteName()
             If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If IO.Directory.Exists(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "My Notes")) = False Then
                     My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "My Notes"))
@@ -27,7 +27,10 @@ Public Class MyNotes
                     ' appears.
                     Exit Sub
                 End Try
+            Else
+                Exit Sub
             End If
+            End Using
         Else
             If IO.Directory.Exists(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "My Notes")) = False Then
                 My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "My Notes"))
@@ -55,6 +58,7 @@ Public Class MyNotes
             Select Case XtraMessageBox.Show("Do you want to save the changes to this note?", "My Notes", MessageBoxButtons.YesNoCancel)
                 Case Windows.Forms.DialogResult.Yes
                     tsbSave.PerformClick()
+                    If Me.tbNotes.IsModified Then Exit Sub
                     ' PerformClick runs the Save handler to completion before the list and editor
                     ' are cleared.
                     Me.lstNotes.SelectedIndex = -1
@@ -112,7 +116,7 @@ Public Class MyNotes
             Exit Sub
         End If
 
-        For Each File As String In My.Computer.FileSystem.GetFiles(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "My Notes"), FileIO.SearchOption.SearchAllSubDirectories, "*.txt")
+        For Each File As String In My.Computer.FileSystem.GetFiles(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "My Notes"), FileIO.SearchOption.SearchTopLevelOnly, "*.txt")
             ' Drops the four characters of ".txt", so "Shopping.txt" is listed as "Shopping".
             lstNotes.Items.Add(My.Computer.FileSystem.GetFileInfo(File).Name.Substring(0, My.Computer.FileSystem.GetFileInfo(File).Name.Length - 4))
         Next
@@ -155,6 +159,10 @@ Public Class MyNotes
                 Case Windows.Forms.DialogResult.No
                 Case Windows.Forms.DialogResult.Yes
                     tsbSave.PerformClick()
+                    If Me.tbNotes.IsModified Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
                     Me.lstNotes.SelectedIndex = -1
                     Me.tbNotes.Text = String.Empty
             End Select
@@ -189,7 +197,7 @@ Public Class MyNotes
             XtraMessageBox.Show("Please select a note first.", "No Note Selected", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        Dim frm As New NoteName()
+        Using frm As New NoteName()
         Dim accnt As String = lstNotes.SelectedItem.ToString
         frm.txtFile.Text = accnt
         ' The file is checked before the dialog opens, so a note removed outside the window is
@@ -220,6 +228,7 @@ Public Class MyNotes
                 Exit Sub
             End Try
         End If
+        End Using
     End Sub
 
     ''' <summary>
@@ -264,6 +273,15 @@ Public Class MyNotes
     End Sub
 
     Private Sub tsbRefresh_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbRefresh.Click
+        If Me.tbNotes.IsModified Then
+            Select Case XtraMessageBox.Show("Do you want to save the changes to this note?", "My Notes", MessageBoxButtons.YesNoCancel)
+                Case Windows.Forms.DialogResult.Yes
+                    tsbSave.PerformClick()
+                    If Me.tbNotes.IsModified Then Exit Sub
+                Case Windows.Forms.DialogResult.Cancel
+                    Exit Sub
+            End Select
+        End If
         LoadSavedNotes()
     End Sub
 End Class
