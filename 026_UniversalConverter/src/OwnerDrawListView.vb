@@ -330,7 +330,7 @@ Partial Public NotInheritable Class OwnerDrawListView
                                 uRectangle.Y = e.Bounds.Location.Y + 4 + e.Item.ImageList.Images(e.Item.ImageIndex).Height
                             End If
 
-                            uRectangle.Height = uRectangle.Height - (uRectangle.Y)
+                            uRectangle.Height = e.Bounds.Bottom - uRectangle.Y
                         Else
                             .Alignment = StringAlignment.Near
                             .LineAlignment = StringAlignment.Center
@@ -407,6 +407,7 @@ Partial Public NotInheritable Class OwnerDrawListView
                 If e.ColumnIndex = 0 Then
                     If Not e.Item.ImageList Is Nothing AndAlso e.Item.ImageIndex > -1 Then
                         uRectangle.X = e.Bounds.Location.X + 2 + e.Item.ImageList.Images(e.Item.ImageIndex).Width
+                        uRectangle.Width = uRectangle.Width - 2 - e.Item.ImageList.Images(e.Item.ImageIndex).Width
                     End If
 
                     uRectangle.Y = e.Bounds.Location.Y
@@ -558,6 +559,7 @@ Partial Public NotInheritable Class OwnerDrawListView
     End Sub
 
     Protected Overrides Sub OnLostFocus(ByVal e As System.EventArgs)
+        MyBase.OnLostFocus(e)
         Invalidate()
     End Sub
 
@@ -664,9 +666,9 @@ Partial Public NotInheritable Class OwnerDrawListView
             ' HeaderBounds is Shared, so the most recently created header defines the repaint area
             ' for every instance.
             OwnerDrawListView.HeaderBounds.X = 0
-            OwnerDrawListView.HeaderBounds.Y = NativeMethods.HeaderRect.Top - NativeMethods.HeaderRect.Bottom
-            OwnerDrawListView.HeaderBounds.Width = NativeMethods.HeaderRect.Left + NativeMethods.HeaderRect.Right
-            OwnerDrawListView.HeaderBounds.Height = NativeMethods.HeaderRect.Bottom - 1
+            OwnerDrawListView.HeaderBounds.Y = 0
+            OwnerDrawListView.HeaderBounds.Width = NativeMethods.HeaderRect.Right - NativeMethods.HeaderRect.Left
+            OwnerDrawListView.HeaderBounds.Height = NativeMethods.HeaderRect.Bottom - NativeMethods.HeaderRect.Top
         End Sub
 
         Public Sub New()
