@@ -180,5 +180,6 @@ Public Class QuickCodeFinder
             Case String.Empty
                 DevExpress.XtraEditors.XtraMessageBox.Show("You did not select a conversion name.", "No Conversion Name Selected", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Select
+        newPopup.Dispose()
     End Sub
 End Class
