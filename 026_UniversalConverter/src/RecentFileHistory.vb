@@ -212,11 +212,12 @@ Public NotInheritable Class RecentFileHistory
         Loop
 
         ' Unlike RebuildMenu, items here are in file order (oldest first), show the full path as
-        ' text and have no Tag.
+        ' text and also keep it in Tag.
         For Each item As String In indexDelete
             ' Multicheck again
             If GetItemClickHandler() IsNot Nothing Then
                 Dim lastUsedSubMenuItem As New ToolStripMenuItem(item, Nothing, GetItemClickHandler())
+                lastUsedSubMenuItem.Tag = item
                 If GetHistoryMenu().DropDownItems.Contains(lastUsedSubMenuItem) = False Then
                     GetHistoryMenu().DropDownItems.Add(lastUsedSubMenuItem)
                 End If
@@ -234,6 +235,7 @@ Public NotInheritable Class RecentFileHistory
         ' Add crucial items (and put separator first)
         GetHistoryMenu().DropDownItems.Add(toolStripSep)
         GetHistoryMenu().DropDownItems.Add(deleteAllRecent)
+        GetHistoryMenu().Enabled = True
 
         ' The file name is built the same way in LoadHistory and deleteLastUsedAll, so all three
         ' must stay in step. The writer replaces the whole file.
