@@ -58,16 +58,22 @@ Partial Public Class ReportViewer
                         Exit Sub
                     End Try
                 Case Else
-                    Dim sreader As IO.StreamReader
+                    Dim sreader As IO.StreamReader = Nothing
 
                     ' The box is emptied and given a 13-point regular selection font before the
                     ' file's text is assigned.
                     RichTextBox1.Clear()
                     RichTextBox1.SelectAll()
                     RichTextBox1.SelectionFont = New System.Drawing.Font("", 13.0F, Drawing.FontStyle.Regular)
-                    sreader = New StreamReader(OpenFiles.FileName)
-                    RichTextBox1.Text = sreader.ReadToEnd()
-                    sreader.Close()
+                    Try
+                        sreader = New StreamReader(OpenFiles.FileName)
+                        RichTextBox1.Text = sreader.ReadToEnd()
+                    Catch ex As System.Exception
+                        XtraMessageBox.Show("", My.Resources.ACCESS_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        Exit Sub
+                    Finally
+                        If sreader IsNot Nothing Then sreader.Close()
+                    End Try
                     sreader = Nothing
 
                     ' Puts the caret at the start of the loaded text with nothing selected.
@@ -105,10 +111,10 @@ Partial Public Class ReportViewer
                 Case Is = ".RTF"
                     ' Save the text in the file.
                     Try
-                        ' Only IOException is caught here; the success message is shown only when
-                        ' the save returned normally.
+                        ' Only IOException and UnauthorizedAccessException are caught here; the
+                        ' success message is shown only when the save returned normally.
                         RichTextBox1.SaveFile(filename)
-                    Catch ex As IO.IOException
+                    Catch ex As System.Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is UnauthorizedAccessException
                         XtraMessageBox.Show(My.Resources.ERROR_TEXT + filename + My.Resources.FILE_CANT_BE_SAVED + System.Environment.NewLine + My.Resources.NO_FILE_PERMISSION, My.Resources.IO_FILE_ERROR, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         ' Failure paths exit before the title and Modified flag are updated, so
                         ' the document still counts as unsaved.
@@ -182,9 +188,10 @@ Partial Public Class ReportViewer
             Dim Result As Integer
             Result = XtraMessageBox.Show("Save Changes?", "Save Changes?", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If Result = System.Windows.Forms.DialogResult.No Then
-                Exit Sub
-            Else
                 Me.Close()
+            Else
+                SaveFile(Me, EventArgs.Empty)
+                If Not RichTextBox1.Modified Then Me.Close()
             End If
         Else
             Me.Close()
