@@ -158,12 +158,12 @@ Partial Public Class ReportViewer
             End If
             Try
                 Cursor.Current = Cursors.WaitCursor
-                ' Text that is not a number makes CSng throw InvalidCastException. The catch below
-                ' clears the box and returns without updating undo/redo.
+                ' Text that is not a valid size, or a selection without a single font, throws. The
+                ' catch below clears the box and returns without updating undo/redo.
                 rtbDocument.SelectionFont2 = New Font(rtbDocument.SelectionFont2.Name, CSng(cboFontSize.Text.Trim))
                 Cursor.Current = Cursors.Default
                 rtbDocument.Refresh()
-            Catch ex As InvalidCastException
+            Catch ex As Exception
                 XtraMessageBox.Show(bt.ant(865358956), "Information", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 cboFontSize.Text = String.Empty
                 cboFontSize.Focus()
@@ -398,10 +398,11 @@ Partial Public Class ReportViewer
 
 
         cboFontName.Properties.Items.Clear()
-        Dim mfc As New InstalledFontCollection
-        For Each fml As FontFamily In mfc.Families
-            cboFontName.Properties.Items.Add(fml.Name)
-        Next
+        Using mfc As New InstalledFontCollection
+            For Each fml As FontFamily In mfc.Families
+                cboFontName.Properties.Items.Add(fml.Name)
+            Next
+        End Using
         'The default font in a lot of office programs
         If rtbDocument.Text = String.Empty Then
             rtbDocument.Font = New Font("Arial", 13, FontStyle.Regular)
@@ -553,8 +554,9 @@ Partial Public Class ReportViewer
     Private Sub Replace_Click(ByVal e As Object, ByVal s As System.EventArgs)
         ' The dialog gets the document control itself and is shown modally, so the viewer waits
         ' until it closes.
-        Dim replaceForm As New aw(Me.rtbDocument)
-        replaceForm.ShowDialog()
+        Using replaceForm As New aw(Me.rtbDocument)
+            replaceForm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Document_LinkClicked(ByVal e As Object, ByVal s As LinkClickedEventArgs)
