@@ -115,7 +115,7 @@ Partial Public Class ReportViewer
                     BtnFontColour.Color = RTB.SelectionColor
                 End If
 
-                If RTB.SelectionFont().Size <> "Default" Then
+                If RTB.SelectionFont() IsNot Nothing Then
                     Try
                         bzv = True
                         ' CInt rounds half to even, so a 10.5 pt selection looks up "10" and an
@@ -159,7 +159,7 @@ Partial Public Class ReportViewer
 
 
 
-            ' Lettered and roman-numeral lists check neither button. SquareList shows as numbered.
+            ' Lettered and roman-numeral lists check neither button. SquareList shows as bullets.
             With RTB.SelectionListType
                 Select Case .Type
                     Case AdvRTB.ParaListStyle.ListType.None
@@ -184,8 +184,8 @@ Partial Public Class ReportViewer
                         ListButtonNumbered.Checked = True
                         ListButtonBullets.Checked = False
                     Case AdvRTB.ParaListStyle.ListType.SquareList
-                        ListButtonNumbered.Checked = True
-                        ListButtonBullets.Checked = False
+                        ListButtonNumbered.Checked = False
+                        ListButtonBullets.Checked = True
                 End Select
             End With
 
