@@ -75,18 +75,22 @@ Partial Class ReportViewer
 
             Select Case where
                 Case sevenhundred1
-                    ' Only an IOException is caught here; it exits before the file name, title and
-                    ' modified flag are updated.
+                    ' An IOException or UnauthorizedAccessException is caught here; it exits before the
+                    ' file name, title and modified flag are updated.
                     Try
                         CType(Me.AdvRTB1, RichTextBox).SaveFile(Me.SaveTextDialog.FileName, RichTextBoxStreamType.RichText)
                     Catch ex As System.IO.IOException
                         XtraMessageBox.Show(sevenhundred2, sevenhundred3, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
+                    Catch ex As System.UnauthorizedAccessException
+                        XtraMessageBox.Show(sevenhundred2, sevenhundred3, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        Exit Sub
                     End Try
                     XtraMessageBox.Show(sevenhundred4, sevenhundred5, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Case sevenhundred6, sevenhundred7
+                    Dim sw As System.IO.StreamWriter = Nothing
                     Try
-                        Dim sw As New System.IO.StreamWriter(Me.SaveTextDialog.FileName)
+                        sw = New System.IO.StreamWriter(Me.SaveTextDialog.FileName)
                         sw.Write(Screen1(Me.AdvRTB1))
                         sw.Close()
                         sw = Nothing
@@ -96,18 +100,26 @@ Partial Class ReportViewer
                         Me.AdvRTB1.Modified = False
                         XtraMessageBox.Show(sevenhundred4, sevenhundred5, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Catch ex As Exception
+                        If sw IsNot Nothing Then sw.Dispose()
                         XtraMessageBox.Show(sevenhundred8, fourhundred8, MessageBoxButtons.OK, MessageBoxIcon.Error)
                         Exit Sub
                     End Try
                 Case Else
-                    Dim sw As New System.IO.StreamWriter(Me.SaveTextDialog.FileName)
-                    sw.Write(CType(Me.AdvRTB1, RichTextBox).Text)
-                    sw.Close()
-                    sw = Nothing
-                    Me.AdvRTB1.SelectionStart = 0
-                    CType(Me.AdvRTB1, RichTextBox).SelectionLength = 0
+                    Dim sw As System.IO.StreamWriter = Nothing
+                    Try
+                        sw = New System.IO.StreamWriter(Me.SaveTextDialog.FileName)
+                        sw.Write(CType(Me.AdvRTB1, RichTextBox).Text)
+                        sw.Close()
+                        sw = Nothing
+                        Me.AdvRTB1.SelectionStart = 0
+                        CType(Me.AdvRTB1, RichTextBox).SelectionLength = 0
 
-                    XtraMessageBox.Show(sevenhundred4, sevenhundred5, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        XtraMessageBox.Show(sevenhundred4, sevenhundred5, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Catch ex As Exception
+                        If sw IsNot Nothing Then sw.Dispose()
+                        XtraMessageBox.Show(sevenhundred8, fourhundred8, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
+                    End Try
             End Select
 
             ' Any branch that returns early skips this, so the title keeps the previous file name.
