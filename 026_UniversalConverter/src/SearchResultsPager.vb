@@ -256,7 +256,7 @@ Public NotInheritable Class SearchResultsPager
 
         ' True only when a second item exists; with 5 results, page 3 has index2 = 5 and Count =
         ' 5, so the second panel is hidden.
-        If Me.SearchResults.Count >= index2 + 1 Then
+        If Me.SearchResults IsNot Nothing AndAlso Me.SearchResults.Count >= index2 + 1 Then
             Me.Item2Panel.Visible = True
             Me.SetSecondItem(index2)
         Else
