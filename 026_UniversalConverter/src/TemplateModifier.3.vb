@@ -62,9 +62,15 @@ Partial Public Class TemplateModifier
     ''' New and Close still ask before discarding.
     ''' </summary>
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
-        Dim sw As New IO.StreamWriter(templateFile)
-        sw.Write(ExtendedRichTextBox1.Rtf)
-        sw.Close()
+        Dim sw As IO.StreamWriter = Nothing
+        Try
+            sw = New IO.StreamWriter(templateFile)
+            sw.Write(ExtendedRichTextBox1.Rtf)
+            sw.Close()
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         sw = Nothing
         ExtendedRichTextBox1.DeselectAll()
         ' Cleared only after the file is written, so a later New or Close does not prompt for
