@@ -235,14 +235,15 @@ Partial Public Class TemplateModifier
 
             Try
                 Dim fn As String = OpenPicture.FileName
-                Dim pg As Image = Image.FromFile(fn)
+                Using pg As Image = Image.FromFile(fn)
                 ' The image reaches the editor through the clipboard, so whatever the clipboard
                 ' held before is replaced by the picture.
-                Clipboard.SetDataObject(pg)
+                Clipboard.SetDataObject(pg, True)
                 Dim fmt As DataFormats.Format = DataFormats.GetFormat(DataFormats.Bitmap)
                 If txtShow.CanPaste(fmt) Then
                     txtShow.Paste(fmt)
                 End If
+                End Using
             Catch ex As Exception
                 XtraMessageBox.Show(Language.GetString("ERR_LOAD_PICTURE"), Language.GetString("LBL_ERRORS"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -260,8 +261,9 @@ Partial Public Class TemplateModifier
                 Try
                     ' The default template is read from the application's startup folder, not from
                     ' templateFile.
-                    Dim sr As New StreamReader(Application.StartupPath & "\Template.rtf")
-                    txtShow.Rtf = sr.ReadToEnd
+                    Using sr As New StreamReader(Application.StartupPath & "\Template.rtf")
+                        txtShow.Rtf = sr.ReadToEnd
+                    End Using
                 Catch ex As Exception
                     XtraMessageBox.Show(Language.GetString("ERR_TEMPLATE_LOAD"), Language.GetString("LBL_ERRORS"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
@@ -403,11 +405,12 @@ Partial Public Class TemplateModifier
                 ' The Font(name, size) constructor gives a Regular style, so changing the size
                 ' also drops bold, italic and underline from the selection. The text is trimmed
                 ' first, so " 14 " becomes 14. CSng parses with the current culture. Only
-                ' InvalidCastException is handled here; other font errors go to the caller.
+                ' InvalidCastException and ArgumentException are handled here; other font errors
+                ' go to the caller.
                 txtShow.SelectionFont2 = New Font(txtShow.SelectionFont2.Name, CSng(txt_Size.Text.Trim()))
                 Cursor.Current = Cursors.Default
                 txtShow.Refresh()
-            Catch ex As InvalidCastException
+            Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is ArgumentException
                 XtraMessageBox.Show(Language.GetString("ERR_INV_FONT_SIZE"), Language.GetString("LBL_ERRORS"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 txt_Size.Text = String.Empty
                 txt_Size.Focus()
@@ -530,10 +533,11 @@ Partial Public Class TemplateModifier
 
         Try
             ' The template is read only when the loader file exists in the startup folder. The
-            ' reader is closed only when reading succeeds.
-            Dim sr As New StreamReader(templateFile)
-            txtShow.Rtf = sr.ReadToEnd
-            sr.Close()
+            ' reader is closed whether or not reading succeeds.
+            Using sr As New StreamReader(templateFile)
+                txtShow.Rtf = sr.ReadToEnd
+                sr.Close()
+            End Using
         Catch ex As Exception
             XtraMessageBox.Show(Language.GetString("ERR_TEMPLATE_LOAD"), Language.GetString("LBL_ERRORS"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
