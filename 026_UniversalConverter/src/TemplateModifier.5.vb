@@ -223,9 +223,9 @@ Partial Public Class TemplateModifier
     End Sub
     Private Sub Combo4_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
-            ' Only changes made while simpleButton3 has focus apply a font. Index changes made
-            ' from code while focus is elsewhere do not re-apply it.
-            If Not simpleButton3.Focused Then
+            ' Only changes made by the user apply a font. Index changes made from code, while
+            ' chan is True, do not re-apply it.
+            If chan Then
                 Exit Sub
             End If
             RichTextBox1.SelectionFont2 = New Font(simpleButton3.Text, Convert.ToInt32(Combo4.Text))
