@@ -212,8 +212,9 @@ Partial Public Class UniversalConverter
 
     Private Sub DetectLangBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        Dim frm As New LanguageInfo()
-        frm.ShowDialog()
+        Using frm As New LanguageInfo()
+            frm.ShowDialog()
+        End Using
 
     End Sub
 
