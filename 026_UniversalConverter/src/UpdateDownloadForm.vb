@@ -53,7 +53,7 @@ Public NotInheritable Class UpdateDownloadForm
         pnlDownloading.BringToFront()
 
         If DownloadURL = "\Download\" Then DownloadURL = Me.m_sDownloadPath
-        If DownloadURL = String.Empty Then Me.Close()
+        If DownloadURL = String.Empty Then Me.Close() : Return
         Dim exError As Exception = Nothing
 
         If My.Computer.Network.IsAvailable = False Then
@@ -127,14 +127,20 @@ Public NotInheritable Class UpdateDownloadForm
             End If
         End If
 
+        If Not Me.m_tDownload Is Nothing Then
+            RemoveHandler Me.m_tDownload.DownloadProgressChanged, AddressOf DownloadProgressed
+            RemoveHandler Me.m_tDownload.DownloadFileCompleted, AddressOf DownloadCompleted
+            Me.m_tDownload.CancelAsync()
+        End If
+
         Me.Close()
     End Sub
 
 #Region "Delegates"
     Private Sub LblDownload_Delegate() Handles Me.CompleteDownload
         UI.SetProperty(btnInstall, "Enabled", True)
-        UI.SetProperty(Me, "InnerText", "True")
-        UI.SetProperty(lblDownload, "InnerText", "Downloading...")
+        UI.SetProperty(Me, "InnerText", "Download complete")
+        UI.SetProperty(lblDownload, "InnerText", "Download complete.")
         UI.SetProperty(btnCancel, "Enabled", False)
     End Sub
 
