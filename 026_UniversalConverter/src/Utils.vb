@@ -22,16 +22,23 @@ Module UpdateChecker
         Try
             ' A local version that cannot be parsed, including the empty string returned by
             ' NormalizeVersion, shows the message and stops the check.
-            localver = New Version(NormalizeVersion(AppUtilities.GetVersionString()))
+            localver = New Version(NormalizeVersion(AppUtilities.GetVersionString().TrimStart("v"c)))
         Catch ex As Exception
             XtraMessageBox.Show(StringTable.ns(-1266377652))
             Exit Sub
         End Try
-        Dim wc As New WebClient()
-        Dim sr As StreamReader = New StreamReader(wc.OpenRead(StringTable.ns(-1266377322)))
         Dim lastestverMajor As Integer = 0, lastestverMinor As Integer = 0,
             lastestverBuild As Integer = 0, lastestverRevision As Integer = 0
-        Dim totalver As String = sr.ReadToEnd
+        Dim totalver As String = Nothing
+        Try
+            Using wc As New WebClient(), sr As StreamReader = New StreamReader(wc.OpenRead(StringTable.ns(-1266377322)))
+                totalver = sr.ReadToEnd
+            End Using
+        Catch ex As WebException
+            Exit Sub
+        Catch ex As IOException
+            Exit Sub
+        End Try
         ' Blank parts are dropped, so "2..1" counts as two parts: 2 and 1.
         Dim totalverspilt() As String = totalver.Split(CChar("."))
         Dim lastestversion As Version
@@ -43,6 +50,7 @@ Module UpdateChecker
                 Continue For
             End If
         Next
+        Try
         Select Case entryList.Count
             Case 0
                 Exit Sub
@@ -62,6 +70,11 @@ Module UpdateChecker
                 lastestverBuild = CInt(entryList(2).Trim(CType(vbNullChar, Char)))
                 lastestverRevision = CInt(entryList(3).Trim(CType(vbNullChar, Char)))
         End Select
+        Catch ex As InvalidCastException
+            Exit Sub
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
 
         lastestversion = New Version(lastestverMajor, lastestverMinor, lastestverBuild, lastestverRevision)
 
@@ -90,9 +103,9 @@ Module UpdateChecker
             Case 1
                 Return String.Empty
             Case 2
-                Return CStr(ls(0) + (vbCrLf + (ls(1) + (".0.0"))))
+                Return CStr(ls(0) + ("." + (ls(1) + (".0.0"))))
             Case 3
-                Return CStr(ls(0) + (vbCrLf + (ls(1) + (vbCrLf + (ls(2) + (".0"))))))
+                Return CStr(ls(0) + ("." + (ls(1) + ("." + (ls(2) + (".0"))))))
             Case 4
                 Return ver
             Case Else
