@@ -28,7 +28,7 @@ Module ValueConverters
                 End If
                 divine = CDec(Value.Substring(0, Value.IndexOf("/")))
                 bound = CDec(Value.Substring(Value.IndexOf("/") + 1))
-                result = (Scalar + (divine / bound)).ToString()
+                result = (Scalar + If(Scalar < 0, -(divine / bound), divine / bound)).ToString()
             End If
             Return result
         Catch ex As Exception
