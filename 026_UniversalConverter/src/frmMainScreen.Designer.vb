@@ -613,7 +613,7 @@ Partial Class frmMainScreen
         '
         Me.ResultTextBox.Location = New System.Drawing.Point(93, 18)
         Me.ResultTextBox.Name = "txtOutputFolder"
-        Me.ResultTextBox.Properties.Mask.EditMask = "C:\\.*"
+        Me.ResultTextBox.Properties.Mask.EditMask = "([a-zA-Z]:\\|\\\\).*"
         Me.ResultTextBox.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.ResultTextBox.Size = New System.Drawing.Size(180, 20)
         Me.ResultTextBox.TabIndex = 984
