@@ -16,7 +16,8 @@ Public Class frmMyNotes
         Else 'There is a selected note, save over it. 
             SaveCurrent(currentNoteName)
         End If
-        tbNotes.IsModified = False
+        ' SaveCurrent clears the modified flag only when the note was written.
+        If tbNotes.IsModified Then Exit Sub
         ' LoadSavedNotes sets the selection to -1, which clears currentNoteName through
         ' lstNotes_SelectedIndexChanged, so the name is kept here first.
         Dim tmp As String = currentNoteName
@@ -39,6 +40,7 @@ Public Class frmMyNotes
             ' Only set after the write succeeded, so a failed save keeps the previous note as
             ' current.
             currentNoteName = namee
+            tbNotes.IsModified = False
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show("Couldn't save note!" & ControlChars.NewLine & ControlChars.NewLine &
                                                         "Make sure you have a valid name and there isn't another note with the same name.", "My Notes", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -102,7 +104,7 @@ Public Class frmMyNotes
         If exists = False Then
             Exit Sub
         Else 'Lets load all of the file names. 
-            For Each Item In My.Computer.FileSystem.GetFiles(Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "UC-Notes\"), FileIO.SearchOption.SearchAllSubDirectories, "*.txt")
+            For Each Item In My.Computer.FileSystem.GetFiles(Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "UC-Notes\"), FileIO.SearchOption.SearchTopLevelOnly, "*.txt")
                 ' The list shows the file name without its 4-character ".txt" ending, e.g.
                 ' "Groceries.txt" becomes "Groceries".
                 lstNotes.Items.Add(My.Computer.FileSystem.GetFileInfo(Item).Name.Substring(0, My.Computer.FileSystem.GetFileInfo(Item).Name.Length - 4))
