@@ -5,10 +5,13 @@ Public Class frmSearchUCOnline
 
     ''' <summary>
     ''' This one field is shared by all three panels. Each search or display-all click overwrites
-    ''' it, and every completion handler passes its current value to the grid, not the value in
+    ''' it, and most completion handlers pass its current value to the grid, not the value in
     ''' effect when that handler's request began.
     ''' </summary>
     Private SortOrder As UCOnline.SortStyle
+
+    ' Sort order in effect when the last theme search began.
+    Private ThemesSortOrder As UCOnline.SortStyle
 
 #Region " Constructors & Destructor "
 
@@ -159,6 +162,7 @@ Public Class frmSearchUCOnline
             ' ArgumentException. The constructor's initial selection is what keeps SelectedItem
             ' from being Nothing here.
             .SortOrder = CType([Enum].Parse(GetType(UCOnline.SortStyle), AppUtilities.RemoveIgnoreCaseMatches(.cmbSortThemesBy.SelectedItem.ToString().Trim())), UCOnline.SortStyle)
+            .ThemesSortOrder = .SortOrder
             .SearchObj.SearchThemesAsync("YOUR_APP_ID", .tbSearchTermThemes.Text.Trim(), .SortOrder)
 
             ' The grid's content is hidden while the request is pending and stays hidden until a
@@ -293,14 +297,16 @@ Public Class frmSearchUCOnline
         'Check for errors.
         If e.Error IsNot Nothing Then
             ' Exit Sub leaves the match count and page list from the previous result in place. The
-            ' buttons are re-enabled only on the success path below.
+            ' buttons are re-enabled here as on the success path below.
             XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
             Me.ThemesGrid.SetSearching(False)
+            Me.btnSearchThemes.Enabled = True
+            Me.btnDisplayAllThemes.Enabled = True
             Exit Sub
         End If
 
         'Set grid datasource.
-        Me.ThemesGrid.ShowResults(e.Result.ToList(), Me.SortOrder)
+        Me.ThemesGrid.ShowResults(e.Result.ToList(), Me.ThemesSortOrder)
 
         'Set total matches found.
         Me.lblThemeMatchesFound.Text = e.Result.Count.ToString()
@@ -332,6 +338,8 @@ Public Class frmSearchUCOnline
         If e.Error IsNot Nothing Then
             XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
             Me.ThemesGrid.SetSearching(False)
+            Me.btnSearchThemes.Enabled = True
+            Me.btnDisplayAllThemes.Enabled = True
             Exit Sub
         End If
 
@@ -398,6 +406,8 @@ Public Class frmSearchUCOnline
             ' On error the templates grid is taken out of its pending state. The match count and
             ' page list from the last result stay as they were.
             Me.TemplatesGrid.ShowNoResults(False)
+            Me.btnSearchTemplates.Enabled = True
+            Me.btnDisplayAllTemplates.Enabled = True
             Exit Sub
         End If
 
@@ -431,6 +441,8 @@ Public Class frmSearchUCOnline
         If e.Error IsNot Nothing Then
             XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
             Me.TemplatesGrid.ShowNoResults(False)
+            Me.btnSearchTemplates.Enabled = True
+            Me.btnDisplayAllTemplates.Enabled = True
             Exit Sub
         End If
 
@@ -492,6 +504,8 @@ Public Class frmSearchUCOnline
             ' On error the plugins grid is taken out of its pending state. The match count and
             ' page list from the last result stay as they were.
             Me.PluginsGrid.ShowNoResultsState(False)
+            Me.btnSearchPlugins.Enabled = True
+            Me.btnDisplayAllPlugins.Enabled = True
             Exit Sub
         End If
 
@@ -525,6 +539,8 @@ Public Class frmSearchUCOnline
         If e.Error IsNot Nothing Then
             XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
             Me.PluginsGrid.ShowNoResultsState(False)
+            Me.btnSearchPlugins.Enabled = True
+            Me.btnDisplayAllPlugins.Enabled = True
             Exit Sub
         End If
 
