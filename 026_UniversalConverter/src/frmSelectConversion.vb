@@ -55,7 +55,7 @@ Public Class frmSelectConversion
         DateSource.LockWindowUpdate(Me.Handle)
         AppUtilities.ResetConversionSelection(Me)
         DateSource.LockWindowUpdate(IntPtr.Zero)
-        MyBase.ShowDialog()
+        Return MyBase.ShowDialog()
     End Function
 
     ''' <summary>
