@@ -47,6 +47,7 @@ Public Class frmZeroResult
         ' recalculated answer is rounded more finely.
         Me.nudRounding.Properties.MinValue = mainFormInput.GetCountSpinner().Value + 1
         Me.nudRounding.Properties.MaxValue = New Decimal(15)
+        Me.nudRounding.Value = Me.nudRounding.Properties.MinValue
     End Sub
 
     ''' <summary>
