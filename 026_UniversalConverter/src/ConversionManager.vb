@@ -13,57 +13,57 @@ Module ConversionManager
     ''' <remarks></remarks>
     Public Sub RunConversion(ByVal ucMain As Universal_Converter.frmMainScreen)
         'Store the value of the count spinner
-        DateSource.hk(Convert.ToInt32(ucMain.GetCountSpinner().Value))
+        DateSource.SetRoundingNumber(Convert.ToInt32(ucMain.GetCountSpinner().Value))
 
         'Make sure a conversion is selected
-        If DateSource.hp() Is Nothing Then
+        If DateSource.GetConversion() Is Nothing Then
             'No conversion is selected, so warn the user
             MessageBoxes.ShowNoSelectionWarning()
         Else
             ' When a conversion overrides default validation, only its own PerformValidation runs.
             ' Either check failing leaves the output and history untouched, though the count
             ' spinner value is already stored.
-            If Not DateSource.hp().OverrideDefaultValidation Then
+            If Not DateSource.GetConversion().OverrideDefaultValidation Then
                 'Perform validation on the string
                 'Do not convert if validation failed
-                If Not ValidationHelper.axd(ucMain, DateSource.hp()) Then Exit Sub
+                If Not ValidationHelper.axd(ucMain, DateSource.GetConversion()) Then Exit Sub
             Else
-                If Not DateSource.hp().PerformValidation(ucMain) Then Exit Sub
+                If Not DateSource.GetConversion().PerformValidation(ucMain) Then Exit Sub
             End If
 
             'Obtain the input from the user (selected index and text)
             Dim cell As FormattedNumber = k.fv(ucMain)
 
             'Store the most recent cell conversion
-            DateSource.hs(cell)
+            DateSource.SetLastItem(cell)
 
             'Get string that directly results from the conversion process
-            Dim sRaw As String = cell.FormatRounded(DateSource.hj())
+            Dim sRaw As String = cell.FormatRounded(DateSource.Decimals)
 
             'Determine if the result should be in another format
             If ucMain.GetSecondCheckBox().Checked Then
                 'Use the scientific format
-                sRaw = cell.FormatScientific(DateSource.hj())
+                sRaw = cell.FormatScientific(DateSource.Decimals)
             ElseIf ucMain.GetThirdCheckBox().Checked Then
                 'Use the grouped format
-                sRaw = cell.FormatGrouped(DateSource.hj())
+                sRaw = cell.FormatGrouped(DateSource.Decimals)
             End If
 
             'Publish the result
             ucMain.GetOutputMemo().Text = sRaw
 
             'Append to conversion history
-            HistoryManager.PushEntry(ucMain, DateSource.hr())
+            HistoryManager.PushEntry(ucMain, DateSource.GetFormattedNumber())
 
             'Determine if we should check the 0 result (user preference)
-            If DateSource.gq().bhq() Then
+            If DateSource.GetSettings().bhq() Then
                 'Check zero result
-                If Not DateSource.hp().DisableZeroResultDialogue Then
+                If Not DateSource.GetConversion().DisableZeroResultDialogue Then
                     'Only when the conversion had a source value
-                    If DateSource.hr().GetUnit().GetSource() IsNot Nothing Then
+                    If DateSource.GetFormattedNumber().GetUnit().GetSource() IsNot Nothing Then
                         ' The zero-result dialogue appears only after the output is published and
                         ' the history entry is pushed.
-                        If ucMain.GetOutputMemo().Text.StartsWith("b") OrElse ucMain.GetOutputMemo().Text.StartsWith("b" & DateSource.gq().bhi()) Then
+                        If ucMain.GetOutputMemo().Text.StartsWith("b") OrElse ucMain.GetOutputMemo().Text.StartsWith("b" & DateSource.GetSettings().bhi()) Then
                             'If b's precede the result, then we have a pure 0
                             Dim zeroResult As New Universal_Converter.frmZeroResult
                             ' ShowDialog blocks until the dialogue is closed.
@@ -108,14 +108,14 @@ Module ConversionManager
 
         ' Creates an empty plugin list on first use so the loop below and FindConversion can
         ' enumerate it.
-        If DateSource.hv() Is Nothing Then DateSource.hw(New List(Of DateSource.PluginEntry))
+        If DateSource.GetPlugins() Is Nothing Then DateSource.SetPlugins(New List(Of DateSource.PluginEntry))
 
         Dim allConversions As New List(Of String)
 
         'First look through the conversions that are built into the program
         For Each convr As UCPluginBase.Interfaces.IConversion In GetConversions(False)
             'Skip conversions that need internet access when the user disabled them
-            If DateSource.gq().bgg() AndAlso convr.NeedsInternet Then Continue For
+            If DateSource.GetSettings().bgg() AndAlso convr.NeedsInternet Then Continue For
 
             ' A built-in and a plugin with the same name are both listed.
             If Not String.IsNullOrEmpty(convr.Name) Then
@@ -124,7 +124,7 @@ Module ConversionManager
         Next
 
         'Now look through custom conversions
-        For Each custombj As DateSource.PluginEntry In DateSource.hv()
+        For Each custombj As DateSource.PluginEntry In DateSource.GetPlugins()
             'Custom is the struct holding the assembly location
             'as well as the user-friendly name.
             tempConversion = DirectCast(PluginFactory.ei(custombj), UCPluginBase.Interfaces.IConversion)
@@ -132,7 +132,7 @@ Module ConversionManager
             With tempConversion
 
                 'Skip conversions that need internet access when the user disabled them
-                If DateSource.gq().bgg() AndAlso .NeedsInternet Then Continue For
+                If DateSource.GetSettings().bgg() AndAlso .NeedsInternet Then Continue For
 
                 If Not String.IsNullOrEmpty(.Name) Then
                     allConversions.Add(.Name.Trim)
@@ -431,7 +431,7 @@ Module ConversionManager
         instances.SetMainScreenForm(mainScreen)
 
         'Set new conversion
-        DateSource.hq(conversion)
+        DateSource.SetConversion(conversion)
 
         'Update status
         AppInstances.GetFormInstances().GetMainScreenForm().tslConversion.Text = conversion.Name
@@ -483,10 +483,10 @@ Module ConversionManager
         End If
 
         'Push undo
-        DateSource.gy().auv(New UCPluginBase.State(AppInstances.GetFormInstances().GetMainScreenForm().GetButtonEditor1().Text, _
+        DateSource.GetUndo().auv(New UCPluginBase.State(AppInstances.GetFormInstances().GetMainScreenForm().GetButtonEditor1().Text, _
                                                    AppInstances.GetFormInstances().GetMainScreenForm().GetChoiceBox2().SelectedItem, _
                                                    AppInstances.GetFormInstances().GetMainScreenForm().GetChoiceBox1().SelectedItem, _
-                                                   DateSource.hp(), Nothing))
+                                                   DateSource.GetConversion(), Nothing))
 
         'If the converters form is open, close it
         If GetSelectConversionForm() IsNot Nothing Then GetSelectConversionForm().Close()
@@ -548,7 +548,7 @@ Module ConversionManager
         ApplyConversion(conversion.GetConverter())
 
         'Make this the most recent cell conversion
-        DateSource.hs(cell)
+        DateSource.SetLastItem(cell)
 
         'Restore the selected items of the combo boxes
         With form
@@ -556,12 +556,12 @@ Module ConversionManager
             ' ApplyConversion resets the screen and selects the first entries, so the saved
             ' selections and input are restored afterwards. The undo entry it pushes holds those
             ' defaults.
-            .GetChoiceBox2().SelectedItem = DateSource.hr().GetUnit().GetTarget()
+            .GetChoiceBox2().SelectedItem = DateSource.GetFormattedNumber().GetUnit().GetTarget()
 
-            .GetChoiceBox1().SelectedItem = DateSource.hr().GetUnit().GetTag()
+            .GetChoiceBox1().SelectedItem = DateSource.GetFormattedNumber().GetUnit().GetTag()
 
             'Restore the input
-            .GetButtonEditor1().Text = DateSource.hr().GetUnit().GetSource().ToString
+            .GetButtonEditor1().Text = DateSource.GetFormattedNumber().GetUnit().GetSource().ToString
 
             'Convert
             RunConversion(form)
@@ -618,7 +618,7 @@ Module ConversionManager
             ' Names are compared trimmed and lower-cased. Built-ins are searched first, so a
             ' plugin with the same name as a built-in is never returned.
             If conversion.Name.Trim.ToLower = conversionName.Trim.ToLower Then
-                If DateSource.gq().bgg() AndAlso conversion.NeedsInternet Then
+                If DateSource.GetSettings().bgg() AndAlso conversion.NeedsInternet Then
                     'Deny
                     denied = True
                     Return Nothing
@@ -629,16 +629,16 @@ Module ConversionManager
         Next
 
         'Check external
-        For Each conversion As DateSource.PluginEntry In DateSource.hv()
+        For Each conversion As DateSource.PluginEntry In DateSource.GetPlugins()
             'Load type and check name
             Dim custom As UCPluginBase.Interfaces.IConversion = DirectCast(PluginFactory.ei(conversion), UCPluginBase.Interfaces.IConversion)
-            ' DateSource.hv() must already be set here. GetConversionNames is what creates it when
+            ' DateSource.GetPlugins() must already be set here. GetConversionNames is what creates it when
             ' it is Nothing.
             With custom
 
                 If .Name.Trim.ToLower = conversionName.Trim.ToLower Then
                     'Check for internet
-                    If DateSource.gq().bgg() AndAlso custom.NeedsInternet Then
+                    If DateSource.GetSettings().bgg() AndAlso custom.NeedsInternet Then
                         'Deny
                         denied = True
                         Return Nothing

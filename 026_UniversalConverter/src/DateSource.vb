@@ -2,8 +2,7 @@ Imports UCPluginBase.Interfaces
 
 ''' <summary>
 ''' The program's state: settings, current conversion and result, decimals, the F-key conversions,
-''' file name and history, theme, plug-in list and licence. The short names (gq, hj, hk, hp, hq, hr,
-''' hs, hv, hw, gy) are the same members under their other names.
+''' file name and history, theme, plug-in list and licence.
 ''' </summary>
 Public NotInheritable Class DateSource
 
@@ -52,9 +51,6 @@ Public NotInheritable Class DateSource
 #Region "Settings and theme"
     Public Shared Function GetSettings() As BusinessLevel.UCSettings
         Return _settings
-    End Function
-    Public Shared Function gq() As BusinessLevel.UCSettings
-        Return GetSettings()
     End Function
     Public Shared Function GetCurrentSettings() As BusinessLevel.UCSettings
         Return GetSettings()
@@ -106,12 +102,6 @@ Public NotInheritable Class DateSource
     Public Shared Sub SetConversion(ByVal conversion As IConversion)
         _conversion = conversion
     End Sub
-    Public Shared Function hp() As IConversion
-        Return GetConversion()
-    End Function
-    Public Shared Sub hq(ByVal conversion As IConversion)
-        SetConversion(conversion)
-    End Sub
     Public Shared Function GetUCPlugin() As IConversion
         Return GetConversion()
     End Function
@@ -133,12 +123,6 @@ Public NotInheritable Class DateSource
     End Function
     Public Shared Sub SetLastItem(ByVal number As FormattedNumber)
         _lastItem = number
-    End Sub
-    Public Shared Function hr() As FormattedNumber
-        Return GetFormattedNumber()
-    End Function
-    Public Shared Sub hs(ByVal number As FormattedNumber)
-        SetLastItem(number)
     End Sub
     Public Shared ReadOnly Property CurrentResult As FormattedNumber
         Get
@@ -180,12 +164,6 @@ Public NotInheritable Class DateSource
             _decimals = value
         End Set
     End Property
-    Public Shared Function hj() As Integer
-        Return Decimals
-    End Function
-    Public Shared Sub hk(ByVal value As Integer)
-        Decimals = value
-    End Sub
     Public Shared Sub SetRoundingNumber(ByVal value As Integer)
         Decimals = value
     End Sub
@@ -225,9 +203,6 @@ Public NotInheritable Class DateSource
     Public Shared Function GetUndo() As StatePair
         Return _undo
     End Function
-    Public Shared Function gy() As StatePair
-        Return GetUndo()
-    End Function
     Public Shared ReadOnly Property ChangeTracker As StatePair
         Get
             Return GetUndo()
@@ -248,15 +223,15 @@ Public NotInheritable Class DateSource
 #End Region
 
 #Region "Plug-ins"
-    Public Shared Function hv() As List(Of PluginEntry)
+    Public Shared Function GetPlugins() As List(Of PluginEntry)
         Return _plugins
     End Function
-    Public Shared Sub hw(ByVal plugins As List(Of PluginEntry))
+    Public Shared Sub SetPlugins(ByVal plugins As List(Of PluginEntry))
         _plugins = plugins
     End Sub
     Public Shared Function GetPluginEntries() As IEnumerable(Of PluginEntry)
-        If hv() Is Nothing Then hw(New List(Of PluginEntry))
-        Return hv()
+        If GetPlugins() Is Nothing Then SetPlugins(New List(Of PluginEntry))
+        Return GetPlugins()
     End Function
 #End Region
 

@@ -123,7 +123,7 @@ Public Structure FormattedNumber
         ' -1 selects the default count. Any other value goes straight to Math.Round, which accepts
         ' only 0 to 15 digits for a Double.
         If decimals = -1 Then
-            decimals = DateSource.hj()
+            decimals = DateSource.Decimals
         End If
         _decimals = decimals
         Dim scientific_d() As String = CStr(d_number).Split("E"c)
@@ -141,7 +141,7 @@ Public Structure FormattedNumber
                 If fuellteilchen.Length = 2 AndAlso CDec(fuellteilchen(1)) = 0 Then
                     _scientifical = fuellteilchen(0)
                 End If
-                _scientifical = _scientifical & DateSource.gq().bhi() & parts(1)
+                _scientifical = _scientifical & DateSource.GetSettings().bhi() & parts(1)
             End If
         Else
             _scientifical = CStr(Math.Round(d_number, decimals, MidpointRounding.AwayFromZero)).Replace(StringTable.ns(-1266326513), CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
@@ -177,7 +177,7 @@ Public Structure FormattedNumber
         If mantissa = String.Empty Then
             mantissa = StringTable.ns(-1266326035)
         End If
-        _scientific_Text = mantissa & DateSource.gq().bhi() & exponent
+        _scientific_Text = mantissa & DateSource.GetSettings().bhi() & exponent
     End Sub
 #End Region
 

@@ -46,7 +46,7 @@ Partial Public Module HistoryManager
             ' Each push moves the position to the newest entry. Newer entries that were skipped
             ' past are not dropped.
             currentIndex = historyStack.Count - 1
-            DateSource.hs(number)
+            DateSource.SetLastItem(number)
             RebuildEntries()
             UpdateNavigationState(mainScreen)
         End If
@@ -63,7 +63,7 @@ Partial Public Module HistoryManager
         For Each entry As FormattedNumber In entries
             ' The unit and the original text are compared. If several entries match, the last one in
             ' newest-first order, which is the oldest, is removed.
-            If entry.GetUnit() = DateSource.hr().GetUnit() AndAlso entry.GetOriginalText() = DateSource.hr().GetOriginalText() Then
+            If entry.GetUnit() = DateSource.GetFormattedNumber().GetUnit() AndAlso entry.GetOriginalText() = DateSource.GetFormattedNumber().GetOriginalText() Then
                 current = entry
             End If
         Next

@@ -8,14 +8,14 @@ Public Module PluginFactory
     ''' </summary>
     ''' <param name="clear">Whether the plug-ins found before are forgotten first</param>
     Public Sub ReInitialise(ByVal clear As Boolean)
-        If clear OrElse DateSource.hv() Is Nothing Then DateSource.hw(New List(Of DateSource.PluginEntry))
+        If clear OrElse DateSource.GetPlugins() Is Nothing Then DateSource.SetPlugins(New List(Of DateSource.PluginEntry))
         Dim folder As New IO.DirectoryInfo(IO.Path.Combine(Application.StartupPath, "Plugins"))
         If Not folder.Exists Then Exit Sub
         For Each file As IO.FileInfo In folder.GetFiles("*.dll")
             Try
                 For Each t As Type In Reflection.Assembly.LoadFrom(file.FullName).GetTypes()
                     If t.IsPublic AndAlso Not t.IsAbstract AndAlso t.GetInterface("IConversion", True) IsNot Nothing Then
-                        DateSource.hv().Add(New DateSource.PluginEntry With {.AssemblyPath = file.FullName, .Name = t.FullName})
+                        DateSource.GetPlugins().Add(New DateSource.PluginEntry With {.AssemblyPath = file.FullName, .Name = t.FullName})
                     End If
                 Next
             Catch ex As Exception

@@ -10,7 +10,7 @@ Public Module k
     ''' message is flagged, so it stays out of the history.
     ''' </summary>
     Public Function fv(ByVal ucMain As frmMainScreen) As FormattedNumber
-        Dim request As New ConversionRequest(DateSource.hp(), If(ucMain.GetButtonEditor1().Enabled, ucMain.GetButtonEditor1().Text, ucMain.LanguageBox.Text), ucMain.GetChoiceBox2().SelectedItem, ucMain.GetChoiceBox1().SelectedItem, New Object() {ucMain.GetFirstCheckBox().Checked})
+        Dim request As New ConversionRequest(DateSource.GetConversion(), If(ucMain.GetButtonEditor1().Enabled, ucMain.GetButtonEditor1().Text, ucMain.LanguageBox.Text), ucMain.GetChoiceBox2().SelectedItem, ucMain.GetChoiceBox1().SelectedItem, New Object() {ucMain.GetFirstCheckBox().Checked})
         Dim hasError As Boolean = False
         Dim result As String = request.GetConverter().Convert(ucMain, request.GetSource(), request.GetTarget(), request.GetTag(), request.GetArguments(), hasError)
         Return New FormattedNumber(If(result, String.Empty), request, hasError)

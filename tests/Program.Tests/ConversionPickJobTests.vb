@@ -45,7 +45,7 @@ Public Class ConversionPickJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Pressure")
         Try
             ConvertJobTests.Convert(main, "1", "Atmospheres", "Gigapascals")
-            Assert.Equal("1" & DateSource.gq().bhi() & "-09 GPa", main.GetOutputMemo().Text)
+            Assert.Equal("1" & DateSource.GetSettings().bhi() & "-09 GPa", main.GetOutputMemo().Text)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try
@@ -77,8 +77,8 @@ Public Class ConversionPickJobTests
         Try
             For Each conversion As String In {"Speed", StringTable.ns(-1266324988)}
                 main.GetConversionCombo().SelectedItem = conversion
-                Assert.Equal(conversion, DateSource.hp().Name)
-                Assert.Equivalent(DateSource.hp().GetConvertFromList(), main.GetChoiceBox2().Items.Cast(Of String)())
+                Assert.Equal(conversion, DateSource.GetConversion().Name)
+                Assert.Equivalent(DateSource.GetConversion().GetConvertFromList(), main.GetChoiceBox2().Items.Cast(Of String)())
             Next
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
