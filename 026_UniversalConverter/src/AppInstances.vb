@@ -25,9 +25,6 @@ Public Module AppInstances
         Public Function GetMainForm() As UniversalConverter
             Return My.Forms.UniversalConverter
         End Function
-        Public Function agj() As frmMainScreen
-            Return GetMainScreenForm()
-        End Function
         ''' <summary>
         ''' The main screen under its older name, whose rndbinary is the mixed-fraction check box.
         ''' </summary>

@@ -149,9 +149,6 @@ Public NotInheritable Class StatePair
     Public Sub Store(state As UCPluginBase.State)
         SetFirstState(state)
     End Sub
-    Public Sub auv(state As UCPluginBase.State)
-        Store(state)
-    End Sub
     Public Sub Clear()
         ResetFirstState()
         secondState = Nothing

@@ -26,7 +26,7 @@ Module ConversionManager
             If Not DateSource.GetConversion().OverrideDefaultValidation Then
                 'Perform validation on the string
                 'Do not convert if validation failed
-                If Not ValidationHelper.axd(ucMain, DateSource.GetConversion()) Then Exit Sub
+                If Not ValidationHelper.ValidateHostData(ucMain, DateSource.GetConversion()) Then Exit Sub
             Else
                 If Not DateSource.GetConversion().PerformValidation(ucMain) Then Exit Sub
             End If
@@ -56,14 +56,14 @@ Module ConversionManager
             HistoryManager.PushEntry(ucMain, DateSource.GetFormattedNumber())
 
             'Determine if we should check the 0 result (user preference)
-            If DateSource.GetSettings().bhq() Then
+            If DateSource.GetSettings().GetShowZeroResultDialog() Then
                 'Check zero result
                 If Not DateSource.GetConversion().DisableZeroResultDialogue Then
                     'Only when the conversion had a source value
                     If DateSource.GetFormattedNumber().GetUnit().GetSource() IsNot Nothing Then
                         ' The zero-result dialogue appears only after the output is published and
                         ' the history entry is pushed.
-                        If ucMain.GetOutputMemo().Text.StartsWith("b") OrElse ucMain.GetOutputMemo().Text.StartsWith("b" & DateSource.GetSettings().bhi()) Then
+                        If ucMain.GetOutputMemo().Text.StartsWith("b") OrElse ucMain.GetOutputMemo().Text.StartsWith("b" & DateSource.GetSettings().GetScientificNotationSymbol()) Then
                             'If b's precede the result, then we have a pure 0
                             Dim zeroResult As New Universal_Converter.frmZeroResult
                             ' ShowDialog blocks until the dialogue is closed.
@@ -115,7 +115,7 @@ Module ConversionManager
         'First look through the conversions that are built into the program
         For Each convr As UCPluginBase.Interfaces.IConversion In GetConversions(False)
             'Skip conversions that need internet access when the user disabled them
-            If DateSource.GetSettings().bgg() AndAlso convr.NeedsInternet Then Continue For
+            If DateSource.GetSettings().GetHideInternetConvs() AndAlso convr.NeedsInternet Then Continue For
 
             ' A built-in and a plugin with the same name are both listed.
             If Not String.IsNullOrEmpty(convr.Name) Then
@@ -127,12 +127,12 @@ Module ConversionManager
         For Each custombj As DateSource.PluginEntry In DateSource.GetPlugins()
             'Custom is the struct holding the assembly location
             'as well as the user-friendly name.
-            tempConversion = DirectCast(PluginFactory.ei(custombj), UCPluginBase.Interfaces.IConversion)
+            tempConversion = DirectCast(PluginFactory.LoadConversion(custombj), UCPluginBase.Interfaces.IConversion)
             ' Continue For inside this With moves on to the next plugin entry.
             With tempConversion
 
                 'Skip conversions that need internet access when the user disabled them
-                If DateSource.GetSettings().bgg() AndAlso .NeedsInternet Then Continue For
+                If DateSource.GetSettings().GetHideInternetConvs() AndAlso .NeedsInternet Then Continue For
 
                 If Not String.IsNullOrEmpty(.Name) Then
                     allConversions.Add(.Name.Trim)
@@ -483,7 +483,7 @@ Module ConversionManager
         End If
 
         'Push undo
-        DateSource.GetUndo().auv(New UCPluginBase.State(AppInstances.GetFormInstances().GetMainScreenForm().GetButtonEditor1().Text, _
+        DateSource.GetUndo().Store(New UCPluginBase.State(AppInstances.GetFormInstances().GetMainScreenForm().GetButtonEditor1().Text, _
                                                    AppInstances.GetFormInstances().GetMainScreenForm().GetChoiceBox2().SelectedItem, _
                                                    AppInstances.GetFormInstances().GetMainScreenForm().GetChoiceBox1().SelectedItem, _
                                                    DateSource.GetConversion(), Nothing))
@@ -618,7 +618,7 @@ Module ConversionManager
             ' Names are compared trimmed and lower-cased. Built-ins are searched first, so a
             ' plugin with the same name as a built-in is never returned.
             If conversion.Name.Trim.ToLower = conversionName.Trim.ToLower Then
-                If DateSource.GetSettings().bgg() AndAlso conversion.NeedsInternet Then
+                If DateSource.GetSettings().GetHideInternetConvs() AndAlso conversion.NeedsInternet Then
                     'Deny
                     denied = True
                     Return Nothing
@@ -631,14 +631,14 @@ Module ConversionManager
         'Check external
         For Each conversion As DateSource.PluginEntry In DateSource.GetPlugins()
             'Load type and check name
-            Dim custom As UCPluginBase.Interfaces.IConversion = DirectCast(PluginFactory.ei(conversion), UCPluginBase.Interfaces.IConversion)
+            Dim custom As UCPluginBase.Interfaces.IConversion = DirectCast(PluginFactory.LoadConversion(conversion), UCPluginBase.Interfaces.IConversion)
             ' DateSource.GetPlugins() must already be set here. GetConversionNames is what creates it when
             ' it is Nothing.
             With custom
 
                 If .Name.Trim.ToLower = conversionName.Trim.ToLower Then
                     'Check for internet
-                    If DateSource.GetSettings().bgg() AndAlso custom.NeedsInternet Then
+                    If DateSource.GetSettings().GetHideInternetConvs() AndAlso custom.NeedsInternet Then
                         'Deny
                         denied = True
                         Return Nothing

@@ -141,7 +141,7 @@ Public Structure FormattedNumber
                 If fuellteilchen.Length = 2 AndAlso CDec(fuellteilchen(1)) = 0 Then
                     _scientifical = fuellteilchen(0)
                 End If
-                _scientifical = _scientifical & DateSource.GetSettings().bhi() & parts(1)
+                _scientifical = _scientifical & DateSource.GetSettings().GetScientificNotationSymbol() & parts(1)
             End If
         Else
             _scientifical = CStr(Math.Round(d_number, decimals, MidpointRounding.AwayFromZero)).Replace(StringTable.ns(-1266326513), CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
@@ -177,7 +177,7 @@ Public Structure FormattedNumber
         If mantissa = String.Empty Then
             mantissa = StringTable.ns(-1266326035)
         End If
-        _scientific_Text = mantissa & DateSource.GetSettings().bhi() & exponent
+        _scientific_Text = mantissa & DateSource.GetSettings().GetScientificNotationSymbol() & exponent
     End Sub
 #End Region
 

@@ -85,7 +85,7 @@ Partial Public Module HistoryManager
             ConversionManager.RestoreMainScreen(mainScreen, historyEntries(currentIndex).GetDocument())
             historyEntries.Reverse()
         End If
-        UpdateNavigationState(AppInstances.GetFormInstances().agj())
+        UpdateNavigationState(AppInstances.GetFormInstances().GetMainScreenForm())
     End Sub
 
     ''' <summary>

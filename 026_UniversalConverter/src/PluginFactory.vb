@@ -31,8 +31,4 @@ Public Module PluginFactory
         Return Reflection.Assembly.LoadFrom(entry.AssemblyPath).CreateInstance(entry.Name)
     End Function
 
-    Public Function ei(ByVal entry As DateSource.PluginEntry) As Object
-        Return LoadConversion(entry)
-    End Function
-
 End Module

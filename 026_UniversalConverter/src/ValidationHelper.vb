@@ -23,8 +23,4 @@ Public Module ValidationHelper
         Return ValidateHostData(host, conversion)
     End Function
 
-    Public Function axd(ByVal host As frmMainScreen, ByVal conversion As UCPluginBase.Interfaces.IConversion) As Boolean
-        Return ValidateHostData(host, conversion)
-    End Function
-
 End Module

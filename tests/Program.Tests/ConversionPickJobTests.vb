@@ -45,7 +45,7 @@ Public Class ConversionPickJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Pressure")
         Try
             ConvertJobTests.Convert(main, "1", "Atmospheres", "Gigapascals")
-            Assert.Equal("1" & DateSource.GetSettings().bhi() & "-09 GPa", main.GetOutputMemo().Text)
+            Assert.Equal("1" & DateSource.GetSettings().GetScientificNotationSymbol() & "-09 GPa", main.GetOutputMemo().Text)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try

@@ -128,9 +128,6 @@ Public NotInheritable Class UCSettings
     Public Sub SetHideInternetConvs(ByVal value As Boolean)
         _HideInternetConvs = value
     End Sub
-    Public Function bgg() As Boolean
-        Return GetHideInternetConvs()
-    End Function
     Public Function GetF1() As IConversion
         Return _F1
     End Function
@@ -215,9 +212,6 @@ Public NotInheritable Class UCSettings
     Public Sub SetScientificNotationSymbol(ByVal value As String)
         _ScientificNotationSymbol = value
     End Sub
-    Public Function bhi() As String
-        Return GetScientificNotationSymbol()
-    End Function
     Public ReadOnly Property UnitSymbol As String
         Get
             Return GetScientificNotationSymbol()
@@ -253,9 +247,6 @@ Public NotInheritable Class UCSettings
     Public Sub SetShowZeroResultDialog(ByVal value As Boolean)
         _ShowZeroResultDialog = value
     End Sub
-    Public Function bhq() As Boolean
-        Return GetShowZeroResultDialog()
-    End Function
     Public ReadOnly Property IsActive As Boolean
         Get
             Return GetShowZeroResultDialog()
