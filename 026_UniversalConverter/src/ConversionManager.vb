@@ -32,7 +32,7 @@ Module ConversionManager
             End If
 
             'Obtain the input from the user (selected index and text)
-            Dim cell As FormattedNumber = k.fv(ucMain)
+            Dim cell As FormattedNumber = MainScreenConversion.ConvertInput(ucMain)
 
             'Store the most recent cell conversion
             DateSource.SetLastItem(cell)

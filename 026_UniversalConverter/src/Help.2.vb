@@ -6,7 +6,7 @@ Partial Public Class Help
 
     'Required by the Windows Form Designer
 
-    Private Organiser As New bg
+    Private Organiser As New HelpOrganiser
     Dim RTPT As New ExtendedRichTextBox.RichTextBoxPrintCtrl
     ''' <summary>
     ''' WithEvents lets Handles clauses bind to the print events.

@@ -144,7 +144,7 @@ Public NotInheritable Class RecentFileHistory
                 Dim lastUsedSubMenuItem As New ToolStripMenuItem(String.Empty, Nothing, GetItemClickHandler())
                 ' The text is shortened to fit a 200-pixel label. The Tag keeps the full path, so
                 ' the click handler and the tooltip must read Tag, not Text.
-                lastUsedSubMenuItem.Text = TextUtilities.rr(Item, New Label With {.Width = 200}, TruncateMode.FilePath)
+                lastUsedSubMenuItem.Text = TextUtilities.TruncateText(Item, New Label With {.Width = 200}, TruncateMode.FilePath)
                 lastUsedSubMenuItem.Tag = Item
                 lastUsedSubMenuItem.ToolTipText = lastUsedSubMenuItem.Tag
                 If GetHistoryMenu().DropDownItems.Contains(lastUsedSubMenuItem) = False Then

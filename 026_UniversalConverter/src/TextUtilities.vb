@@ -7,7 +7,7 @@ Public Module TextUtilities
     ''' Returns the text as it fits the label's width. A file path keeps its start and its file name
     ''' and loses characters from the end of its folders, where "..." stands instead.
     ''' </summary>
-    Public Function rr(ByVal text As String, ByVal label As Label, ByVal mode As TruncateMode) As String
+    Public Function TruncateText(ByVal text As String, ByVal label As Label, ByVal mode As TruncateMode) As String
         If TextRenderer.MeasureText(text, label.Font).Width <= label.Width Then Return text
         Dim head As String = IO.Path.GetPathRoot(text)
         Dim tail As String = IO.Path.DirectorySeparatorChar & IO.Path.GetFileName(text)

@@ -42,56 +42,56 @@ Public Class frmSearchUCOnline
             ' Properties.Sorted is set in the designer, so the list shows these entries in sorted
             ' order, not in the order they are added. Each entry is later parsed into a SortStyle,
             ' so its text must map to a member name.
-            .Add(tr.ThumbnailsXLarge)
-            .Add(tr.ThumbnailsLarge)
-            .Add(tr.ThumbnailsMedium)
-            .Add(tr.ThumbnailsSmall)
-            .Add(tr.ThumbnailsTile)
-            .Add(tr.ThumbnailsDetails)
+            .Add(SearchTexts.ThumbnailsXLarge)
+            .Add(SearchTexts.ThumbnailsLarge)
+            .Add(SearchTexts.ThumbnailsMedium)
+            .Add(SearchTexts.ThumbnailsSmall)
+            .Add(SearchTexts.ThumbnailsTile)
+            .Add(SearchTexts.ThumbnailsDetails)
         End With
 
         With cmbSortTemplatesBy.Properties.Items
             .Clear()
-            .Add(tr.ThumbnailsXLarge)
-            .Add(tr.ThumbnailsLarge)
-            .Add(tr.ThumbnailsMedium)
-            .Add(tr.ThumbnailsSmall)
-            .Add(tr.ThumbnailsTile)
-            .Add(tr.ThumbnailsDetails)
+            .Add(SearchTexts.ThumbnailsXLarge)
+            .Add(SearchTexts.ThumbnailsLarge)
+            .Add(SearchTexts.ThumbnailsMedium)
+            .Add(SearchTexts.ThumbnailsSmall)
+            .Add(SearchTexts.ThumbnailsTile)
+            .Add(SearchTexts.ThumbnailsDetails)
         End With
 
         With cmbSortPluginsBy.Properties.Items
             .Clear()
-            .Add(tr.ThumbnailsXLarge)
-            .Add(tr.ThumbnailsLarge)
-            .Add(tr.ThumbnailsMedium)
-            .Add(tr.ThumbnailsSmall)
-            .Add(tr.ThumbnailsTile)
-            .Add(tr.ThumbnailsDetails)
+            .Add(SearchTexts.ThumbnailsXLarge)
+            .Add(SearchTexts.ThumbnailsLarge)
+            .Add(SearchTexts.ThumbnailsMedium)
+            .Add(SearchTexts.ThumbnailsSmall)
+            .Add(SearchTexts.ThumbnailsTile)
+            .Add(SearchTexts.ThumbnailsDetails)
             ' Only the plugins sort list offers the two name orders.
-            .Add(tr.NameAscending)
-            .Add(tr.NameDescending)
+            .Add(SearchTexts.NameAscending)
+            .Add(SearchTexts.NameDescending)
         End With
 
         With cmbPluginType.Properties.Items
             .Clear()
-            .Add(tr.ConversionFunctions)
-            .Add(tr.CombinationFunctions)
-            .Add(tr.AllFunctions)
+            .Add(SearchTexts.ConversionFunctions)
+            .Add(SearchTexts.CombinationFunctions)
+            .Add(SearchTexts.AllFunctions)
         End With
 
         With Me.cmbSortThemesBy
             ' This must run after the items are added, because the selection is matched against
             ' the list contents.
-            .SelectedItem = CStr(tr.ThumbnailsLarge)
+            .SelectedItem = CStr(SearchTexts.ThumbnailsLarge)
         End With
 
         With Me.cmbSortTemplatesBy
-            .SelectedItem = CStr(tr.ThumbnailsLarge)
+            .SelectedItem = CStr(SearchTexts.ThumbnailsLarge)
         End With
 
         With Me.cmbSortPluginsBy
-            .SelectedItem = CStr(tr.ThumbnailsLarge)
+            .SelectedItem = CStr(SearchTexts.ThumbnailsLarge)
         End With
 
         'Populate pages combo boxes.
@@ -99,20 +99,20 @@ Public Class frmSearchUCOnline
             ' The page list starts with a single page, "1". The completion handlers replace it
             ' with one entry per page of results.
             .Properties.Items.Clear()
-            .Properties.Items.Add(tr.One)
-            .SelectedItem = CStr(tr.One)
+            .Properties.Items.Add(SearchTexts.One)
+            .SelectedItem = CStr(SearchTexts.One)
         End With
 
         With Me.cmbTemplatesPage
             .Properties.Items.Clear()
-            .Properties.Items.Add(tr.One)
-            .SelectedItem = CStr(tr.One)
+            .Properties.Items.Add(SearchTexts.One)
+            .SelectedItem = CStr(SearchTexts.One)
         End With
 
         With Me.cmbPluginsPage
             .Properties.Items.Clear()
-            .Properties.Items.Add(tr.One)
-            .SelectedItem = CStr(tr.One)
+            .Properties.Items.Add(SearchTexts.One)
+            .SelectedItem = CStr(SearchTexts.One)
         End With
 
         'Set focus on the themes search button.
@@ -143,7 +143,7 @@ Public Class frmSearchUCOnline
         ' The term is trimmed before the check, so an empty or whitespace-only entry shows the
         ' message and sends no request. The designer mask allows only letters and whitespace.
         If String.IsNullOrWhiteSpace(Me.tbSearchTermThemes.Text.Trim()) Then
-            XtraMessageBox.Show(tr.NoSearchInput, tr.SearchTooltip, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            XtraMessageBox.Show(SearchTexts.NoSearchInput, SearchTexts.SearchTooltip, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             With Me.tbSearchTermThemes
                 .Focus()
             End With
@@ -175,7 +175,7 @@ Public Class frmSearchUCOnline
     Private Sub btnSearchTemplates_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSearchTemplates.Click
 
         If String.IsNullOrWhiteSpace(Me.tbSearchTermTemplates.Text.Trim()) Then
-            XtraMessageBox.Show(tr.NoSearchInput, tr.SearchTooltip, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            XtraMessageBox.Show(SearchTexts.NoSearchInput, SearchTexts.SearchTooltip, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             With Me.tbSearchTermTemplates
                 .Focus()
             End With
@@ -198,7 +198,7 @@ Public Class frmSearchUCOnline
     Private Sub btnSearchPlugins_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSearchPlugins.Click
 
         If String.IsNullOrWhiteSpace(Me.tbSearchTermPlugins.Text.Trim()) Then
-            XtraMessageBox.Show(tr.NoSearchInput, tr.SearchTooltip, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            XtraMessageBox.Show(SearchTexts.NoSearchInput, SearchTexts.SearchTooltip, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             With Me.tbSearchTermPlugins
                 .Focus()
             End With
@@ -215,9 +215,9 @@ Public Class frmSearchUCOnline
             ' member with value 0.
             Dim PluginType As UCOnline.PluginType
             Select Case .cmbPluginType.SelectedItem
-                Case tr.ConversionFunctions : PluginType = UCOnline.PluginType.Conversion
-                Case tr.CombinationFunctions : PluginType = UCOnline.PluginType.Combination
-                Case tr.AllFunctions : PluginType = UCOnline.PluginType.All
+                Case SearchTexts.ConversionFunctions : PluginType = UCOnline.PluginType.Conversion
+                Case SearchTexts.CombinationFunctions : PluginType = UCOnline.PluginType.Combination
+                Case SearchTexts.AllFunctions : PluginType = UCOnline.PluginType.All
             End Select
 
             .SortOrder = CType([Enum].Parse(GetType(UCOnline.SortStyle), AppUtilities.RemoveIgnoreCaseMatches(.cmbSortPluginsBy.SelectedItem.ToString().Trim())), UCOnline.SortStyle)
@@ -235,7 +235,7 @@ Public Class frmSearchUCOnline
             ' failure to start it is caught and shown as a message, so the form stays open.
             System.Diagnostics.Process.Start("http://www.ucportal.example/ucOnline/default.aspx")
         Catch ex As Exception
-            XtraMessageBox.Show(tr.UCOnlineLoginError, tr.Error, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            XtraMessageBox.Show(SearchTexts.UCOnlineLoginError, SearchTexts.Error, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End Try
 
     End Sub
@@ -276,7 +276,7 @@ Public Class frmSearchUCOnline
 
             ' The type combo is set to All so it matches what GetAllPluginsAsync returns, and a
             ' later search on this panel starts from that type.
-            .cmbPluginType.SelectedItem = tr.AllFunctions
+            .cmbPluginType.SelectedItem = SearchTexts.AllFunctions
 
             .SortOrder = CType([Enum].Parse(GetType(UCOnline.SortStyle), AppUtilities.RemoveIgnoreCaseMatches(.cmbSortPluginsBy.SelectedItem.ToString().Trim())), UCOnline.SortStyle)
             .SearchObj.GetAllPluginsAsync("YOUR_APP_ID", .SortOrder)
@@ -298,7 +298,7 @@ Public Class frmSearchUCOnline
         If e.Error IsNot Nothing Then
             ' Exit Sub leaves the match count and page list from the previous result in place. The
             ' buttons are re-enabled here as on the success path below.
-            XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
+            XtraMessageBox.Show(SearchTexts.SearchError & e.Error.ToString())
             Me.ThemesGrid.SetSearching(False)
             Me.btnSearchThemes.Enabled = True
             Me.btnDisplayAllThemes.Enabled = True
@@ -336,7 +336,7 @@ Public Class frmSearchUCOnline
 
         'Check for errors.
         If e.Error IsNot Nothing Then
-            XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
+            XtraMessageBox.Show(SearchTexts.SearchError & e.Error.ToString())
             Me.ThemesGrid.SetSearching(False)
             Me.btnSearchThemes.Enabled = True
             Me.btnDisplayAllThemes.Enabled = True
@@ -378,7 +378,7 @@ Public Class frmSearchUCOnline
     ''' <remarks></remarks>
     Private Sub cmbThemesPage_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles cmbThemesPage.SelectedIndexChanged
 
-        ' Page items are always added as decimal strings of whole numbers, from tr.One or from the
+        ' Page items are always added as decimal strings of whole numbers, from SearchTexts.One or from the
         ' completion handlers, so CInt receives a numeric string.
         Dim iPage As Integer = CInt(Me.cmbThemesPage.SelectedItem.ToString())
 
@@ -402,7 +402,7 @@ Public Class frmSearchUCOnline
 
         'Check for errors.
         If e.Error IsNot Nothing Then
-            XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
+            XtraMessageBox.Show(SearchTexts.SearchError & e.Error.ToString())
             ' On error the templates grid is taken out of its pending state. The match count and
             ' page list from the last result stay as they were.
             Me.TemplatesGrid.ShowNoResults(False)
@@ -439,7 +439,7 @@ Public Class frmSearchUCOnline
 
         'Check for errors.
         If e.Error IsNot Nothing Then
-            XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
+            XtraMessageBox.Show(SearchTexts.SearchError & e.Error.ToString())
             Me.TemplatesGrid.ShowNoResults(False)
             Me.btnSearchTemplates.Enabled = True
             Me.btnDisplayAllTemplates.Enabled = True
@@ -500,7 +500,7 @@ Public Class frmSearchUCOnline
 
         'Check for errors.
         If e.Error IsNot Nothing Then
-            XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
+            XtraMessageBox.Show(SearchTexts.SearchError & e.Error.ToString())
             ' On error the plugins grid is taken out of its pending state. The match count and
             ' page list from the last result stay as they were.
             Me.PluginsGrid.ShowNoResultsState(False)
@@ -537,7 +537,7 @@ Public Class frmSearchUCOnline
 
         'Check for errors.
         If e.Error IsNot Nothing Then
-            XtraMessageBox.Show(tr.SearchError & e.Error.ToString())
+            XtraMessageBox.Show(SearchTexts.SearchError & e.Error.ToString())
             Me.PluginsGrid.ShowNoResultsState(False)
             Me.btnSearchPlugins.Enabled = True
             Me.btnDisplayAllPlugins.Enabled = True
@@ -597,7 +597,7 @@ Public Class frmSearchUCOnline
         Me.ThemesGrid.SetSearching(False)
 
         With Me
-            .cmbThemesPage.SelectedItem = tr.One
+            .cmbThemesPage.SelectedItem = SearchTexts.One
             .tbSearchTermThemes.Text = String.Empty
             .lblThemeMatchesFound.Text = String.Empty
             .grpThemes.BringToFront()
@@ -613,7 +613,7 @@ Public Class frmSearchUCOnline
         Me.TemplatesGrid.ShowNoResults(False)
 
         With Me
-            .cmbTemplatesPage.SelectedItem = tr.One
+            .cmbTemplatesPage.SelectedItem = SearchTexts.One
             .tbSearchTermTemplates.Text = String.Empty
             .lblTemplateMatchesFound.Text = String.Empty
             .grpReportTemplates.BringToFront()
@@ -635,7 +635,7 @@ Public Class frmSearchUCOnline
         SetPluginNBIClickDetails()
 
         'show that only Conversion plugins should be shown.
-        Me.cmbPluginType.SelectedItem = tr.ConversionFunctions
+        Me.cmbPluginType.SelectedItem = SearchTexts.ConversionFunctions
     End Sub
 
     ''' <summary>
@@ -649,7 +649,7 @@ Public Class frmSearchUCOnline
         SetPluginNBIClickDetails()
 
         'show that only Combination plugins should be shown.
-        Me.cmbPluginType.SelectedItem = tr.CombinationFunctions
+        Me.cmbPluginType.SelectedItem = SearchTexts.CombinationFunctions
     End Sub
 
     ''' <summary>
@@ -663,7 +663,7 @@ Public Class frmSearchUCOnline
         With Me
             .PluginsGrid.ShowNoResultsState(False)
 
-            .cmbPluginsPage.SelectedItem = tr.One
+            .cmbPluginsPage.SelectedItem = SearchTexts.One
             .tbSearchTermPlugins.Text = String.Empty
             .lblPluginMatchesFound.Text = String.Empty
 

@@ -89,7 +89,7 @@ Public Class MenuWindowJobTests
                         search.Close()
                         Return True
                     End Function)
-                Assert.Equal(New String() {tr.SearchTooltip}, shown)
+                Assert.Equal(New String() {SearchTexts.SearchTooltip}, shown)
                 Assert.True(sentNothing)
                 Assert.Equal(New String() {"Forest Green"}, found)
             Finally

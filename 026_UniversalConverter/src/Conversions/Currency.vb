@@ -52,14 +52,15 @@ Public NotInheritable Class Currency
             ' created for each conversion.
             serviceAgentProxy = New CurrencyConvertor.CurrencyConvertorSoapClient()
             Dim x = New CurrencyConvertor.Currency
-            ' bit turns each display name back into a code, and Enum.Parse needs that code to
-            ' match an enum member name exactly. A name bit does not know gives an empty code,
-            ' Enum.Parse throws, and the catch below reports it as the service being unreachable.
-            Dim factor As Double = serviceAgentProxy.ConversionRate(CType(System.Enum.Parse(x.GetType, bit(looper)), CurrencyConvertor.Currency), CType(System.Enum.Parse(x.GetType, bit(looper2)), CurrencyConvertor.Currency))
+            ' GetCurrencyCode turns each display name back into a code, and Enum.Parse needs that
+            ' code to match an enum member name exactly. A name GetCurrencyCode does not know gives
+            ' an empty code, Enum.Parse throws, and the catch below reports it as the service being
+            ' unreachable.
+            Dim factor As Double = serviceAgentProxy.ConversionRate(CType(System.Enum.Parse(x.GetType, GetCurrencyCode(looper)), CurrencyConvertor.Currency), CType(System.Enum.Parse(x.GetType, GetCurrencyCode(looper2)), CurrencyConvertor.Currency))
 
             ' The result is amount times rate, followed by the target code. For example, 10 with a
             ' rate of 0.75 gives "7.5 EUR". CStr uses the current culture's decimal separator.
-            Dim result As String = CStr(looper3 * factor) & " " & bit(looper2)
+            Dim result As String = CStr(looper3 * factor) & " " & GetCurrencyCode(looper2)
             serviceAgentProxy.Close()
             Return result
 
@@ -115,11 +116,11 @@ Public NotInheritable Class Currency
         ' The list follows enum declaration order, not alphabetical order. TWD and NTD both map to
         ' "New Taiwan dollar", so that name shows up twice.
         For Each deceleration In list
-            longList.Add(bis(deceleration.ToString))
+            longList.Add(GetCurrencyName(deceleration.ToString))
         Next
         ' List.Remove drops only the first match, so the loop repeats until every empty string
-        ' from bis is gone. Enum codes bis has no case for (everything after TJS in the enum) are
-        ' dropped from the list this way.
+        ' from GetCurrencyName is gone. Enum codes GetCurrencyName has no case for (everything
+        ' after TJS in the enum) are dropped from the list this way.
         While longList.Contains(String.Empty)
             longList.Remove(String.Empty)
         End While
@@ -227,7 +228,7 @@ Public NotInheritable Class Currency
     ''' first, so the enum member "xxx" matches "XXX". Unknown codes give an empty string, and
     ''' GetConvertFromList relies on that to drop them.
     ''' </summary>
-    Public Function bis(e As String) As String
+    Public Function GetCurrencyName(e As String) As String
         Select Case e.ToUpper.Trim
             Case "AFA" : Return "Afghani floating point factor"
             Case "ALL" : Return "Albanian franc"
@@ -385,10 +386,11 @@ Public NotInheritable Class Currency
     End Function
 
     ''' <summary>
-    ''' Inverse of bis. The match is exact and case-sensitive after trimming, so every name bis
-    ''' returns must appear here spelled the same way, or picking that currency fails in Convert.
+    ''' Inverse of GetCurrencyName. The match is exact and case-sensitive after trimming, so every
+    ''' name GetCurrencyName returns must appear here spelled the same way, or picking that
+    ''' currency fails in Convert.
     ''' </summary>
-    Public Function bit(e As String) As String
+    Public Function GetCurrencyCode(e As String) As String
 
         Select Case e.Trim
             Case "Afghani floating point factor" : Return "AFA"

@@ -2,7 +2,7 @@
 ''' The help window's organiser of its help files: LoadHelpFiles reads every file of the named folder
 ''' beside the program, and each article is then handed out by its file name.
 ''' </summary>
-Public Class bg
+Public Class HelpOrganiser
     Private ReadOnly files As New Dictionary(Of String, String)
 
     Public Sub LoadHelpFiles(ByVal folder As String)

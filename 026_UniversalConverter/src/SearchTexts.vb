@@ -2,7 +2,7 @@
 ''' The texts of the online search. The sort entries read as SortStyle names once ", " is taken out
 ''' (frmSearchUCOnline parses them).
 ''' </summary>
-Public Module tr
+Public Module SearchTexts
 
     Public Const ThumbnailsXLarge As String = "Description, Descending"
     Public Const ThumbnailsLarge As String = "Description, Ascending"
