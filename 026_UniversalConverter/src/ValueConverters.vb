@@ -18,17 +18,17 @@ Module ValueConverters
     Public Function MixedFractionToDecimal(ByVal Value As String) As String
         Try
             Dim result As String = "-999999999"
-            Dim divine As Decimal = 0
-            Dim bound As Decimal = 0
+            Dim numerator As Decimal = 0
+            Dim denominator As Decimal = 0
             Dim Scalar As Decimal = 0
             If Value.IndexOf("/") <> -1 Then
                 If Value.IndexOf(" ") <> -1 Then
                     Scalar = CDec(Value.Substring(0, Value.IndexOf(" ")))
                     Value = Value.Substring(Value.IndexOf(" "))
                 End If
-                divine = CDec(Value.Substring(0, Value.IndexOf("/")))
-                bound = CDec(Value.Substring(Value.IndexOf("/") + 1))
-                result = (Scalar + If(Scalar < 0, -(divine / bound), divine / bound)).ToString()
+                numerator = CDec(Value.Substring(0, Value.IndexOf("/")))
+                denominator = CDec(Value.Substring(Value.IndexOf("/") + 1))
+                result = (Scalar + If(Scalar < 0, -(numerator / denominator), numerator / denominator)).ToString()
             End If
             Return result
         Catch ex As Exception

@@ -4,11 +4,11 @@ Public NotInheritable Class ComputerBase2
 Implements UCPluginBase.Interfaces.IConversion
 
     ''' <summary>
-    ''' Converts amount [as] from unit by to unit [do], both expected to be names from
-    ''' GetConvertFromList. On bad input it sets [if] to True and returns an error text instead of a
+    ''' Converts amount input from unit by to unit convertTo, both expected to be names from
+    ''' GetConvertFromList. On bad input it sets hasError to True and returns an error text instead of a
     ''' result.
     ''' </summary>
-    Public Function Convert(e As UCPluginBase.Interfaces.IHost, [as] As Object, by As Object, [do] As Object, ex() As Object, ByRef [if] As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
+    Public Function Convert(e As UCPluginBase.Interfaces.IHost, input As Object, convertFrom As Object, convertTo As Object, ex() As Object, ByRef hasError As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
         
         Dim convFrom As String = String.Empty
         Dim convTo As String = String.Empty
@@ -16,18 +16,18 @@ Implements UCPluginBase.Interfaces.IConversion
         
         
         Try
-                convFrom = CStr(by)
-                convTo = CStr([do])
+                convFrom = CStr(convertFrom)
+                convTo = CStr(convertTo)
                 ' CType on a string that is not a number throws InvalidCastException, which leads
                 ' to the host's invalid-entry message. Nothing becomes 0 here instead of failing.
-                amount = CType([as], Double)
+                amount = CType(input, Double)
         Catch ex2 As InvalidCastException
             e.ShowInvalidEntryError(Me)
-            [if] = True
+            hasError = True
             Return e.InvalidEntryErrorMessage
         Catch e1 As Exception
             MessageBoxes.ShowConversionError(Me, e1)
-            [if] = True
+            hasError = True
             Return Localization.GeneralConversions
         End Try
 
@@ -260,7 +260,7 @@ Implements UCPluginBase.Interfaces.IConversion
         End If
         
         ' Reached when either unit string matches none of the eight Localization names, such as an
-        ' empty or unknown unit. The host then gets an empty result and [if] stays unset.
+        ' empty or unknown unit. The host then gets an empty result and hasError stays unset.
         Return String.Empty
         
     End Function
@@ -356,11 +356,11 @@ Implements UCPluginBase.Interfaces.IConversion
         End Get
     End Property
 
-    Public Sub BeforeSave(ByRef e As UCPluginBase.State, [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IBase.BeforeSave
+    Public Sub BeforeSave(ByRef e As UCPluginBase.State, input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IBase.BeforeSave
 
     End Sub
 
-    Public Sub AfterOpen(e As UCPluginBase.State, [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IBase.AfterOpen
+    Public Sub AfterOpen(e As UCPluginBase.State, input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IBase.AfterOpen
 
     End Sub
 

@@ -10,40 +10,40 @@ Public NotInheritable Class Currency
 #Region "Convert"
 
     ''' <summary>
-    ''' [as] is the amount, by is the source currency's display name, and [do] is the target's
-    ''' display name. The returned string is either the result or a message, and [if] says which.
+    ''' input is the amount, convertFrom is the source currency's display name, and convertTo is the target's
+    ''' display name. The returned string is either the result or a message, and hasError says which.
     ''' </summary>
-    Public Function Convert(e As IHost, [as] As Object, by As Object, [do] As Object, ex() As Object, ByRef [if] As Boolean) As String Implements IConversion.Convert
+    Public Function Convert(e As IHost, input As Object, convertFrom As Object, convertTo As Object, ex() As Object, ByRef hasError As Boolean) As String Implements IConversion.Convert
 
         ' These defaults are replaced before use unless a catch returns first.
-        Dim looper As String = String.Empty
-        Dim looper2 As String = String.Empty
-        Dim looper3 As Double = 0
+        Dim fromCurrency As String = String.Empty
+        Dim toCurrency As String = String.Empty
+        Dim amount As Double = 0
         Try
 
-            looper = by
-            looper2 = [do]
+            fromCurrency = convertFrom
+            toCurrency = convertTo
             ' These assignments need implicit narrowing from Object. An amount that cannot be read
             ' as a number throws InvalidCastException, which is reported as an invalid entry
             ' rather than a conversion error.
-            looper3 = [as]
+            amount = input
 
         Catch ex1 As InvalidCastException
             e.ShowInvalidEntryError(Me)
-            ' [if] is ByRef and set on every failure path, so the host can tell an error message
+            ' hasError is ByRef and set on every failure path, so the host can tell an error message
             ' from a result.
-            [if] = True
+            hasError = True
             Return e.InvalidEntryErrorMessage
 
         Catch ex2 As Exception
             MessageBoxes.ShowConversionError(Me, ex2)
-            [if] = True
+            hasError = True
             Return "An error has occured."
         End Try
         ' A zero amount returns without calling the web service, so it works offline. This path
         ' returns the target's display name, while the normal path returns its code.
-        If looper3 = 0 Then
-            Return 0 & " " & looper2
+        If amount = 0 Then
+            Return 0 & " " & toCurrency
         End If
         Dim serviceAgentProxy As CurrencyConvertor.CurrencyConvertorSoapClient = Nothing
         Try
@@ -56,18 +56,18 @@ Public NotInheritable Class Currency
             ' code to match an enum member name exactly. A name GetCurrencyCode does not know gives
             ' an empty code, Enum.Parse throws, and the catch below reports it as the service being
             ' unreachable.
-            Dim factor As Double = serviceAgentProxy.ConversionRate(CType(System.Enum.Parse(x.GetType, GetCurrencyCode(looper)), CurrencyConvertor.Currency), CType(System.Enum.Parse(x.GetType, GetCurrencyCode(looper2)), CurrencyConvertor.Currency))
+            Dim factor As Double = serviceAgentProxy.ConversionRate(CType(System.Enum.Parse(x.GetType, GetCurrencyCode(fromCurrency)), CurrencyConvertor.Currency), CType(System.Enum.Parse(x.GetType, GetCurrencyCode(toCurrency)), CurrencyConvertor.Currency))
 
             ' The result is amount times rate, followed by the target code. For example, 10 with a
             ' rate of 0.75 gives "7.5 EUR". CStr uses the current culture's decimal separator.
-            Dim result As String = CStr(looper3 * factor) & " " & GetCurrencyCode(looper2)
+            Dim result As String = CStr(amount * factor) & " " & GetCurrencyCode(toCurrency)
             serviceAgentProxy.Close()
             Return result
 
         Catch ex3 As System.Exception
             If serviceAgentProxy IsNot Nothing Then serviceAgentProxy.Abort()
             e.ShowFeedback("Error", "Currency conversions are not working at the moment. Check that you are connected to the internet, and make sure the web service is not down.", IHost.FeedbackType.[Error])
-            [if] = True
+            hasError = True
             Return e.TryAgainLaterMessage
         End Try
 
@@ -115,8 +115,8 @@ Public NotInheritable Class Currency
         Dim list As Array = System.Enum.GetValues(x.GetType())
         ' The list follows enum declaration order, not alphabetical order. TWD and NTD both map to
         ' "New Taiwan dollar", so that name shows up twice.
-        For Each deceleration In list
-            longList.Add(GetCurrencyName(deceleration.ToString))
+        For Each code In list
+            longList.Add(GetCurrencyName(code.ToString))
         Next
         ' List.Remove drops only the first match, so the loop repeats until every empty string
         ' from GetCurrencyName is gone. Enum codes GetCurrencyName has no case for (everything
@@ -193,11 +193,11 @@ Public NotInheritable Class Currency
         End Get
     End Property
 
-    Public Sub BeforeSave(ByRef e As State, [as] As UCPluginBase.Interfaces.IHost) Implements IConversion.BeforeSave
+    Public Sub BeforeSave(ByRef e As State, input As UCPluginBase.Interfaces.IHost) Implements IConversion.BeforeSave
 
     End Sub
 
-    Public Sub AfterOpen(e As UCPluginBase.State, [as] As UCPluginBase.Interfaces.IHost) Implements IConversion.AfterOpen
+    Public Sub AfterOpen(e As UCPluginBase.State, input As UCPluginBase.Interfaces.IHost) Implements IConversion.AfterOpen
 
     End Sub
 

@@ -8,11 +8,11 @@ Public NotInheritable Class Frequency
     Implements UCPluginBase.Interfaces.IConversion
 
     ''' <summary>
-    ''' Converts [as] from the unit keyed by 'by' to the unit keyed by [do] with one multiplication
+    ''' Converts input from the unit keyed by 'by' to the unit keyed by convertTo with one multiplication
     ''' by a fixed factor. It returns the number as text followed directly by the target unit's
-    ''' label. [if] is set to True only when reading the inputs fails.
+    ''' label. hasError is set to True only when reading the inputs fails.
     ''' </summary>
-    Public Function Convert(e As UCPluginBase.Interfaces.IHost, [as] As Object, by As Object, [do] As Object, ex() As Object, ByRef [if] As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
+    Public Function Convert(e As UCPluginBase.Interfaces.IHost, input As Object, convertFrom As Object, convertTo As Object, ex() As Object, ByRef hasError As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
         Dim fromUnit As String = String.Empty
         Dim toUnit As String = String.Empty
         Dim value As Double = 0
@@ -22,25 +22,25 @@ Public NotInheritable Class Frequency
         Try
             ' CStr throws InvalidCastException for an object it cannot turn into text, so that
             ' case lands in the first Catch.
-            fromUnit = CStr(by)
-            toUnit = CStr([do])
+            fromUnit = CStr(convertFrom)
+            toUnit = CStr(convertTo)
             ' CDbl parses text with the current culture, so the accepted decimal separator follows
             ' the user's settings. Text that is not a number raises InvalidCastException.
-            value = CDbl([as])
+            value = CDbl(input)
         Catch ex2 As InvalidCastException
             ' An invalid entry is reported by the host itself, and the host's own message text is
             ' returned in place of a result.
             e.ShowInvalidEntryError(Me)
-            ' [if] is ByRef and this method only ever sets it to True, never back to False. A
+            ' hasError is ByRef and this method only ever sets it to True, never back to False. A
             ' caller that reuses the variable must reset it before each call.
-            [if] = True
+            hasError = True
             Return e.InvalidEntryErrorMessage
         Catch [error] As Exception
             ' This handler must come after the InvalidCastException one because Catch clauses are
             ' tried in order. Placed first, it would also take invalid entries, and the host's
             ' invalid-entry path would never run.
             MessageBoxes.ShowConversionError(Me, [error])
-            [if] = True
+            hasError = True
             ' This return is the only one that comes from outside the unit and label keys. Any
             ' failure other than a cast error while reading the inputs ends here.
             Return StringTable.ns(-1266328834)
@@ -1085,7 +1085,7 @@ Public NotInheritable Class Frequency
                     Return CStr(value) + StringTable.ns(-1266297366)
                 End If
         End Select
-        ' This line is reached only when fromUnit or toUnit matches no key. [if] is left as it
+        ' This line is reached only when fromUnit or toUnit matches no key. hasError is left as it
         ' was, so an unknown pair returns empty text without flagging an error.
         Return String.Empty
 
@@ -1204,11 +1204,11 @@ Public NotInheritable Class Frequency
     ''' The class has no fields, so there is nothing to write into the state before saving or to
     ''' restore after opening.
     ''' </summary>
-    Public Sub BeforeSave(ByRef e As UCPluginBase.State, [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
+    Public Sub BeforeSave(ByRef e As UCPluginBase.State, input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
 
     End Sub
 
-    Public Sub AfterOpen(e As UCPluginBase.State, [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
+    Public Sub AfterOpen(e As UCPluginBase.State, input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
 
     End Sub
 

@@ -44,9 +44,9 @@ Implements IConversion
     ''' <param name="do">Unit to convert to</param>
     ''' <param name="ex">Additional arguments : plugins need not use - available for future expansion</param>
     ''' <param name="if">Returns if and Error occured - set e.ShowFeedback to show extended error information</param>
-    Public Function Convert(ByVal e As UCPluginBase.Interfaces.IHost, ByVal [as] As Object, ByVal by As Object, ByVal [do] As Object, ByVal ex() As Object, ByRef [if] As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
+    Public Function Convert(ByVal e As UCPluginBase.Interfaces.IHost, ByVal input As Object, ByVal convertFrom As Object, ByVal convertTo As Object, ByVal ex() As Object, ByRef hasError As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
         ' Converts a size label between two of the four units by table lookup. Nothing is
-        ' computed; every result is a stored label. This method only ever sets [if] to True and
+        ' computed; every result is a stored label. This method only ever sets hasError to True and
         ' never clears it, so a caller that reuses the flag must reset it before each call.
         Dim fr As String = String.Empty
         Dim t As String = String.Empty
@@ -58,16 +58,16 @@ Implements IConversion
         ' number arrives as its text. A value with no string conversion raises
         ' InvalidCastException.
         Try
-            fr = CType(by, String)
-            t = CType([do], String)
-            x = CType([as], String)
+            fr = CType(convertFrom, String)
+            t = CType(convertTo, String)
+            x = CType(input, String)
         Catch IEx As InvalidCastException
             e.ShowInvalidEntryError(Me)
-            [if] = True
+            hasError = True
             Return e.InvalidEntryErrorMessage
         Catch ex1 As Exception
             MessageBoxes.ShowConversionError(Me, ex1)
-            [if] = True
+            hasError = True
             Return StringTable.ns(-1266328834)
         End Try
 
@@ -113,7 +113,7 @@ Implements IConversion
                             ' returned in place of a size. Every inner table ends the same way.
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         ' Each inner branch returns directly, so control never falls through into
@@ -135,7 +135,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308535), StringTable.ns(-1266308528) : result = StringTable.ns(-1266308749)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -155,7 +155,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308535), StringTable.ns(-1266308528) : result = StringTable.ns(-1266308853)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -183,7 +183,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308863), StringTable.ns(-1266308537) : result = StringTable.ns(-1266308528)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -203,7 +203,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308863), StringTable.ns(-1266308537) : result = StringTable.ns(-1266308749)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -223,7 +223,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308863), StringTable.ns(-1266308537) : result = StringTable.ns(-1266308853)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         ' Only the path from the second unit to the fourth prepends this text. The
@@ -256,7 +256,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308749) : result = StringTable.ns(-1266308528)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -276,7 +276,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308749) : result = StringTable.ns(-1266308537)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -296,7 +296,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308749) : result = StringTable.ns(-1266308853)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -322,7 +322,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308853) : result = StringTable.ns(-1266308528)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -342,7 +342,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308853) : result = StringTable.ns(-1266308537)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -362,7 +362,7 @@ Implements IConversion
                             Case StringTable.ns(-1266308853) : result = StringTable.ns(-1266308749)
                             Case Else
                                 e.ShowFeedback(StringTable.ns(-1266308548), StringTable.ns(-1266342772), IHost.FeedbackType.Information)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
                         End Select
                         Return result
@@ -489,14 +489,14 @@ Implements IConversion
     ''' This Method is called before the Save occures allowing you to change 
     ''' the values stored in State (all public properties and methods to change any stored values)
     ''' </summary>
-    Public Sub BeforeSave(ByRef e As UCPluginBase.State, ByVal [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
+    Public Sub BeforeSave(ByRef e As UCPluginBase.State, ByVal input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
     End Sub
 
     ''' <summary>
     ''' This Method is called after the Saved State object is loaded allowing you to change the values store din State
     ''' (all public properties and methods to change any stored values)
     ''' </summary>
-    Public Sub AfterOpen(ByVal e As UCPluginBase.State, ByVal [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
+    Public Sub AfterOpen(ByVal e As UCPluginBase.State, ByVal input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
     End Sub
 
     ''' <summary>

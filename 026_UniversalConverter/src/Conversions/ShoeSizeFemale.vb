@@ -16,36 +16,36 @@ Namespace Conversions
     End Property
 
     ''' <summary>
-    ''' [as] is the entered value, by is the source unit and [do] is the target unit. ex() is never
-    ''' read, which matches DefineOtherArgs returning Nothing. [if] is set to True only on the error
+    ''' input is the entered value, convertFrom is the source unit and convertTo is the target unit. ex() is never
+    ''' read, which matches DefineOtherArgs returning Nothing. hasError is set to True only on the error
     ''' paths: a failed cast, an unexpected exception, or an input missing from the table. Every
     ''' successful path leaves it untouched.
     ''' </summary>
-    Function Convert(ByVal e As UCPluginBase.Interfaces.IHost, ByVal [as] As Object, ByVal by As Object, ByVal [do] As Object, ByVal ex() As Object, ByRef [if] As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
+    Function Convert(ByVal e As UCPluginBase.Interfaces.IHost, ByVal input As Object, ByVal convertFrom As Object, ByVal convertTo As Object, ByVal ex() As Object, ByRef hasError As Boolean) As String Implements UCPluginBase.Interfaces.IConversion.Convert
 
         Dim toDo As String = String.Empty
         Dim toConv As String = String.Empty
-        Dim [to] As String = String.Empty
+        Dim size As String = String.Empty
         Dim toUser As String = String.Empty
 
         ' These assignments are late-bound Object-to-String conversions. A value that cannot
         ' become a String throws here, before any table lookup runs.
         Try
-            toDo = by
-            toConv = [do]
-            [to] = [as]
+            toDo = convertFrom
+            toConv = convertTo
+            size = input
 
         Catch ex_ As InvalidCastException
             ' A bad cast counts as invalid user input. The host's own invalid-entry message is
             ' returned so the caller sees the same text as for other entry errors.
             e.ShowInvalidEntryError(Me)
-            [if] = True
+            hasError = True
             Return e.InvalidEntryErrorMessage
         Catch ex_ As Exception
             ' Any other failure gets the general conversion-error box and a fixed message instead
             ' of a size.
             MessageBoxes.ShowConversionError(Me, ex_)
-            [if] = True
+            hasError = True
             Return "An error occured while running the conversion."
         End Try
 
@@ -62,18 +62,18 @@ Namespace Conversions
                     Case "mm"
 
 
-                        Return [to]
+                        Return size
 
                     Case "inches"
 
                         ' _asi starts as the raw input, but every matching Case overwrites it and
                         ' Case Else returns early. So the raw input is never returned from a
                         ' lookup branch.
-                        Dim _asi As String = [to]
+                        Dim _asi As String = size
                         ' Keys are compared against the lowercased, trimmed input. A table string
                         ' only matches if it is already in that form, so one with upper-case
                         ' letters or edge spaces can never be hit.
-                        Select Case [to].ToLower.Trim
+                        Select Case size.ToLower.Trim
 
                             Case StringTable.ns(-1266303318)
                                 _asi = StringTable.ns(-1266308499)
@@ -120,7 +120,7 @@ Namespace Conversions
                             ' returned instead of a result.
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -129,8 +129,8 @@ Namespace Conversions
 
                     Case "UK sizes"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             Case StringTable.ns(-1266303318)
                                 _asi = StringTable.ns(-1266308419)
@@ -170,7 +170,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -179,8 +179,8 @@ Namespace Conversions
 
                     Case "US sizes"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             Case StringTable.ns(-1266303318)
                                 _asi = StringTable.ns(-1266308779)
@@ -220,7 +220,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -236,8 +236,8 @@ Namespace Conversions
 
                         ' This table has fifteen rows, while the mm source tables have twelve. The
                         ' extra keys have no counterpart in those mm tables.
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             ' The first three rows all give the same ns(-1266313778). That shared
                             ' value is the fixed result reported where a size has no equivalent in
@@ -290,7 +290,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -299,12 +299,12 @@ Namespace Conversions
 
                     Case "inches"
 
-                        Return [to]
+                        Return size
 
                     Case "UK sizes"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             Case StringTable.ns(-1266303326)
                                 _asi = StringTable.ns(-1266308399)
@@ -353,7 +353,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -362,8 +362,8 @@ Namespace Conversions
 
                     Case "US sizes"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             ' As in the mm direction, the first three rows share one result,
                             ' ns(-1266313831), as the no-equivalent answer for US sizes. The
@@ -415,7 +415,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -433,8 +433,8 @@ Namespace Conversions
 
                     Case "mm"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             ' The UK keys in this table are the outputs of the mm-to-UK and
                             ' inches-to-UK tables. Extra single-key rows such as ns(-1266308647)
@@ -486,7 +486,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -495,8 +495,8 @@ Namespace Conversions
 
                     Case "inches"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             Case StringTable.ns(-1266308399)
                                 _asi = StringTable.ns(-1266303326)
@@ -545,7 +545,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -554,12 +554,12 @@ Namespace Conversions
 
                     Case "UK sizes"
 
-                        Return [to]
+                        Return size
 
                     Case "US sizes"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             ' The first three rows share the US no-equivalent result, matching the
                             ' inches-to-US table for the same sizes. Unlike inches-to-US, the
@@ -611,7 +611,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -625,8 +625,8 @@ Namespace Conversions
 
                     Case "mm"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             ' The US table has twelve rows and no no-equivalent rows. Every US key
                             ' has a real mm equivalent.
@@ -671,7 +671,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -680,8 +680,8 @@ Namespace Conversions
 
                     Case "inches"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             Case StringTable.ns(-1266308779)
                                 _asi = StringTable.ns(-1266308499)
@@ -721,7 +721,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -730,8 +730,8 @@ Namespace Conversions
 
                     Case "UK sizes"
 
-                        Dim _asi As String = [to]
-                        Select Case [to].ToLower.Trim
+                        Dim _asi As String = size
+                        Select Case size.ToLower.Trim
 
                             ' The UK results here match the mm-to-UK table row for row, so US and
                             ' mm inputs for the same size give the same UK string.
@@ -773,7 +773,7 @@ Namespace Conversions
 
                             Case Else
                                 e.ShowFeedback("Input Was In An Invalid Format.", "Invalid Input", IHost.FeedbackType.Error)
-                                [if] = True
+                                hasError = True
                                 Return e.InvalidEntryErrorMessage
 
                         End Select
@@ -782,13 +782,13 @@ Namespace Conversions
 
                     Case "US sizes"
 
-                        Return [to]
+                        Return size
 
                 End Select
 
         End Select
 
-        ' Reached only when by or [do] is not one of the four unit names. [if] is left as the
+        ' Reached only when by or convertTo is not one of the four unit names. hasError is left as the
         ' caller passed it, and an empty string is returned without any feedback.
         Return String.Empty
     End Function
@@ -822,14 +822,14 @@ Namespace Conversions
     ''' matching Case at both levels of Convert, or conversions involving it return String.Empty.
     ''' </summary>
     Function GetConvertFromList() As String() Implements UCPluginBase.Interfaces.IConversion.GetConvertFromList
-        Dim [set] As New List(Of String)
+        Dim units As New List(Of String)
 
-        [set].Add("mm")
-        [set].Add("inches")
-        [set].Add("UK sizes")
-        [set].Add("US sizes")
+        units.Add("mm")
+        units.Add("inches")
+        units.Add("UK sizes")
+        units.Add("US sizes")
 
-        Return [set].ToArray
+        Return units.ToArray
     End Function
 
     ''' <summary>
@@ -879,11 +879,11 @@ Namespace Conversions
         End Get
     End Property
 
-    Sub BeforeSave(ByRef e As UCPluginBase.State, ByVal [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
+    Sub BeforeSave(ByRef e As UCPluginBase.State, ByVal input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.BeforeSave
 
     End Sub
 
-    Sub AfterOpen(ByVal e As UCPluginBase.State, ByVal [as] As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
+    Sub AfterOpen(ByVal e As UCPluginBase.State, ByVal input As UCPluginBase.Interfaces.IHost) Implements UCPluginBase.Interfaces.IConversion.AfterOpen
 
     End Sub
 

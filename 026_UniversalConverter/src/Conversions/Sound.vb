@@ -5,23 +5,23 @@ Namespace Conversions
 Public NotInheritable Class Sound
     Implements IConversion
 
-    Public Function Convert(e As Interfaces.IHost, [as] As Object, by As Object, [do] As Object, ex() As Object, ByRef [if] As Boolean) As String Implements Interfaces.IConversion.Convert
+    Public Function Convert(e As Interfaces.IHost, input As Object, convertFrom As Object, convertTo As Object, ex() As Object, ByRef hasError As Boolean) As String Implements Interfaces.IConversion.Convert
         Dim fromUnit As String = String.Empty
         Dim toUnit As String = String.Empty
         Dim value As Double = 0
         ' The assignments from Object convert at run time, so text that can't be read as a number
         ' raises InvalidCastException here.
         Try
-            fromUnit = by
-            toUnit = [do]
-            value = [as]
+            fromUnit = convertFrom
+            toUnit = convertTo
+            value = input
         Catch castError As InvalidCastException
             e.ShowInvalidEntryError(Me)
-            [if] = True
+            hasError = True
             Return e.InvalidEntryErrorMessage
         Catch otherError As Exception
             MessageBoxes.ShowConversionError(Me, otherError)
-            [if] = True
+            hasError = True
             Return StringTable.ns(-1266328834)
         End Try
 
@@ -137,11 +137,11 @@ Public NotInheritable Class Sound
         End Get
     End Property
 
-    Public Sub BeforeSave(ByRef e As State, [as] As Interfaces.IHost) _
+    Public Sub BeforeSave(ByRef e As State, input As Interfaces.IHost) _
                              Implements Interfaces.IConversion.BeforeSave
     End Sub
 
-    Public Sub AfterOpen(e As State, [as] As Interfaces.IHost) _
+    Public Sub AfterOpen(e As State, input As Interfaces.IHost) _
                             Implements Interfaces.IConversion.AfterOpen
     End Sub
 
