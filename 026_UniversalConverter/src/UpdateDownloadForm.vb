@@ -139,14 +139,14 @@ Public NotInheritable Class UpdateDownloadForm
 #Region "Delegates"
     Private Sub LblDownload_Delegate() Handles Me.CompleteDownload
         UI.SetProperty(btnInstall, "Enabled", True)
-        UI.SetProperty(Me, "InnerText", "Download complete")
-        UI.SetProperty(lblDownload, "InnerText", "Download complete.")
+        UI.SetProperty(Me, "Text", "Download complete")
+        UI.SetProperty(lblDownload, "Text", "Download complete.")
         UI.SetProperty(btnCancel, "Enabled", False)
     End Sub
 
     Private Sub lblError_Delegate(ByVal ex As Exception) Handles Me.ExceptionOccured
         UI.CallMethod(pnlError, "BringToFront")
-        UI.SetProperty(Me, "InnerText", "Hmmm...")
+        UI.SetProperty(Me, "Text", "Hmmm...")
 
         Me.m_exError = ex
     End Sub
@@ -154,7 +154,7 @@ Public NotInheritable Class UpdateDownloadForm
     Private Sub ProgressMain_Delegate(perc As Integer)
         UI.SetProperty(progressMain, "Position", perc)
 
-        UI.SetProperty(Me, "InnerText", "Downloading (" + perc.ToString + "%)...")
+        UI.SetProperty(Me, "Text", "Downloading (" + perc.ToString + "%)...")
     End Sub
 
 #End Region
