@@ -85,8 +85,9 @@ Public Class frmUpdator
         Try
             Me.TopMost = False
             Me.BringToFront()
-            thrDownload = New Thread(AddressOf DownloadSetup)
-            thrDownload.Start()
+            ' Started from this thread, so the download's progress and completion come back here in
+            ' the order they happen, and a late progress report cannot overwrite the finished state.
+            DownloadSetup()
         Catch ex As Exception
             RaiseEvent ErrorUpdating()
         End Try
@@ -102,6 +103,11 @@ Public Class frmUpdator
             If thrDownload.IsAlive Then
                 thrDownload.Abort()
             End If
+        End If
+        If Not wcDownload Is Nothing Then
+            RemoveHandler wcDownload.DownloadProgressChanged, AddressOf DownloadProgress
+            RemoveHandler wcDownload.DownloadFileCompleted, AddressOf DownloadCompleted
+            wcDownload.CancelAsync()
         End If
         Me.Close()
     End Sub
