@@ -98,15 +98,11 @@ Public Class MainScreenJobTests
             main.GetMainTabs().SelectedTabPage = main.InputTabPage
 
             Dim report As String = String.Empty
-            Dim reader As New Timer With {.Interval = 100}
-            AddHandler reader.Tick, Sub()
-                                        For Each viewer As ReportViewer In Application.OpenForms.OfType(Of ReportViewer)()
-                                            report = viewer.TxtReportText.Text
-                                        Next
-                                    End Sub
-            reader.Start()
-            ConvertJobTests.WhileClosingOtherWindows(main, Sub() main.GetSecondaryButton().PerformClick())
-            reader.Stop()
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() main.GetSecondaryButton().PerformClick(),
+                                                     Function(f)
+                                                         If TypeOf f Is ReportViewer Then report = DirectCast(f, ReportViewer).TxtReportText.Text
+                                                         Return False
+                                                     End Function)
             Assert.Contains("Trip", report)
             Assert.Contains("Length: 5 Feet = 0.8333 Inches", report)
         Finally
