@@ -5,7 +5,6 @@ Imports System.Threading
 Public Class frmUpdator
 
     Dim strLocalhost As String = String.Empty
-    Dim thrDownload As Thread = Nothing
     Dim thrProcess As Thread = Nothing
     Private Delegate Sub DelegateQuery(ByVal p As Integer)
     Private Delegate Sub DelegateReset()
@@ -99,11 +98,6 @@ Public Class frmUpdator
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton2.Click, btnExit2.Click, btnClose3.Click, btnClose4.Click
-        If Not thrDownload Is Nothing Then
-            If thrDownload.IsAlive Then
-                thrDownload.Abort()
-            End If
-        End If
         If Not wcDownload Is Nothing Then
             RemoveHandler wcDownload.DownloadProgressChanged, AddressOf DownloadProgress
             RemoveHandler wcDownload.DownloadFileCompleted, AddressOf DownloadCompleted
