@@ -79,10 +79,7 @@ Partial Class ReportViewer
                     ' file name, title and modified flag are updated.
                     Try
                         CType(Me.AdvRTB1, RichTextBox).SaveFile(Me.SaveTextDialog.FileName, RichTextBoxStreamType.RichText)
-                    Catch ex As System.IO.IOException
-                        XtraMessageBox.Show(sevenhundred2, sevenhundred3, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    Catch ex As System.UnauthorizedAccessException
+                    Catch ex As System.Exception When TypeOf ex Is System.IO.IOException OrElse TypeOf ex Is System.UnauthorizedAccessException
                         XtraMessageBox.Show(sevenhundred2, sevenhundred3, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
                     End Try
