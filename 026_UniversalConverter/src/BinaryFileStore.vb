@@ -15,6 +15,7 @@ Public NotInheritable Class BinaryFileStore(Of T)
         Dim stream As Stream = File.Open(fileName, FileMode.Open, FileAccess.Read, FileShare.Read)
         Try
             Dim formatter As New BinaryFormatter
+            formatter.Binder = New StoredTypeBinder()
             value = CType(formatter.Deserialize(stream), T)
         Finally
             If (Not stream Is Nothing) Then
@@ -23,6 +24,22 @@ Public NotInheritable Class BinaryFileStore(Of T)
         End Try
         Return value
     End Function
+
+    ''' <summary>
+    ''' Builds only the types that the program's own files hold (the stored object, its conversions, their state, version
+    ''' and font), so a file from elsewhere cannot have any other type made while it is read.
+    ''' </summary>
+    Private NotInheritable Class StoredTypeBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+        Private Shared ReadOnly StoredTypes As Type() = {GetType(T), GetType(UCPluginBase.State), GetType(Version), GetType(System.Drawing.Font), GetType(System.Drawing.FontStyle), GetType(System.Drawing.GraphicsUnit)}
+        Public Overrides Function BindToType(assemblyName As String, typeName As String) As Type
+            Dim storedType As Type = Type.GetType(typeName & ", " & assemblyName, False)
+            If storedType Is Nothing OrElse Not (Array.IndexOf(StoredTypes, storedType) >= 0 OrElse GetType(UCPluginBase.Interfaces.IConversion).IsAssignableFrom(storedType)) Then
+                Throw New System.Runtime.Serialization.SerializationException(typeName)
+            End If
+            Return storedType
+        End Function
+    End Class
 
 End Class
 #End Region
