@@ -312,7 +312,7 @@ Public MustInherit Class ConversionLib
                 End If
             End If
         ElseIf Scientific = False And ThousandSeparator = False Then
-            Dim s() As String = amount.ToString(FormatString17).Split("."c)
+            Dim s() As String = Math.Round(amount, rnum).ToString(FormatString17).Split("."c)
             If s.Length = 2 Then
                 If String.IsNullOrEmpty(s(1)) Then
                     ' Removes "," grouping characters so that this mode shows plain digits.
@@ -362,12 +362,12 @@ Public MustInherit Class ConversionLib
                     End If
                 End If
             Else
-                Dim sss() As String = s(1).Split(","c)
+                Dim sss() As String = s(0).Split(","c)
                 Dim sss2 As String = String.Empty
                 For Each ss As String In sss
                     sss2 &= ss
                 Next
-                sss2 = s(0).ToString & "." & s(1).ToString
+                sss2 = String.Join(".", s)
                 sss2 = sss2.TrimEnd(New Char() {"."c})
                 Result = sss2
                 If sss2 = "0" Then
