@@ -217,7 +217,8 @@ Public Class Frequency
                 GoTo Decihertz
         End Select
 ' The Hertz section is reached both from its own Case and from any unmatched source name, so every
-' test repeats the firstConv check. Example: 5 Hertz to Radial/Minute gives 5 × 21600 = 108000.
+' test repeats the firstConv check. Example: 5 Hertz to Radial/Minute gives 5 × 376.99111843 =
+' 1884.95559215.
 Hertz:
         ' VB And does not short-circuit, so both comparisons always run. That is harmless here,
         ' because both sides are plain string compares with no side effects.
@@ -226,55 +227,56 @@ Hertz:
         ElseIf firstConv = "Hertz" And secondConv = "Radial" Then
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Hertz" And secondConv = "Radial/Second" Then
-            ' Example: 2 × 1.296E+06 = 2592000. The Radial/Second section multiplies back by
-            ' 7.7160493827E-07, which is about 1 / 1.296E+06, so a round trip returns roughly the
+            ' Example: 2 × 6.2831853072 = 12.5663706144. The Radial/Second section multiplies back
+            ' by 0.15915494309, which is about 1 / 6.2831853072, so a round trip returns roughly the
             ' starting amount.
-            amount *= 1.296E+06
+            amount *= 6.2831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Hertz" And secondConv = "Radial/Minute" Then
-            amount *= 21600
+            amount *= 376.99111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Hertz" And secondConv = "Angular Frequency" Then
             amount *= 360
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Hertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.0E-09
+            amount *= 1
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Hertz" And secondConv = "Revolutions per min." Then
-            ' Revolutions per min. is also a pass-through here. Millichertz further down is
-            ' handled the same way.
+            ' Revolutions per min. multiplies by 60 here. Millichertz further down is a
+            ' pass-through, like Radial.
+            amount *= 60
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Hertz" And secondConv = "Petahertz" Then
-            amount *= 0.001
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Terahertz" Then
-            amount *= 1.0E-06
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Gigahertz" Then
-            amount *= 1000
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Megahertz" Then
-            amount *= 22619.467
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Kilohertz" Then
-            amount *= 376.99112
+            amount *= 0.001
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Millihertz" Then
-            amount *= 6.2831853001
+            amount *= 1000
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Nanohertz" Then
-            amount *= 3600
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Microhertz" Then
-            amount *= 59.999999999
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Millichertz" Then
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Centihertz" Then
-            amount *= 59.999999999
+            amount *= 100
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Hertz" And secondConv = "Decihertz" Then
-            amount *= 1.0E-12
+            amount *= 10
             output = FormatOutput(amount, "Decihertz", True)
         End If
         ' Every section ends in its own Return, so control never runs on into the next label's
@@ -282,179 +284,179 @@ Hertz:
         Return output
 ' This section uses exactly the same factors as the Hertz section. If a factor is changed in one,
 ' changing it in the other too keeps the two sources giving the same result. Example: 3 Radial to
-' Kilohertz gives 3 × 376.99112 = 1130.97336.
+' Kilohertz gives 3 × 0.001 = 0.003.
 Radial:
         If firstConv = "Radial" And secondConv = "Radial" Then
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Radial" And secondConv = "Hertz" Then
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Radial/Second" Then
-            amount *= 1.296E+06
+            amount *= 6.2831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Radial" And secondConv = "Radial/Minute" Then
-            amount *= 21600
+            amount *= 376.99111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Radial" And secondConv = "Angular Frequency" Then
             amount *= 360
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Radial" And secondConv = "Revolutions per sec." Then
-            amount *= 1.0E-09
+            amount *= 1
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Radial" And secondConv = "Revolutions per min." Then
+            amount *= 60
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Radial" And secondConv = "Petahertz" Then
-            amount *= 0.001
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Terahertz" Then
-            amount *= 1.0E-06
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Gigahertz" Then
-            amount *= 1000
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Megahertz" Then
-            amount *= 22619.467
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Kilohertz" Then
-            amount *= 376.99112
+            amount *= 0.001
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Millihertz" Then
-            amount *= 6.2831853001
+            amount *= 1000
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Nanohertz" Then
-            amount *= 3600
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Microhertz" Then
-            amount *= 59.999999999
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Millichertz" Then
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Centihertz" Then
-            amount *= 59.999999999
+            amount *= 100
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Radial" And secondConv = "Decihertz" Then
-            amount *= 1.0E-12
+            amount *= 10
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
 ' Most factors in this section are the Hertz-section factor for the same target scaled by
-' 7.7160493827E-07. Example: 1000000 Radial/Second to Hertz gives 0.77160493827.
+' 0.15915494309. Example: 1000000 Radial/Second to Hertz gives 159154.94309.
 RadialSec:
         If firstConv = "Radial/Second" And secondConv = "Radial/Second" Then
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Hertz" Then
-            amount *= 7.7160493827E-07
+            amount *= 0.15915494309
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Radial" Then
-            amount *= 7.7160493827E-07
+            amount *= 0.15915494309
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Radial/Minute" Then
-            ' Example: 600 × 0.016666666667 = 10.0000000002. The result is not exactly 10 because
-            ' the factor is a rounded decimal.
-            amount *= 0.016666666667
+            ' Example: 600 × 60 = 36000.
+            amount *= 60
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Angular Frequency" Then
-            amount *= 0.00027777777777
+            amount *= 57.295779513
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Revolutions per sec." Then
-            ' Small factors like this one can push tiny amounts toward the denormal range of
+            ' Small factors can push tiny amounts toward the denormal range of
             ' Double and lose precision. They never throw.
-            amount *= 7.7160493827E-16
+            amount *= 0.15915494309
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Revolutions per min." Then
-            amount *= 7.7160493827E-07
+            amount *= 9.5492965855
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Petahertz" Then
-            amount *= 7.7160493827E-10
+            amount *= 1.5915494309E-16
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Terahertz" Then
-            amount *= 7.7160493827E-13
+            amount *= 1.5915494309E-13
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Gigahertz" Then
-            amount *= 0.00077160493827
+            amount *= 1.5915494309E-10
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Megahertz" Then
-            amount *= 0.017453292438
+            amount *= 1.5915494309E-07
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Kilohertz" Then
-            amount *= 0.00029088820988
+            amount *= 0.00015915494309
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Millihertz" Then
-            amount *= 4.8481368057E-06
+            amount *= 159.15494309
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Nanohertz" Then
-            amount *= 0.0027777777777
+            amount *= 1.5915494309E+08
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Microhertz" Then
-            amount *= 4.6296296295E-05
+            amount *= 159154.94309
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Millichertz" Then
-            amount *= 7.7160493827E-07
+            amount *= 0.15915494309
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Centihertz" Then
-            amount *= 4.6296296295E-05
+            amount *= 15.915494309
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Radial/Second" And secondConv = "Decihertz" Then
-            amount *= 7.7160493827E-19
+            amount *= 1.5915494309
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' 4.6296296296E-05 is about 1 / 21600, the reciprocal of the Hertz-to-Radial/Minute factor, so the
-' two directions roughly cancel. Example: 21600 Radial/Minute to Hertz gives 0.999999999994.
+' 0.0026525823849 is about 1 / 376.99111843, the reciprocal of the Hertz-to-Radial/Minute factor, so
+' the two directions roughly cancel. Example: 376.99111843 Radial/Minute to Hertz gives 1.00000000001.
 RadialMin:
         If firstConv = "Radial/Minute" And secondConv = "Radial/Minute" Then
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Hertz" Then
-            amount *= 4.6296296296E-05
+            amount *= 0.0026525823849
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Radial" Then
-            amount *= 4.6296296296E-05
+            amount *= 0.0026525823849
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Radial/Second" Then
-            ' Example: 120 × 60 = 7200. The RadialSec section's Radial/Minute factor of
-            ' 0.016666666667 is roughly the inverse of this one.
-            amount *= 60
+            ' Example: 120 × 0.016666666667 = 2.00000000004. The RadialSec section's Radial/Minute
+            ' factor of 60 is roughly the inverse of this one.
+            amount *= 0.016666666667
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Angular Frequency" Then
-            amount *= 0.016666666666
+            amount *= 0.95492965855
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Revolutions per sec." Then
-            amount *= 4.6296296296E-14
+            amount *= 0.0026525823849
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Revolutions per min." Then
-            amount *= 4.6296296296E-05
+            amount *= 0.15915494309
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Petahertz" Then
-            amount *= 4.6296296296E-08
+            amount *= 2.6525823849E-18
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Terahertz" Then
-            amount *= 4.6296296296E-11
+            amount *= 2.6525823849E-15
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Gigahertz" Then
-            amount *= 0.046296296296
+            amount *= 2.6525823849E-12
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Megahertz" Then
-            amount *= 1.0471975463
+            amount *= 2.6525823849E-09
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Kilohertz" Then
-            amount *= 0.017453292593
+            amount *= 2.6525823849E-06
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Millihertz" Then
-            amount *= 0.00029088820834
+            amount *= 2.6525823849
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Nanohertz" Then
-            amount *= 0.16666666666
+            amount *= 2.6525823849E+06
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Microhertz" Then
-            amount *= 0.0027777777777
+            amount *= 2652.5823849
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Millichertz" Then
-            amount *= 4.6296296296E-05
+            amount *= 0.0026525823849
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Centihertz" Then
-            amount *= 0.0027777777777
+            amount *= 0.26525823849
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Radial/Minute" And secondConv = "Decihertz" Then
-            amount *= 4.6296296296E-17
+            amount *= 0.026525823849
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
@@ -471,652 +473,655 @@ AngularFreq:
             amount *= 0.0027777777778
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Radial/Second" Then
-            ' Example: 0.5 × 3600 = 1800.
-            amount *= 3600
+            ' Example: 0.5 × 0.01745329252 = 0.00872664626.
+            amount *= 0.01745329252
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Radial/Minute" Then
-            amount *= 60.000000001
+            amount *= 1.0471975512
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Revolutions per sec." Then
-            amount *= 2.7777777778E-12
+            amount *= 0.0027777777778
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Revolutions per min." Then
-            amount *= 0.0027777777778
+            amount *= 0.16666666667
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Petahertz" Then
-            amount *= 2.7777777778E-06
+            amount *= 2.7777777778E-18
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Terahertz" Then
-            amount *= 2.7777777778E-09
+            amount *= 2.7777777778E-15
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Gigahertz" Then
-            amount *= 2.7777777778
+            amount *= 2.7777777778E-12
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Megahertz" Then
-            amount *= 62.831852779
+            amount *= 2.7777777778E-09
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Kilohertz" Then
-            amount *= 1.0471975556
+            amount *= 2.7777777778E-06
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Millihertz" Then
-            amount *= 0.017453292501
+            amount *= 2.7777777778
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Nanohertz" Then
-            amount *= 10
+            amount *= 2.7777777778E+06
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Microhertz" Then
-            amount *= 0.16666666666
+            amount *= 2777.7777778
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Millichertz" Then
             amount *= 0.0027777777778
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Centihertz" Then
-            amount *= 0.16666666666
+            amount *= 0.27777777778
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Angular Frequency" And secondConv = "Decihertz" Then
-            amount *= 2.7777777778E-15
+            amount *= 0.027777777778
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' Factors in this section run from 0.001 up to 1.296E+15. Large amounts can reach Double infinity
+' Factors in this section run from 1.0E-15 up to 1.0E+09. Large amounts can reach Double infinity
 ' in multiplication, which gives Infinity rather than an exception. Example: 2 to Radial/Second
-' gives 2.592E+15.
+' gives 12.5663706144.
 RevSec:
         If firstConv = "Revolutions per sec." And secondConv = "Revolutions per sec." Then
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Hertz" Then
-            ' 1.0E+09 is the reciprocal of the 1.0E-09 that the Hertz section uses for this pair,
+            ' 1 is the reciprocal of the 1 that the Hertz section uses for this pair,
             ' so a round trip through both returns the starting amount.
-            amount *= 1.0E+09
+            amount *= 1
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Radial" Then
-            amount *= 1.0E+09
+            amount *= 1
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Radial/Second" Then
-            amount *= 1.296E+15
+            amount *= 6.2831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Radial/Minute" Then
-            amount *= 2.16E+13
+            amount *= 376.99111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Angular Frequency" Then
-            amount *= 360000000000.0
+            amount *= 360
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Revolutions per min." Then
-            amount *= 1.0E+09
+            amount *= 60
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Petahertz" Then
-            amount *= 1.0E+06
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Terahertz" Then
-            amount *= 1000
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Gigahertz" Then
-            amount *= 1.0E+12
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Megahertz" Then
-            amount *= 2.2619467E+13
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Kilohertz" Then
-            amount *= 376991120000.0
+            amount *= 0.001
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Millihertz" Then
-            amount *= 6283185300.1
+            amount *= 1000
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Nanohertz" Then
-            amount *= 3.6E+12
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Microhertz" Then
-            amount *= 59999999999.0
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Millichertz" Then
-            amount *= 1.0E+09
+            amount *= 1
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Centihertz" Then
-            amount *= 59999999999.0
+            amount *= 100
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Revolutions per sec." And secondConv = "Decihertz" Then
-            amount *= 0.001
+            amount *= 10
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' This section repeats the Hertz section's factors target for target. Hertz, Radial and
-' Millichertz targets pass the amount through unchanged.
+' This section repeats the Hertz section's factors divided by 60, target for target. Hertz, Radial
+' and Millichertz targets use 0.016666666667.
 RevMin:
         If firstConv = "Revolutions per min." And secondConv = "Revolutions per min." Then
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Hertz" Then
+            amount *= 0.016666666667
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Radial" Then
+            amount *= 0.016666666667
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Radial/Second" Then
-            amount *= 1.296E+06
+            amount *= 0.10471975512
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Radial/Minute" Then
-            amount *= 21600
+            amount *= 6.2831853072
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Angular Frequency" Then
-            amount *= 360
+            amount *= 6
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Revolutions per sec." Then
-            ' Example: 5E+09 × 1.0E-09 = 5.
-            amount *= 1.0E-09
+            ' Example: 300 × 0.016666666667 = 5.0000000001.
+            amount *= 0.016666666667
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Petahertz" Then
-            amount *= 0.001
+            amount *= 1.6666666667E-17
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Terahertz" Then
-            amount *= 1.0E-06
+            amount *= 1.6666666667E-14
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Gigahertz" Then
-            amount *= 1000
+            amount *= 1.6666666667E-11
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Megahertz" Then
-            amount *= 22619.467
+            amount *= 1.6666666667E-08
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Kilohertz" Then
-            amount *= 376.99112
+            amount *= 1.6666666667E-05
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Millihertz" Then
-            amount *= 6.2831853001
+            amount *= 16.666666667
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Nanohertz" Then
-            amount *= 3600
+            amount *= 1.6666666667E+07
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Microhertz" Then
-            amount *= 59.999999999
+            amount *= 16666.666667
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Millichertz" Then
+            amount *= 0.016666666667
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Centihertz" Then
-            amount *= 59.999999999
+            amount *= 1.6666666667
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Revolutions per min." And secondConv = "Decihertz" Then
-            amount *= 1.0E-12
+            amount *= 0.16666666667
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' Example: 5 to Radial/Minute gives 5 × 2.16E+07 = 1.08E+08.
+' Example: 5 to Radial/Minute gives 5 × 3.7699111843E+17 = 1.88495559215E+18.
 Petahertz:
         If firstConv = "Petahertz" And secondConv = "Petahertz" Then
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Hertz" Then
-            ' 1000 here and 0.001 in the Hertz section are reciprocal, so a round trip returns the
-            ' starting amount.
-            amount *= 1000
+            ' 1.0E+15 here and 1.0E-15 in the Hertz section are reciprocal, so a round trip returns
+            ' the starting amount.
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Radial" Then
-            amount *= 1000
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Radial/Second" Then
-            amount *= 1.296E+09
+            amount *= 6.2831853072E+15
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Radial/Minute" Then
-            amount *= 2.16E+07
+            amount *= 3.7699111843E+17
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Angular Frequency" Then
-            amount *= 360000
+            amount *= 3.6E+17
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.0E-06
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Revolutions per min." Then
-            amount *= 1000
+            amount *= 6.0E+16
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Terahertz" Then
-            ' The Terahertz section multiplies by 1000 for the reverse pair, so the two directions
+            ' The Terahertz section multiplies by 0.001 for the reverse pair, so the two directions
             ' cancel exactly.
-            amount *= 0.001
+            amount *= 1000
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Gigahertz" Then
             amount *= 1.0E+06
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Megahertz" Then
-            amount *= 2.2619467E+07
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Kilohertz" Then
-            amount *= 376991.12
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Millihertz" Then
-            amount *= 6283.1853001
+            amount *= 1.0E+18
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Nanohertz" Then
-            amount *= 3.6E+06
+            amount *= 1.0E+24
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Microhertz" Then
-            amount *= 59999.999999
+            amount *= 1.0E+21
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Millichertz" Then
-            amount *= 1000
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Centihertz" Then
-            amount *= 59999.999999
+            amount *= 1.0E+17
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Petahertz" And secondConv = "Decihertz" Then
-            amount *= 1.0E-09
+            amount *= 1.0E+16
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' Example: 2 to Gigahertz gives 2 × 1.0E+09 = 2E+09.
+' Example: 2 to Gigahertz gives 2 × 1000 = 2000.
 Terahertz:
         If firstConv = "Terahertz" And secondConv = "Terahertz" Then
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Hertz" Then
-            amount *= 1.0E+06
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Radial" Then
-            amount *= 1.0E+06
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Radial/Second" Then
-            amount *= 1.296E+12
+            amount *= 6.2831853072E+12
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Radial/Minute" Then
-            amount *= 21600000000.0
+            amount *= 3.7699111843E+14
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Angular Frequency" Then
-            amount *= 3.6E+08
+            amount *= 3.6E+14
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Revolutions per sec." Then
-            ' The Revolutions per sec. section multiplies by 1000 for the reverse pair, so the two
-            ' cancel.
-            amount *= 0.001
+            ' The Revolutions per sec. section multiplies by 1.0E-12 for the reverse pair, so the
+            ' two cancel.
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Revolutions per min." Then
-            amount *= 1.0E+06
+            amount *= 6.0E+13
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Petahertz" Then
-            amount *= 1000
+            amount *= 0.001
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Gigahertz" Then
-            amount *= 1.0E+09
+            amount *= 1000
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Megahertz" Then
-            amount *= 22619467000.0
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Kilohertz" Then
-            amount *= 3.7699112E+08
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Millihertz" Then
-            amount *= 6283185.3001
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Nanohertz" Then
-            amount *= 3.6E+09
+            amount *= 1.0E+21
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Microhertz" Then
-            amount *= 59999999.999
+            amount *= 1.0E+18
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Millichertz" Then
-            amount *= 1.0E+06
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Centihertz" Then
-            amount *= 59999999.999
+            amount *= 1.0E+14
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Terahertz" And secondConv = "Decihertz" Then
-            amount *= 1.0E-06
+            amount *= 1.0E+13
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' Most factors here are the Hertz-section factor for the same target divided by 1000. Example:
-' Radial/Second uses 1296 here and 1.296E+06 there.
+' Most factors here are the Hertz-section factor for the same target multiplied by 1.0E+09.
+' Example: Radial/Second uses 6.2831853072E+09 here and 6.2831853072 there.
 Gigahertz:
         If firstConv = "Gigahertz" And secondConv = "Gigahertz" Then
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Hertz" Then
-            ' The reciprocal of the 1000 used for Hertz to Gigahertz. Example: 4500 × 0.001 = 4.5.
-            amount *= 0.001
+            ' The reciprocal of the 1.0E-09 used for Hertz to Gigahertz. Example: 4.5 × 1.0E+09 =
+            ' 4.5E+09.
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Radial" Then
-            amount *= 0.001
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Radial/Second" Then
-            amount *= 1296
+            amount *= 6.2831853072E+09
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Radial/Minute" Then
-            amount *= 21.6
+            amount *= 3.7699111843E+11
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Angular Frequency" Then
-            amount *= 0.36
+            amount *= 3.6E+11
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.0E-12
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Revolutions per min." Then
-            amount *= 0.001
+            amount *= 6.0E+10
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Petahertz" Then
             amount *= 1.0E-06
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Terahertz" Then
-            amount *= 1.0E-09
+            amount *= 0.001
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Megahertz" Then
-            amount *= 22.619467
+            amount *= 1000
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Kilohertz" Then
-            amount *= 0.37699112
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Millihertz" Then
-            amount *= 0.0062831853001
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Nanohertz" Then
-            amount *= 3.6
+            amount *= 1.0E+18
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Microhertz" Then
-            amount *= 0.059999999999
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Millichertz" Then
-            amount *= 0.001
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Centihertz" Then
-            amount *= 0.059999999999
+            amount *= 1.0E+11
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Gigahertz" And secondConv = "Decihertz" Then
-            amount *= 1.0E-15
+            amount *= 1.0E+10
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' 4.4209706621E-05 is about 1 / 22619.467, the reciprocal of the Hertz-to-Megahertz factor.
-' Example: 22619.467 Megahertz to Hertz gives about 1.
+' 1.0E+06 is 1 / 1.0E-06, the reciprocal of the Hertz-to-Megahertz factor.
+' Example: 1.0E-06 Megahertz to Hertz gives about 1.
 Megahertz:
         If firstConv = "Megahertz" And secondConv = "Megahertz" Then
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Hertz" Then
-            amount *= 4.4209706621E-05
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Radial" Then
-            amount *= 4.4209706621E-05
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Radial/Second" Then
-            ' Example: 2 × 57.295779781 = 114.591559562.
-            amount *= 57.295779781
+            ' Example: 2 × 6.2831853072E+06 = 12566370.6144.
+            amount *= 6.2831853072E+06
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Radial/Minute" Then
-            amount *= 0.95492966302
+            amount *= 3.7699111843E+08
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Angular Frequency" Then
-            amount *= 0.015915494383
+            amount *= 3.6E+08
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Revolutions per sec." Then
-            amount *= 4.4209706621E-14
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Revolutions per min." Then
-            amount *= 4.4209706621E-05
+            amount *= 6.0E+07
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Petahertz" Then
-            amount *= 4.4209706621E-08
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Terahertz" Then
-            amount *= 4.4209706621E-11
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Gigahertz" Then
-            amount *= 0.044209706621
+            amount *= 0.001
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Kilohertz" Then
-            ' Example: 60 × 0.016666666814 = 1.00000000884. The trailing digits come from the
-            ' rounded factor, not from an exact ratio.
-            amount *= 0.016666666814
+            ' Example: 60 × 1000 = 60000.
+            amount *= 1000
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Millihertz" Then
-            amount *= 0.00027777777876
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Nanohertz" Then
-            amount *= 0.15915494383
+            amount *= 1.0E+15
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Microhertz" Then
-            amount *= 0.0026525823972
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Millichertz" Then
-            amount *= 4.4209706621E-05
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Centihertz" Then
-            amount *= 0.0026525823972
+            amount *= 1.0E+08
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Megahertz" And secondConv = "Decihertz" Then
-            amount *= 4.4209706621E-17
+            amount *= 1.0E+07
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' 0.0026525823738 is about 1 / 376.99112, the reciprocal of the Hertz-to-Kilohertz factor.
-' Example: 376.99112 Kilohertz to Hertz gives about 1.
+' 1000 is 1 / 0.001, the reciprocal of the Hertz-to-Kilohertz factor.
+' Example: 0.001 Kilohertz to Hertz gives about 1.
 Kilohertz:
         If firstConv = "Kilohertz" And secondConv = "Kilohertz" Then
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Hertz" Then
-            amount *= 0.0026525823738
+            amount *= 1000
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Radial" Then
-            amount *= 0.0026525823738
+            amount *= 1000
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Radial/Second" Then
-            ' Example: 2 × 3437.7467565 = 6875.493513.
-            amount *= 3437.7467565
+            ' Example: 2 × 6283.1853072 = 12566.3706144.
+            amount *= 6283.1853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Radial/Minute" Then
-            amount *= 57.295779274
+            amount *= 376991.11843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Angular Frequency" Then
-            amount *= 0.95492965456
+            amount *= 360000
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Revolutions per sec." Then
-            amount *= 2.6525823738E-12
+            amount *= 1000
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Revolutions per min." Then
-            amount *= 0.0026525823738
+            amount *= 60000
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Petahertz" Then
-            amount *= 2.6525823738E-06
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Terahertz" Then
-            amount *= 2.6525823738E-09
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Gigahertz" Then
-            amount *= 2.6525823738
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Megahertz" Then
-            ' Example: 10 × 59.999999469 = 599.99999469.
-            amount *= 59.999999469
+            ' Example: 10 × 0.001 = 0.01.
+            amount *= 0.001
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Millihertz" Then
-            amount *= 0.016666666578
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Nanohertz" Then
-            amount *= 9.5492965456
+            amount *= 1.0E+12
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Microhertz" Then
-            amount *= 0.15915494242
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Millichertz" Then
-            amount *= 0.0026525823738
+            amount *= 1000
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Centihertz" Then
-            amount *= 0.15915494242
+            amount *= 100000
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Kilohertz" And secondConv = "Decihertz" Then
-            amount *= 2.6525823738E-15
+            amount *= 10000
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' 0.15915494327 is about 1 / 6.2831853001, the reciprocal of the Hertz-to-Millihertz factor.
-' Example: 6.2831853001 Millihertz to Hertz gives about 1.
+' 0.001 is 1 / 1000, the reciprocal of the Hertz-to-Millihertz factor.
+' Example: 1000 Millihertz to Hertz gives about 1.
 Millihertz:
         If firstConv = "Millihertz" And secondConv = "Millihertz" Then
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Hertz" Then
-            amount *= 0.15915494327
+            amount *= 0.001
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Radial" Then
-            amount *= 0.15915494327
+            amount *= 0.001
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Radial/Second" Then
-            ' Example: 1 × 206264.80648 = 206264.80648. This is the largest factor in this
-            ' section.
-            amount *= 206264.80648
+            ' Example: 1 × 0.0062831853072 = 0.0062831853072.
+            amount *= 0.0062831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Radial/Minute" Then
-            amount *= 3437.7467747
+            amount *= 0.37699111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Angular Frequency" Then
-            amount *= 57.295779577
+            amount *= 0.36
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.5915494327E-10
+            amount *= 0.001
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Revolutions per min." Then
-            amount *= 0.15915494327
+            amount *= 0.06
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Petahertz" Then
-            amount *= 0.00015915494327
+            amount *= 1.0E-18
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Terahertz" Then
-            amount *= 1.5915494327E-07
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Gigahertz" Then
-            amount *= 159.15494327
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Megahertz" Then
-            amount *= 3599.9999872
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Kilohertz" Then
-            ' Example: 2 × 60.000000317 = 120.000000634.
-            amount *= 60.000000317
+            ' Example: 2 × 1.0E-06 = 2E-06.
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Nanohertz" Then
-            amount *= 572.95779577
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Microhertz" Then
-            amount *= 9.549296596
+            amount *= 1000
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Millichertz" Then
-            amount *= 0.15915494327
+            amount *= 0.001
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Centihertz" Then
-            amount *= 9.549296596
+            amount *= 0.1
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Millihertz" And secondConv = "Decihertz" Then
-            amount *= 1.5915494327E-13
+            amount *= 0.01
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' 0.00027777777778 is about 1 / 3600, the reciprocal of the Hertz-to-Nanohertz factor. Example:
-' 7200 Nanohertz to Hertz gives 2.00000000002.
+' 1.0E-09 is 1 / 1.0E+09, the reciprocal of the Hertz-to-Nanohertz factor. Example:
+' 7200 Nanohertz to Hertz gives 7.2E-06.
 Nanohertz:
         If firstConv = "Nanohertz" And secondConv = "Nanohertz" Then
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Hertz" Then
-            amount *= 0.00027777777778
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Radial" Then
-            amount *= 0.00027777777778
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Radial/Second" Then
-            ' Example: 3 × 360 = 1080.
-            amount *= 360
+            ' Example: 3 × 6.2831853072E-09 = 1.88495559216E-08.
+            amount *= 6.2831853072E-09
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Radial/Minute" Then
-            amount *= 6.0000000001
+            amount *= 3.7699111843E-07
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Angular Frequency" Then
-            amount *= 0.1
+            amount *= 3.6E-07
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Revolutions per sec." Then
-            amount *= 2.7777777778E-13
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Revolutions per min." Then
-            amount *= 0.00027777777778
+            amount *= 6.0E-08
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Petahertz" Then
-            amount *= 2.7777777778E-07
+            amount *= 1.0E-24
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Terahertz" Then
-            amount *= 2.7777777778E-10
+            amount *= 1.0E-21
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Gigahertz" Then
-            amount *= 0.27777777778
+            amount *= 1.0E-18
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Megahertz" Then
-            ' Example: 2 × 6.2831852779 = 12.5663705558.
-            amount *= 6.2831852779
+            ' Example: 2 × 1.0E-15 = 2E-15.
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Kilohertz" Then
-            amount *= 0.10471975556
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Millihertz" Then
-            amount *= 0.0017453292501
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Microhertz" Then
-            amount *= 0.016666666666
+            amount *= 0.001
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Millichertz" Then
-            amount *= 0.00027777777778
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Centihertz" Then
-            amount *= 0.016666666666
+            amount *= 1.0E-07
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Nanohertz" And secondConv = "Decihertz" Then
-            amount *= 2.7777777778E-16
+            amount *= 1.0E-08
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' 0.016666666667 is about 1 / 59.999999999, the reciprocal of the Hertz-to-Microhertz factor.
-' Example: 120 Microhertz to Hertz gives 2.00000000004.
+' 1.0E-06 is 1 / 1.0E+06, the reciprocal of the Hertz-to-Microhertz factor.
+' Example: 120 Microhertz to Hertz gives 0.00012.
 Microhertz:
         If firstConv = "Microhertz" And secondConv = "Microhertz" Then
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Hertz" Then
-            amount *= 0.016666666667
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Radial" Then
-            amount *= 0.016666666667
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Radial/Second" Then
-            amount *= 21600
+            amount *= 6.2831853072E-06
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Radial/Minute" Then
-            amount *= 360.00000001
+            amount *= 0.00037699111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Angular Frequency" Then
-            amount *= 6.0000000001
+            amount *= 0.00036
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.6666666667E-11
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Revolutions per min." Then
-            amount *= 0.016666666667
+            amount *= 6.0E-05
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Petahertz" Then
-            amount *= 1.6666666667E-05
+            amount *= 1.0E-21
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Terahertz" Then
-            amount *= 1.6666666667E-08
+            amount *= 1.0E-18
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Gigahertz" Then
-            amount *= 16.666666667
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Megahertz" Then
-            amount *= 376.99111668
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Kilohertz" Then
-            amount *= 6.2831853335
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Millihertz" Then
-            amount *= 0.104719755
+            amount *= 0.001
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Nanohertz" Then
-            amount *= 60.000000001
+            amount *= 1000
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Millichertz" Then
-            amount *= 0.016666666667
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Centihertz" Then
-            ' Microhertz to Centihertz passes the amount through unchanged. The Centihertz section
-            ' does the same for the reverse pair.
+            ' Microhertz to Centihertz multiplies by 0.0001. The Centihertz section multiplies by
+            ' 10000 for the reverse pair.
+            amount *= 0.0001
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Microhertz" And secondConv = "Decihertz" Then
-            amount *= 1.6666666667E-14
+            amount *= 1.0E-05
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' This section repeats the Hertz section's factors target for target. Hertz, Radial and
-' Revolutions per min. targets pass the amount through unchanged.
+' This section repeats the Hertz section's factors target for target. Hertz and Radial
+' targets pass the amount through unchanged.
 Millichertz:
         If firstConv = "Millichertz" And secondConv = "Millichertz" Then
             output = FormatOutput(amount, "Millichertz", True)
@@ -1125,169 +1130,171 @@ Millichertz:
         ElseIf firstConv = "Millichertz" And secondConv = "Radial" Then
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Radial/Second" Then
-            amount *= 1.296E+06
+            amount *= 6.2831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Radial/Minute" Then
-            amount *= 21600
+            amount *= 376.99111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Angular Frequency" Then
             amount *= 360
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.0E-09
+            amount *= 1
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Revolutions per min." Then
+            amount *= 60
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Petahertz" Then
-            amount *= 0.001
+            amount *= 1.0E-15
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Terahertz" Then
-            amount *= 1.0E-06
+            amount *= 1.0E-12
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Gigahertz" Then
-            amount *= 1000
+            amount *= 1.0E-09
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Megahertz" Then
-            ' Example: 2 × 22619.467 = 45238.934.
-            amount *= 22619.467
+            ' Example: 2 × 1.0E-06 = 2E-06.
+            amount *= 1.0E-06
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Kilohertz" Then
-            amount *= 376.99112
+            amount *= 0.001
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Millihertz" Then
-            amount *= 6.2831853001
+            amount *= 1000
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Nanohertz" Then
-            amount *= 3600
+            amount *= 1.0E+09
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Microhertz" Then
-            amount *= 59.999999999
+            amount *= 1.0E+06
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Centihertz" Then
-            amount *= 59.999999999
+            amount *= 100
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Millichertz" And secondConv = "Decihertz" Then
-            amount *= 1.0E-12
+            amount *= 10
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' This section repeats the Microhertz section's factors target for target, apart from the
-' pass-through to Microhertz. Keep the two in step when a factor changes.
+' This section repeats the Microhertz section's factors times 10000 target for target, apart from
+' the Microhertz target. Keep the two in step when a factor changes.
 Centihertz:
         If firstConv = "Centihertz" And secondConv = "Centihertz" Then
             output = FormatOutput(amount, "Centihertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Hertz" Then
-            amount *= 0.016666666667
+            amount *= 0.01
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Radial" Then
-            amount *= 0.016666666667
+            amount *= 0.01
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Radial/Second" Then
-            ' Example: 0.5 × 21600 = 10800.
-            amount *= 21600
+            ' Example: 0.5 × 0.062831853072 = 0.031415926536.
+            amount *= 0.062831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Radial/Minute" Then
-            amount *= 360.00000001
+            amount *= 3.7699111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Angular Frequency" Then
-            amount *= 6.0000000001
+            amount *= 3.6
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Revolutions per sec." Then
-            amount *= 1.6666666667E-11
+            amount *= 0.01
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Revolutions per min." Then
-            amount *= 0.016666666667
+            amount *= 0.6
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Petahertz" Then
-            amount *= 1.6666666667E-05
+            amount *= 1.0E-17
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Terahertz" Then
-            amount *= 1.6666666667E-08
+            amount *= 1.0E-14
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Gigahertz" Then
-            amount *= 16.666666667
+            amount *= 1.0E-11
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Megahertz" Then
-            amount *= 376.99111668
+            amount *= 1.0E-08
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Kilohertz" Then
-            amount *= 6.2831853335
+            amount *= 1.0E-05
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Millihertz" Then
-            amount *= 0.104719755
+            amount *= 10
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Nanohertz" Then
-            amount *= 60.000000001
+            amount *= 1.0E+07
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Microhertz" Then
+            amount *= 10000
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Millichertz" Then
-            amount *= 0.016666666667
+            amount *= 0.01
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Centihertz" And secondConv = "Decihertz" Then
-            amount *= 1.6666666667E-14
+            amount *= 0.1
             output = FormatOutput(amount, "Decihertz", True)
         End If
         Return output
-' Factors here reach 1.296E+18, the largest in this function. Any amount above about 1.387E+290
+' Factors here reach 1.0E+08. Any amount above about 1.797E+300
 ' overflows to Infinity for that target, because Double.MaxValue is about 1.797E+308. Example: 2
-' to Hertz gives 2E+12.
+' to Hertz gives 0.2.
 Decihertz:
         If firstConv = "Decihertz" And secondConv = "Decihertz" Then
             output = FormatOutput(amount, "Decihertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Hertz" Then
-            ' 1.0E+12 and the 1.0E-12 in the Hertz section are reciprocal, so a round trip returns
+            ' 0.1 and the 10 in the Hertz section are reciprocal, so a round trip returns
             ' the starting amount.
-            amount *= 1.0E+12
+            amount *= 0.1
             output = FormatOutput(amount, "Hertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Radial" Then
-            amount *= 1.0E+12
+            amount *= 0.1
             output = FormatOutput(amount, "Radial", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Radial/Second" Then
-            amount *= 1.296E+18
+            amount *= 0.62831853072
             output = FormatOutput(amount, "Radial/Second", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Radial/Minute" Then
-            amount *= 2.16E+16
+            amount *= 37.699111843
             output = FormatOutput(amount, "Radial/Minute", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Angular Frequency" Then
-            amount *= 3.6E+14
+            amount *= 36
             output = FormatOutput(amount, "Angular Frequency", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Revolutions per sec." Then
-            ' Example: 0.004 × 1000 = 4.
-            amount *= 1000
+            ' Example: 40 × 0.1 = 4.
+            amount *= 0.1
             output = FormatOutput(amount, "Revolutions per sec.", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Revolutions per min." Then
-            amount *= 1.0E+12
+            amount *= 6
             output = FormatOutput(amount, "Revolutions per min.", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Petahertz" Then
-            amount *= 1.0E+09
+            amount *= 1.0E-16
             output = FormatOutput(amount, "Petahertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Terahertz" Then
-            amount *= 1.0E+06
+            amount *= 1.0E-13
             output = FormatOutput(amount, "Terahertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Gigahertz" Then
-            amount *= 1.0E+15
+            amount *= 1.0E-10
             output = FormatOutput(amount, "Gigahertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Megahertz" Then
-            amount *= 2.2619467E+16
+            amount *= 1.0E-07
             output = FormatOutput(amount, "Megahertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Kilohertz" Then
-            amount *= 3.7699112E+14
+            amount *= 0.0001
             output = FormatOutput(amount, "Kilohertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Millihertz" Then
-            amount *= 6.2831853001E+12
+            amount *= 100
             output = FormatOutput(amount, "Millihertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Nanohertz" Then
-            amount *= 3.6E+15
+            amount *= 1.0E+08
             output = FormatOutput(amount, "Nanohertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Microhertz" Then
-            amount *= 5.9999999999E+13
+            amount *= 100000
             output = FormatOutput(amount, "Microhertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Millichertz" Then
-            amount *= 1.0E+12
+            amount *= 0.1
             output = FormatOutput(amount, "Millichertz", True)
         ElseIf firstConv = "Decihertz" And secondConv = "Centihertz" Then
-            amount *= 5.9999999999E+13
+            amount *= 10
             output = FormatOutput(amount, "Centihertz", True)
         End If
         ' A target name with no matching ElseIf in this section, Angular Frequency being the only

@@ -54,10 +54,10 @@ Public NotInheritable Class Frequency
         ' used the same way in every block.
         Select Case fromUnit
             ' This block converts from ns(-1266297314), and each factor is the other unit's scale
-            ' relative to this one. The blocks for ns(-1266296984), ns(-1266297073) and
+            ' relative to this one. The blocks for ns(-1266296984), ns(-1266297051) and
             ' ns(-1266297269) use exactly the same factors, so these four units convert into one
-            ' another with the value unchanged. Example: 2 to ns(-1266296993) gives 2 × 1296000 =
-            ' 2592000.
+            ' another with the value unchanged. Example: 2 to ns(-1266296993) gives 2 × 6.2831853072 =
+            ' 12.5663706144.
             Case StringTable.ns(-1266297314)
                 If fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297314) Then
                     ' The value is returned as it is. CStr formats with the current culture and
@@ -67,53 +67,55 @@ Public NotInheritable Class Frequency
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296984) Then
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296993) Then
-                    ' 1296000 = 21600 × 60 = 360 × 3600. These are the same ratios that link
-                    ' ns(-1266297011), ns(-1266297039) and ns(-1266296993) in their own blocks.
-                    value = value * 1296000.0
+                    ' 6.2831853072 = 376.99111843 / 60 = 360 × 0.01745329252. These are the same
+                    ' ratios that link ns(-1266297011), ns(-1266297039) and ns(-1266296993) in their
+                    ' own blocks.
+                    value = value * 6.2831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21600
+                    value = value * 376.99111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297039) Then
                     value = value * 360
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297051) Then
-                    ' Example: 5 becomes 5E-09, which CStr prints in exponent form.
-                    value = value * 1.0E-9
+                    ' Example: 5 stays 5.
+                    value = value * 1
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297073) Then
+                    value = value * 60
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 0.001
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.0E-6
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1000
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22619.467
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376.99112
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6.2831853001
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59.999999999
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297269) Then
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59.999999999
+                    value = value * 100
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297314) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-12
+                    value = value * 10
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
             ' Every factor here equals the one for the same target in the ns(-1266297314) block,
@@ -124,174 +126,174 @@ Public NotInheritable Class Frequency
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297314) Then
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1296000.0
+                    value = value * 6.2831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21600
+                    value = value * 376.99111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297039) Then
                     value = value * 360
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.0E-9
+                    value = value * 1
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297073) Then
+                    value = value * 60
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 0.001
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.0E-6
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1000
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22619.467
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376.99112
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6.2831853001
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59.999999999
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297269) Then
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59.999999999
+                    value = value * 100
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296984) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-12
+                    value = value * 10
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
             ' These factors are the reciprocals of the ns(-1266297314) block's values, rounded to
-            ' about eleven significant digits, e.g. 1 / 1296000 ≈ 7.7160493827E-07. A round trip
-            ' through this unit may therefore not return the exact input. 1 × 7.7160493827E-07 ×
-            ' 1296000 comes to about 0.999999999998 rather than 1.
+            ' about eleven significant digits, e.g. 1 / 6.2831853072 ≈ 0.15915494309. A round trip
+            ' through this unit may therefore not return the exact input. 1 × 0.15915494309 ×
+            ' 6.2831853072 comes to about 0.99999999999134 rather than 1.
             Case StringTable.ns(-1266296993)
                 If fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296993) Then
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 7.7160493827E-07
+                    value = value * 0.15915494309
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 7.7160493827E-07
+                    value = value * 0.15915494309
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 0.016666666667
+                    value = value * 60
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 0.00027777777777
+                    value = value * 57.295779513
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 7.7160493827E-16
+                    value = value * 0.15915494309
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 7.7160493827E-07
+                    value = value * 9.5492965855
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 7.7160493827E-10
+                    value = value * 1.5915494309E-16
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 7.7160493827E-13
+                    value = value * 1.5915494309E-13
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 0.00077160493827
+                    value = value * 1.5915494309E-10
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 0.017453292438
+                    value = value * 1.5915494309E-07
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 0.00029088820988
+                    value = value * 0.00015915494309
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 4.8481368057E-06
+                    value = value * 159.15494309
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 0.0027777777777
+                    value = value * 159154943.09
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 4.6296296295E-05
+                    value = value * 159154.94309
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 7.7160493827E-07
+                    value = value * 0.15915494309
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 4.6296296295E-05
+                    value = value * 15.915494309
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296993) And toUnit = StringTable.ns(-1266297303) Then
-                    ' This is the smallest factor in the table. An input below about 3E-306 in
-                    ' magnitude gives a product that underflows to 0, so the result reads as 0
-                    ' plus the label and no exception is raised.
-                    value = value * 7.7160493827E-19
+                    ' This is ten times the factor to ns(-1266297314), because ns(-1266297303)
+                    ' is a tenth of that unit.
+                    value = value * 1.5915494309
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Converting from ns(-1266297011) is ×60 to ns(-1266296993) and about ÷60 to
-            ' ns(-1266297039). Because the factors are rounded, 90 to ns(-1266297039) gives 90 ×
-            ' 0.016666666666 = 1.49999999994, not exactly 1.5.
+            ' Converting from ns(-1266297011) is about ÷60 to ns(-1266296993) and about ×0.955 to
+            ' ns(-1266297039). Because the factors are rounded, 90 to ns(-1266296993) gives 90 ×
+            ' 0.016666666667 = 1.50000000003, not exactly 1.5.
             Case StringTable.ns(-1266297011)
                 If fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297011) Then
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 4.6296296296E-05
+                    value = value * 0.0026525823849
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 4.6296296296E-05
+                    value = value * 0.0026525823849
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 60
+                    value = value * 0.016666666667
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 0.016666666666
+                    value = value * 0.95492965855
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 4.6296296296E-14
+                    value = value * 0.0026525823849
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 4.6296296296E-05
+                    value = value * 0.15915494309
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 4.6296296296E-08
+                    value = value * 2.6525823849E-18
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 4.6296296296E-11
+                    value = value * 2.6525823849E-15
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 0.046296296296
+                    value = value * 2.6525823849E-12
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 1.0471975463
+                    value = value * 2.6525823849E-09
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 0.017453292593
+                    value = value * 2.6525823849E-06
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.00029088820834
+                    value = value * 2.6525823849
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 0.16666666666
+                    value = value * 2652582.3849
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 0.0027777777777
+                    value = value * 2652.5823849
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 4.6296296296E-05
+                    value = value * 0.0026525823849
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 0.0027777777777
+                    value = value * 0.26525823849
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297011) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 4.6296296296E-17
+                    value = value * 0.026525823849
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Converting from ns(-1266297039) is ×3600 to ns(-1266296993) and ×10 to
-            ' ns(-1266297223). Example: 3 to ns(-1266296993) gives 10800.
+            ' Converting from ns(-1266297039) is ×0.01745329252 to ns(-1266296993) and
+            ' ×2777777.7778 to ns(-1266297223). Example: 3 to ns(-1266296993) gives 0.05235987756.
             Case StringTable.ns(-1266297039)
                 If fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297039) Then
                     Return CStr(value) + StringTable.ns(-1266297147)
@@ -302,620 +304,624 @@ Public NotInheritable Class Frequency
                     value = value * 0.0027777777778
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 3600
+                    value = value * 0.01745329252
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 60.000000001
+                    value = value * 1.0471975512
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 2.7777777778E-12
+                    value = value * 0.0027777777778
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.0027777777778
+                    value = value * 0.16666666667
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 2.7777777778E-06
+                    value = value * 2.7777777778E-18
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 2.7777777778E-09
+                    value = value * 2.7777777778E-15
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 2.7777777778
+                    value = value * 2.7777777778E-12
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 62.831852779
+                    value = value * 2.7777777778E-09
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 1.0471975556
+                    value = value * 2.7777777778E-06
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.017453292501
+                    value = value * 2.7777777778
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 10
+                    value = value * 2777777.7778
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 0.16666666666
+                    value = value * 2777.7777778
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297269) Then
                     value = value * 0.0027777777778
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 0.16666666666
+                    value = value * 0.27777777778
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297039) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 2.7777777778E-15
+                    value = value * 0.027777777778
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Factors from ns(-1266297051) are the base-group factors scaled by 1E+9. To the four
-            ' base keys the factor is 1E+9, the reverse of their 1E-9. Example: 2 to
-            ' ns(-1266296993) gives 2 × 1.296E+15 = 2.592E+15.
+            ' Factors from ns(-1266297051) are the base-group factors unscaled. To the four
+            ' base keys the factor is 1, as is theirs to it. Example: 2 to
+            ' ns(-1266296993) gives 2 × 6.2831853072 = 12.5663706144.
             Case StringTable.ns(-1266297051)
                 If fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297051) Then
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 1000000000.0
+                    value = value * 1
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 1000000000.0
+                    value = value * 1
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1.296E+15
+                    value = value * 6.2831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 2.16E+13
+                    value = value * 376.99111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 360000000000.0
+                    value = value * 360
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 1000000000.0
+                    value = value * 60
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 1000000.0
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1000
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1000000000000.0
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 2.2619467E+13
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376991120000.0
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6283185300.1
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600000000000.0
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59999999999.0
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 1000000000.0
+                    value = value * 1
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59999999999.0
+                    value = value * 100
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297051) And toUnit = StringTable.ns(-1266297303) Then
-                    ' This factor is the reverse of the ×1000 used from ns(-1266297303) back to
+                    ' This factor is the reverse of the ×0.1 used from ns(-1266297303) back to
                     ' ns(-1266297051).
-                    value = value * 0.001
+                    value = value * 10
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Same factors as the ns(-1266297314) block, so conversion to any of the four
-            ' base-group keys copies the value.
+            ' Same factors as the ns(-1266297314) block ÷ 60, so conversion to any of the four
+            ' base-group keys gives about a 60th of the value.
             Case StringTable.ns(-1266297073)
                 If fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297073) Then
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297314) Then
+                    value = value * 0.016666666667
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296984) Then
+                    value = value * 0.016666666667
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1296000.0
+                    value = value * 0.10471975512
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21600
+                    value = value * 6.2831853072
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 360
+                    value = value * 6
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.0E-9
+                    value = value * 0.016666666667
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 0.001
+                    value = value * 1.6666666667E-17
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.0E-6
+                    value = value * 1.6666666667E-14
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1000
+                    value = value * 1.6666666667E-11
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22619.467
+                    value = value * 1.6666666667E-08
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376.99112
+                    value = value * 1.6666666667E-05
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6.2831853001
+                    value = value * 16.666666667
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600
+                    value = value * 16666666.667
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59.999999999
+                    value = value * 16666.666667
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297269) Then
+                    value = value * 0.016666666667
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59.999999999
+                    value = value * 1.6666666667
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297073) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-12
+                    value = value * 0.16666666667
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' ns(-1266296836) sits at 1000× the base group. Every factor here is the base block's
-            ' factor times 1000, e.g. 1296000 × 1000 = 1296000000.
+            ' ns(-1266296836) sits at 1E+15× the base group. Every factor here is the base block's
+            ' factor times 1E+15, e.g. 6.2831853072 × 1E+15 = 6.2831853072E+15.
             Case StringTable.ns(-1266296836)
                 If fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296836) Then
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 1000
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 1000
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1296000000.0
+                    value = value * 6.2831853072E+15
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21600000.0
+                    value = value * 3.7699111843E+17
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 360000
+                    value = value * 3.6E+17
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.0E-6
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 1000
+                    value = value * 6.0E+16
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 0.001
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296888) Then
                     value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22619467.0
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376991.12
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6283.1853001
+                    value = value * 1.0E+18
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600000.0
+                    value = value * 1.0E+24
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59999.999999
+                    value = value * 1.0E+21
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 1000
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59999.999999
+                    value = value * 1.0E+17
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296836) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-9
+                    value = value * 1.0E+16
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' ns(-1266296858) sits at 1E+6× the base group. Example: 3 to ns(-1266296836) gives
-            ' 3000.
+            ' ns(-1266296858) sits at 1E+12× the base group. Example: 3 to ns(-1266296836) gives
+            ' 0.003.
             Case StringTable.ns(-1266296858)
                 If fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296858) Then
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 1000000.0
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 1000000.0
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1296000000000.0
+                    value = value * 6283185307200.0
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21600000000.0
+                    value = value * 376991118430000.0
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 360000000.0
+                    value = value * 360000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 0.001
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 1000000.0
+                    value = value * 60000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 1000
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1000000000.0
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22619467000.0
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376991120.0
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6283185.3001
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600000000.0
+                    value = value * 1.0E+21
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59999999.999
+                    value = value * 1.0E+18
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 1000000.0
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59999999.999
+                    value = value * 100000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296858) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-6
+                    value = value * 10000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' ns(-1266296888) sits at 0.001× the base group. Example: 500 to ns(-1266296993) gives
-            ' 500 × 1296 = 648000.
+            ' ns(-1266296888) sits at 1E+9× the base group. Example: 500 to ns(-1266296993) gives
+            ' 500 × 6283185307.2 = 3141592653600.
             Case StringTable.ns(-1266296888)
                 If fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296888) Then
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 0.001
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 0.001
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1296
+                    value = value * 6283185307.2
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21.6
+                    value = value * 376991118430.0
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 0.36
+                    value = value * 360000000000.0
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.0E-12
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.001
+                    value = value * 60000000000.0
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296836) Then
                     value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.0E-9
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22.619467
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 0.37699112
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.0062831853001
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3.6
+                    value = value * 1.0E+18
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 0.059999999999
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 0.001
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 0.059999999999
+                    value = value * 100000000000.0
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296888) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-15
+                    value = value * 10000000000.0
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
             ' Factors from ns(-1266296909) are roughly reciprocals of its entries in other blocks,
-            ' e.g. 4.4209706621E-05 ≈ 1 / 22619.467. Round trips therefore differ from the input
+            ' e.g. 6283185.3072 ≈ 1 / 1.5915494309E-07. Round trips therefore differ from the input
             ' in the last digits.
             Case StringTable.ns(-1266296909)
                 If fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296909) Then
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 4.4209706621E-05
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 4.4209706621E-05
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 57.295779781
+                    value = value * 6283185.3072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 0.95492966302
+                    value = value * 376991118.43
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 0.015915494383
+                    value = value * 360000000.0
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 4.4209706621E-14
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 4.4209706621E-05
+                    value = value * 60000000.0
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 4.4209706621E-08
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 4.4209706621E-11
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 0.044209706621
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 0.016666666814
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.00027777777876
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 0.15915494383
+                    value = value * 1.0E+15
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 0.0026525823972
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 4.4209706621E-05
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 0.0026525823972
+                    value = value * 100000000.0
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296909) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 4.4209706621E-17
+                    value = value * 10000000.0
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Factors from ns(-1266296927) follow the same pattern: 0.0026525823738 ≈ 1 /
-            ' 376.99112. The step to ns(-1266296909) is about ×60, matching 22619.467 / 376.99112.
+            ' Factors from ns(-1266296927) follow the same pattern: 6283.1853072 ≈ 1 /
+            ' 0.00015915494309. The step to ns(-1266296909) is ×0.001, matching 1.0E-6 / 0.001.
             Case StringTable.ns(-1266296927)
                 If fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296927) Then
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 0.0026525823738
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 0.0026525823738
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 3437.7467565
+                    value = value * 6283.1853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 57.295779274
+                    value = value * 376991.11843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 0.95492965456
+                    value = value * 360000
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 2.6525823738E-12
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.0026525823738
+                    value = value * 60000
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 2.6525823738E-06
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 2.6525823738E-09
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 2.6525823738
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 59.999999469
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.016666666578
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 9.5492965456
+                    value = value * 1000000000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 0.15915494242
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 0.0026525823738
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 0.15915494242
+                    value = value * 100000
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296927) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 2.6525823738E-15
+                    value = value * 10000
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Factors from ns(-1266296939) start from 0.15915494327 ≈ 1 / 6.2831853001 to the base
+            ' Factors from ns(-1266296939) start from 0.001 to the base
             ' group. The other factors here are that value scaled by the base block's factors,
-            ' e.g. 0.15915494327 × 1000 = 159.15494327.
+            ' e.g. 0.001 × 6.2831853072 = 0.0062831853072.
             Case StringTable.ns(-1266296939)
                 If fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296939) Then
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 0.15915494327
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 0.15915494327
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 206264.80648
+                    value = value * 0.0062831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 3437.7467747
+                    value = value * 0.37699111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 57.295779577
+                    value = value * 0.36
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.5915494327E-10
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.15915494327
+                    value = value * 0.06
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 0.00015915494327
+                    value = value * 1.0E-18
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.5915494327E-07
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 159.15494327
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 3599.9999872
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 60.000000317
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 572.95779577
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 9.549296596
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 0.15915494327
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 9.549296596
+                    value = value * 0.1
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266296939) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.5915494327E-13
+                    value = value * 0.01
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' ns(-1266297223) sits at 3600× the base group, so the factor to those keys is 1/3600.
-            ' The 0.1 to ns(-1266297039) reverses the ×10 in that block.
+            ' ns(-1266297223) sits at 1E-9× the base group, so the factor to those keys is 1E-9.
+            ' The 3.6E-07 to ns(-1266297039) reverses the ×2777777.7778 in that block.
             Case StringTable.ns(-1266297223)
                 If fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297223) Then
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 0.00027777777778
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 0.00027777777778
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 360
+                    value = value * 6.2831853072E-09
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 6.0000000001
+                    value = value * 3.7699111843E-07
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 0.1
+                    value = value * 3.6E-07
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 2.7777777778E-13
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.00027777777778
+                    value = value * 6.0E-08
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 2.7777777778E-07
+                    value = value * 1.0E-24
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 2.7777777778E-10
+                    value = value * 1.0E-21
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 0.27777777778
+                    value = value * 1.0E-18
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 6.2831852779
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 0.10471975556
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.0017453292501
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 0.016666666666
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 0.00027777777778
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 0.016666666666
+                    value = value * 1.0E-7
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297223) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 2.7777777778E-16
+                    value = value * 1.0E-8
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' This block has the same factors as the ns(-1266297293) block, so these two units
-            ' convert into each other with the value unchanged.
+            ' This block has the ns(-1266297293) block's factors × 0.0001, so these two units
+            ' convert into each other by a factor of 10000.
             Case StringTable.ns(-1266297245)
                 If fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297245) Then
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 0.016666666667
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 0.016666666667
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 21600
+                    value = value * 6.2831853072E-06
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 360.00000001
+                    value = value * 0.00037699111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 6.0000000001
+                    value = value * 0.00036
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.6666666667E-11
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.016666666667
+                    value = value * 6.0E-05
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 1.6666666667E-05
+                    value = value * 1.0E-21
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.6666666667E-08
+                    value = value * 1.0E-18
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 16.666666667
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 376.99111668
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 6.2831853335
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.104719755
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 60.000000001
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 0.016666666667
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297293) Then
+                    value = value * 0.0001
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297245) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.6666666667E-14
+                    value = value * 1.0E-5
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
             ' Same factors as the ns(-1266297314) block.
@@ -927,161 +933,163 @@ Public NotInheritable Class Frequency
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296984) Then
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1296000.0
+                    value = value * 6.2831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 21600
+                    value = value * 376.99111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297039) Then
                     value = value * 360
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.0E-9
+                    value = value * 1
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297073) Then
+                    value = value * 60
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 0.001
+                    value = value * 1.0E-15
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.0E-6
+                    value = value * 1.0E-12
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1000
+                    value = value * 1.0E-9
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 22619.467
+                    value = value * 1.0E-6
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376.99112
+                    value = value * 0.001
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6.2831853001
+                    value = value * 1000
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3600
+                    value = value * 1000000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59.999999999
+                    value = value * 1000000.0
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59.999999999
+                    value = value * 100
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297269) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.0E-12
+                    value = value * 10
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' Same factors as the ns(-1266297245) block.
+            ' Same factors as the ns(-1266297245) block × 10000.
             Case StringTable.ns(-1266297293)
                 If fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297293) Then
                     Return CStr(value) + StringTable.ns(-1266297366)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 0.016666666667
+                    value = value * 0.01
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 0.016666666667
+                    value = value * 0.01
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 21600
+                    value = value * 0.062831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 360.00000001
+                    value = value * 3.7699111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 6.0000000001
+                    value = value * 3.6
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1.6666666667E-11
+                    value = value * 0.01
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 0.016666666667
+                    value = value * 0.6
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 1.6666666667E-05
+                    value = value * 1.0E-17
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1.6666666667E-08
+                    value = value * 1.0E-14
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 16.666666667
+                    value = value * 1.0E-11
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 376.99111668
+                    value = value * 1.0E-8
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 6.2831853335
+                    value = value * 1.0E-5
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 0.104719755
+                    value = value * 10
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 60.000000001
+                    value = value * 10000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297245) Then
+                    value = value * 10000
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 0.016666666667
+                    value = value * 0.01
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297293) And toUnit = StringTable.ns(-1266297303) Then
-                    value = value * 1.6666666667E-14
+                    value = value * 0.1
                     Return CStr(value) + StringTable.ns(-1266297375)
                 End If
-            ' ns(-1266297303) holds the largest factors in the table, with 1.296E+18 to
-            ' ns(-1266296993). Double multiplication does not throw on overflow. An input above
-            ' about 1.4E+290 gives infinity, which CStr prints with the culture's infinity symbol.
+            ' ns(-1266297303) has factors up to 1.0E+8, to
+            ' ns(-1266297223). Double multiplication does not throw on overflow. An input above
+            ' about 1.8E+300 gives infinity, which CStr prints with the culture's infinity symbol.
             Case StringTable.ns(-1266297303)
                 If fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297303) Then
                     Return CStr(value) + StringTable.ns(-1266297375)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297314) Then
-                    value = value * 1000000000000.0
+                    value = value * 0.1
                     Return CStr(value) + StringTable.ns(-1266297335)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296984) Then
-                    value = value * 1000000000000.0
+                    value = value * 0.1
                     Return CStr(value) + StringTable.ns(-1266297095)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296993) Then
-                    value = value * 1.296E+18
+                    value = value * 0.62831853072
                     Return CStr(value) + StringTable.ns(-1266297107)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297011) Then
-                    value = value * 2.16E+16
+                    value = value * 37.699111843
                     Return CStr(value) + StringTable.ns(-1266297136)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297039) Then
-                    value = value * 360000000000000.0
+                    value = value * 36
                     Return CStr(value) + StringTable.ns(-1266297147)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297051) Then
-                    value = value * 1000
+                    value = value * 0.1
                     Return CStr(value) + StringTable.ns(-1266297170)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297073) Then
-                    value = value * 1000000000000.0
+                    value = value * 6
                     Return CStr(value) + StringTable.ns(-1266297179)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296836) Then
-                    value = value * 1000000000.0
+                    value = value * 1.0E-16
                     Return CStr(value) + StringTable.ns(-1266297197)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296858) Then
-                    value = value * 1000000.0
+                    value = value * 1.0E-13
                     Return CStr(value) + StringTable.ns(-1266297202)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296888) Then
-                    value = value * 1.0E+15
+                    value = value * 1.0E-10
                     Return CStr(value) + StringTable.ns(-1266297211)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296909) Then
-                    value = value * 2.2619467E+16
+                    value = value * 1.0E-7
                     Return CStr(value) + StringTable.ns(-1266297488)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296927) Then
-                    value = value * 376991120000000.0
+                    value = value * 0.0001
                     Return CStr(value) + StringTable.ns(-1266297497)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266296939) Then
-                    value = value * 6283185300100.0
+                    value = value * 100
                     Return CStr(value) + StringTable.ns(-1266297528)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297223) Then
-                    value = value * 3.6E+15
+                    value = value * 100000000.0
                     Return CStr(value) + StringTable.ns(-1266297539)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297245) Then
-                    value = value * 59999999999000.0
+                    value = value * 100000
                     Return CStr(value) + StringTable.ns(-1266297564)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297269) Then
-                    value = value * 1000000000000.0
+                    value = value * 0.1
                     Return CStr(value) + StringTable.ns(-1266297587)
                 ElseIf fromUnit = StringTable.ns(-1266297303) And toUnit = StringTable.ns(-1266297293) Then
-                    value = value * 59999999999000.0
+                    value = value * 10
                     Return CStr(value) + StringTable.ns(-1266297366)
                 End If
         End Select
