@@ -105,7 +105,8 @@ Public Class FuelConsumption
     ''' <summary>
     ''' Converts amount from the unit named by firstConv to the one named by secondConv. It returns
     ''' the formatted text from FormatOutput, or an empty string when the pair is not recognised.
-    ''' Every non-identity result is amount times one fixed factor, with no offset. amount is ByVal,
+    ''' Every non-identity result is amount times one fixed factor, or that factor divided by amount
+    ''' between consumption and economy units, with no offset. amount is ByVal,
     ''' so the scaling inside never reaches the caller's variable.
     ''' </summary>
     Public Shared Function Convert(ByVal amount As Double, ByVal firstConv As String, ByVal secondConv As String) As String
@@ -150,29 +151,29 @@ L1:
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Miles/Gallon (US)") Then
             'Litres per 100 km -> Miles per Gallon (US)
-            amount *= 235.2145833
+            amount = 235.2145833 / amount
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Km/Gallon (US)") Then
             'Litres per 100 km -> Km per Gallon (US)
-            amount *= 378.5411784
+            amount = 378.5411784 / amount
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Miles/Gallon (UK)") Then
             'Litres per 100 km -> Miles per Gallon (UK)
-            amount *= 282.4809363
+            amount = 282.4809363 / amount
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Km/Gallon (UK)") Then
             'Litres per 100 km -> Km per Gallon (UK)
-            amount *= 454.609
+            amount = 454.609 / amount
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Miles/Litre") Then
             'Litres per 100 km -> Miles per Litre
-            amount *= 62.1371192
+            amount = 62.1371192 / amount
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Km/Litre") Then
             'Litres per 100 km -> Km per Litre
-            amount *= 100
-            ' The multiplier is applied to the caller's number as given. No zero or negative check
-            ' is made before scaling.
+            amount = 100 / amount
+            ' The factor is divided by the caller's number as given. No zero or negative check
+            ' is made before dividing.
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Litres/100 km" And secondConv = "Gallons (US)/100 miles") Then
             'Litres per 100 km -> Gallons (US) per 100 miles
@@ -209,7 +210,7 @@ L2:
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Litres/100 km") Then
             'Miles/Gallon (US) -> Litres per 100 km
-            amount *= 235.2145833
+            amount = 235.2145833 / amount
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Km/Gallon (US)") Then
             'Miles/Gallon (US) -> Km/Gallon (US)
@@ -240,23 +241,23 @@ L2:
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Gallons (US)/100 miles") Then
             'Miles/Gallon (US) -> Gallons (US) per 100 miles
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 mi", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Gallons (US)/100 km") Then
             'Miles/Gallon (US) -> Gallons (US) per 100 km
-            amount *= 62.1371192
+            amount = 62.1371192 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 km", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Gallons (UK)/100 miles") Then
             'Miles/Gallon (US) -> Gallons (UK) per 100 miles
-            amount *= 83.2674185
+            amount = 83.2674185 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 mi", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Gallons (UK)/100 km") Then
             'Miles/Gallon (US) -> Gallons (UK) per 100 km
-            amount *= 51.7399751
+            amount = 51.7399751 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 km", True)
         ElseIf (firstConv = "Miles/Gallon (US)" And secondConv = "Litres/100 miles") Then
             'Miles/Gallon (US) -> Litres per 100 miles
-            amount *= 378.5411784
+            amount = 378.5411784 / amount
             symbol = FormatOutput(amount, "L/100 mi", True)
         End If
         ' An unknown secondConv in this block also ends here with an empty result.
@@ -268,7 +269,7 @@ L3:
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Litres/100 km") Then
             'Km/Gallon (US) -> Litres per 100 km
-            amount *= 378.5411784
+            amount = 378.5411784 / amount
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Miles/Gallon (US)") Then
             'Km/Gallon (US) -> Miles per Gallon (US)
@@ -293,23 +294,23 @@ L3:
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Gallons (US)/100 miles") Then
             'Km/Gallon (US) -> Gallons (US) per 100 miles
-            amount *= 160.9344
+            amount = 160.9344 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 mi", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Gallons (US)/100 km") Then
             'Km/Gallon (US) -> Gallons (US) per 100 km
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 km", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Gallons (UK)/100 miles") Then
             'Km/Gallon (US) -> Gallons (UK) per 100 miles
-            amount *= 134.0059203
+            amount = 134.0059203 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 mi", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Gallons (UK)/100 km") Then
             'Km/Gallon (US) -> Gallons (UK) per 100 km
-            amount *= 83.2674185
+            amount = 83.2674185 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 km", True)
         ElseIf (firstConv = "Km/Gallon (US)" And secondConv = "Litres/100 miles") Then
             'Km/Gallon (US) -> Litres per 100 miles
-            amount *= 609.2029742
+            amount = 609.2029742 / amount
             symbol = FormatOutput(amount, "L/100 mi", True)
         End If
         Return symbol
@@ -320,7 +321,7 @@ L4:
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Litres/100 km") Then
             'Miles/Gallon (UK) -> Litres per 100 km
-            amount *= 282.4809363
+            amount = 282.4809363 / amount
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Miles/Gallon (US)") Then
             'Miles/Gallon (UK) -> Miles per Gallon (US)
@@ -344,23 +345,23 @@ L4:
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Gallons (US)/100 miles") Then
             'Miles/Gallon (UK) -> Gallons (US) per 100 miles
-            amount *= 120.0949926
+            amount = 120.0949926 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 mi", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Gallons (US)/100 km") Then
             'Miles/Gallon (UK) -> Gallons (US) per 100 km
-            amount *= 74.6235687
+            amount = 74.6235687 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 km", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Gallons (UK)/100 miles") Then
             'Miles/Gallon (UK) -> Gallons (UK) per 100 miles
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 mi", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Gallons (UK)/100 km") Then
             'Miles/Gallon (UK) -> Gallons (UK) per 100 km
-            amount *= 62.1371192
+            amount = 62.1371192 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 km", True)
         ElseIf (firstConv = "Miles/Gallon (UK)" And secondConv = "Litres/100 miles") Then
             'Miles/Gallon (UK) -> Litres per 100 miles
-            amount *= 454.609
+            amount = 454.609 / amount
             symbol = FormatOutput(amount, "L/100 mi", True)
         End If
         Return symbol
@@ -371,7 +372,7 @@ L5:
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Litres/100 km") Then
             'Km/Gallon (UK) -> Litres per 100 km
-            amount *= 454.609
+            amount = 454.609 / amount
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Miles/Gallon (US)") Then
             'Km/Gallon (UK) -> Miles per Gallon (US)
@@ -395,23 +396,23 @@ L5:
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Gallons (US)/100 miles") Then
             'Km/Gallon (UK) -> Gallons (US) per 100 miles
-            amount *= 193.2741557
+            amount = 193.2741557 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 mi", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Gallons (US)/100 km") Then
             'Km/Gallon (UK) -> Gallons (US) per 100 km
-            amount *= 120.0949926
+            amount = 120.0949926 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 km", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Gallons (UK)/100 miles") Then
             'Km/Gallon (UK) -> Gallons (UK) per 100 miles
-            amount *= 160.9344
+            amount = 160.9344 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 mi", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Gallons (UK)/100 km") Then
             'Km/Gallon (UK) -> Gallons (UK) per 100 km
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 km", True)
         ElseIf (firstConv = "Km/Gallon (UK)" And secondConv = "Litres/100 miles") Then
             'Km/Gallon (UK) -> Litres per 100 miles
-            amount *= 731.6222665
+            amount = 731.6222665 / amount
             symbol = FormatOutput(amount, "L/100 mi", True)
         End If
         Return symbol
@@ -422,7 +423,7 @@ L6:
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Litres/100 km") Then
             'Miles/Litre -> Litres per 100 km
-            amount *= 62.1371192
+            amount = 62.1371192 / amount
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Miles/Gallon (US)") Then
             'Miles/Litre -> Miles per Gallon (US)
@@ -448,23 +449,23 @@ L6:
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Gallons (US)/100 miles") Then
             'Miles/Litre -> Gallons (US) per 100 miles
-            amount *= 26.4172052
+            amount = 26.4172052 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 mi", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Gallons (US)/100 km") Then
             'Miles/Litre -> Gallons (US) per 100 km
-            amount *= 16.4148903
+            amount = 16.4148903 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 km", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Gallons (UK)/100 miles") Then
             'Miles/Litre -> Gallons (UK) per 100 miles
-            amount *= 21.9969248
+            amount = 21.9969248 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 mi", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Gallons (UK)/100 km") Then
             'Miles/Litre -> Gallons (UK) per 100 km
-            amount *= 13.6682554
+            amount = 13.6682554 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 km", True)
         ElseIf (firstConv = "Miles/Litre" And secondConv = "Litres/100 miles") Then
             'Miles/Litre -> Litres per 100 miles
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "L/100 mi", True)
         End If
         Return symbol
@@ -475,7 +476,7 @@ L7:
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Litres/100 km") Then
             'Km/Litre -> Litres per 100 km
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Miles/Gallon (US)") Then
             'Km/Litre -> Miles per Gallon (US)
@@ -500,23 +501,23 @@ L7:
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Gallons (US)/100 miles") Then
             'Km/Litre -> Gallons (US) per 100 miles
-            amount *= 42.5143707
+            amount = 42.5143707 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 mi", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Gallons (US)/100 km") Then
             'Km/Litre -> Gallons (US) per 100 km
-            amount *= 26.4172052
+            amount = 26.4172052 / amount
             symbol = FormatOutput(amount, "Gal (US)/100 km", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Gallons (UK)/100 miles") Then
             'Km/Litre -> Gallons (UK) per 100 miles
-            amount *= 35.400619
+            amount = 35.400619 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 mi", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Gallons (UK)/100 km") Then
             'Km/Litre -> Gallons (UK) per 100 km
-            amount *= 21.9969248
+            amount = 21.9969248 / amount
             symbol = FormatOutput(amount, "Gal (UK)/100 km", True)
         ElseIf (firstConv = "Km/Litre" And secondConv = "Litres/100 miles") Then
             'Km/Litre -> Litres per 100 miles
-            amount *= 160.9344
+            amount = 160.9344 / amount
             symbol = FormatOutput(amount, "L/100 mi", True)
         End If
         Return symbol
@@ -531,27 +532,27 @@ L8:
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Miles/Gallon (US)") Then
             'Gallons (US)/100 miles -> Miles per Gallon (US)
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Km/Gallon (US)") Then
             'Gallons (US)/100 miles -> Km per Gallon (US)
-            amount *= 160.9344
+            amount = 160.9344 / amount
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Miles/Gallon (UK)") Then
             'Gallons (US)/100 miles -> Miles per Gallon (UK)
-            amount *= 120.0949926
+            amount = 120.0949926 / amount
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Km/Gallon (UK)") Then
             'Gallons (US)/100 miles -> Km per Gallon (UK)
-            amount *= 193.2741557
+            amount = 193.2741557 / amount
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Miles/Litre") Then
             'Gallons (US)/100 miles -> Miles per Litre
-            amount *= 26.4172052
+            amount = 26.4172052 / amount
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Km/Litre") Then
             'Gallons (US)/100 miles -> Km per Litre
-            amount *= 42.5143707
+            amount = 42.5143707 / amount
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Gallons (US)/100 miles" And secondConv = "Gallons (US)/100 km") Then
             'Gallons (US)/100 miles -> Gallons (US) per 100 km
@@ -587,27 +588,27 @@ L9:
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Miles/Gallon (US)") Then
             'Gallons (US)/100 km -> Miles per Gallon (US)
-            amount *= 62.1371192
+            amount = 62.1371192 / amount
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Km/Gallon (US)") Then
             'Gallons (US)/100 km -> Km per Gallon (US)
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Miles/Gallon (UK)") Then
             'Gallons (US)/100 km -> Miles per Gallon (UK)
-            amount *= 74.6235687
+            amount = 74.6235687 / amount
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Km/Gallon (UK)") Then
             'Gallons (US)/100 km -> Km per Gallon (UK)
-            amount *= 120.0949926
+            amount = 120.0949926 / amount
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Miles/Litre") Then
             'Gallons (US)/100 km -> Miles per Litre
-            amount *= 16.4148903
+            amount = 16.4148903 / amount
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Km/Litre") Then
             'Gallons (US)/100 km -> Km per Litre
-            amount *= 26.4172052
+            amount = 26.4172052 / amount
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Gallons (US)/100 km" And secondConv = "Gallons (US)/100 miles") Then
             'Gallons (US)/100 km -> Gallons (US) per 100 miles
@@ -640,27 +641,27 @@ L10:
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Miles/Gallon (US)") Then
             'Gallons (UK)/100 miles -> Miles per Gallon (US)
-            amount *= 83.2674185
+            amount = 83.2674185 / amount
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Km/Gallon (US)") Then
             'Gallons (UK)/100 miles -> Km per Gallon (US)
-            amount *= 134.0059203
+            amount = 134.0059203 / amount
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Miles/Gallon (UK)") Then
             'Gallons (UK)/100 miles -> Miles per Gallon (UK)
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Km/Gallon (UK)") Then
             'Gallons (UK)/100 miles -> Km per Gallon (UK)
-            amount *= 160.9344
+            amount = 160.9344 / amount
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Miles/Litre") Then
             'Gallons (UK)/100 miles -> Miles per Litre
-            amount *= 21.9969248
+            amount = 21.9969248 / amount
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Km/Litre") Then
             'Gallons (UK)/100 miles -> Km per Litre
-            amount *= 35.400619
+            amount = 35.400619 / amount
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Gallons (UK)/100 miles" And secondConv = "Gallons (US)/100 miles") Then
             'Gallons (UK)/100 miles -> Gallons (US) per 100 miles
@@ -692,27 +693,27 @@ L11:
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Miles/Gallon (US)") Then
             'Gallons (UK)/100 km -> Miles per Gallon (US)
-            amount *= 51.7399751
+            amount = 51.7399751 / amount
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Km/Gallon (US)") Then
             'Gallons (UK)/100 km -> Km per Gallon (US)
-            amount *= 83.2674185
+            amount = 83.2674185 / amount
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Miles/Gallon (UK)") Then
             'Gallons (UK)/100 km -> Miles per Gallon (UK)
-            amount *= 62.1371192
+            amount = 62.1371192 / amount
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Km/Gallon (UK)") Then
             'Gallons (UK)/100 km -> Km per Gallon (UK)
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Miles/Litre") Then
             'Gallons (UK)/100 km -> Miles per Litre
-            amount *= 13.6682554
+            amount = 13.6682554 / amount
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Km/Litre") Then
             'Gallons (UK)/100 km -> Km per Litre
-            amount *= 21.9969248
+            amount = 21.9969248 / amount
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Gallons (UK)/100 km" And secondConv = "Gallons (US)/100 miles") Then
             'Gallons (UK)/100 km -> Gallons (US) per 100 miles
@@ -745,27 +746,27 @@ L12:
             symbol = FormatOutput(amount, "L/100 km", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Miles/Gallon (US)") Then
             'Litres per 100 miles -> Miles per Gallon (US)
-            amount *= 378.5411784
+            amount = 378.5411784 / amount
             symbol = FormatOutput(amount, "Mi/Gal (US)", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Km/Gallon (US)") Then
             'Litres per 100 miles -> Km per Gallon (US)
-            amount *= 609.2029742
+            amount = 609.2029742 / amount
             symbol = FormatOutput(amount, "Km/Gal (US)", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Miles/Gallon (UK)") Then
             'Litres per 100 miles -> Miles per Gallon (UK)
-            amount *= 454.609
+            amount = 454.609 / amount
             symbol = FormatOutput(amount, "Mi/Gal (UK)", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Km/Gallon (UK)") Then
             'Litres per 100 miles -> Km per Gallon (UK)
-            amount *= 731.6222665
+            amount = 731.6222665 / amount
             symbol = FormatOutput(amount, "Km/Gal (UK)", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Miles/Litre") Then
             'Litres per 100 miles -> Miles per Litre
-            amount *= 100
+            amount = 100 / amount
             symbol = FormatOutput(amount, "Mi/L", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Km/Litre") Then
             'Litres per 100 miles -> Km per Litre
-            amount *= 160.9344
+            amount = 160.9344 / amount
             symbol = FormatOutput(amount, "Km/L", True)
         ElseIf (firstConv = "Litres/100 miles" And secondConv = "Gallons (US)/100 miles") Then
             'Litres per 100 miles -> Gallons (US) per 100 miles

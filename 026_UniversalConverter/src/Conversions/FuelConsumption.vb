@@ -53,14 +53,14 @@ Namespace Conversions
             End If
             If ConvertFrom = ConvList.MPG_UK And ConvertTo = ConvList.L_100KM Then
                 ' Economy and consumption are reciprocal, so the same constant divides in both
-                ' directions. For example, 30 gives 235.2145833 / 30 = about 7.84 l/100km, and
-                ' 7.84 gives back about 30. A zero input gives Infinity from Double division
+                ' directions. For example, 30 gives 282.4809363 / 30 = about 9.42 l/100km, and
+                ' 9.42 gives back about 30. A zero input gives Infinity from Double division
                 ' instead of an exception.
-                Vallocal = 235.2145833 / Vallocal
+                Vallocal = 282.4809363 / Vallocal
                 Return Vallocal & " l/100km"
             End If
             If ConvertFrom = ConvList.MPG_UK And ConvertTo = ConvList.MPG_US Then
-                Vallocal = 282.4809363 / Vallocal
+                Vallocal *= 0.8326742
                 Return Vallocal & " MPG"
             End If
 
@@ -69,11 +69,11 @@ L100KM:
                 Return Vallocal & " l/100km"
             End If
             If ConvertFrom = ConvList.L_100KM And ConvertTo = ConvList.MPG_UK Then
-                Vallocal = 235.2145833 / Vallocal
+                Vallocal = 282.4809363 / Vallocal
                 Return Vallocal & "l"
             End If
             If ConvertFrom = ConvList.L_100KM And ConvertTo = ConvList.MPG_US Then
-                Vallocal *= 1.2009499
+                Vallocal = 235.2145833 / Vallocal
                 Return Vallocal & " MPG"
             End If
 MPGUS:
@@ -81,11 +81,11 @@ MPGUS:
                 Return Vallocal & " MPG"
             End If
             If ConvertFrom = ConvList.MPG_US And ConvertTo = ConvList.MPG_UK Then
-                Vallocal = 282.4809363 / Vallocal
+                Vallocal *= 1.2009499
                 Return Vallocal & "l"
             End If
             If ConvertFrom = ConvList.MPG_US And ConvertTo = ConvList.L_100KM Then
-                Vallocal *= 0.8326742
+                Vallocal = 235.2145833 / Vallocal
                 Return Vallocal & " l/100km"
 
             End If
