@@ -84,8 +84,8 @@ Public Class OvenTemp
         Return conv
     End Function
     ''' <summary>
-    ''' The three tables share eleven rows in one order: under "GM" the amounts run 110 to 240,
-    ''' under "F" 225 to 475, and under "C" 0.25 to 9. For example, row 3 is 140, 275 and 1. Any row
+    ''' The three tables share eleven rows in one order: under "C" the amounts run 110 to 240,
+    ''' under "F" 225 to 475, and under "GM" 0.25 to 9. For example, row 3 is 140, 275 and 1. Any row
     ''' changed here has to change in all nine blocks that follow.
     ''' </summary>
     Shared Function Convert(ByVal amount As Double, ByVal firstConv As String, ByVal secondConv As String) As String
@@ -101,41 +101,41 @@ Public Class OvenTemp
             Case "C"
             'Degrees Celsius
         End Select
-        'Gas Marks to Degrees F Conversion'
-        If firstConv = "GM" And secondConv = "GM" Then
+        'Degrees C to Gas Mark Conversion'
+        If firstConv = "C" And secondConv = "C" Then
             ' Select Case on a Double matches only exact values, so 140 passes but 140.5 or 145
             ' falls to Case Else. A same-unit pair is still checked against the table rather than
             ' echoed back.
             Select Case amount
                 Case 110
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 130
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 140
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 150
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 170
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 180
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 190
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 200
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 220
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 230
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 240
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case Else
                     ' Invalid input shows a modal message from inside Convert and returns the text
                     ' "INVALID INPUT" instead of throwing, so callers must check for that string.
                     XtraMessageBox.Show("Please input a valid temperature in Gas Marks. E.g. 140", ">>Katachi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return ("INVALID INPUT")
             End Select
-        ElseIf firstConv = "GM" And secondConv = "F" Then
+        ElseIf firstConv = "C" And secondConv = "F" Then
             ' The input is replaced by the matching table value before formatting, so FormatOutput
             ' receives the target figure: 170 becomes 325.
             Select Case amount
@@ -176,7 +176,7 @@ Public Class OvenTemp
                     XtraMessageBox.Show("Please input a valid temperature in Gas Marks. E.g. 140", ">>Katachi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return ("INVALID INPUT")
             End Select
-        ElseIf firstConv = "GM" And secondConv = "C" Then
+        ElseIf firstConv = "C" And secondConv = "GM" Then
             ' This pair builds its text directly instead of calling FormatOutput, and the text
             ' names both a Celsius figure and a gas mark. For example, 140 gives "140 Degrees
             ' Celsius =~ Gas Mark 1".
@@ -208,7 +208,7 @@ Public Class OvenTemp
                     Return ("INVALID INPUT")
             End Select
             ' Returning here leaves the later If blocks untested; they only match when firstConv
-            ' is "F" or "C".
+            ' is "F" or "GM".
             Return (result)
         End If
         'Degrees F to Gas Mark Conversion'
@@ -240,47 +240,47 @@ Public Class OvenTemp
                     XtraMessageBox.Show("Please input a valid temperature in Gas Marks. E.g. 140", ">>Katachi", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return ("INVALID INPUT")
             End Select
-        ElseIf firstConv = "F" And secondConv = "GM" Then
+        ElseIf firstConv = "F" And secondConv = "C" Then
             Select Case amount
                 Case 225
                     amount = 110
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 250
                     amount = 130
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 275
                     amount = 140
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 300
                     amount = 150
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 325
                     amount = 170
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 350
                     amount = 180
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 375
                     amount = 190
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 400
                     amount = 200
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 425
                     amount = 220
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 450
                     amount = 230
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 475
                     amount = 240
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case Else
                     XtraMessageBox.Show("Please input a valid temperature in Gas Marks. E.g. 140", ">>Katachi", MessageBoxButtons.OK, MessageBoxIcon.Information)    'INVALID INPUT TEXT BOX
                     Return ("INVALID INPUT")
             End Select
-        ElseIf firstConv = "F" And secondConv = "C" Then
-            ' Uses the same fixed strings as the "GM" to "C" block, chosen by the Fahrenheit row:
+        ElseIf firstConv = "F" And secondConv = "GM" Then
+            ' Uses the same fixed strings as the "C" to "GM" block, chosen by the Fahrenheit row:
             ' 275 gives the "140 Degrees Celsius =~ Gas Mark 1" text.
             Select Case amount
                 Case 225
@@ -311,8 +311,8 @@ Public Class OvenTemp
             End Select
             Return (result)
         End If
-        'Degrees C to Gas Mark Conversion'
-        If firstConv = "C" And secondConv = "C" Then
+        'Gas Marks to Degrees F Conversion'
+        If firstConv = "GM" And secondConv = "GM" Then
             Select Case amount
                 ' 0.25 and 0.5 are exact in binary floating point, so typed values of 0.25 and 0.5
                 ' match, while 0.3 does not.
@@ -344,49 +344,49 @@ Public Class OvenTemp
                     Result = ("INVALID INPUT")
                     Return (Result)
             End Select
-        ElseIf firstConv = "C" And secondConv = "GM" Then
+        ElseIf firstConv = "GM" And secondConv = "C" Then
             Select Case amount
-                ' Maps the "C" rows onto the "GM" amounts: 4 becomes 180 before formatting.
+                ' Maps the "GM" rows onto the "C" amounts: 4 becomes 180 before formatting.
                 Case 0.25
                     amount = 110
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 0.5
                     amount = 130
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 1
                     amount = 140
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 2
                     amount = 150
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 3
                     amount = 170
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 4
                     amount = 180
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 5
                     amount = 190
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 6
                     amount = 200
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 7
                     amount = 220
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 8
                     amount = 230
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case 9
                     amount = 240
-                    result = FormatOutput(amount, "GM", True)
+                    result = FormatOutput(amount, "C", True)
                 Case Else
                     XtraMessageBox.Show("Please input a valid temperature in Gas Marks. E.g. 140", ">>Katachi", MessageBoxButtons.OK, MessageBoxIcon.Information)    'INVALID INPUT TEXT BOX
                     Return ("INVALID INPUT")
             End Select
-        ElseIf firstConv = "C" And secondConv = "F" Then
+        ElseIf firstConv = "GM" And secondConv = "F" Then
             Select Case amount
-                ' Maps the "C" rows onto the Fahrenheit figures on the same row: 0.5 becomes 250.
+                ' Maps the "GM" rows onto the Fahrenheit figures on the same row: 0.5 becomes 250.
                 Case 0.25
                     amount = 225
                     result = FormatOutput(amount, "F", True)

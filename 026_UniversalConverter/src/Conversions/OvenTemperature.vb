@@ -49,11 +49,11 @@ Namespace Conversions
             ' the items carrying the same text that GetConvertFromList produced in the current
             ' language.
             Select Case convertfrom
-                Case Messages("Fahrenheit")
+                Case Messages("Celsius")
 
                     ' Converting a unit to itself still checks the value, so a non-standard
                     ' setting is refused here too rather than echoed back.
-                    If convertto = Messages("Fahrenheit") Then
+                    If convertto = Messages("Celsius") Then
                         ' Matching is exact Double equality, so 110.5 or 109.9999 is refused. Only
                         ' the listed whole values pass.
                         Select Case input
@@ -66,10 +66,10 @@ Namespace Conversions
                         End Select
                         ' Concatenating a Double formats it with the current culture, so the
                         ' number part follows the user's locale.
-                        Return output & Messages("F")
+                        Return output & Messages("C")
                     End If
 
-                    If convertto = Messages("Celsius") Then
+                    If convertto = Messages("Fahrenheit") Then
                         ' The tables pair the accepted values of the three items by position, in
                         ' ascending order: the nth value under one item maps to the nth value or
                         ' label under the others. Changing a setting means changing it in every
@@ -102,7 +102,7 @@ Namespace Conversions
                                 encounterederror = True
                                 Return host.InvalidEntryErrorMessage
                         End Select
-                        Return output & Messages("C")
+                        Return output & Messages("F")
                     End If
 
                     If convertto = Messages("GasMark") Then
@@ -139,9 +139,9 @@ Namespace Conversions
                         End Select
                         Return str
                     End If
-                Case Messages("Celsius")
+                Case Messages("Fahrenheit")
 
-                    If convertto = Messages("Celsius") Then
+                    If convertto = Messages("Fahrenheit") Then
                         Select Case input
                             Case 225, 250, 275, 300, 325, 350, 375, 400, 425, 450, 475
                                 output = input
@@ -150,10 +150,10 @@ Namespace Conversions
                                 encounterederror = True
                                 Return host.InvalidEntryErrorMessage
                         End Select
-                        Return output & Messages("C")
+                        Return output & Messages("F")
                     End If
 
-                    If convertto = Messages("Fahrenheit") Then
+                    If convertto = Messages("Celsius") Then
                         Select Case input
                             Case 225
                                 output = 110
@@ -182,7 +182,7 @@ Namespace Conversions
                                 encounterederror = True
                                 Return host.InvalidEntryErrorMessage
                         End Select
-                        Return output & Messages("F")
+                        Return output & Messages("C")
                     End If
 
                     If convertto = Messages("GasMark") Then
@@ -257,8 +257,8 @@ Namespace Conversions
                         Return str
                     End If
 
-                    ' For example, gas mark 4 gives 180 followed by Messages("F").
-                    If convertto = Messages("Fahrenheit") Then
+                    ' For example, gas mark 4 gives 180 followed by Messages("C").
+                    If convertto = Messages("Celsius") Then
                         Select Case input
                             Case 0.25
                                 output = 110
@@ -287,10 +287,10 @@ Namespace Conversions
                                 encounterederror = True
                                 Return host.InvalidEntryErrorMessage
                         End Select
-                        Return output & Messages("F")
+                        Return output & Messages("C")
                     End If
 
-                    If convertto = Messages("Celsius") Then
+                    If convertto = Messages("Fahrenheit") Then
                         Select Case input
                             Case 0.25
                                 output = 225
@@ -319,7 +319,7 @@ Namespace Conversions
                                 encounterederror = True
                                 Return host.InvalidEntryErrorMessage
                         End Select
-                        Return output & Messages("C")
+                        Return output & Messages("F")
                     End If
             End Select
 
