@@ -56,7 +56,7 @@ Namespace Conversions
                     ' The product is a Double with no range check. A very large input times a
                     ' large factor becomes Infinity, which is returned as text and not flagged as
                     ' an error. The & operator formats the number with the current culture.
-                    value *= 1018.5916358
+                    value *= 57.295779513
                     Return value & " °"
                 End If
                 If input = "Radians" And output = "Gradians" Then
@@ -64,7 +64,7 @@ Namespace Conversions
                     Return value & " grad"
                 End If
                 If input = "Radians" And output = "Turns" Then
-                    value *= 57.295779513
+                    value *= 0.15915494309
                     Return value & " rev"
                 End If
                 If input = "Radians" And output = "Arcminute" Then
@@ -78,19 +78,19 @@ Namespace Conversions
                     Return value & """"
                 End If
                 If input = "Radians" And output = "Hours" Then
-                    value *= 5.0929581789
+                    value *= 3.8197186342
                     Return value & " h"
                 End If
                 If input = "Radians" And output = "Quadrints" Then
-                    value *= 2.5464790895
+                    value *= 0.63661977237
                     Return value & " quad"
                 End If
                 If input = "Radians" And output = "Sextants" Then
-                    value *= 1.5915494309
+                    value *= 0.95492965855
                     Return value & " sex"
                 End If
                 If input = "Radians" And output = "Quintants" Then
-                    value *= 1.2732395447
+                    value *= 0.79577471546
                     Return value & " quint"
                 End If
                 If input = "Radians" And output = "Clicks" Then
@@ -98,72 +98,72 @@ Namespace Conversions
                     Return value & " clicks"
                 End If
                 If input = "Radians" And output = "Centesimal_Minutes" Then
-                    value *= 0.63661977237
+                    value *= 6366.1977237
                     Return value & " cgon"
                 End If
                 If input = "Radians" And output = "Centesimal_Degrees" Then
-                    value *= 0.31830988618
+                    value *= 63.661977237
                     Return value & " gon"
                 End If
                 If input = "Radians" And output = "Centesimal_Seconds" Then
-                    value *= 0.15915494309
-                    Return value & " cgon"
+                    value *= 636619.77237
+                    Return value & " cc"
                 End If
 
             Case "Degrees"
                 If input = "Degrees" And output = "Degrees" Then Return value & " °"
                 If input = "Degrees" And output = "Radians" Then
-                    value *= 0.00098174770425
+                    value *= 0.01745329252
                     Return value & " rad"
                 End If
                 If input = "Degrees" And output = "Gradians" Then
-                    ' Worked example: 160 × 0.0625 = 10, returned as "10 grad".
-                    value *= 0.0625
+                    ' Worked example: 9 × 1.1111111111 = 9.9999999999, returned as "9.9999999999 grad".
+                    value *= 1.1111111111
                     Return value & " grad"
                 End If
                 If input = "Degrees" And output = "Turns" Then
-                    value *= 0.05625
+                    value *= 0.0027777777778
                     Return value & " rev"
                 End If
                 If input = "Degrees" And output = "Arcminute" Then
-                    value *= 3.375
+                    value *= 60
                     Return value & "'"
                 End If
                 If input = "Degrees" And output = "Arcsecond" Then
-                    value *= 202.5
+                    value *= 3600
                     Return value & """"
                 End If
                 If input = "Degrees" And output = "Hours" Then
-                    value *= 0.005
+                    value *= 0.066666666667
                     Return value & " h"
                 End If
                 If input = "Degrees" And output = "Quadrints" Then
-                    value *= 0.0025
+                    value *= 0.011111111111
                     Return value & " quad"
                 End If
                 If input = "Degrees" And output = "Sextants" Then
-                    value *= 0.0015625
+                    value *= 0.016666666667
                     Return value & " sex"
                 End If
                 If input = "Degrees" And output = "Quintants" Then
-                    value *= 0.00125
+                    value *= 0.013888888889
                     Return value & " quint"
                 End If
                 If input = "Degrees" And output = "Clicks" Then
-                    value *= 0.0009375
+                    value *= 0.016666666667
                     Return value & " clicks"
                 End If
                 If input = "Degrees" And output = "Centesimal_Minutes" Then
-                    value *= 0.000625
+                    value *= 111.11111111
                     Return value & " cgon"
                 End If
                 If input = "Degrees" And output = "Centesimal_Degrees" Then
-                    value *= 0.0003125
+                    value *= 1.1111111111
                     Return value & " gon"
                 End If
                 If input = "Degrees" And output = "Centesimal_Seconds" Then
-                    value *= 0.00015625
-                    Return value & " cgon"
+                    value *= 11111.111111
+                    Return value & " cc"
                 End If
 
             Case "Gradians"
@@ -173,13 +173,13 @@ Namespace Conversions
                     Return value & " rad"
                 End If
                 If input = "Gradians" And output = "Degrees" Then
-                    ' Worked example: 10 × 16 = 160, returned as "160 °". This factor and the
-                    ' Degrees to Gradians factor multiply to exactly 1 (16 × 0.0625).
-                    value *= 16
+                    ' Worked example: 10 × 0.9 = 9, returned as "9 °". This factor and the
+                    ' Degrees to Gradians factor multiply to almost 1 (0.9 × 1.1111111111).
+                    value *= 0.9
                     Return value & " °"
                 End If
                 If input = "Gradians" And output = "Turns" Then
-                    value *= 0.9
+                    value *= 0.0025
                     Return value & " rev"
                 End If
                 If input = "Gradians" And output = "Arcminute" Then
@@ -193,19 +193,19 @@ Namespace Conversions
                     Return value & """"
                 End If
                 If input = "Gradians" And output = "Hours" Then
-                    value *= 0.08
+                    value *= 0.06
                     Return value & " h"
                 End If
                 If input = "Gradians" And output = "Quadrints" Then
-                    value *= 0.04
+                    value *= 0.01
                     Return value & " quad"
                 End If
                 If input = "Gradians" And output = "Sextants" Then
-                    value *= 0.025
+                    value *= 0.015
                     Return value & " sex"
                 End If
                 If input = "Gradians" And output = "Quintants" Then
-                    value *= 0.02
+                    value *= 0.0125
                     Return value & " quint"
                 End If
                 If input = "Gradians" And output = "Clicks" Then
@@ -213,73 +213,73 @@ Namespace Conversions
                     Return value & " clicks"
                 End If
                 If input = "Gradians" And output = "Centesimal_Minutes" Then
-                    value *= 0.01
+                    value *= 100
                     Return value & " cgon"
                 End If
                 If input = "Gradians" And output = "Centesimal_Degrees" Then
-                    value *= 0.005
+                    value *= 1
                     Return value & " gon"
                 End If
                 If input = "Gradians" And output = "Centesimal_Seconds" Then
-                    value *= 0.0025
-                    Return value & " cgon"
+                    value *= 10000
+                    Return value & " cc"
                 End If
 
             Case "Turns"
                 If input = "Turns" And output = "Turns" Then Return value & " rev"
                 If input = "Turns" And output = "Radians" Then
-                    value *= 0.01745329252
+                    value *= 6.2831853072
                     Return value & " rad"
                 End If
                 If input = "Turns" And output = "Degrees" Then
-                    value *= 17.777777778
+                    value *= 360
                     Return value & " °"
                 End If
                 If input = "Turns" And output = "Gradians" Then
-                    value *= 1.1111111111
+                    value *= 400
                     Return value & " grad"
                 End If
                 If input = "Turns" And output = "Arcminute" Then
-                    ' Another truncated factor: an input of 1 gives 59.999999999', while the Turns
-                    ' to Arcsecond factor is the exact 3600.
-                    value *= 59.999999999
+                    ' An exact factor: an input of 1 gives 21600', and the Turns
+                    ' to Arcsecond factor is the exact 1296000.
+                    value *= 21600
                     Return value & "'"
                 End If
                 If input = "Turns" And output = "Arcsecond" Then
-                    value *= 3600
+                    value *= 1296000
                     Return value & """"
                 End If
                 If input = "Turns" And output = "Hours" Then
-                    value *= 0.088888888889
+                    value *= 24
                     Return value & " h"
                 End If
                 If input = "Turns" And output = "Quadrints" Then
-                    value *= 0.044444444444
+                    value *= 4
                     Return value & " quad"
                 End If
                 If input = "Turns" And output = "Sextants" Then
-                    value *= 0.027777777778
+                    value *= 6
                     Return value & " sex"
                 End If
                 If input = "Turns" And output = "Quintants" Then
-                    value *= 0.022222222222
+                    value *= 5
                     Return value & " quint"
                 End If
                 If input = "Turns" And output = "Clicks" Then
-                    value *= 0.016666666667
+                    value *= 6
                     Return value & " clicks"
                 End If
                 If input = "Turns" And output = "Centesimal_Minutes" Then
-                    value *= 0.011111111111
+                    value *= 40000
                     Return value & " cgon"
                 End If
                 If input = "Turns" And output = "Centesimal_Degrees" Then
-                    value *= 0.0055555555556
+                    value *= 400
                     Return value & " gon"
                 End If
                 If input = "Turns" And output = "Centesimal_Seconds" Then
-                    value *= 0.0027777777778
-                    Return value & " cgon"
+                    value *= 4000000
+                    Return value & " cc"
                 End If
 
             Case "Arcminute"
@@ -289,7 +289,7 @@ Namespace Conversions
                     Return value & " rad"
                 End If
                 If input = "Arcminute" And output = "Degrees" Then
-                    value *= 0.2962962963
+                    value *= 0.016666666667
                     Return value & " °"
                 End If
                 If input = "Arcminute" And output = "Gradians" Then
@@ -297,7 +297,7 @@ Namespace Conversions
                     Return value & " grad"
                 End If
                 If input = "Arcminute" And output = "Turns" Then
-                    value *= 0.016666666667
+                    value *= 0.000046296296296
                     Return value & " rev"
                 End If
                 If input = "Arcminute" And output = "Arcsecond" Then
@@ -308,19 +308,19 @@ Namespace Conversions
                     Return value & """"
                 End If
                 If input = "Arcminute" And output = "Hours" Then
-                    value *= 0.0014814814815
+                    value *= 0.0011111111111
                     Return value & " h"
                 End If
                 If input = "Arcminute" And output = "Quadrints" Then
-                    value *= 0.00074074074075
+                    value *= 0.00018518518519
                     Return value & " quad"
                 End If
                 If input = "Arcminute" And output = "Sextants" Then
-                    value *= 0.00046296296297
+                    value *= 0.00027777777778
                     Return value & " sex"
                 End If
                 If input = "Arcminute" And output = "Quintants" Then
-                    value *= 0.00037037037037
+                    value *= 0.00023148148148
                     Return value & " quint"
                 End If
                 If input = "Arcminute" And output = "Clicks" Then
@@ -328,16 +328,16 @@ Namespace Conversions
                     Return value & " clicks"
                 End If
                 If input = "Arcminute" And output = "Centesimal_Minutes" Then
-                    value *= 0.00018518518519
+                    value *= 1.8518518519
                     Return value & " cgon"
                 End If
                 If input = "Arcminute" And output = "Centesimal_Degrees" Then
-                    value *= 0.000092592592594
+                    value *= 0.018518518519
                     Return value & " gon"
                 End If
                 If input = "Arcminute" And output = "Centesimal_Seconds" Then
-                    value *= 0.000046296296297
-                    Return value & " cgon"
+                    value *= 185.18518519
+                    Return value & " cc"
                 End If
 
             Case "Arcsecond"
@@ -350,7 +350,7 @@ Namespace Conversions
                     Return value & " rad"
                 End If
                 If input = "Arcsecond" And output = "Degrees" Then
-                    value *= 0.0049382716049
+                    value *= 0.00027777777778
                     Return value & " °"
                 End If
                 If input = "Arcsecond" And output = "Gradians" Then
@@ -358,7 +358,7 @@ Namespace Conversions
                     Return value & " grad"
                 End If
                 If input = "Arcsecond" And output = "Turns" Then
-                    value *= 0.00027777777778
+                    value *= 0.00000077160493827
                     Return value & " rev"
                 End If
                 If input = "Arcsecond" And output = "Arcminute" Then
@@ -366,19 +366,19 @@ Namespace Conversions
                     Return value & "'"
                 End If
                 If input = "Arcsecond" And output = "Hours" Then
-                    value *= 0.000024691358025
+                    value *= 0.000018518518519
                     Return value & " h"
                 End If
                 If input = "Arcsecond" And output = "Quadrints" Then
-                    value *= 0.000012345679012
+                    value *= 0.0000030864197531
                     Return value & " quad"
                 End If
                 If input = "Arcsecond" And output = "Sextants" Then
-                    value *= 0.0000077160493827
+                    value *= 0.0000046296296296
                     Return value & " sex"
                 End If
                 If input = "Arcsecond" And output = "Quintants" Then
-                    value *= 0.0000061728395062
+                    value *= 0.0000038580246914
                     Return value & " quint"
                 End If
                 If input = "Arcsecond" And output = "Clicks" Then
@@ -386,240 +386,240 @@ Namespace Conversions
                     Return value & " clicks"
                 End If
                 If input = "Arcsecond" And output = "Centesimal_Minutes" Then
-                    value *= 0.0000030864197531
+                    value *= 0.030864197531
                     Return value & " cgon"
                 End If
                 If input = "Arcsecond" And output = "Centesimal_Degrees" Then
-                    value *= 0.0000015432098765
+                    value *= 0.00030864197531
                     Return value & " gon"
                 End If
                 If input = "Arcsecond" And output = "Centesimal_Seconds" Then
-                    value *= 0.00000077160493827
-                    Return value & " cgon"
+                    value *= 3.0864197531
+                    Return value & " cc"
                 End If
 
             Case "Hours"
                 If input = "Hours" And output = "Hours" Then Return value & " h"
                 If input = "Hours" And output = "Radians" Then
-                    value *= 0.19634954085
+                    value *= 0.2617993878
                     Return value & " rad"
                 End If
                 If input = "Hours" And output = "Degrees" Then
-                    ' Worked example: 0.5 × 200 = 100, returned as "100 °".
-                    value *= 200
+                    ' Worked example: 0.5 × 15 = 7.5, returned as "7.5 °".
+                    value *= 15
                     Return value & " °"
                 End If
                 If input = "Hours" And output = "Gradians" Then
-                    value *= 12.5
+                    value *= 16.666666667
                     Return value & " grad"
                 End If
                 If input = "Hours" And output = "Turns" Then
-                    value *= 11.25
+                    value *= 0.041666666667
                     Return value & " rev"
                 End If
                 If input = "Hours" And output = "Arcminute" Then
-                    value *= 674.99999999
+                    value *= 900
                     Return value & "'"
                 End If
                 If input = "Hours" And output = "Arcsecond" Then
-                    value *= 40500
+                    value *= 54000
                     Return value & """"
                 End If
                 If input = "Hours" And output = "Quadrints" Then
-                    value *= 0.5
+                    value *= 0.16666666667
                     Return value & " quad"
                 End If
                 If input = "Hours" And output = "Sextants" Then
-                    value *= 0.3125
+                    value *= 0.25
                     Return value & " sex"
                 End If
                 If input = "Hours" And output = "Quintants" Then
-                    value *= 0.25
+                    value *= 0.20833333333
                     Return value & " quint"
                 End If
                 If input = "Hours" And output = "Clicks" Then
-                    value *= 0.1875
+                    value *= 0.25
                     Return value & " clicks"
                 End If
                 If input = "Hours" And output = "Centesimal_Minutes" Then
-                    value *= 0.125
+                    value *= 1666.6666667
                     Return value & " cgon"
                 End If
                 If input = "Hours" And output = "Centesimal_Degrees" Then
-                    value *= 0.0625
+                    value *= 16.666666667
                     Return value & " gon"
                 End If
                 If input = "Hours" And output = "Centesimal_Seconds" Then
-                    value *= 0.03125
-                    Return value & " cgon"
+                    value *= 166666.66667
+                    Return value & " cc"
                 End If
 
             Case "Quadrints"
                 If input = "Quadrints" And output = "Quadrints" Then Return value & " quad"
                 If input = "Quadrints" And output = "Radians" Then
-                    value *= 0.3926990817
+                    value *= 1.5707963268
                     Return value & " rad"
                 End If
                 If input = "Quadrints" And output = "Degrees" Then
-                    value *= 400
+                    value *= 90
                     Return value & " °"
                 End If
                 If input = "Quadrints" And output = "Gradians" Then
-                    value *= 25
+                    value *= 100
                     Return value & " grad"
                 End If
                 If input = "Quadrints" And output = "Turns" Then
-                    value *= 22.5
+                    value *= 0.25
                     Return value & " rev"
                 End If
                 If input = "Quadrints" And output = "Arcminute" Then
-                    value *= 1350
+                    value *= 5400
                     Return value & "'"
                 End If
                 If input = "Quadrints" And output = "Arcsecond" Then
-                    value *= 81000
+                    value *= 324000
                     Return value & """"
                 End If
                 If input = "Quadrints" And output = "Hours" Then
-                    ' Worked example: 3 × 2 = 6, returned as "6 h". This factor and the Hours to
-                    ' Quadrints factor of 0.5 multiply to exactly 1.
-                    value *= 2
+                    ' Worked example: 3 × 6 = 18, returned as "18 h". This factor and the Hours to
+                    ' Quadrints factor of 0.16666666667 multiply to almost 1.
+                    value *= 6
                     Return value & " h"
                 End If
                 If input = "Quadrints" And output = "Sextants" Then
-                    value *= 0.625
+                    value *= 1.5
                     Return value & " sex"
                 End If
                 If input = "Quadrints" And output = "Quintants" Then
-                    value *= 0.5
+                    value *= 1.25
                     Return value & " quint"
                 End If
                 If input = "Quadrints" And output = "Clicks" Then
-                    value *= 0.375
+                    value *= 1.5
                     Return value & " clicks"
                 End If
                 If input = "Quadrints" And output = "Centesimal_Minutes" Then
-                    value *= 0.25
+                    value *= 10000
                     Return value & " cgon"
                 End If
                 If input = "Quadrints" And output = "Centesimal_Degrees" Then
-                    value *= 0.125
+                    value *= 100
                     Return value & " gon"
                 End If
                 If input = "Quadrints" And output = "Centesimal_Seconds" Then
-                    value *= 0.0625
-                    Return value & " cgon"
+                    value *= 1000000
+                    Return value & " cc"
                 End If
 
             Case "Sextants"
                 If input = "Sextants" And output = "Sextants" Then Return value & " sex"
                 If input = "Sextants" And output = "Radians" Then
-                    value *= 0.62831853072
+                    value *= 1.0471975512
                     Return value & " rad"
                 End If
                 If input = "Sextants" And output = "Degrees" Then
-                    value *= 640
+                    value *= 60
                     Return value & " °"
                 End If
                 If input = "Sextants" And output = "Gradians" Then
-                    value *= 40
+                    value *= 66.666666667
                     Return value & " grad"
                 End If
                 If input = "Sextants" And output = "Turns" Then
-                    ' Worked example: 2 × 36 = 72, returned as "72 rev".
-                    value *= 36
+                    ' Worked example: 3 × 0.16666666667 = 0.50000000001, returned as "0.50000000001 rev".
+                    value *= 0.16666666667
                     Return value & " rev"
                 End If
                 If input = "Sextants" And output = "Arcminute" Then
-                    value *= 2160
+                    value *= 3600
                     Return value & "'"
                 End If
                 If input = "Sextants" And output = "Arcsecond" Then
-                    value *= 129600
+                    value *= 216000
                     Return value & """"
                 End If
                 If input = "Sextants" And output = "Hours" Then
-                    value *= 3.2
+                    value *= 4
                     Return value & " h"
                 End If
                 If input = "Sextants" And output = "Quadrints" Then
-                    value *= 1.6
+                    value *= 0.66666666667
                     Return value & " quad"
                 End If
                 If input = "Sextants" And output = "Quintants" Then
-                    value *= 0.8
+                    value *= 0.83333333333
                     Return value & " quint"
                 End If
                 If input = "Sextants" And output = "Clicks" Then
-                    value *= 0.6
+                    value *= 1
                     Return value & " clicks"
                 End If
                 If input = "Sextants" And output = "Centesimal_Minutes" Then
-                    value *= 0.4
+                    value *= 6666.6666667
                     Return value & " cgon"
                 End If
                 If input = "Sextants" And output = "Centesimal_Degrees" Then
-                    value *= 0.2
+                    value *= 66.666666667
                     Return value & " gon"
                 End If
                 If input = "Sextants" And output = "Centesimal_Seconds" Then
-                    value *= 0.1
-                    Return value & " cgon"
+                    value *= 666666.66667
+                    Return value & " cc"
                 End If
 
             Case "Quintants"
                 If input = "Quintants" And output = "Quintants" Then Return value & " quint"
                 If input = "Quintants" And output = "Radians" Then
-                    value *= 0.7853981634
+                    value *= 1.2566370614
                     Return value & " rad"
                 End If
                 If input = "Quintants" And output = "Degrees" Then
-                    value *= 800
+                    value *= 72
                     Return value & " °"
                 End If
                 If input = "Quintants" And output = "Gradians" Then
-                    value *= 50
+                    value *= 80
                     Return value & " grad"
                 End If
                 If input = "Quintants" And output = "Turns" Then
-                    value *= 45
+                    value *= 0.2
                     Return value & " rev"
                 End If
                 If input = "Quintants" And output = "Arcminute" Then
-                    value *= 2700
+                    value *= 4320
                     Return value & "'"
                 End If
                 If input = "Quintants" And output = "Arcsecond" Then
-                    value *= 162000
+                    value *= 259200
                     Return value & """"
                 End If
                 If input = "Quintants" And output = "Hours" Then
-                    value *= 4
+                    value *= 4.8
                     Return value & " h"
                 End If
                 If input = "Quintants" And output = "Quadrints" Then
-                    value *= 2
+                    value *= 0.8
                     Return value & " quad"
                 End If
                 If input = "Quintants" And output = "Sextants" Then
-                    value *= 1.25
+                    value *= 1.2
                     Return value & " sex"
                 End If
                 If input = "Quintants" And output = "Clicks" Then
-                    value *= 0.75
+                    value *= 1.2
                     Return value & " clicks"
                 End If
                 If input = "Quintants" And output = "Centesimal_Minutes" Then
-                    value *= 0.5
+                    value *= 8000
                     Return value & " cgon"
                 End If
                 If input = "Quintants" And output = "Centesimal_Degrees" Then
-                    value *= 0.25
+                    value *= 80
                     Return value & " gon"
                 End If
                 If input = "Quintants" And output = "Centesimal_Seconds" Then
-                    value *= 0.125
-                    Return value & " cgon"
+                    value *= 800000
+                    Return value & " cc"
                 End If
 
             Case "Clicks"
@@ -629,7 +629,7 @@ Namespace Conversions
                     Return value & " rad"
                 End If
                 If input = "Clicks" And output = "Degrees" Then
-                    value *= 1066.6666667
+                    value *= 60
                     Return value & " °"
                 End If
                 If input = "Clicks" And output = "Gradians" Then
@@ -637,10 +637,10 @@ Namespace Conversions
                     Return value & " grad"
                 End If
                 If input = "Clicks" And output = "Turns" Then
-                    ' Worked example: 1 × 60 = 60, returned as "60 rev". The reverse Turns to
-                    ' Clicks factor 0.016666666667 is rounded, so a round trip gives
-                    ' 1.00000000002.
-                    value *= 60
+                    ' Worked example: 1 × 0.16666666667 = 0.16666666667, returned as
+                    ' "0.16666666667 rev". This factor is rounded, so a round trip with the reverse
+                    ' Turns to Clicks factor 6 gives 1.00000000002.
+                    value *= 0.16666666667
                     Return value & " rev"
                 End If
                 If input = "Clicks" And output = "Arcminute" Then
@@ -652,32 +652,32 @@ Namespace Conversions
                     Return value & """"
                 End If
                 If input = "Clicks" And output = "Hours" Then
-                    value *= 5.3333333333
+                    value *= 4
                     Return value & " h"
                 End If
                 If input = "Clicks" And output = "Quadrints" Then
-                    value *= 2.6666666667
+                    value *= 0.66666666667
                     Return value & " quad"
                 End If
                 If input = "Clicks" And output = "Sextants" Then
-                    value *= 1.6666666667
+                    value *= 1
                     Return value & " sex"
                 End If
                 If input = "Clicks" And output = "Quintants" Then
-                    value *= 1.3333333333
+                    value *= 0.83333333333
                     Return value & " quint"
                 End If
                 If input = "Clicks" And output = "Centesimal_Minutes" Then
-                    value *= 0.66666666667
+                    value *= 6666.6666667
                     Return value & " cgon"
                 End If
                 If input = "Clicks" And output = "Centesimal_Degrees" Then
-                    value *= 0.33333333333
+                    value *= 66.666666667
                     Return value & " gon"
                 End If
                 If input = "Clicks" And output = "Centesimal_Seconds" Then
-                    value *= 0.16666666667
-                    Return value & " cgon"
+                    value *= 666666.66667
+                    Return value & " cc"
                 End If
 
             Case "Centesimal_Minutes"
@@ -686,167 +686,167 @@ Namespace Conversions
                 ' are never tried.
                 If input = "Centesimal_Minutes" And output = "Centesimal_Minutes" Then Return value & " cgon"
                 If input = "Centesimal_Minutes" And output = "Radians" Then
-                    value *= 1.5707963268
+                    value *= 0.00015707963268
                     Return value & " rad"
                 End If
                 If input = "Centesimal_Minutes" And output = "Degrees" Then
-                    value *= 1600
+                    value *= 0.009
                     Return value & " °"
                 End If
                 If input = "Centesimal_Minutes" And output = "Gradians" Then
-                    value *= 100
+                    value *= 0.01
                     Return value & " grad"
                 End If
                 If input = "Centesimal_Minutes" And output = "Turns" Then
-                    value *= 90
+                    value *= 0.000025
                     Return value & " rev"
                 End If
                 If input = "Centesimal_Minutes" And output = "Arcminute" Then
-                    value *= 5399.9999999
+                    value *= 0.54
                     Return value & "'"
                 End If
                 If input = "Centesimal_Minutes" And output = "Arcsecond" Then
-                    value *= 324000
+                    value *= 32.4
                     Return value & """"
                 End If
                 If input = "Centesimal_Minutes" And output = "Hours" Then
-                    value *= 8
+                    value *= 0.0006
                     Return value & " h"
                 End If
                 If input = "Centesimal_Minutes" And output = "Quadrints" Then
-                    value *= 4
+                    value *= 0.0001
                     Return value & " quad"
                 End If
                 If input = "Centesimal_Minutes" And output = "Sextants" Then
-                    value *= 2.5
+                    value *= 0.00015
                     Return value & " sex"
                 End If
                 If input = "Centesimal_Minutes" And output = "Quintants" Then
-                    value *= 2
+                    value *= 0.000125
                     Return value & " quint"
                 End If
                 If input = "Centesimal_Minutes" And output = "Clicks" Then
-                    value *= 1.5
+                    value *= 0.00015
                     Return value & " clicks"
                 End If
                 If input = "Centesimal_Minutes" And output = "Centesimal_Degrees" Then
-                    value *= 0.5
+                    value *= 0.01
                     Return value & " gon"
                 End If
                 If input = "Centesimal_Minutes" And output = "Centesimal_Seconds" Then
-                    value *= 0.25
-                    Return value & " cgon"
+                    value *= 100
+                    Return value & " cc"
                 End If
 
             Case "Centesimal_Degrees"
                 If input = "Centesimal_Degrees" And output = "Centesimal_Degrees" Then Return value & " gon"
                 If input = "Centesimal_Degrees" And output = "Radians" Then
-                    value *= 3.1415926536
+                    value *= 0.015707963268
                     Return value & " rad"
                 End If
                 If input = "Centesimal_Degrees" And output = "Degrees" Then
-                    value *= 3200
+                    value *= 0.9
                     Return value & " °"
                 End If
                 If input = "Centesimal_Degrees" And output = "Gradians" Then
-                    value *= 200
+                    value *= 1
                     Return value & " grad"
                 End If
                 If input = "Centesimal_Degrees" And output = "Turns" Then
-                    value *= 180
+                    value *= 0.0025
                     Return value & " rev"
                 End If
                 If input = "Centesimal_Degrees" And output = "Arcminute" Then
-                    value *= 10800
+                    value *= 54
                     Return value & "'"
                 End If
                 If input = "Centesimal_Degrees" And output = "Arcsecond" Then
-                    value *= 648000
+                    value *= 3240
                     Return value & """"
                 End If
                 If input = "Centesimal_Degrees" And output = "Hours" Then
-                    value *= 16
+                    value *= 0.06
                     Return value & " h"
                 End If
                 If input = "Centesimal_Degrees" And output = "Quadrints" Then
-                    value *= 8
+                    value *= 0.01
                     Return value & " quad"
                 End If
                 If input = "Centesimal_Degrees" And output = "Sextants" Then
-                    value *= 5
+                    value *= 0.015
                     Return value & " sex"
                 End If
                 If input = "Centesimal_Degrees" And output = "Quintants" Then
-                    value *= 4
+                    value *= 0.0125
                     Return value & " quint"
                 End If
                 If input = "Centesimal_Degrees" And output = "Clicks" Then
-                    value *= 3
+                    value *= 0.015
                     Return value & " clicks"
                 End If
                 If input = "Centesimal_Degrees" And output = "Centesimal_Minutes" Then
-                    value *= 2
+                    value *= 100
                     Return value & " cgon"
                 End If
                 If input = "Centesimal_Degrees" And output = "Centesimal_Seconds" Then
-                    value *= 0.5
-                    Return value & " cgon"
+                    value *= 10000
+                    Return value & " cc"
                 End If
 
             Case "Centesimal_Seconds"
                 ' The same-unit test returns before any scaling. The remaining tests each multiply
-                ' by a whole number, so results here carry no rounding from the factor itself.
-                If input = "Centesimal_Seconds" And output = "Centesimal_Seconds" Then Return value & " cgon"
+                ' by a decimal fraction, so results here can carry rounding from the factor itself.
+                If input = "Centesimal_Seconds" And output = "Centesimal_Seconds" Then Return value & " cc"
                 If input = "Centesimal_Seconds" And output = "Radians" Then
-                    value *= 6.2831853072
+                    value *= 0.0000015707963268
                     Return value & " rad"
                 End If
                 If input = "Centesimal_Seconds" And output = "Degrees" Then
-                    value *= 6400
+                    value *= 0.00009
                     Return value & " °"
                 End If
                 If input = "Centesimal_Seconds" And output = "Gradians" Then
-                    value *= 400
+                    value *= 0.0001
                     Return value & " grad"
                 End If
                 If input = "Centesimal_Seconds" And output = "Turns" Then
-                    value *= 360
+                    value *= 0.00000025
                     Return value & " rev"
                 End If
                 If input = "Centesimal_Seconds" And output = "Arcminute" Then
-                    value *= 21600
+                    value *= 0.0054
                     Return value & "'"
                 End If
                 If input = "Centesimal_Seconds" And output = "Arcsecond" Then
-                    value *= 1296000
+                    value *= 0.324
                     Return value & """"
                 End If
                 If input = "Centesimal_Seconds" And output = "Hours" Then
-                    value *= 32
+                    value *= 0.000006
                     Return value & " h"
                 End If
                 If input = "Centesimal_Seconds" And output = "Quadrints" Then
-                    value *= 16
+                    value *= 0.000001
                     Return value & " quad"
                 End If
                 If input = "Centesimal_Seconds" And output = "Sextants" Then
-                    value *= 10
+                    value *= 0.0000015
                     Return value & " sex"
                 End If
                 If input = "Centesimal_Seconds" And output = "Quintants" Then
-                    value *= 8
+                    value *= 0.00000125
                     Return value & " quint"
                 End If
                 If input = "Centesimal_Seconds" And output = "Clicks" Then
-                    value *= 6
+                    value *= 0.0000015
                     Return value & " clicks"
                 End If
                 If input = "Centesimal_Seconds" And output = "Centesimal_Minutes" Then
-                    value *= 4
+                    value *= 0.01
                     Return value & " cgon"
                 End If
                 If input = "Centesimal_Seconds" And output = "Centesimal_Degrees" Then
-                    value *= 2
+                    value *= 0.0001
                     Return value & " gon"
                 End If
 
