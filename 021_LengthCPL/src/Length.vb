@@ -139,37 +139,37 @@ Public Class Length
                     amount = amount * 0.1
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.005468066491689
+                    amount = amount * 0.03937007874016
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 0.03280839895013
+                    amount = amount * 0.003280839895013
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.00004970969537899
+                    amount = amount * 0.001093613298338
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 0.3937007874016
+                    amount = amount * 0.0001988387815159
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.00001
+                    amount = amount * 0.00004970969537899
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.000002071237307458
+                    amount = amount * 0.000004970969537899
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 0.01
+                    amount = amount * 0.0000006213711922373
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.000006213711922373
+                    amount = amount * 0.0000002071237307458
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 10
+                    amount = amount * 0.0000005399568034557
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.00198838781516
+                    amount = amount * 0.001
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Millimeter (mm)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 0.01093613298338
+                    amount = amount * 0.000001
                     returnType = FormatOutput(amount, "kilometer (km)", True)
                 End If
             Case "Centimeter (cm)"
@@ -180,37 +180,37 @@ Public Class Length
                     amount = amount * 10
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.05468066491689
+                    amount = amount * 0.3937007874016
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 0.3280839895013
+                    amount = amount * 0.03280839895013
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.0004970969537899
+                    amount = amount * 0.01093613298338
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 3.937007874016
+                    amount = amount * 0.001988387815159
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.0001
+                    amount = amount * 0.0004970969537899
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.00002071237307458
+                    amount = amount * 0.00004970969537899
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 0.1
+                    amount = amount * 0.000006213711922373
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.00006213711922373
+                    amount = amount * 0.000002071237307458
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 100
+                    amount = amount * 0.000005399568034557
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.0198838781516
+                    amount = amount * 0.01
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Centimeter (cm)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 0.1093613298338
+                    amount = amount * 0.00001
                     returnType = FormatOutput(amount, "kilometer (km)", True)
                 End If
             Case "Inch (in)"
@@ -220,80 +220,80 @@ Public Class Length
                     ' From here on, each branch multiplies by a fixed literal factor. Changing one
                     ' factor does not change the reverse pair, which sits under the other unit's
                     ' Case.
-                    amount = amount * 182.88
+                    amount = amount * 25.4
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 18.288
+                    amount = amount * 2.54
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 6
+                    amount = amount * 0.08333333333333
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.009090909090909
+                    amount = amount * 0.02777777777778
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 72
+                    amount = amount * 0.005050505050505
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.0018288
+                    amount = amount * 0.001262626262626
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.0003787878787879
+                    amount = amount * 0.0001262626262626
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 1.8288
+                    amount = amount * 0.00001578282828283
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.001136363636364
+                    amount = amount * 0.000005260942760943
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 1828.8
+                    amount = amount * 0.00001371490280778
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.3636363636364
+                    amount = amount * 0.0254
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Inch (in)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 2
+                    amount = amount * 0.0000254
                     returnType = FormatOutput(amount, "kilometer (km)", True)
                 End If
             Case "Foot (ft.)"
                 If firstConv = "Foot (ft.)" And secondConv = "Foot (ft.)" Then
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 30.48
+                    amount = amount * 304.8
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 3.048
+                    amount = amount * 30.48
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.1666666666667
+                    amount = amount * 12
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.001515151515152
+                    amount = amount * 0.3333333333333
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 12
+                    amount = amount * 0.06060606060606
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.0003048
+                    amount = amount * 0.01515151515152
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.00006313131313131
+                    amount = amount * 0.001515151515152
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 0.3048
+                    amount = amount * 0.0001893939393939
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.0001893939393939
+                    amount = amount * 0.00006313131313131
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 304.8
+                    amount = amount * 0.0001645788336933
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.06060606060606
+                    amount = amount * 0.3048
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Foot (ft.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 0.3333333333333
+                    amount = amount * 0.0003048
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -301,40 +301,40 @@ Public Class Length
                 If firstConv = "Yard (yd.)" And secondConv = "Yard (yd.)" Then
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 20116.8
+                    amount = amount * 914.4
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 2011.68
+                    amount = amount * 91.44
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 110
+                    amount = amount * 36
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 660
+                    amount = amount * 3
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 7920
+                    amount = amount * 0.1818181818182
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.201168
+                    amount = amount * 0.04545454545455
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.04166666666666
+                    amount = amount * 0.004545454545455
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 201.168
+                    amount = amount * 0.0005681818181818
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.125
+                    amount = amount * 0.0001893939393939
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 201168
+                    amount = amount * 0.0004937365010799
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 40
+                    amount = amount * 0.9144
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Yard (yd.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 220
+                    amount = amount * 0.0009144
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -342,40 +342,40 @@ Public Class Length
                 If firstConv = "Rod (rd.)" And secondConv = "Rod (rd.)" Then
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 2.54
+                    amount = amount * 5029.2
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 0.254
+                    amount = amount * 502.92
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.01388888888889
+                    amount = amount * 198
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 0.08333333333333
+                    amount = amount * 16.5
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.0001262626262626
+                    amount = amount * 5.5
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.0000254
+                    amount = amount * 0.25
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.000005260942760943
+                    amount = amount * 0.025
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 0.0254
+                    amount = amount * 0.003125
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.00001578282828283
+                    amount = amount * 0.001041666666667
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 25.4
+                    amount = amount * 0.00271555075594
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.005050505050505
+                    amount = amount * 5.0292
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Rod (rd.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 0.02777777777778
+                    amount = amount * 0.0050292
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -383,40 +383,40 @@ Public Class Length
                 If firstConv = "Chain (ch.)" And secondConv = "Chain (ch.)" Then
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 100000
+                    amount = amount * 20116.8
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 10000
+                    amount = amount * 2011.68
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 546.8066491688
+                    amount = amount * 792
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 3280.839895013
+                    amount = amount * 66
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 4.970969537899
+                    amount = amount * 22
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 39370.07874016
+                    amount = amount * 4
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.2071237307458
+                    amount = amount * 0.1
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 1000
+                    amount = amount * 0.0125
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.6213711922373
+                    amount = amount * 0.004166666666667
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 1000000
+                    amount = amount * 0.01086220302376
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 198.8387815159
+                    amount = amount * 20.1168
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Chain (ch.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 1093.613298338
+                    amount = amount * 0.0201168
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -424,40 +424,40 @@ Public Class Length
                 If firstConv = "Furlong (fur.)" And secondConv = "Furlong (fur.)" Then
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 482803.2
+                    amount = amount * 201168
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 48280.32
+                    amount = amount * 20116.8
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 2640
+                    amount = amount * 7920
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 15840
+                    amount = amount * 660
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 24
+                    amount = amount * 220
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 190080
+                    amount = amount * 40
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 4.828032
+                    amount = amount * 10
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 4828.032
+                    amount = amount * 0.125
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "League (lea.)" Then
-                    amount = amount * 3
+                    amount = amount * 0.04166666666667
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 4828032
+                    amount = amount * 0.1086220302376
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 960.0000000001
+                    amount = amount * 201.168
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Furlong (fur.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 5280
+                    amount = amount * 0.201168
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -465,40 +465,40 @@ Public Class Length
                 If firstConv = "Mile (mi.)" And secondConv = "Mile (mi.)" Then
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 100
+                    amount = amount * 1609344
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 10
+                    amount = amount * 160934.4
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.5468066491689
+                    amount = amount * 63360
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 3.280839895013
+                    amount = amount * 5280
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.004970969537899
+                    amount = amount * 1760
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 39.37007874016
+                    amount = amount * 320
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.001
+                    amount = amount * 80
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.0002071237307458
+                    amount = amount * 8
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.0006213711922373
+                    amount = amount * 0.3333333333333
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 1000
+                    amount = amount * 0.8689762419006
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.198838781516
+                    amount = amount * 1609.344
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Mile (mi.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 1.093613298338
+                    amount = amount * 1.609344
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -506,40 +506,40 @@ Public Class Length
                 If firstConv = "League (lea.)" And secondConv = "League (lea.)" Then
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 160934.4
+                    amount = amount * 4828032
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 16093.44
+                    amount = amount * 482803.2
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Inch (in)" Then
-                    amount = amount * 880
+                    amount = amount * 190080
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 5280
+                    amount = amount * 15840
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 8
+                    amount = amount * 5280
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 63360
+                    amount = amount * 960
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 1.609344
+                    amount = amount * 240
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.3333333333333
+                    amount = amount * 24
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 1609.344
+                    amount = amount * 3
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 1609344
+                    amount = amount * 2.606928725702
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Meter (m)" Then
-                    amount = amount * 320
+                    amount = amount * 4828.032
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "League (lea.)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 1760
+                    amount = amount * 4.828032
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -551,40 +551,40 @@ Public Class Length
                     ' This is the same-unit case, so amount is unchanged.
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 0.1
+                    amount = amount * 1852000
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 0.01
+                    amount = amount * 185200
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.0005468066491689
+                    amount = amount * 72913.38582677
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 0.003280839895013
+                    amount = amount * 6076.115485564
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.000004970969537899
+                    amount = amount * 2025.371828521
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 0.03937007874016
+                    amount = amount * 368.2494233675
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.000001
+                    amount = amount * 92.06235584188
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.0000002071237307458
+                    amount = amount * 9.206235584188
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 0.001
+                    amount = amount * 1.150779448024
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.0000006213711922373
+                    amount = amount * 0.3835931493412
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.000198838781516
+                    amount = amount * 1852
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Nautical Mile (NM)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 0.001093613298338
+                    amount = amount * 1.852
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -592,40 +592,40 @@ Public Class Length
                 If firstConv = "Meter (m)" And secondConv = "Meter (m)" Then
                     returnType = FormatOutput(amount, "Meter (m)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 502.92
+                    amount = amount * 1000
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 50.292
+                    amount = amount * 100
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Inch (in)" Then
-                    amount = amount * 2.75
+                    amount = amount * 39.37007874016
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 16.5
+                    amount = amount * 3.280839895013
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.025
+                    amount = amount * 1.093613298338
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 198
+                    amount = amount * 0.1988387815159
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.0050292
+                    amount = amount * 0.04970969537899
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.001041666666667
+                    amount = amount * 0.004970969537899
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 5.0292
+                    amount = amount * 0.0006213711922373
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.003125
+                    amount = amount * 0.0002071237307458
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 5029.2
+                    amount = amount * 0.0005399568034557
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Meter (m)" And secondConv = "Kilometer (km)" Then
-                    amount = amount * 5.5
+                    amount = amount * 0.001
                     returnType = FormatOutput(amount, "kilometer (km)", True)
 
                 End If
@@ -637,40 +637,40 @@ Public Class Length
                     ' unchanged.
                     returnType = FormatOutput(amount, "kilometer (km)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Millimeter (mm)" Then
-                    amount = amount * 91.44
+                    amount = amount * 1000000
                     returnType = FormatOutput(amount, "millimeter (mm)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Centimeter (cm)" Then
-                    amount = amount * 9.144
+                    amount = amount * 100000
                     returnType = FormatOutput(amount, "centimeter (cm)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Inch (in)" Then
-                    amount = amount * 0.5
+                    amount = amount * 39370.07874016
                     returnType = FormatOutput(amount, "Inch (in)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Foot (ft.)" Then
-                    amount = amount * 3
+                    amount = amount * 3280.839895013
                     returnType = FormatOutput(amount, "foot (ft.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Yard (yd.)" Then
-                    amount = amount * 0.004545454545455
+                    amount = amount * 1093.613298338
                     returnType = FormatOutput(amount, "Yard (yd.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Rod (rd.)" Then
-                    amount = amount * 36
+                    amount = amount * 198.8387815159
                     returnType = FormatOutput(amount, "rod (rd.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Chain (ch.)" Then
-                    amount = amount * 0.0009144
+                    amount = amount * 49.70969537899
                     returnType = FormatOutput(amount, "chain (ch.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Furlong (fur.)" Then
-                    amount = amount * 0.0001893939393939
+                    amount = amount * 4.970969537899
                     returnType = FormatOutput(amount, "Furlong (fur.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Mile (mi.)" Then
-                    amount = amount * 0.9144
+                    amount = amount * 0.6213711922373
                     returnType = FormatOutput(amount, "mile (mi.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "League (lea.)" Then
-                    amount = amount * 0.0005681818181818
+                    amount = amount * 0.2071237307458
                     returnType = FormatOutput(amount, "league (lea.)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Nautical Mile (NM)" Then
-                    amount = amount * 914.4
+                    amount = amount * 0.5399568034557
                     returnType = FormatOutput(amount, "nautical mile (nm)", True)
                 ElseIf firstConv = "Kilometer (km)" And secondConv = "Meter (m)" Then
-                    amount = amount * 0.1818181818182
+                    amount = amount * 1000
                     returnType = FormatOutput(amount, "Meter (m)", True)
 
                 End If

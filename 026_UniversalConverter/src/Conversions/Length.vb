@@ -20,7 +20,7 @@ Public NotInheritable Class Length
     End Property
 
     ''' <summary>
-    ''' Returns the converted value followed by a space and the target unit name, for example "220
+    ''' Returns the converted value followed by a space and the target unit name, for example "72
     ''' Inches". Sets hasError to True only when reading the inputs fails. An unknown from-unit or
     ''' to-unit leaves hasError unchanged and returns String.Empty.
     ''' </summary>
@@ -56,8 +56,8 @@ Public NotInheritable Class Length
         ' The outer Case picks the from-unit and the inner Ifs pick the to-unit. Each branch
         ' multiplies by one constant factor and returns at once, so at most one branch runs. In
         ' every pair the factor for A to B is the reciprocal of the factor for B to A, to about
-        ' thirteen significant digits. For example, Feet to Centimeters uses 12 and Centimeters to
-        ' Feet uses 0.08333333333333. Changing one factor means changing its mirror too, or
+        ' thirteen significant digits. For example, Feet to Centimeters uses 30.48 and Centimeters to
+        ' Feet uses 0.03280839895013. Changing one factor means changing its mirror too, or
         ' converting there and back will no longer return the starting value.
         Select Case detectedUnit
             Case "Nanometers"
@@ -70,51 +70,51 @@ Public NotInheritable Class Length
                     Return inputValue & " Nanometers"
                 End If
                 If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 0.1)
+                    inputValue = (inputValue * 1.0E-06)
                     Return inputValue & " Millimeters"
                 End If
                 If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.005468066491689)
+                    inputValue = (inputValue * 3.937007874016E-08)
                     Return inputValue & " Inches"
                 End If
                 If toUnit = "Feet" Then
-                    inputValue = (inputValue * 0.03280839895013)
+                    inputValue = (inputValue * 3.280839895013E-09)
                     Return inputValue & " Feet"
                 End If
                 If toUnit = "Yards" Then
-                    inputValue = (inputValue * 4.970969537899E-05)
+                    inputValue = (inputValue * 1.093613298338E-09)
                     Return inputValue & " Yards"
                 End If
                 If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 0.3937007874016)
+                    inputValue = (inputValue * 1.0E-07)
                     Return inputValue & " Centimeters"
                 End If
                 If toUnit = "Miles" Then
-                    inputValue = (inputValue * 1.0E-05)
+                    inputValue = (inputValue * 6.213711922373E-13)
                     Return inputValue & " Miles"
                 End If
                 If toUnit = "Meters" Then
-                    inputValue = (inputValue * 2.071237307458E-06)
+                    inputValue = (inputValue * 1.0E-09)
                     Return inputValue & " Meters"
                 End If
                 If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 0.01)
+                    inputValue = (inputValue * 1.0E-12)
                     Return inputValue & " Kilometers"
                 End If
                 If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 6.213711922373E-06)
+                    inputValue = (inputValue * 0.001)
                     Return inputValue & " Micrometers"
                 End If
                 If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 10.0)
+                    inputValue = (inputValue * 1.0E-08)
                     Return inputValue & " Decimeters"
                 End If
                 If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.00198838781516)
+                    inputValue = (inputValue * 10.0)
                     Return inputValue & " Angstroms"
                 End If
                 If toUnit = "Liga" Then
-                    inputValue = (inputValue * 0.01093613298338)
+                    inputValue = (inputValue * 2.071237307458E-13)
                     Return inputValue & " Liga"
                 End If
             Case "Millimeters"
@@ -122,491 +122,11 @@ Public NotInheritable Class Length
                     Return inputValue & " Millimeters"
                 End If
                 If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 10.0)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.05468066491689)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 0.3280839895013)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 0.0004970969537899)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 3.937007874016)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.0001)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 2.071237307458E-05)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 0.1)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 6.213711922373E-05)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 100.0)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.0198838781516)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 0.1093613298338)
-                    Return inputValue & " Liga"
-                End If
-            Case "Inches"
-                If toUnit = "Inches" Then
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 182.88)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 18.288)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 6.0)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    ' The Inches and Yards factors are reciprocals: 0.009090909090909 here and 110
-                    ' for Yards to Inches.
-                    inputValue = (inputValue * 0.009090909090909)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 72.0)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.0018288)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 0.0003787878787879)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 1.8288)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.001136363636364)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 1828.8)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.3636363636364)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 2.0)
-                    Return inputValue & " Liga"
-                End If
-            Case "Feet"
-                If toUnit = "Feet" Then
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 30.48)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 3.048)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.1666666666667)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 0.001515151515152)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 12.0)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.0003048)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 6.313131313131E-05)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 0.3048)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.0001893939393939)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 304.8)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.06060606060606)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 0.3333333333333)
-                    Return inputValue & " Liga"
-                End If
-            Case "Yards"
-                If toUnit = "Yards" Then
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 20116.8)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 2011.68)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    ' Worked example: 2 Yards gives 2 * 110 = 220, returned as "220 Inches".
-                    inputValue = (inputValue * 110.0)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 660.0)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 7920.0)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.201168)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    ' Worked example: 48 Yards gives 48 * 0.04166666666666, which is about 2, so
-                    ' the output may show trailing digits such as 1.99999999999968 instead of 2.
-                    inputValue = (inputValue * 0.04166666666666)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 201.168)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.125)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 201168.0)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 40.0)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 220.0)
-                    Return inputValue & " Liga"
-                End If
-            Case "Centimeters"
-                If toUnit = "Centimeters" Then
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 2.54)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 0.254)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.01388888888889)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 0.08333333333333)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 0.0001262626262626)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 2.54E-05)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 5.260942760943E-06)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 0.0254)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 1.578282828283E-05)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 25.4)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.005050505050505)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 0.02777777777778)
-                    Return inputValue & " Liga"
-                End If
-            Case "Miles"
-                If toUnit = "Miles" Then
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 100000.0)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 10000.0)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 546.8066491688)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 3280.839895013)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 4.970969537899)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 39370.07874016)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 0.2071237307458)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 1000.0)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.6213711922373)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
                     inputValue = (inputValue * 1000000.0)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 198.8387815159)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 1093.613298338)
-                    Return inputValue & " Liga"
-                End If
-            Case "Meters"
-                If toUnit = "Meters" Then
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 482803.2)
                     Return inputValue & " Nanometers"
                 End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 48280.32)
-                    Return inputValue & " Millimeters"
-                End If
                 If toUnit = "Inches" Then
-                    inputValue = (inputValue * 2640.0)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 15840.0)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 24.0)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 190080.0)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 4.828032)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 4828.032)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 3.0)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 4828032.0)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    ' The trailing 1 in the last decimal place keeps this factor the reciprocal of
-                    ' the Angstroms to Meters factor, 0.001041666666667. Results can show a tiny
-                    ' excess, so 1 gives 960.0000000001.
-                    inputValue = (inputValue * 960.0000000001)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 5280.0)
-                    Return inputValue & " Liga"
-                End If
-            Case "Kilometers"
-                If toUnit = "Kilometers" Then
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 100.0)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 10.0)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.5468066491689)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 3.280839895013)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 0.004970969537899)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 39.37007874016)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.001)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 0.0002071237307458)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.0006213711922373)
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 1000.0)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.198838781516)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 1.093613298338)
-                    Return inputValue & " Liga"
-                End If
-            Case "Micrometers"
-                If toUnit = "Micrometers" Then
-                    Return inputValue & " Micrometers"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 160934.4)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 16093.44)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 880.0)
-                    Return inputValue & " Inches"
-                End If
-                If toUnit = "Feet" Then
-                    inputValue = (inputValue * 5280.0)
-                    Return inputValue & " Feet"
-                End If
-                If toUnit = "Yards" Then
-                    inputValue = (inputValue * 8.0)
-                    Return inputValue & " Yards"
-                End If
-                If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 63360.0)
-                    Return inputValue & " Centimeters"
-                End If
-                If toUnit = "Miles" Then
-                    inputValue = (inputValue * 1.609344)
-                    Return inputValue & " Miles"
-                End If
-                If toUnit = "Meters" Then
-                    inputValue = (inputValue * 0.3333333333333)
-                    Return inputValue & " Meters"
-                End If
-                If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 1609.344)
-                    Return inputValue & " Kilometers"
-                End If
-                If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 1609344.0)
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 320.0)
-                    Return inputValue & " Angstroms"
-                End If
-                If toUnit = "Liga" Then
-                    inputValue = (inputValue * 1760.0)
-                    Return inputValue & " Liga"
-                End If
-            Case "Decimeters"
-                If toUnit = "Decimeters" Then
-                    Return inputValue & " Decimeters"
-                End If
-                If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 0.1)
-                    Return inputValue & " Nanometers"
-                End If
-                If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 0.01)
-                    Return inputValue & " Millimeters"
-                End If
-                If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.0005468066491689)
+                    inputValue = (inputValue * 0.03937007874016)
                     Return inputValue & " Inches"
                 End If
                 If toUnit = "Feet" Then
@@ -614,35 +134,513 @@ Public NotInheritable Class Length
                     Return inputValue & " Feet"
                 End If
                 If toUnit = "Yards" Then
-                    inputValue = (inputValue * 4.970969537899E-06)
+                    inputValue = (inputValue * 0.001093613298338)
                     Return inputValue & " Yards"
                 End If
                 If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 0.03937007874016)
+                    inputValue = (inputValue * 0.1)
                     Return inputValue & " Centimeters"
                 End If
                 If toUnit = "Miles" Then
-                    inputValue = (inputValue * 1.0E-06)
+                    inputValue = (inputValue * 6.213711922373E-07)
                     Return inputValue & " Miles"
                 End If
                 If toUnit = "Meters" Then
-                    inputValue = (inputValue * 2.071237307458E-07)
+                    inputValue = (inputValue * 0.001)
                     Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 1.0E-06)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 1000.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 0.01)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 10000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 2.071237307458E-07)
+                    Return inputValue & " Liga"
+                End If
+            Case "Inches"
+                If toUnit = "Inches" Then
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 25400000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 25.4)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 0.08333333333333)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    ' The Inches and Yards factors are reciprocals: 0.02777777777778 here and 36
+                    ' for Yards to Inches.
+                    inputValue = (inputValue * 0.02777777777778)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 2.54)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 1.578282828283E-05)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 0.0254)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 2.54E-05)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 25400.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 0.254)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 254000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 5.260942760943E-06)
+                    Return inputValue & " Liga"
+                End If
+            Case "Feet"
+                If toUnit = "Feet" Then
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 304800000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 304.8)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 12.0)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 0.3333333333333)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 30.48)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 0.0001893939393939)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 0.3048)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 0.0003048)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 304800.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 3.048)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 3048000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 6.313131313131E-05)
+                    Return inputValue & " Liga"
+                End If
+            Case "Yards"
+                If toUnit = "Yards" Then
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 914400000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 914.4)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    ' Worked example: 2 Yards gives 2 * 36 = 72, returned as "72 Inches".
+                    inputValue = (inputValue * 36.0)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 3.0)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 91.44)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 0.0005681818181818)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    ' Worked example: 48 Yards gives 48 * 0.9144, which is 43.8912.
+                    inputValue = (inputValue * 0.9144)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 0.0009144)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 914400.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 9.144)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 9144000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 0.0001893939393939)
+                    Return inputValue & " Liga"
+                End If
+            Case "Centimeters"
+                If toUnit = "Centimeters" Then
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 10000000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 10.0)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 0.3937007874016)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 0.03280839895013)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 0.01093613298338)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 6.213711922373E-06)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 0.01)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 1.0E-05)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 10000.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 0.1)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 100000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 2.071237307458E-06)
+                    Return inputValue & " Liga"
+                End If
+            Case "Miles"
+                If toUnit = "Miles" Then
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 1609344000000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 1609344.0)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 63360.0)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 5280.0)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 1760.0)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 160934.4)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 1609.344)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 1.609344)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 1609344000.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 16093.44)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 16093440000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 0.3333333333333)
+                    Return inputValue & " Liga"
+                End If
+            Case "Meters"
+                If toUnit = "Meters" Then
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 1000000000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 1000.0)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 39.37007874016)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 3.280839895013)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 1.093613298338)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 100.0)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 0.0006213711922373)
+                    Return inputValue & " Miles"
                 End If
                 If toUnit = "Kilometers" Then
                     inputValue = (inputValue * 0.001)
                     Return inputValue & " Kilometers"
                 End If
                 If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 6.213711922373E-07)
+                    inputValue = (inputValue * 1000000.0)
                     Return inputValue & " Micrometers"
                 End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 10.0)
+                    Return inputValue & " Decimeters"
+                End If
                 If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.000198838781516)
+                    ' This factor is the reciprocal of the Angstroms to Meters factor, 1.0E-10,
+                    ' so 1 gives 10000000000.
+                    inputValue = (inputValue * 10000000000.0)
                     Return inputValue & " Angstroms"
                 End If
                 If toUnit = "Liga" Then
-                    inputValue = (inputValue * 0.001093613298338)
+                    inputValue = (inputValue * 0.0002071237307458)
+                    Return inputValue & " Liga"
+                End If
+            Case "Kilometers"
+                If toUnit = "Kilometers" Then
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 1000000000000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 1000000.0)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 39370.07874016)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 3280.839895013)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 1093.613298338)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 100000.0)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 0.6213711922373)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 1000.0)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 1000000000.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 10000.0)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 10000000000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 0.2071237307458)
+                    Return inputValue & " Liga"
+                End If
+            Case "Micrometers"
+                If toUnit = "Micrometers" Then
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 1000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 0.001)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 3.937007874016E-05)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 3.280839895013E-06)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 1.093613298338E-06)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 0.0001)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 6.213711922373E-10)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 1.0E-06)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 1.0E-09)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Decimeters" Then
+                    inputValue = (inputValue * 1.0E-05)
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 10000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 2.071237307458E-10)
+                    Return inputValue & " Liga"
+                End If
+            Case "Decimeters"
+                If toUnit = "Decimeters" Then
+                    Return inputValue & " Decimeters"
+                End If
+                If toUnit = "Nanometers" Then
+                    inputValue = (inputValue * 100000000.0)
+                    Return inputValue & " Nanometers"
+                End If
+                If toUnit = "Millimeters" Then
+                    inputValue = (inputValue * 100.0)
+                    Return inputValue & " Millimeters"
+                End If
+                If toUnit = "Inches" Then
+                    inputValue = (inputValue * 3.937007874016)
+                    Return inputValue & " Inches"
+                End If
+                If toUnit = "Feet" Then
+                    inputValue = (inputValue * 0.3280839895013)
+                    Return inputValue & " Feet"
+                End If
+                If toUnit = "Yards" Then
+                    inputValue = (inputValue * 0.1093613298338)
+                    Return inputValue & " Yards"
+                End If
+                If toUnit = "Centimeters" Then
+                    inputValue = (inputValue * 10.0)
+                    Return inputValue & " Centimeters"
+                End If
+                If toUnit = "Miles" Then
+                    inputValue = (inputValue * 6.213711922373E-05)
+                    Return inputValue & " Miles"
+                End If
+                If toUnit = "Meters" Then
+                    inputValue = (inputValue * 0.1)
+                    Return inputValue & " Meters"
+                End If
+                If toUnit = "Kilometers" Then
+                    inputValue = (inputValue * 0.0001)
+                    Return inputValue & " Kilometers"
+                End If
+                If toUnit = "Micrometers" Then
+                    inputValue = (inputValue * 100000.0)
+                    Return inputValue & " Micrometers"
+                End If
+                If toUnit = "Angstroms" Then
+                    inputValue = (inputValue * 1000000000.0)
+                    Return inputValue & " Angstroms"
+                End If
+                If toUnit = "Liga" Then
+                    inputValue = (inputValue * 2.071237307458E-05)
                     Return inputValue & " Liga"
                 End If
             Case "Angstroms"
@@ -650,51 +648,51 @@ Public NotInheritable Class Length
                     Return inputValue & " Angstroms"
                 End If
                 If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 502.92)
+                    inputValue = (inputValue * 0.1)
                     Return inputValue & " Nanometers"
                 End If
                 If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 50.292)
+                    inputValue = (inputValue * 1.0E-07)
                     Return inputValue & " Millimeters"
                 End If
                 If toUnit = "Inches" Then
-                    inputValue = (inputValue * 2.75)
+                    inputValue = (inputValue * 3.937007874016E-09)
                     Return inputValue & " Inches"
                 End If
                 If toUnit = "Feet" Then
-                    inputValue = (inputValue * 16.5)
+                    inputValue = (inputValue * 3.280839895013E-10)
                     Return inputValue & " Feet"
                 End If
                 If toUnit = "Yards" Then
-                    inputValue = (inputValue * 0.025)
+                    inputValue = (inputValue * 1.093613298338E-10)
                     Return inputValue & " Yards"
                 End If
                 If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 198.0)
+                    inputValue = (inputValue * 1.0E-08)
                     Return inputValue & " Centimeters"
                 End If
                 If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.0050292)
+                    inputValue = (inputValue * 6.213711922373E-14)
                     Return inputValue & " Miles"
                 End If
                 If toUnit = "Meters" Then
-                    inputValue = (inputValue * 0.001041666666667)
+                    inputValue = (inputValue * 1.0E-10)
                     Return inputValue & " Meters"
                 End If
                 If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 5.0292)
+                    inputValue = (inputValue * 1.0E-13)
                     Return inputValue & " Kilometers"
                 End If
                 If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.003125)
+                    inputValue = (inputValue * 0.0001)
                     Return inputValue & " Micrometers"
                 End If
                 If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 5029.2)
+                    inputValue = (inputValue * 1.0E-09)
                     Return inputValue & " Decimeters"
                 End If
                 If toUnit = "Liga" Then
-                    inputValue = (inputValue * 5.5)
+                    inputValue = (inputValue * 2.071237307458E-14)
                     Return inputValue & " Liga"
                 End If
             Case "Liga"
@@ -702,51 +700,51 @@ Public NotInheritable Class Length
                     Return inputValue & " Liga"
                 End If
                 If toUnit = "Nanometers" Then
-                    inputValue = (inputValue * 91.44)
+                    inputValue = (inputValue * 4828032000000.0)
                     Return inputValue & " Nanometers"
                 End If
                 If toUnit = "Millimeters" Then
-                    inputValue = (inputValue * 9.144)
+                    inputValue = (inputValue * 4828032.0)
                     Return inputValue & " Millimeters"
                 End If
                 If toUnit = "Inches" Then
-                    inputValue = (inputValue * 0.5)
+                    inputValue = (inputValue * 190080.0)
                     Return inputValue & " Inches"
                 End If
                 If toUnit = "Feet" Then
-                    inputValue = (inputValue * 3.0)
+                    inputValue = (inputValue * 15840.0)
                     Return inputValue & " Feet"
                 End If
                 If toUnit = "Yards" Then
-                    inputValue = (inputValue * 0.004545454545455)
+                    inputValue = (inputValue * 5280.0)
                     Return inputValue & " Yards"
                 End If
                 If toUnit = "Centimeters" Then
-                    inputValue = (inputValue * 36.0)
+                    inputValue = (inputValue * 482803.2)
                     Return inputValue & " Centimeters"
                 End If
                 If toUnit = "Miles" Then
-                    inputValue = (inputValue * 0.0009144)
+                    inputValue = (inputValue * 3.0)
                     Return inputValue & " Miles"
                 End If
                 If toUnit = "Meters" Then
-                    inputValue = (inputValue * 0.0001893939393939)
+                    inputValue = (inputValue * 4828.032)
                     Return inputValue & " Meters"
                 End If
                 If toUnit = "Kilometers" Then
-                    inputValue = (inputValue * 0.9144)
+                    inputValue = (inputValue * 4.828032)
                     Return inputValue & " Kilometers"
                 End If
                 If toUnit = "Micrometers" Then
-                    inputValue = (inputValue * 0.0005681818181818)
+                    inputValue = (inputValue * 4828032000.0)
                     Return inputValue & " Micrometers"
                 End If
                 If toUnit = "Decimeters" Then
-                    inputValue = (inputValue * 914.4)
+                    inputValue = (inputValue * 48280.32)
                     Return inputValue & " Decimeters"
                 End If
                 If toUnit = "Angstroms" Then
-                    inputValue = (inputValue * 0.1818181818182)
+                    inputValue = (inputValue * 48280320000000.0)
                     Return inputValue & " Angstroms"
                 End If
         End Select
