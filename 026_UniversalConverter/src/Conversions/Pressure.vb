@@ -46,7 +46,7 @@ Public NotInheritable Class Pressure
         ' error.
         Select Case fromUnit
             Case "Atmospheres"
-                factor = 1.0
+                factor = 101325.0
             Case "Exapascals"
                 ' For the prefixed pascal units, the factor here and the multiplier in the toUnit
                 ' block are reciprocals. Converting such a unit to itself therefore returns the
@@ -67,21 +67,21 @@ Public NotInheritable Class Pressure
             Case "Decapascals"
                 factor = 10.0 '10 Pa
             Case "Centipascals"
-                factor = 10 ^ -1.0
-            Case "Millipascals"
                 factor = 10 ^ -2.0
-            Case "Micropascals"
+            Case "Millipascals"
                 factor = 10 ^ -3.0
-            Case "Nanopascals"
+            Case "Micropascals"
                 factor = 10 ^ -6.0
-            Case "Picopascals"
+            Case "Nanopascals"
                 factor = 10 ^ -9.0
-            Case "Femtopascals"
+            Case "Picopascals"
                 factor = 10 ^ -12.0
-            Case "Attopascals"
+            Case "Femtopascals"
                 factor = 10 ^ -15.0
-            Case "Zeptopascals"
+            Case "Attopascals"
                 factor = 10 ^ -18.0
+            Case "Zeptopascals"
+                factor = 10 ^ -21.0
             Case StringTable.ns(-1266309913)
                 factor = 1.0
             Case "Newtons per square centimeter"
@@ -111,9 +111,9 @@ Public NotInheritable Class Pressure
             Case "Tons-force (short) per square inch"
                 factor = 13789514.5863379 'N/m^2
             Case "Pounds per square foot"
-                factor = 107251.78011595 'N/m^2
+                factor = 47.88025898 'N/m^2
             Case "Poundals per square foot"
-                factor = 15444256.336697
+                factor = 1.488163944
             Case StringTable.ns(-1266310653)
                 factor = 6894757.2931783
             Case StringTable.ns(-1266310417)
@@ -162,7 +162,7 @@ Public NotInheritable Class Pressure
             Case "Atmospheres"
                 ' CStr formats the Double with the current culture, so the decimal separator and
                 ' the exponent form in the result follow the user's settings.
-                Return CStr(amount * (factor)) & " atm"
+                Return CStr(amount * (factor) * (1 / 101325.0)) & " atm"
             Case "Exapascals"
                 Return CStr(amount * (factor) * (10 ^ -18)) & " EPa"
             Case "Petapascals"
@@ -180,21 +180,21 @@ Public NotInheritable Class Pressure
             Case "Decapascals"
                 Return CStr(amount * (factor) * (10 ^ -1)) & " dPa"
             Case "Centipascals"
-                Return CStr(amount * (factor) * (10 ^ 1)) & " cPa"
+                Return CStr(amount * (factor) * (10 ^ 2)) & " cPa"
             Case "Millipascals"
-                Return CStr(amount * (factor) * (10 ^ 2)) & " mPa"
+                Return CStr(amount * (factor) * (10 ^ 3)) & " mPa"
             Case "Micropascals"
-                Return CStr(amount * (factor) * (10 ^ 3)) & " µPa"
+                Return CStr(amount * (factor) * (10 ^ 6)) & " µPa"
             Case "Nanopascals"
-                Return CStr(amount * (factor) * (10 ^ 6)) & " nPa"
+                Return CStr(amount * (factor) * (10 ^ 9)) & " nPa"
             Case "Picopascals"
-                Return CStr(amount * (factor) * (10 ^ 9)) & " pPa"
+                Return CStr(amount * (factor) * (10 ^ 12)) & " pPa"
             Case "Femtopascals"
-                Return CStr(amount * (factor) * (10 ^ 12)) & " fPa"
+                Return CStr(amount * (factor) * (10 ^ 15)) & " fPa"
             Case "Attopascals"
-                Return CStr(amount * (factor) * (10 ^ 15)) & " aPa"
+                Return CStr(amount * (factor) * (10 ^ 18)) & " aPa"
             Case "Zeptopascals"
-                Return CStr(amount * (factor) * (10 ^ 18)) & " zPa"
+                Return CStr(amount * (factor) * (10 ^ 21)) & " zPa"
             Case StringTable.ns(-1266309913)
                 Return CStr(amount * (factor)) & StringTable.ns(-1266307202)
             Case "Newtons per square centimeter"
@@ -216,7 +216,7 @@ Public NotInheritable Class Pressure
             Case "Kilogram-force per square centimeter"
                 Return CStr(amount * (factor) * (1.0197 * (10 ^ -5))) & " kgf/cm²"
             Case "Kilogram-force per square millimeter"
-                Return CStr(amount * (factor) * (1.02 * (10 ^ -7))) & " kgf/mm²"
+                Return CStr(amount * (factor) * (1.019716213 * (10 ^ -7))) & " kgf/mm²"
             Case "Grams-force per square centimeter"
                 Return CStr(amount * (factor) * (1.0197162 * (10 ^ -2))) & " gf/cm²"
             Case "Tons-force (short) per square foot"
@@ -224,15 +224,15 @@ Public NotInheritable Class Pressure
                 ' fixed symbol, so renaming the unit also changes the displayed suffix.
                 Return CStr(amount * (factor) * (1.0443 * (10 ^ -5))) & StringTable.ns(-1266325861) & toUnit.ToLower()
             Case "Tons-force (short) per square inch"
-                Return CStr(amount * (factor) * (7.3 * (10 ^ -8))) & StringTable.ns(-1266325861) & toUnit.ToLower()
+                Return CStr(amount * (factor) * (7.2518868865 * (10 ^ -8))) & StringTable.ns(-1266325861) & toUnit.ToLower()
             Case "Pounds per square foot"
-                Return CStr(amount * (factor) * (9.324 * (10 ^ -6))) & StringTable.ns(-1266325861) & toUnit.ToLower()
+                Return CStr(amount * (factor) * (2.0885434233 * (10 ^ -2))) & StringTable.ns(-1266325861) & toUnit.ToLower()
             Case "Poundals per square foot"
-                Return CStr(amount * (factor) * (6.5 * (10 ^ -8))) & StringTable.ns(-1266325861) & toUnit.ToLower()
+                Return CStr(amount * (factor) * (6.71968975 * (10 ^ -1))) & StringTable.ns(-1266325861) & toUnit.ToLower()
             Case StringTable.ns(-1266310653)
-                Return CStr(amount * (factor) * (1.45 * (10 ^ -7))) & StringTable.ns(-1266307111)
+                Return CStr(amount * (factor) * (1.4503773773 * (10 ^ -7))) & StringTable.ns(-1266307111)
             Case StringTable.ns(-1266310417)
-                Return CStr(amount * (factor) * (1.45 * (10 ^ -7))) & StringTable.ns(-1266325861) & toUnit.ToLower()
+                Return CStr(amount * (factor) * (1.4503773773 * (10 ^ -7))) & StringTable.ns(-1266325861) & toUnit.ToLower()
             Case "Pounds-force per square foot"
                 Return CStr(amount * (factor) * (2.0885434 * (10 ^ -2))) & " lbf/ft²"
             Case StringTable.ns(-1266310457)
