@@ -149,32 +149,32 @@ Meters:
       amount = amount * 2.2369362921
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 0.036
+      amount = amount * 3.280839895
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Light Speed" Then
-      amount = amount * 0.00001
+      amount = amount * 3.335640952E-09
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Knot" Then
-      amount = amount * 0.019438444925
+      amount = amount * 1.9438444924
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Mach" Then
-      amount = amount * 2.938669958E-05
+      amount = amount * 0.002938669958
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 0.01
+      amount = amount * 39.37007874
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Millimeter/Second" Then
       amount = amount * 1000
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 6.2137119224E-06
+      amount = amount * 100
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Decimeter/Second" Then
       ' Worked number: 4 with factor 10 gives 40.
       amount = amount * 10
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 3.335640952E-11
+      amount = amount * 0.1
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Meter/Second" And secondConv = "Micron/Second" Then
       amount = amount * 1000000.0
@@ -193,34 +193,34 @@ Kilometers:
       amount = amount * 0.62137119224
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Foot/Second" Then
-      amount = amount * 1.09728
+      amount = amount * 0.91134441528
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Light Speed" Then
-      amount = amount * 0.0003048
+      amount = amount * 9.2656693111E-10
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Knot" Then
-      amount = amount * 0.5924838013
+      amount = amount * 0.53995680346
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Mach" Then
-      amount = amount * 0.00089570660319
+      amount = amount * 0.00081629721055
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Inch/Second" Then
-      amount = amount * 0.3048
+      amount = amount * 10.936132983
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Millimeter/Second" Then
-      amount = amount * 0.68181818182
+      amount = amount * 277.77777778
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.00018939393939
+      amount = amount * 27.777777778
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Decimeter/Second" Then
-      amount = amount * 304.8
+      amount = amount * 2.7777777778
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Dekameter/Second" Then
-      amount = amount * 1.0167033622E-09
+      amount = amount * 0.027777777778
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Kilometer/Hour" And secondConv = "Micron/Second" Then
-      amount = amount * 0.00089570660319
+      amount = amount * 277777.77778
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -231,37 +231,37 @@ Miles:
       amount = amount * 0.44704
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 0.083333333333
+      amount = amount * 1.609344
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Foot/Second" Then
-      amount = amount * 0.091439999999
+      amount = amount * 1.4666666667
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Light Speed" Then
-      amount = amount * 2.54E-05
+      amount = amount * 1.4911649312E-09
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Knot" Then
-      amount = amount * 0.049373650108
+      amount = amount * 0.8689762419
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Mach" Then
-      amount = amount * 7.4642216933E-05
+      amount = amount * 0.001313703018
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Inch/Second" Then
-      amount = amount * 0.0254
+      amount = amount * 17.6
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Millimeter/Second" Then
-      amount = amount * 0.056818181818
+      amount = amount * 447.04
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Centimeter/Second" Then
-      amount = amount * 1.5782828283E-05
+      amount = amount * 44.704
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Decimeter/Second" Then
-      amount = amount * 25.4
+      amount = amount * 4.4704
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Dekameter/Second" Then
-      amount = amount * 8.472528018E-11
+      amount = amount * 0.044704
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Mile/Hour" And secondConv = "Micron/Second" Then
-      amount = amount * 7.4642216933E-05
+      amount = amount * 447040
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -272,37 +272,37 @@ Feet:
       amount = amount * 0.3048
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 0.91134441529
+      amount = amount * 1.09728
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 10.936132983
+      amount = amount * 0.68181818182
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Light Speed" Then
-      amount = amount * 0.00027777777778
+      amount = amount * 1.0167033622E-09
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Knot" Then
-      amount = amount * 0.53995680346
+      amount = amount * 0.5924838013
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Mach" Then
-      amount = amount * 0.00081629721056
+      amount = amount * 0.00089570660319
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 0.27777777778
+      amount = amount * 12
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 0.62137119224
+      amount = amount * 304.8
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.00017260310896
+      amount = amount * 30.48
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Decimeter/Second" Then
-      amount = amount * 277.77777778
+      amount = amount * 3.048
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 9.2656693111E-10
+      amount = amount * 0.03048
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Foot/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 0.00081629721056
+      amount = amount * 304800
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -313,37 +313,37 @@ Light:
       amount = amount * 299792458.0
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 3280.839895
+      amount = amount * 1079252848.8
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Mile/Hour" Then
-      amount = amount * 39370.07874
+      amount = amount * 670616629.38
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Foot/Second" Then
-      amount = amount * 3600
+      amount = amount * 983571056.43
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Knot" Then
-      amount = amount * 1943.8444925
+      amount = amount * 582749918.36
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Mach" Then
-      amount = amount * 2.938669958
+      amount = amount * 880991.08995
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Inch/Second" Then
-      amount = amount * 1000
+      amount = amount * 11802852677.0
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Millimeter/Second" Then
-      amount = amount * 2236.9362921
+      amount = amount * 299792458000.0
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.62137119224
+      amount = amount * 29979245800.0
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Decimeter/Second" Then
-      amount = amount * 1000000.0
+      amount = amount * 2997924580.0
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Dekameter/Second" Then
-      amount = amount * 3.335640952E-06
+      amount = amount * 29979245.8
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Light Speed" And secondConv = "Micron/Second" Then
-      amount = amount * 2.938669958
+      amount = amount * 299792458000000.0
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -354,37 +354,37 @@ Knots:
       amount = amount * 0.51444444444
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 1.6878098571
+      amount = amount * 1.852
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Knot" And secondConv = "Mile/Hour" Then
-      amount = amount * 20.253718285
+      amount = amount * 1.150779448
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Knot" And secondConv = "Foot/Second" Then
-      amount = amount * 1.852
+      amount = amount * 1.6878098571
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Light Speed" Then
-      amount = amount * 0.00051444444444
+      amount = amount * 1.7160019564E-09
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Knot" And secondConv = "Mach" Then
       amount = amount * 0.0015117824339
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Knot" And secondConv = "Inch/Second" Then
-      amount = amount * 0.51444444444
+      amount = amount * 20.253718285
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Millimeter/Second" Then
-      amount = amount * 1.150779448
+      amount = amount * 514.44444444
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.00031966095778
+      amount = amount * 51.444444444
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Decimeter/Second" Then
-      amount = amount * 514.44444444
+      amount = amount * 5.1444444444
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Dekameter/Second" Then
-      amount = amount * 1.7160019564E-09
+      amount = amount * 0.051444444444
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Knot" And secondConv = "Micron/Second" Then
-      amount = amount * 0.0015117824339
+      amount = amount * 514444.44444
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -395,34 +395,34 @@ Machs:
       amount = amount * 340.29
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 1116.4370079
+      amount = amount * 1225.044
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Mach" And secondConv = "Mile/Hour" Then
-      amount = amount * 13397.244094
+      amount = amount * 761.20705082
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Mach" And secondConv = "Foot/Second" Then
-      amount = amount * 1225.044
+      amount = amount * 1116.4370079
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Light Speed" Then
-      amount = amount * 0.34029
+      amount = amount * 1.1350852595E-06
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Mach" And secondConv = "Knot" Then
       amount = amount * 661.47084234
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Mach" And secondConv = "Inch/Second" Then
-      amount = amount * 340.29
+      amount = amount * 13397.244094
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Millimeter/Second" Then
-      amount = amount * 761.20705082
+      amount = amount * 340290
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.21144640301
+      amount = amount * 34029
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Decimeter/Second" Then
-      amount = amount * 340290
+      amount = amount * 3402.9
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Dekameter/Second" Then
-      amount = amount * 1.1350852595E-06
+      amount = amount * 34.029
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Mach" And secondConv = "Micron/Second" Then
       amount = amount * 340290000.0
@@ -433,40 +433,40 @@ Inches:
     If firstConv = "Inch/Second" And secondConv = "Inch/Second" Then
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Meter/Second" Then
-      amount = amount * 100
+      amount = amount * 0.0254
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 3.280839895
+      amount = amount * 0.09144
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 39.37007874
+      amount = amount * 0.056818181818
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 3.6
+      amount = amount * 0.083333333333
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Light Speed" Then
-      amount = amount * 0.001
+      amount = amount * 8.472528018E-11
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Knot" Then
-      amount = amount * 1.9438444925
+      amount = amount * 0.049373650108
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Mach" Then
-      amount = amount * 0.002938669958
+      amount = amount * 7.4642216933E-05
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 2.2369362921
+      amount = amount * 25.4
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.00062137119224
+      amount = amount * 2.54
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Decimeter/Second" Then
-      amount = amount * 1000
+      amount = amount * 0.254
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 3.335640952E-09
+      amount = amount * 0.00254
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Inch/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 0.002938669958
+      amount = amount * 25400
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -474,40 +474,40 @@ Millimeters:
     If firstConv = "Millimeter/Second" And secondConv = "Millimeter/Second" Then
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Meter/Second" Then
-      amount = amount * 44.704
+      amount = amount * 0.001
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 1.4666666667
+      amount = amount * 0.0036
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 17.6
+      amount = amount * 0.0022369362921
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 1.609344
+      amount = amount * 0.003280839895
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Light Speed" Then
-      amount = amount * 0.00044704
+      amount = amount * 3.335640952E-12
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Knot" Then
-      amount = amount * 0.86897624191
+      amount = amount * 0.0019438444924
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Mach" Then
-      amount = amount * 0.001313703018
+      amount = amount * 2.938669958E-06
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 0.44704
+      amount = amount * 0.03937007874
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.00027777777778
+      amount = amount * 0.1
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Decimeter/Second" Then
-      amount = amount * 447.04
+      amount = amount * 0.01
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 1.4911649312E-09
+      amount = amount * 0.0001
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Millimeter/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 0.001313703018
+      amount = amount * 1000
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -515,40 +515,40 @@ Centimeters:
     If firstConv = "Centimeter/Second" And secondConv = "Centimeter/Second" Then
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Meter/Second" Then
-      amount = amount * 160934.4
+      amount = amount * 0.01
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 5280
+      amount = amount * 0.036
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 63360
+      amount = amount * 0.022369362921
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 5793.6384
+      amount = amount * 0.03280839895
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Light Speed" Then
-      amount = amount * 1.609344
+      amount = amount * 3.335640952E-11
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Knot" Then
-      amount = amount * 3128.3144709
+      amount = amount * 0.019438444924
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Mach" Then
-      amount = amount * 4.7293308649
+      amount = amount * 2.938669958E-05
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 1609.344
+      amount = amount * 0.3937007874
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 3600
+      amount = amount * 10
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Decimeter/Second" Then
-      amount = amount * 1609344.0
+      amount = amount * 0.1
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 5.3681937522E-06
+      amount = amount * 0.001
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Centimeter/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 4.7293308649
+      amount = amount * 10000
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -560,37 +560,37 @@ Decimeters:
       amount = amount * 0.1
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 0.003280839895
+      amount = amount * 0.36
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 0.03937007874
+      amount = amount * 0.22369362921
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 0.0036
+      amount = amount * 0.3280839895
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Light Speed" Then
-      amount = amount * 0.000001
+      amount = amount * 3.335640952E-10
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Knot" Then
-      amount = amount * 0.0019438444925
+      amount = amount * 0.19438444924
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Mach" Then
-      amount = amount * 2.938669958E-06
+      amount = amount * 0.0002938669958
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 0.001
+      amount = amount * 3.937007874
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 0.0022369362921
+      amount = amount * 100
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 6.2137119224E-07
+      amount = amount * 10
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 3.335640952E-12
+      amount = amount * 0.01
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     ElseIf firstConv = "Decimeter/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 2.938669958E-06
+      amount = amount * 100000
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -603,39 +603,39 @@ Dekameters:
       amount = amount * 10
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 983571056.43
+      amount = amount * 36
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 11802852677.0
+      amount = amount * 22.369362921
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 1079252848.8
+      amount = amount * 32.80839895
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Light Speed" Then
-      amount = amount * 299792.458
+      amount = amount * 3.335640952E-08
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Knot" Then
-      amount = amount * 582749918.36
+      amount = amount * 19.438444924
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Mach" Then
-      amount = amount * 880991.08995
+      amount = amount * 0.02938669958
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 299792458.0
+      amount = amount * 393.7007874
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 670616629.38
+      amount = amount * 10000
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 186282.39705
+      amount = amount * 1000
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Decimeter/Second" Then
-      ' This is the largest factor in the table. Amounts above about 6E296 become Infinity here
+      ' This is a factor of 100. Amounts above about 1.8E306 become Infinity here
       ' rather than raising an error.
-      amount = amount * 299792458000.0
+      amount = amount * 100
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Dekameter/Second" And secondConv = "Micron/Second" Then
-      amount = amount * 880991.08995
+      amount = amount * 10000000.0
       return_value = FormatOutput(amount, "Micron/Second", True)
     End If
     Return return_value
@@ -646,37 +646,37 @@ Microns:
       amount = amount * 0.000001
       return_value = FormatOutput(amount, "Meter/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Kilometer/Hour" Then
-      amount = amount * 1116.4370079
+      amount = amount * 3.6E-06
       return_value = FormatOutput(amount, "Kilometer/Hour", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Mile/Hour" Then
-      amount = amount * 13397.244094
+      amount = amount * 2.2369362921E-06
       return_value = FormatOutput(amount, "Mile/Hour", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Foot/Second" Then
-      amount = amount * 1225.044
+      amount = amount * 3.280839895E-06
       return_value = FormatOutput(amount, "Foot/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Light Speed" Then
-      amount = amount * 0.34029
+      amount = amount * 3.335640952E-15
       return_value = FormatOutput(amount, "Light Speed", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Knot" Then
-      amount = amount * 661.47084234
+      amount = amount * 1.9438444924E-06
       return_value = FormatOutput(amount, "Knot", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Mach" Then
       amount = amount * 2.938669958E-09
       return_value = FormatOutput(amount, "Mach", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Inch/Second" Then
-      amount = amount * 340.29
+      amount = amount * 3.937007874E-05
       return_value = FormatOutput(amount, "Inch/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Millimeter/Second" Then
-      amount = amount * 761.20705082
+      amount = amount * 0.001
       return_value = FormatOutput(amount, "Millimeter/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Centimeter/Second" Then
-      amount = amount * 0.21144640301
+      amount = amount * 0.0001
       return_value = FormatOutput(amount, "Centimeter/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Decimeter/Second" Then
-      amount = amount * 340290
+      amount = amount * 1.0E-05
       return_value = FormatOutput(amount, "Decimeter/Second", True)
     ElseIf firstConv = "Micron/Second" And secondConv = "Dekameter/Second" Then
-      amount = amount * 1.1350852595E-06
+      amount = amount * 1.0E-07
       return_value = FormatOutput(amount, "Dekameter/Second", True)
     End If
     ' Reached only with a recognised Micron/Second source. An unlisted secondConv leaves

@@ -68,7 +68,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Feet Per Second" Then
-                    amount = amount * 0.3937007874
+                    amount = amount * 0.03280839895
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Kilometers Per Hour" Then
@@ -102,11 +102,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 10
+                    amount = amount * 10000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.00000000003335640952
+                    amount = amount * 0.00000000001022712165
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Speed of Sound" Then
@@ -120,7 +120,7 @@ Namespace Conversions
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Feet Per Second" Then
-                    amount = amount * 12
+                    amount = amount * 1
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Kilometers Per Hour" Then
@@ -152,11 +152,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 304.8
+                    amount = amount * 304800000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.0000000010167033622
+                    amount = amount * 0.00000000031172266791
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Speed of Sound" Then
@@ -166,51 +166,51 @@ Namespace Conversions
             Case "Feet Per Second"
                 If fromUnit = "Feet Per Second" And toUnit = "Feet Per Second" Then Return amount & " Feet Per Second"
                 If fromUnit = "Feet Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 2.54
+                    amount = amount * 30.48
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 0.083333333333
+                    amount = amount * 1
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Kilometers Per Hour" Then
-                    amount = amount * 0.091439999999
+                    amount = amount * 1.09728
                     Return amount & " Kilometers Per Hour"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Kilometers Per Second" Then
-                    amount = amount * 0.0000254
+                    amount = amount * 0.0003048
                     Return amount & " Kilometers Per Second"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Knot" Then
-                    amount = amount * 0.049373650108
+                    amount = amount * 0.5924838013
                     Return amount & " Knot"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Mach (SI Standard)" Then
-                    amount = amount * 0.000074642216933
+                    amount = amount * 0.00089570660319
                     Return amount & " Mach (SI Standard)"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Meters Per Second" Then
-                    amount = amount * 0.0254
+                    amount = amount * 0.3048
                     Return amount & " Meters Per Second"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Miles Per Hour" Then
-                    amount = amount * 0.056818181818
+                    amount = amount * 0.68181818182
                     Return amount & " Miles Per Hour"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Miles Per Second" Then
-                    amount = amount * 0.000015782828283
+                    amount = amount * 0.00018939393939
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 25.4
+                    amount = amount * 304800000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.00000000008472528018
+                    amount = amount * 0.00000000031172266791
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Speed of Sound" Then
-                    amount = amount * 0.000074642216933
+                    amount = amount * 0.00089570660319
                     Return amount & " Speed of Sound"
                 End If
             Case "Kilometers Per Hour"
@@ -224,7 +224,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Feet Per Second" Then
-                    amount = amount * 10.936132983
+                    amount = amount * 0.91134441529
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Kilometers Per Second" Then
@@ -252,11 +252,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 277.77777778
+                    amount = amount * 277777777.78
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.00000000092656693111
+                    amount = amount * 0.00000000028408671251
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Speed of Sound" Then
@@ -274,7 +274,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Feet Per Second" Then
-                    amount = amount * 39370.07874
+                    amount = amount * 3280.839895
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Kilometers Per Hour" Then
@@ -304,11 +304,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 1000000
+                    amount = amount * 1000000000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.000003335640952
+                    amount = amount * 0.000001022712165
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Speed of Sound" Then
@@ -326,7 +326,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Knot" And toUnit = "Feet Per Second" Then
-                    amount = amount * 20.253718285
+                    amount = amount * 1.6878098571
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Knot" And toUnit = "Kilometers Per Hour" Then
@@ -354,11 +354,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Knot" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 514.44444444
+                    amount = amount * 514444444.44
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Knot" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.0000000017160019564
+                    amount = amount * 0.00000000052612859157
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Knot" And toUnit = "Speed of Sound" Then
@@ -376,7 +376,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Feet Per Second" Then
-                    amount = amount * 13397.244094
+                    amount = amount * 1116.4370079
                     Return amount & " Feet Per Second"
                 End If
                 ' Consistent with the Meters Per Second row: 340.29 × 3.6 = 1225.044.
@@ -405,11 +405,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 340290
+                    amount = amount * 340290000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.0000011350852595
+                    amount = amount * 0.00000034801872264
                     Return amount & " Parsecs Per Year"
                 End If
                 ' No multiplication. Mach (SI Standard) and Speed of Sound are treated as the same
@@ -428,7 +428,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Feet Per Second" Then
-                    amount = amount * 39.37007874
+                    amount = amount * 3.280839895
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Kilometers Per Hour" Then
@@ -456,13 +456,13 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 1000
+                    amount = amount * 1000000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Parsecs Per Year" Then
                     ' Results this small print in exponent form: 1 Meters Per Second gives
-                    ' "3.335640952E-09 Parsecs Per Year".
-                    amount = amount * 0.000000003335640952
+                    ' "1.022712165E-09 Parsecs Per Year".
+                    amount = amount * 0.000000001022712165
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Speed of Sound" Then
@@ -480,7 +480,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Feet Per Second" Then
-                    amount = amount * 17.6
+                    amount = amount * 1.4666666667
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Kilometers Per Hour" Then
@@ -510,11 +510,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 447.04
+                    amount = amount * 447040000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.0000000014911649312
+                    amount = amount * 0.00000000045719324626
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Speed of Sound" Then
@@ -532,7 +532,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Feet Per Second" Then
-                    amount = amount * 63360
+                    amount = amount * 5280
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Kilometers Per Hour" Then
@@ -560,11 +560,11 @@ Namespace Conversions
                     Return amount & " Miles Per Hour"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 1609344
+                    amount = amount * 1609344000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.0000053681937522
+                    amount = amount * 0.0000016458956865
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Speed of Sound" Then
@@ -574,51 +574,51 @@ Namespace Conversions
             Case "Nanometers Per Second"
                 If fromUnit = "Nanometers Per Second" And toUnit = "Nanometers Per Second" Then Return amount & " Nanometers Per Second"
                 If fromUnit = "Nanometers Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 0.1
+                    amount = amount * 0.0000001
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 0.003280839895
+                    amount = amount * 0.000000003280839895
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Feet Per Second" Then
-                    amount = amount * 0.03937007874
+                    amount = amount * 0.000000003280839895
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Kilometers Per Hour" Then
-                    amount = amount * 0.0036
+                    amount = amount * 0.0000000036
                     Return amount & " Kilometers Per Hour"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Kilometers Per Second" Then
-                    amount = amount * 0.000001
+                    amount = amount * 0.000000000001
                     Return amount & " Kilometers Per Second"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Knot" Then
-                    amount = amount * 0.0019438444925
+                    amount = amount * 0.0000000019438444925
                     Return amount & " Knot"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Mach (SI Standard)" Then
-                    amount = amount * 0.000002938669958
+                    amount = amount * 0.000000000002938669958
                     Return amount & " Mach (SI Standard)"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Meters Per Second" Then
-                    amount = amount * 0.001
+                    amount = amount * 0.000000001
                     Return amount & " Meters Per Second"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Miles Per Hour" Then
-                    amount = amount * 0.0022369362921
+                    amount = amount * 0.0000000022369362921
                     Return amount & " Miles Per Hour"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Miles Per Second" Then
-                    amount = amount * 0.00000062137119224
+                    amount = amount * 0.00000000000062137119224
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.000000000003335640952
+                    amount = amount * 0.000000000000000001022712165
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Speed of Sound" Then
-                    amount = amount * 0.000002938669958
+                    amount = amount * 0.000000000002938669958
                     Return amount & " Speed of Sound"
                 End If
             Case "Parsecs Per Year"
@@ -627,54 +627,54 @@ Namespace Conversions
                     ' The factors in this Case are the largest in the table. A large enough input
                     ' overflows to infinity without an exception, so failed stays False and the
                     ' culture's infinity text is returned with the unit name.
-                    amount = amount * 29979245800
+                    amount = amount * 97779222168
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 983571056.43
+                    amount = amount * 3207979729.9
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Feet Per Second" Then
-                    amount = amount * 11802852677
+                    amount = amount * 3207979729.9
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Kilometers Per Hour" Then
-                    amount = amount * 1079252848.8
+                    amount = amount * 3520051998.1
                     Return amount & " Kilometers Per Hour"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Kilometers Per Second" Then
-                    amount = amount * 299792.458
+                    amount = amount * 977792.22168
                     Return amount & " Kilometers Per Second"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Knot" Then
-                    amount = amount * 582749918.36
+                    amount = amount * 1900676024.9
                     Return amount & " Knot"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Mach (SI Standard)" Then
-                    amount = amount * 880991.08995
+                    amount = amount * 2873408.627
                     Return amount & " Mach (SI Standard)"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Meters Per Second" Then
-                    ' The Kilometers Per Second factor (299792.458) and the Nanometers Per Second
-                    ' factor (299792458000) are this value divided and multiplied by 1000. Those
-                    ' are the same ratios used from Meters Per Second.
-                    amount = amount * 299792458
+                    ' The Kilometers Per Second factor (977792.22168) and the Nanometers Per Second
+                    ' factor (977792221680000000) are this value divided by 1000 and multiplied by
+                    ' 1000000000. Those are the same ratios used from Meters Per Second.
+                    amount = amount * 977792221.68
                     Return amount & " Meters Per Second"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Miles Per Hour" Then
-                    amount = amount * 670616629.38
+                    amount = amount * 2187258906.8
                     Return amount & " Miles Per Hour"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Miles Per Second" Then
-                    amount = amount * 186282.39705
+                    amount = amount * 607571.91855
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 299792458000
+                    amount = amount * 977792221680000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Speed of Sound" Then
-                    amount = amount * 880991.08995
+                    amount = amount * 2873408.627
                     Return amount & " Speed of Sound"
                 End If
             ' Mirrors the Mach (SI Standard) Case with the two unit names swapped. Keep the two
@@ -690,7 +690,7 @@ Namespace Conversions
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Speed of Sound" And toUnit = "Feet Per Second" Then
-                    amount = amount * 13397.244094
+                    amount = amount * 1116.4370079
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Speed of Sound" And toUnit = "Kilometers Per Hour" Then
@@ -723,11 +723,11 @@ Namespace Conversions
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Speed of Sound" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 340290
+                    amount = amount * 340290000000
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Speed of Sound" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.0000011350852595
+                    amount = amount * 0.00000034801872264
                     Return amount & " Parsecs Per Year"
                 End If
         End Select
