@@ -146,10 +146,10 @@ Public Class Weight
                     amount *= 0.03527396195 'Accurate conversion 0.0352739619496
                     Result = FormatOutput(amount, "Ounce(s)", True)
                 ElseIf firstConv = "Gram" And secondConv = "Stone" Then
-                    amount *= 1000
+                    amount *= 0.00015747304442
                     Result = FormatOutput(amount, "Stone(s)", True)
                 ElseIf firstConv = "Gram" And secondConv = "Tonne" Then
-                    amount *= 0.000157473044
+                    amount *= 0.000001
                     Result = FormatOutput(amount, "Tonne(s)", True)
                 ElseIf firstConv = "Gram" And secondConv = "Ton" Then
                     amount *= 0.000001
@@ -174,10 +174,10 @@ Public Class Weight
                     amount *= 16
                     Result = FormatOutput(amount, "Ounce(s)", True)
                 ElseIf firstConv = "Pound" And secondConv = "Stone" Then
-                    amount *= 453592.37
+                    amount *= 0.0714285714 'Recurring number, correct to 10DP
                     Result = FormatOutput(amount, "Stone(s)", True)
                 ElseIf firstConv = "Pound" And secondConv = "Tonne" Then
-                    amount *= 0.0714285714 'Recurring number, correct to 10DP
+                    amount *= 0.00045359237
                     Result = FormatOutput(amount, "Tonne(s)", True)
                 ElseIf firstConv = "Pound" And secondConv = "Ton" Then
                     amount *= 0.00045359237
@@ -199,10 +199,10 @@ Public Class Weight
                     amount *= 0.0625
                     Result = FormatOutput(amount, "Pound(s)", True)
                 ElseIf firstConv = "Ounce" And secondConv = "Stone" Then
-                    amount *= 28349.523125
+                    amount *= 0.004464285714
                     Result = FormatOutput(amount, "Stone(s)", True)
                 ElseIf firstConv = "Ounce" And secondConv = "Tonne" Then
-                    amount *= 0.00446428571
+                    amount *= 0.000028349523125
                     Result = FormatOutput(amount, "Tonne(s)", True)
                 ElseIf firstConv = "Ounce" And secondConv = "Ton" Then
                     amount *= 0.000028349523125
@@ -213,22 +213,22 @@ Public Class Weight
                 If firstConv = "Stone" And secondConv = "Stone" Then
                     Result = FormatOutput(amount, "Stone(s)", True)
                 ElseIf firstConv = "Stone" And secondConv = "Kilogram" Then
-                    amount *= 0.000001
+                    amount *= 6.35029318
                     Result = FormatOutput(amount, "Kilogram(s)", True)
                 ElseIf firstConv = "Stone" And secondConv = "Gram" Then
-                    amount *= 0.001
+                    amount *= 6350.29318
                     Result = FormatOutput(amount, "Gram(s)", True)
                 ElseIf firstConv = "Stone" And secondConv = "Pound" Then
-                    amount *= 0.0000022046226218
+                    amount *= 14
                     Result = FormatOutput(amount, "Pound(s)", True)
                 ElseIf firstConv = "Stone" And secondConv = "Ounce" Then
-                    amount *= 0.00003527396195
+                    amount *= 224
                     Result = FormatOutput(amount, "Ounce(s)", True)
                 ElseIf firstConv = "Stone" And secondConv = "Tonne" Then
-                    amount *= 0.000000157473044
+                    amount *= 0.00635029318
                     Result = FormatOutput(amount, "Tonne(s)", True)
                 ElseIf firstConv = "Stone" And secondConv = "Ton" Then
-                    amount *= 0.000000001
+                    amount *= 0.00635029318
                     Result = FormatOutput(amount, "Ton(s)", True)
                 End If
                 Return Result
@@ -236,22 +236,22 @@ Public Class Weight
                 If firstConv = "Tonne" And secondConv = "Tonne" Then
                     Result = FormatOutput(amount, "Tonne(s)", True)
                 ElseIf firstConv = "Tonne" And secondConv = "Kilogram" Then
-                    amount *= 6.35029318
+                    amount *= 1000
                     Result = FormatOutput(amount, "Kilogram(s)", True)
                 ElseIf firstConv = "Tonne" And secondConv = "Gram" Then
-                    amount *= 6350.29318
+                    amount *= 1000000
                     Result = FormatOutput(amount, "Gram(s)", True)
                 ElseIf firstConv = "Tonne" And secondConv = "Pound" Then
-                    amount *= 14
+                    amount *= 2204.6226218
                     Result = FormatOutput(amount, "Pound(s)", True)
                 ElseIf firstConv = "Tonne" And secondConv = "Ounce" Then
-                    amount *= 224
+                    amount *= 35273.96195
                     Result = FormatOutput(amount, "Ounce(s)", True)
                 ElseIf firstConv = "Tonne" And secondConv = "Stone" Then
-                    amount *= 6350293.18
+                    amount *= 157.47304442
                     Result = FormatOutput(amount, "Stone(s)", True)
                 ElseIf firstConv = "Tonne" And secondConv = "Ton" Then
-                    amount *= 0.00635029318
+                    amount *= 1
                     Result = FormatOutput(amount, "Ton(s)", True)
                 End If
                 Return Result
@@ -271,10 +271,10 @@ Public Class Weight
                     amount *= 35273.96195
                     Result = FormatOutput(amount, "Ounce(s)", True)
                 ElseIf firstConv = "Ton" And secondConv = "Stone" Then
-                    amount *= 1000000000
+                    amount *= 157.47304442
                     Result = FormatOutput(amount, "Stone(s)", True)
                 ElseIf firstConv = "Ton" And secondConv = "Tonne" Then
-                    amount *= 157.473044
+                    amount *= 1
                     Result = FormatOutput(amount, "Tonne(s)", True)
                 End If
                 Return Result
@@ -298,10 +298,10 @@ Public Class Weight
             amount *= 35.27396195 'Accurate conversion 35.2739619496
             Result = FormatOutput(amount, "Ounce(s)", True)
         ElseIf firstConv = "Kilogram" And secondConv = "Stone" Then
-            amount *= 1000000
+            amount *= 0.15747304442
             Result = FormatOutput(amount, "Stone(s)", True)
         ElseIf firstConv = "Kilogram" And secondConv = "Tonne" Then
-            amount *= 0.157473044
+            amount *= 0.001
             Result = FormatOutput(amount, "Tonne(s)", True)
         ElseIf firstConv = "Kilogram" And secondConv = "Ton" Then
             amount *= 0.001

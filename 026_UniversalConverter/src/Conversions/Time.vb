@@ -81,17 +81,17 @@ Public NotInheritable Class Time
             Case "month"
                 factor = 2628000
             Case "gregorian month"
-                factor = 2551443.84
+                factor = 2629746
             Case "year"
                 factor = 31536000
             Case "gregorian year"
-                factor = 31557600
+                factor = 31556952
             Case "leap year"
                 factor = 31622400
             Case "Julian year"
-                factor = 31556930
+                factor = 31557600
             Case "tropical year"
-                factor = 31558149.54
+                factor = 31556925.19
             Case "sidereal day"
                 factor = 86164.09
             Case "sidereal h"
@@ -101,25 +101,25 @@ Public NotInheritable Class Time
             Case "sidereal s"
                 factor = 0.99726956
             Case "synodic month"
-                factor = 1209600
+                factor = 2551442.877
             Case "Planck time"
-                factor = 315360000
+                factor = 5.39116E-44
             Case "decade"
-                factor = 3153600000
+                factor = 315360000
             Case "century"
-                factor = 31536000000
+                factor = 3153600000
             Case "millenium"
-                factor = 220752000
+                factor = 31536000000
             Case "lustrum"
-                factor = 252288000
-            Case "indiction"
-                factor = 283824000
-            Case "saecular"
-                factor = 473040000
-            Case "generation"
                 factor = 157680000
+            Case "indiction"
+                factor = 473040000
+            Case "saecular"
+                factor = 3153600000
+            Case "generation"
+                factor = 788400000
             Case "olympiad"
-                factor = 5.39056E-44
+                factor = 126144000
 
         End Select
 
@@ -152,22 +152,22 @@ Public NotInheritable Class Time
             Case "d"
                 Return CStr(amount * factor * 0.000011574) & " d"
             Case "week"
-                Return CStr(amount * factor * 0.000001653) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 1.653439153E-06) & " " & toUnit.ToLower
             Case "month"
-                Return CStr(amount * factor * 0.000000381) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.805175038E-07) & " " & toUnit.ToLower
             Case "gregorian month"
-                Return CStr(amount * factor * 0.000000392) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.802648621E-07) & " " & toUnit.ToLower
             Case "year"
-                Return CStr(amount * factor * 0.000000032) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.170979198E-08) & " " & toUnit.ToLower
             Case "gregorian year"
                 ' This case uses the suffix "a" instead of the unit name.
-                Return CStr(amount * factor * 0.000000032) & " a"
+                Return CStr(amount * factor * 3.168873851E-08) & " a"
             Case "leap year"
-                Return CStr(amount * factor * 0.000000032) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.162315321E-08) & " " & toUnit.ToLower
             Case "Julian year"
-                Return CStr(amount * factor * 0.000000032) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.168808781E-08) & " " & toUnit.ToLower
             Case "tropical year"
-                Return CStr(amount * factor * 0.000000032) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.168876543E-08) & " " & toUnit.ToLower
             Case "sidereal day"
                 Return CStr(amount * factor * 0.000011606) & " " & toUnit.ToLower
             Case "sidereal h"
@@ -177,26 +177,26 @@ Public NotInheritable Class Time
             Case "sidereal s"
                 Return CStr(amount * factor * 1.002737916) & " " & toUnit.ToLower
             Case "synodic month"
-                Return CStr(amount * factor * 0.000000827) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.919350925E-07) & " " & toUnit.ToLower
             Case "Planck time"
-                Return CStr(amount * factor * 0.000000003) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 1.854888373E+43) & " " & toUnit.ToLower
             Case "decade"
-                Return CStr(amount * factor * 3.170979198E-10) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.170979198E-09) & " " & toUnit.ToLower
             Case "century"
-                Return CStr(amount * factor * 3.170979198E-11) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.170979198E-10) & " " & toUnit.ToLower
             Case "millenium"
-                Return CStr(amount * factor * 0.000000005) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.170979198E-11) & " " & toUnit.ToLower
             Case "lustrum"
-                Return CStr(amount * factor * 0.000000004) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 6.341958397E-09) & " " & toUnit.ToLower
             Case "indiction"
-                Return CStr(amount * factor * 0.000000004) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 2.113986132E-09) & " " & toUnit.ToLower
             Case "saecular"
-                Return CStr(amount * factor * 0.000000002) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 3.170979198E-10) & " " & toUnit.ToLower
             Case "generation"
-                Return CStr(amount * factor * 0.000000006) & " " & toUnit.ToLower
+                Return CStr(amount * factor * 1.268391679E-09) & " " & toUnit.ToLower
             Case "olympiad"
                 ' This suffix is not lowercased, unlike most other named units.
-                Return CStr(amount * factor * 1.855094832E+43) & " " & toUnit
+                Return CStr(amount * factor * 7.927447996E-09) & " " & toUnit
         End Select
         ' Reached only when toUnit matches no case. The result is empty and hasError is left
         ' unchanged.

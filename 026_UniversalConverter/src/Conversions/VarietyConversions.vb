@@ -49,11 +49,11 @@ Namespace Conversions
                 Case "Ampere per Inch"
                     FromValue = 39.37007874
                 Case "Ampere per Millimeter"
-                    FromValue = 10.0#
-                Case "Ampere per Kilometer"
                     FromValue = 1000.0#
+                Case "Ampere per Kilometer"
+                    FromValue = 0.001
                 Case "Ampere per Foot (US Survery)"
-                    FromValue = 393.700787402
+                    FromValue = 3.2808333333
                 ' Both names share one source factor and the same target multiplier, so converting
                 ' between them returns the input unchanged.
                 Case "Ampere per Circular Inch", "Ampere per Mil"
@@ -70,11 +70,11 @@ Namespace Conversions
                 Case "Ampere per Inch"
                     Return (Value * FromValue * 0.0254) & " A/in"
                 Case "Ampere per Millimeter"
-                    Return (Value * FromValue * 0.1) & " A/mm"
+                    Return (Value * FromValue * 0.001) & " A/mm"
                 Case "Ampere per Kilometer"
-                    Return (Value * FromValue * 0.001) & " A/km"
+                    Return (Value * FromValue * 1000.0#) & " A/km"
                 Case "Ampere per Foot (US Survery)"
-                    Return (Value * FromValue * 0.00254) & " A/ft"
+                    Return (Value * FromValue * 0.3048006096) & " A/ft"
                 Case "Ampere per Circular Inch"
                     Return (Value * FromValue * 0.012566371) & " A/circ. in."
                 Case "Ampere per Mil"
