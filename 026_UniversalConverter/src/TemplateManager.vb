@@ -580,7 +580,7 @@ Partial Module TemplateManager
         If docConversion.Contains(HolderCurrentTimeHour1) Then      'Busca al PlaceHolder
 
             Dim TotalHour As String = Now.Hour.ToString 'Toma el Total de Horas
-            Dim timeHour As String = DateTime.ParseExact(TotalHour, "Hmm", Nothing).ToString("Hmm") 'Pasa el Valor a Horas (PlaceHolders despues horas)
+            Dim timeHour As String = DateTime.ParseExact(TotalHour, "%H", Nothing).ToString("%H") 'Pasa el Valor a Horas (PlaceHolders despues horas)
             timeHour = timeHour.TrimStart("0"c) 'Reajusta las horas sin Cero inicial
 
             docConversion = Replace(docConversion, HolderCurrentTimeHour1, timeHour) 'Reemplaza el PlaceHolder por el valor obtenido
