@@ -138,9 +138,9 @@ Public Class FractionDecimal
         denominator = 1
         ent = numerator / denominator
 
-        ' Ends only when numerator/denominator equals d exactly as a Double. For 0.75 the steps
+        ' Ends when numerator/denominator is within 1E-09 of d. For 0.75 the steps
         ' give 1/1, 2/2, 2/3, 3/3 and then 3/4.
-        Do While ent <> d
+        Do While Math.Abs(ent - d) > 0.000000001
             If ent < d Then
                 numerator += 1
             Else

@@ -38,14 +38,14 @@ Module ValueConverters
 
     ''' <summary>
     ''' Raises the numerator while the quotient is below val, otherwise tries the next denominator.
-    ''' The loop ends only when n/d equals val exactly as a Double. Example: 0.75 gives 3/4.
+    ''' The loop ends when n/d is within 1E-09 of val. Example: 0.75 gives 3/4.
     ''' </summary>
     Public Function DecimalToFraction(ByVal val As Double, ByVal asMixedNumber As Boolean) As String
         Try
             Dim numerator As Long = 1
             Dim denominator As Long = 1
             Dim quotient As Double = CDbl(numerator) / CDbl(denominator)
-            While quotient <> val
+            While Math.Abs(quotient - val) > 0.000000001
                 If quotient < val Then
                     numerator += 1
                 Else
