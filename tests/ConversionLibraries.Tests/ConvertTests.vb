@@ -32,35 +32,40 @@ Public Class ConvertTests
         Assert.Equal(expected, ConversionLib.Result)
     End Sub
 
-    ' 5 x 21600 = 108000; 3 x 376.99112 = 1130.97336.
+    ' 5 x 376.99111843 = 1884.95559215; 3 x 0.001 = 0.003.
     <Theory>
-    <InlineData(5.0, "Hertz", "Radial/Minute", "{0} 108000 Radial/Minute")>
-    <InlineData(3.0, "Radial", "Kilohertz", "{0} 1130.97336 Kilohertz")>
+    <InlineData(5.0, "Hertz", "Radial/Minute", "{0} 1884.95559215 Radial/Minute")>
+    <InlineData(3.0, "Radial", "Kilohertz", "{0} 0.003 Kilohertz")>
     Public Sub Frequency(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, FrequencyCPL.Frequency.Convert(amount, FrequencyCPL.Frequency.GetConv(fromUnit), FrequencyCPL.Frequency.GetConv(toUnit)))
     End Sub
 
-    ' 8 x 1.609344 = 12.874752; 30 x 1.2009499 = 36.028497.
+    ' 8 x 1.609344 = 12.874752; 30 x 1.2009499 = 36.028497; between fuel per distance and distance per fuel the
+    ' factor is divided by the amount: 235.2145833 / 8 = 29.4018229125, 235.2145833 / 30 = 7.84048611.
     <Theory>
     <InlineData(8.0, "Litres/100 km", "Litres/100 miles", "{0} 12.874752 L/100 mi")>
     <InlineData(30.0, "Miles/Gallon (US)", "Miles/Gallon (UK)", "{0} 36.028497 Mi/Gal (UK)")>
+    <InlineData(8.0, "Litres/100 km", "Miles/Gallon (US)", "{0} 29.4018229125 Mi/Gal (US)")>
+    <InlineData(30.0, "Miles/Gallon (US)", "Litres/100 km", "{0} 7.84048611 L/100 km")>
     Public Sub FuelConsumption(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, FuelConsumptionCPL.FuelConsumption.Convert(amount, FuelConsumptionCPL.FuelConsumption.GetConv(fromUnit), FuelConsumptionCPL.FuelConsumption.GetConv(toUnit)))
     End Sub
 
-    ' 25 x 0.1 = 2.5; 4 x 10 = 40.
+    ' 25 x 0.1 = 2.5; 4 x 10 = 40; 1 x 1000 = 1000.
     <Theory>
     <InlineData(25.0, "Millimeter (mm)", "Centimeter (cm)", "{0} 2.5 centimeter (cm)")>
     <InlineData(4.0, "Centimeter (cm)", "Millimeter (mm)", "{0} 40 millimeter (mm)")>
+    <InlineData(1.0, "Kilometer (km)", "Meter (m)", "{0} 1000 Meter (m)")>
     Public Sub Length(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, LengthCPL.Length.Convert(amount, LengthCPL.Length.GetConv(fromUnit), LengthCPL.Length.GetConv(toUnit)))
     End Sub
 
-    ' 4 x 10 = 40; 25 x 0.1 = 2.5; 10 x 3.6 = 36.
+    ' 4 x 10 = 40; 25 x 0.1 = 2.5; 10 x 3.6 = 36; 1 x 1.609344 = 1.609344.
     <Theory>
+    <InlineData(1.0, "Mile/Hour", "Kilometer/Hour", "{0} 1.609344 Kilometer/Hour")>
     <InlineData(4.0, "Meter/Second", "Decimeter/Second", "{0} 40 Decimeter/Second")>
     <InlineData(10.0, "Meter/Second", "Kilometer/Hour", "{0} 36 Kilometer/Hour")>
     <InlineData(25.0, "Decimeter/Second", "Meter/Second", "{0} 2.5 Meter/Second")>
@@ -69,10 +74,11 @@ Public Class ConvertTests
         Assert.Equal(expected, SpeedCPL.Speed.Convert(amount, SpeedCPL.Speed.GetConv(fromUnit), SpeedCPL.Speed.GetConv(toUnit)))
     End Sub
 
-    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g.
+    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g; 10 kg / 6.35029318 = 1.5747304442 st.
     <Theory>
     <InlineData(10.0, "Pounds", "Kilograms", "{0} 4.5359237 Kilogram(s)")>
     <InlineData(2.5, "Kilograms", "Grams", "{0} 2500 Gram(s)")>
+    <InlineData(10.0, "Kilograms", "Stones", "{0} 1.5747304442 Stone(s)")>
     Public Sub Weight(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, WeightCPL.Weight.Convert(amount, WeightCPL.Weight.GetConv(fromUnit), WeightCPL.Weight.GetConv(toUnit)))

@@ -6,9 +6,18 @@ Public Class FormatOutputTests
     <InlineData(1234.5678, 2, "{0} 1234.57 m")>
     <InlineData(2.125, 2, "{0} 2.12 m")>
     <InlineData(5.0, 2, "{0} 5 m")>
+    <InlineData(2.996, 2, "{0} 3 m")>
     Public Sub PlainModeRoundsAndDropsGrouping(amount As Double, rounding As Integer, expected As String)
         UseFormat(False, False, rounding)
         Assert.Equal(expected, ConversionLib.FormatOutput(amount, "m"))
+    End Sub
+
+    ' Where the culture's decimal mark is not ".", the number is shown as that culture writes it.
+    <Fact>
+    Public Sub PlainModeKeepsAnotherCulturesDecimalMark()
+        UseFormat(False, False, 2)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Assert.Equal("{0} 5,0 m", ConversionLib.FormatOutput(5.0, "m"))
     End Sub
 
     <Fact>

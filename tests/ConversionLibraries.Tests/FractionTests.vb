@@ -29,6 +29,7 @@ Public Class FractionTests
     <InlineData("1/4", "Fraction", "Decimal", False, "{0} 0.25")>
     <InlineData("0.75", "Decimal", "Fraction", False, "Conversion Result: " & vbCrLf & vbCrLf & "3/4")>
     <InlineData("1.25", "Decimal", "Fraction", True, "Conversion Result: " & vbCrLf & vbCrLf & "1 1/4")>
+    <InlineData("0.30000000000000004", "Decimal", "Fraction", False, "Conversion Result: " & vbCrLf & vbCrLf & "3/10")>
     <InlineData("abc", "Decimal", "Fraction", False, "Invalid entry")>
     <InlineData("1/0", "Fraction", "Decimal", False, "Invalid Entry")>
     Public Sub FractionDecimalConvert(amount As String, fromUnit As String, toUnit As String, mixed As Boolean, expected As String)

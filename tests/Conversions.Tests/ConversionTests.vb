@@ -31,6 +31,7 @@ Public Class ConversionTests
     <Theory>
     <InlineData("Acceleration", 0, 1, "500", 5.0)>             ' factor 0.01, the code's own example
     <InlineData("Angles", 0, 2, "1", 63.661977237)>            ' radian to gradians: 200/pi
+    <InlineData("Angles", 0, 1, "1", 57.295779513)>            ' radian to degrees: 180/pi
     <InlineData("Area", 0, 1, "10", 4.0468564224)>             ' acre to hectares
     <InlineData("Astronomical", 0, 1, "1", 149597870.7)>       ' astronomical unit to kilometres
     <InlineData("Capacitance", 0, 14, "2", 2000.0)>            ' farad to millifarads
@@ -39,19 +40,26 @@ Public Class ConversionTests
     <InlineData("ElectricResistance", 1, 0, "5", 5000000.0)>   ' the code's own example
     <InlineData("FieldStrength", 0, 1, "1000", 1.0)>           ' factor 0.001
     <InlineData("Force", 0, 8, "1000", 1.0)>                   ' factor 0.001
-    <InlineData("Frequency", 0, 2, "2", 2592000.0)>            ' the code's own example: 2 x 1296000
-    <InlineData("FuelConsumption", 0, 1, "30", 7.84048611)>    ' the code's own example: 235.2145833 / 30
+    <InlineData("Frequency", 0, 2, "2", 12.5663706144)>        ' the code's own example: 2 x 6.2831853072
+    <InlineData("Frequency", 0, 8, "5", 5E-09)>                ' hertz to gigahertz
+    <InlineData("FuelConsumption", 0, 1, "30", 9.41603121)>    ' UK mpg to l/100km: 282.4809363 / 30
+    <InlineData("FuelConsumption", 0, 2, "30", 24.980226)>     ' UK mpg to US mpg: 30 x 0.8326742
     <InlineData("HeatDensity", 1, 2, "1", 1.0)>                ' Btu and BThU are one unit
     <InlineData("Illuminance", 0, 3, "1", 1.0)>                ' foot-candle to foot-lambert
     <InlineData("ImageResolution", 0, 1, "1", 1000.0)>         ' pixels per metre to per kilometre
-    <InlineData("Length", 3, 5, "2", 24.0)>                    ' the code's own example: Feet to Centimeters uses 12
+    <InlineData("Length", 3, 5, "2", 60.96)>                   ' the code's own example: Feet to Centimeters uses 30.48
+    <InlineData("Length", 8, 7, "1", 1000.0)>                  ' kilometre to metres
     <InlineData("LinearCurrentDensity", 0, 1, "100", 1.0)>     ' A/m to A/cm
+    <InlineData("LinearCurrentDensity", 4, 0, "1000", 1.0)>    ' A/km to A/m
     <InlineData("Luminance", 3, 4, "144", 1.0)>                ' cd/ft2 to cd/in2
     <InlineData("MagnetomotiveForce", 1, 2, "2", 2000000.0)>   ' the code's own example: 2 Gilbert to Biot
     <InlineData("Permeability", 0, 1, "1", 17478392340.0)>     ' 1 / 5.72135E-11
     <InlineData("Pressure", 5, 6, "1", 1000.0)>                ' megapascal to kilopascals
+    <InlineData("Pressure", 0, 6, "1", 101.325)>               ' atmosphere to kilopascals
+    <InlineData("Pressure", 11, 10, "1000", 1.0)>              ' micropascals to millipascals
     <InlineData("Sound", 0, 1, "1", 10.0)>                     ' bel to decibels
     <InlineData("Speed", 3, 7, "36", 10.0)>                    ' km/h to m/s
+    <InlineData("Speed", 7, 2, "1", 3.280839895)>              ' m/s to ft/s
     <InlineData("SurfaceTension", 0, 4, "1", 1000.0)>          ' N/m to dyn/cm
     <InlineData("Temperature", 0, 1, "100", 212.0)>            ' Celsius to Fahrenheit
     <InlineData("ThermalExpansion", 4, 4, "3", 3.0)>
@@ -67,6 +75,8 @@ Public Class ConversionTests
     <InlineData(9, 8, "2", 120.0)>   ' h to min
     <InlineData(11, 10, "1", 7.0)>   ' week to d
     <InlineData(8, 0, "1.5", 90.0)>  ' min to s
+    <InlineData(32, 14, "1", 4.0)>   ' olympiad to year
+    <InlineData(24, 0, "1", 5.39116E-44)>  ' Planck time to s
     Public Sub Time(fromIndex As Integer, toIndex As Integer, value As String, expected As Double)
         AssertNumber(expected, Run("Time", fromIndex, toIndex, value))
     End Sub
@@ -88,6 +98,7 @@ Public Class ConversionTests
     <InlineData(0, 1, "0.75", "3/4")>
     <InlineData(0, 1, "1.5", "3/2")>
     <InlineData(1, 0, "3/4", "0.75")>
+    <InlineData(0, 1, "0.30000000000000004", "3/10")>
     Public Sub FractionsAndDecimals(fromIndex As Integer, toIndex As Integer, value As String, expected As String)
         Assert.Equal(expected, Run("FractionsAndDecimals", fromIndex, toIndex, value))
     End Sub
@@ -126,9 +137,9 @@ Public Class ConversionTests
     End Sub
 
     <Theory>
-    <InlineData(0, 1, "180", "350 C")>
-    <InlineData(1, 0, "350", "180 F")>
-    <InlineData(0, 2, "180", "Gas Mark 4")>
+    <InlineData(0, 1, "350", "180 C")>
+    <InlineData(1, 0, "180", "350 F")>
+    <InlineData(0, 2, "350", "Gas Mark 4")>
     Public Sub OvenTemperature(fromIndex As Integer, toIndex As Integer, value As String, expected As String)
         Assert.Equal(expected, Run("OvenTemperature", fromIndex, toIndex, value))
     End Sub

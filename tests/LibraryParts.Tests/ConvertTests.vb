@@ -106,12 +106,11 @@ Public Class ConvertTests
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() LanguageCPL.Language.GetConv("Klingon"))
     End Sub
 
-    ' Gas mark 1 is 140 C and 275 F (the "GM" column holds the Celsius row, "C" the gas mark);
-    ' gas mark 4 is 180 C.
+    ' Gas mark 4 is 180 C and 350 F.
     <Theory>
-    <InlineData(140, "GM", "F", "{0} 275 F")>
-    <InlineData(4, "C", "GM", "{0} 180 GM")>
-    <InlineData(275, "F", "C", "CONVERSION>> 140 Degrees Celsius =~ Gas Mark 1")>
+    <InlineData(4, "GM", "F", "{0} 350 F")>
+    <InlineData(180, "C", "GM", "CONVERSION>> 180 Degrees Celsius =~ Gas Mark 4")>
+    <InlineData(350, "F", "C", "{0} 180 C")>
     Public Sub OvenTemp_reads_the_table(amount As Double, from As String, [to] As String, expected As String)
         Assert.Equal(expected, OvenTempCPL.OvenTemp.Convert(amount, OvenTempCPL.OvenTemp.GetConv(from), [to]))
     End Sub

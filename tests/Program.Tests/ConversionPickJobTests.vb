@@ -38,14 +38,14 @@ Public Class ConversionPickJobTests
     End Sub
 
     ''' <summary>
-    ''' A result in E notation (1E-09 GPa) shows with the scientific-notation symbol of the settings.
+    ''' A result in E notation (1E-12 EPa) shows with the scientific-notation symbol of the settings.
     ''' </summary>
     <Fact>
     Public Sub ENotationResultShowsTheSettingsSymbol()
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Pressure")
         Try
-            ConvertJobTests.Convert(main, "1", "Atmospheres", "Gigapascals")
-            Assert.Equal("1" & DateSource.GetSettings().GetScientificNotationSymbol() & "-09 GPa", main.GetOutputMemo().Text)
+            ConvertJobTests.Convert(main, "1", "Megapascals", "Exapascals")
+            Assert.Equal("1" & DateSource.GetSettings().GetScientificNotationSymbol() & "-12 EPa", main.GetOutputMemo().Text)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try

@@ -70,7 +70,7 @@ Public Class ConvertJobTests
     End Function
 
     ''' <summary>
-    ''' The result is the conversion's own (2 x 0.1666666666667 Inches per Feet), rounded to the 4
+    ''' The result is the conversion's own (2 Inches are 1/6 Feet), rounded to the 4
     ''' decimals of the default settings, and it enters the history.
     ''' </summary>
     <Fact>
@@ -78,9 +78,9 @@ Public Class ConvertJobTests
         Dim main As frmMainScreen = OpenMainScreen("Length")
         Try
             Dim entries As Integer = HistoryManager.GetHistoryStack().Count
-            Dim shown As List(Of String) = Convert(main, "2", "Feet", "Inches")
+            Dim shown As List(Of String) = Convert(main, "2", "Inches", "Feet")
             Assert.Empty(shown)
-            Assert.Equal("0.3333 Inches", main.GetOutputMemo().Text)
+            Assert.Equal("0.1667 Feet", main.GetOutputMemo().Text)
             Assert.Equal(entries + 1, HistoryManager.GetHistoryStack().Count)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)

@@ -47,7 +47,7 @@ Public Class FileAndHistoryJobTests
             Assert.Equal("3", main.GetButtonEditor1().Text)
             Assert.Equal("Feet", main.GetChoiceBox2().SelectedItem)
             Assert.Equal("Inches", main.GetChoiceBox1().SelectedItem)
-            Assert.Equal("0.5 Inches", main.GetOutputMemo().Text)
+            Assert.Equal("36 Inches", main.GetOutputMemo().Text)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try

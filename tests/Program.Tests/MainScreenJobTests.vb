@@ -35,7 +35,7 @@ Public Class MainScreenJobTests
             Assert.Equal("4", main.GetButtonEditor1().Text)
             Assert.Equal("Feet", main.GetChoiceBox2().SelectedItem)
             Assert.Equal("Inches", main.GetChoiceBox1().SelectedItem)
-            Assert.Equal("0.6667 Inches", main.GetOutputMemo().Text)
+            Assert.Equal("48 Inches", main.GetOutputMemo().Text)
         Finally
             IO.File.Delete(file)
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
@@ -56,7 +56,7 @@ Public Class MainScreenJobTests
             Dim recent As ToolStripItem = DateSource.GetFileHistory().GetHistoryMenu().DropDownItems.Cast(Of ToolStripItem)().First(Function(item) file.Equals(item.Tag))
             ConvertJobTests.WhileClosingOtherWindows(main, Sub() recent.PerformClick())
             Assert.Equal("3", main.GetButtonEditor1().Text)
-            Assert.Equal("0.5 Inches", main.GetOutputMemo().Text)
+            Assert.Equal("36 Inches", main.GetOutputMemo().Text)
         Finally
             IO.File.Delete(file)
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
@@ -74,10 +74,10 @@ Public Class MainScreenJobTests
             ConvertJobTests.Convert(main, "8", "Feet", "Inches")
             main.GetToolButton1().PerformClick()
             Assert.Equal("6", main.GetButtonEditor1().Text)
-            Assert.Equal("1 Inches", main.GetOutputMemo().Text)
+            Assert.Equal("72 Inches", main.GetOutputMemo().Text)
             main.GetToolButton2().PerformClick()
             Assert.Equal("8", main.GetButtonEditor1().Text)
-            Assert.Equal("1.3333 Inches", main.GetOutputMemo().Text)
+            Assert.Equal("96 Inches", main.GetOutputMemo().Text)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try
@@ -92,7 +92,9 @@ Public Class MainScreenJobTests
         Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
         Try
             IO.Directory.CreateDirectory(DateSource.GetWorkingDirectoryLocation)
-            IO.File.Copy(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MainScreenJobTests).Assembly.Location), "NoOpen", "Conversion Report.rtf"), IO.Path.Combine(DateSource.GetWorkingDirectoryLocation, "Conversion Report.rtf"), True)
+            ' The template asks for the hour without its leading zero, [HORA12], where the shipped one has [HORA24].
+            Dim template As String = IO.File.ReadAllText(IO.Path.Combine(IO.Path.GetDirectoryName(GetType(MainScreenJobTests).Assembly.Location), "NoOpen", "Conversion Report.rtf"))
+            IO.File.WriteAllText(IO.Path.Combine(DateSource.GetWorkingDirectoryLocation, "Conversion Report.rtf"), template.Replace("[HORA24]", "[HORA12]"))
             ConvertJobTests.Convert(main, "5", "Feet", "Inches")
             main.ResultTextBox.Text = "Trip"
             main.GetMainTabs().SelectedTabPage = main.InputTabPage
@@ -104,7 +106,8 @@ Public Class MainScreenJobTests
                                                          Return False
                                                      End Function)
             Assert.Contains("Trip", report)
-            Assert.Contains("Length: 5 Feet = 0.8333 Inches", report)
+            Assert.Contains("Length: 5 Feet = 60 Inches", report)
+            Assert.Matches(" [1-9]?[0-9]:[0-9][0-9] - ", report)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try
