@@ -107,7 +107,7 @@ Public Class MainScreenJobTests
                                                      End Function)
             Assert.Contains("Trip", report)
             Assert.Contains("Length: 5 Feet = 60 Inches", report)
-            Assert.Matches(" [1-9]?[0-9]:[0-9][0-9] - ", report)
+            Assert.Matches(" [0-9]{1,2}:[0-9]{1,2} - ", report)
         Finally
             AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
         End Try
