@@ -60,117 +60,117 @@ Namespace Conversions
                 ' Same-unit pairs return the parsed value unchanged. The output is the value as
                 ' reformatted from Double, not the text entered, so "1.50" comes back as "1.5".
                 If fromUnit = "Angstroms (UK)" And toUnit = "Angstroms (UK)" Then Return amount & " Angstroms (UK)"
-                ' Each factor is the reciprocal of the one for the reversed pair. Here
-                ' 0.03280839895 pairs with 30.48 for Angstroms (US) to Angstroms (UK), and
-                ' 0.03280839895 × 30.48 ≈ 1. Changing one factor means changing its partner too.
+                ' Each factor is the reciprocal of the one for the reversed pair. Here the
+                ' 0.0000000003280839895 to Feet Per Second pairs with 3048000000 for Feet Per Second
+                ' to Angstroms (UK), and their product is 1. Changing one factor means changing its partner too.
                 If fromUnit = "Angstroms (UK)" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 0.03280839895
+                    amount = amount * 1
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Feet Per Second" Then
-                    amount = amount * 0.03280839895
+                    amount = amount * 0.0000000003280839895
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Kilometers Per Hour" Then
-                    amount = amount * 0.036
+                    amount = amount * 0.00000000036
                     Return amount & " Kilometers Per Hour"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Kilometers Per Second" Then
-                    amount = amount * 0.00001
+                    amount = amount * 0.0000000000001
                     Return amount & " Kilometers Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Knot" Then
-                    amount = amount * 0.019438444925
+                    amount = amount * 0.00000000019438444924
                     Return amount & " Knot"
                 End If
                 ' Mach (SI Standard) and Speed of Sound carry identical factors in every Case, so
                 ' an edit to one must be repeated for the other.
                 If fromUnit = "Angstroms (UK)" And toUnit = "Mach (SI Standard)" Then
-                    amount = amount * 0.00002938669958
+                    amount = amount * 0.0000000000002938669958
                     Return amount & " Mach (SI Standard)"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Meters Per Second" Then
-                    amount = amount * 0.01
+                    amount = amount * 0.0000000001
                     Return amount & " Meters Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Miles Per Hour" Then
-                    amount = amount * 0.022369362921
+                    amount = amount * 0.00000000022369362921
                     Return amount & " Miles Per Hour"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Miles Per Second" Then
-                    amount = amount * 0.0000062137119224
+                    amount = amount * 0.000000000000062137119224
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 10000000
+                    amount = amount * 0.1
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.00000000001022712165
+                    amount = amount * 0.0000000000000000001022712165
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Angstroms (UK)" And toUnit = "Speed of Sound" Then
-                    amount = amount * 0.00002938669958
+                    amount = amount * 0.0000000000002938669958
                     Return amount & " Speed of Sound"
                 End If
             Case "Angstroms (US)"
                 If fromUnit = "Angstroms (US)" And toUnit = "Angstroms (US)" Then Return amount & " Angstroms (US)"
                 If fromUnit = "Angstroms (US)" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 30.48
+                    amount = amount * 1
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Feet Per Second" Then
-                    amount = amount * 1
+                    amount = amount * 0.0000000003280839895
                     Return amount & " Feet Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Kilometers Per Hour" Then
-                    amount = amount * 1.09728
+                    amount = amount * 0.00000000036
                     Return amount & " Kilometers Per Hour"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Kilometers Per Second" Then
-                    amount = amount * 0.0003048
+                    amount = amount * 0.0000000000001
                     Return amount & " Kilometers Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Knot" Then
-                    amount = amount * 0.5924838013
+                    amount = amount * 0.00000000019438444924
                     Return amount & " Knot"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Mach (SI Standard)" Then
-                    amount = amount * 0.00089570660319
+                    amount = amount * 0.0000000000002938669958
                     Return amount & " Mach (SI Standard)"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Meters Per Second" Then
-                    amount = amount * 0.3048
+                    amount = amount * 0.0000000001
                     Return amount & " Meters Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Miles Per Hour" Then
-                    amount = amount * 0.68181818182
+                    amount = amount * 0.00000000022369362921
                     Return amount & " Miles Per Hour"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Miles Per Second" Then
-                    amount = amount * 0.00018939393939
+                    amount = amount * 0.000000000000062137119224
                     Return amount & " Miles Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Nanometers Per Second" Then
-                    amount = amount * 304800000
+                    amount = amount * 0.1
                     Return amount & " Nanometers Per Second"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Parsecs Per Year" Then
-                    amount = amount * 0.00000000031172266791
+                    amount = amount * 0.0000000000000000001022712165
                     Return amount & " Parsecs Per Year"
                 End If
                 If fromUnit = "Angstroms (US)" And toUnit = "Speed of Sound" Then
-                    amount = amount * 0.00089570660319
+                    amount = amount * 0.0000000000002938669958
                     Return amount & " Speed of Sound"
                 End If
             Case "Feet Per Second"
                 If fromUnit = "Feet Per Second" And toUnit = "Feet Per Second" Then Return amount & " Feet Per Second"
                 If fromUnit = "Feet Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 30.48
+                    amount = amount * 3048000000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 1
+                    amount = amount * 3048000000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Feet Per Second" And toUnit = "Kilometers Per Hour" Then
@@ -216,11 +216,11 @@ Namespace Conversions
             Case "Kilometers Per Hour"
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Kilometers Per Hour" Then Return amount & " Kilometers Per Hour"
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 27.777777778
+                    amount = amount * 2777777777.8
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 0.91134441529
+                    amount = amount * 2777777777.8
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Kilometers Per Hour" And toUnit = "Feet Per Second" Then
@@ -266,11 +266,11 @@ Namespace Conversions
             Case "Kilometers Per Second"
                 If fromUnit = "Kilometers Per Second" And toUnit = "Kilometers Per Second" Then Return amount & " Kilometers Per Second"
                 If fromUnit = "Kilometers Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 100000
+                    amount = amount * 10000000000000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 3280.839895
+                    amount = amount * 10000000000000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Kilometers Per Second" And toUnit = "Feet Per Second" Then
@@ -318,11 +318,11 @@ Namespace Conversions
             Case "Knot"
                 If fromUnit = "Knot" And toUnit = "Knot" Then Return amount & " Knot"
                 If fromUnit = "Knot" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 51.444444444
+                    amount = amount * 5144444444.4
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Knot" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 1.6878098571
+                    amount = amount * 5144444444.4
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Knot" And toUnit = "Feet Per Second" Then
@@ -368,11 +368,11 @@ Namespace Conversions
             Case "Mach (SI Standard)"
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Mach (SI Standard)" Then Return amount & " Mach (SI Standard)"
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 34029
+                    amount = amount * 3402900000000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 1116.4370079
+                    amount = amount * 3402900000000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Mach (SI Standard)" And toUnit = "Feet Per Second" Then
@@ -420,11 +420,11 @@ Namespace Conversions
             Case "Meters Per Second"
                 If fromUnit = "Meters Per Second" And toUnit = "Meters Per Second" Then Return amount & " Meters Per Second"
                 If fromUnit = "Meters Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 100
+                    amount = amount * 10000000000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 3.280839895
+                    amount = amount * 10000000000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Meters Per Second" And toUnit = "Feet Per Second" Then
@@ -472,11 +472,11 @@ Namespace Conversions
             Case "Miles Per Hour"
                 If fromUnit = "Miles Per Hour" And toUnit = "Miles Per Hour" Then Return amount & " Miles Per Hour"
                 If fromUnit = "Miles Per Hour" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 44.704
+                    amount = amount * 4470400000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 1.4666666667
+                    amount = amount * 4470400000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Miles Per Hour" And toUnit = "Feet Per Second" Then
@@ -524,11 +524,11 @@ Namespace Conversions
             Case "Miles Per Second"
                 If fromUnit = "Miles Per Second" And toUnit = "Miles Per Second" Then Return amount & " Miles Per Second"
                 If fromUnit = "Miles Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 160934.4
+                    amount = amount * 16093440000000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 5280
+                    amount = amount * 16093440000000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Miles Per Second" And toUnit = "Feet Per Second" Then
@@ -574,11 +574,11 @@ Namespace Conversions
             Case "Nanometers Per Second"
                 If fromUnit = "Nanometers Per Second" And toUnit = "Nanometers Per Second" Then Return amount & " Nanometers Per Second"
                 If fromUnit = "Nanometers Per Second" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 0.0000001
+                    amount = amount * 10
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 0.000000003280839895
+                    amount = amount * 10
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Nanometers Per Second" And toUnit = "Feet Per Second" Then
@@ -627,11 +627,11 @@ Namespace Conversions
                     ' The factors in this Case are the largest in the table. A large enough input
                     ' overflows to infinity without an exception, so failed stays False and the
                     ' culture's infinity text is returned with the unit name.
-                    amount = amount * 97779222168
+                    amount = amount * 9.7779222168E+18
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 3207979729.9
+                    amount = amount * 9.7779222168E+18
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Parsecs Per Year" And toUnit = "Feet Per Second" Then
@@ -682,11 +682,11 @@ Namespace Conversions
             Case "Speed of Sound"
                 If fromUnit = "Speed of Sound" And toUnit = "Speed of Sound" Then Return amount & " Speed of Sound"
                 If fromUnit = "Speed of Sound" And toUnit = "Angstroms (UK)" Then
-                    amount = amount * 34029
+                    amount = amount * 3402900000000
                     Return amount & " Angstroms (UK)"
                 End If
                 If fromUnit = "Speed of Sound" And toUnit = "Angstroms (US)" Then
-                    amount = amount * 1116.4370079
+                    amount = amount * 3402900000000
                     Return amount & " Angstroms (US)"
                 End If
                 If fromUnit = "Speed of Sound" And toUnit = "Feet Per Second" Then
