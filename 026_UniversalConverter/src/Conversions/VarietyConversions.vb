@@ -204,7 +204,7 @@ Namespace Conversions
         Implements IConversion
 
         ''' <summary>
-        ''' Converts through Lambert as the common unit (factor 1.0). The source factor converts
+        ''' Converts through candela per square metre as the common unit (factor 1.0). The source factor converts
         ''' into it and the target multiplier converts out of it, so each listed name needs a case
         ''' in both blocks.
         ''' </summary>
@@ -230,11 +230,11 @@ Namespace Conversions
             ' Stays 0.0 for an unlisted source name, so the result is zero rather than an error.
             Dim iFromValue As Double = 0.0#
             ' Every source factor is the reciprocal of its target multiplier, so a same-unit
-            ' conversion returns the input. For Apostilb, 3.4262591 × 0.29186350793 ≈ 1, and for
-            ' Nit, 3183.0989 × 0.00031415926159 ≈ 1. Keep any new pair reciprocal.
+            ' conversion returns the input. For foot-Lambert, 3.4262591 × 0.29186350793 ≈ 1, and
+            ' for Lambert, 3183.0989 × 0.00031415926159 ≈ 1. Keep any new pair reciprocal.
             Select Case sFrom
                 Case "Candela per Square Meter", "Candela per Square Metre"
-                    iFromValue = 0.31830989  '1 / Math.PI
+                    iFromValue = 1.0#
                 Case "Candela per Square Centimeter"
                     iFromValue = 10000
                 Case "Candela per Square Foot"
@@ -242,21 +242,21 @@ Namespace Conversions
                 Case "Candela per Square Inch"
                     iFromValue = 1550.00304 '1 / 0.00064516002498
                 Case "Lambert"
-                    iFromValue = 1.0#
-                Case "Apostilb"
-                    iFromValue = 3.4262591
-                Case "Stilb"
-                    iFromValue = 10000000
-                Case "sb"
-                    iFromValue = 10763.91
-                Case "foot-Lambert"
-                    iFromValue = 1550003.04
-                Case "fL"
-                    iFromValue = 1000
-                Case "Nit"
                     iFromValue = 3183.0989 '1 / 0.00031415926159
+                Case "Apostilb"
+                    iFromValue = 0.31830989 '1 / Math.PI
+                Case "Stilb"
+                    iFromValue = 10000
+                Case "sb"
+                    iFromValue = 10000
+                Case "foot-Lambert"
+                    iFromValue = 3.4262591
+                Case "fL"
+                    iFromValue = 3.4262591
+                Case "Nit"
+                    iFromValue = 1.0#
                 Case "kL"
-                    iFromValue = 3.1830989 '1 / 0.31415926159
+                    iFromValue = 3183098.9 '1 / 0.00000031415926159
                 Case "cd/m2"
                     iFromValue = 1
                 Case "cd/cm2"
@@ -266,29 +266,29 @@ Namespace Conversions
                 ' Both spellings land here. The suffix is the chosen name lowercased, so the label
                 ' follows the spelling picked, e.g. "candela per square metre".
                 Case "Candela per Square Meter", "Candela per Square Metre"
-                    Return (dValue * iFromValue * 3.1415926159) & " " & sTo.ToLower
+                    Return (dValue * iFromValue) & " " & sTo.ToLower
                 Case "Candela per Square Centimeter"
-                    Return (dValue * iFromValue * 0.0001) & " cd/cm"
+                    Return (dValue * iFromValue * 0.0001) & " cd/cm2"
                 Case "Candela per Square Foot"
                     Return (dValue * iFromValue * 0.092903043597) & " cd/ft2"
                 Case "Candela per Square Inch"
                     Return (dValue * iFromValue * 0.00064516002498) & " cd/in2"
                 Case "Lambert"
-                    Return (dValue * iFromValue) & " L"
+                    Return (dValue * iFromValue * 0.00031415926159) & " L"
                 Case "Apostilb"
-                    Return (dValue * iFromValue * 0.29186350793) & " " & sTo
+                    Return (dValue * iFromValue * 3.1415926159) & " " & sTo
                 Case "Stilb"
-                    Return (dValue * iFromValue * 0.0000001) & " cd/cm"
+                    Return (dValue * iFromValue * 0.0001) & " cd/cm2"
                 Case "sb"
-                    Return (dValue * iFromValue * 0.000092903043597) & " cd/ft2"
+                    Return (dValue * iFromValue * 0.0001) & " " & sTo
                 Case "foot-Lambert"
-                    Return (dValue * iFromValue * 0.00000064516002498) & " cd/in2"
+                    Return (dValue * iFromValue * 0.29186350793) & " " & sTo
                 Case "fL"
-                    Return (dValue * iFromValue * 0.001) & " L"
+                    Return (dValue * iFromValue * 0.29186350793) & " " & sTo
                 Case "Nit"
-                    Return (dValue * iFromValue * 0.00031415926159) & " " & sTo.ToLower
+                    Return (dValue * iFromValue) & " " & sTo.ToLower
                 Case "kL"
-                    Return (dValue * iFromValue * 0.31415926159) & " " & sTo.ToLower
+                    Return (dValue * iFromValue * 0.00000031415926159) & " " & sTo.ToLower
                 Case "cd/m2"
                     Return (dValue * iFromValue) & " " & sTo.ToLower
                 Case "cd/cm2"
@@ -451,32 +451,32 @@ Namespace Conversions
             ' Stays 0.0 for an unlisted source name, so the result is zero rather than an error.
             Dim iFromValue As Double = 0.0#
             ' Every source factor is the reciprocal of its target multiplier, so a same-unit
-            ' conversion returns the input. For Ampere, 0.795774715 × 1.256637062 ≈ 1, and for
-            ' Biot, 0.001 × 1000 = 1. Example: 2 Gilbert to Biot gives 2 × 1000 × 1000 = 2000000
-            ' Bt.
+            ' conversion returns the input. For Gilbert, 0.795774715 × 1.256637062 ≈ 1, and for
+            ' Biot, 10 × 0.1 = 1. Example: 2 Gilbert to Biot gives 2 × 0.795774715 × 0.1 =
+            ' 0.159154943 Bt.
             Select Case sSource
                 Case "Amp-Turns"
                     iFromValue = 1.0#
                 Case "Gilbert"
-                    iFromValue = 1000.0#
+                    iFromValue = 0.795774715
                 Case "Biot"
-                    iFromValue = 0.001
+                    iFromValue = 10.0#
                 Case "Henry per Meter"
                     iFromValue = 10.0#
                 Case "Ampere"
-                    iFromValue = 0.795774715
+                    iFromValue = 1.0#
             End Select
             Select Case sDest
                 Case "Amp-Turns"
                     Return (dValue * iFromValue) & " At"
                 Case "Gilbert"
-                    Return (dValue * iFromValue * 0.001) & " Gb"
+                    Return (dValue * iFromValue * 1.256637062) & " Gb"
                 Case "Biot"
-                    Return (dValue * iFromValue * 1000.0#) & " Bt"
+                    Return (dValue * iFromValue * 0.1) & " Bt"
                 Case "Henry per Meter"
                     Return (dValue * iFromValue * 0.1) & " H/m"
                 Case "Ampere"
-                    Return (dValue * iFromValue * 1.256637062) & " A"
+                    Return (dValue * iFromValue) & " A"
             End Select
             ' Reached only when sDest matches none of the listed names.
             Return String.Empty
