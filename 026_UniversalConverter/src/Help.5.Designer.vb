@@ -381,7 +381,7 @@ Partial Class Help
         CharStyle4.Strikeout = False
         CharStyle4.Underline = False
         Me.rtbTechnicalInformation.SelectionCharStyle = CharStyle4
-        Me.rtbTechnicalInformation.SelectionFont2 = New System.Drawing.Font(bt.ant(865379670), 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Inch)
+        Me.rtbTechnicalInformation.SelectionFont2 = New System.Drawing.Font(bt.ant(865379670), 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
         ParaLineSpacing5.ExactSpacing = 0
         ParaLineSpacing5.SpacingStyle = ExtRTB.AdvRTB.ParaLineSpacing.LineSpacingStyle.MultipleLines
         Me.rtbTechnicalInformation.SelectionLineSpacing = ParaLineSpacing5

@@ -429,7 +429,7 @@ Partial Public Class ReportViewer
         Me._fontSize.Padding = New System.Windows.Forms.Padding(2, 0, 2, 0)
         Me._fontSize.Properties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me._fontSize.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me._fontSize.Properties.Items.AddRange(New Object() {"Arial", "Brush Script MT", "Comic Sans MS", "Dubai", "Gill Sans Ultra Bold", "Jd LCD Rounded", "Onyx", "Parisian Script", "Parisian Deluxe Light Italic", "Arial Black", "Arial Narrow", "Bauhaus 93", "Berlin Sans FB", "Berlin Sans FB Demi", "Bernard MT Condensed", "Book Antiqua", "Times New Roman", "Bradley Hand ITC", "Broadway", "Calibri", "Calibri Light", "Californian FB", "Cambria", "Cambria Math", "Candara", "Centaur", "Century", "Chiller", "Colonna MT", "Consolas", "Constantia", "Cooper Black", "Copperplate Gothic Bold", "Copperplate Gothic Light", "Corbel", "Curlz MT", "Cursor", "Dialog", "Dialog Input", "Dubai Medium", "Footlight MT Light", "Forte", "Franklin Gothic Heavy", "Franklin Gothic Medium", "Gabriola", "Gloucester MT Extra Condensed", "Gill Sans MT", "Gill Sans MT Condensed", "Gill Sans MT Ext Condensed Bold", "Gill Sans Ultra Bold Condensed", "Gothic", "Gothic Thin Cursive", "Informal Roman", "Illuminat Abstract", "Illuminat Glow", "Illuminat Positive", "InkPen", "InkPen Rough", "InkPen2", "Jd LCD Rounded 3d", "Jd LCD Rounded Bold", "Jd LCD Segment", "Jokerman", "Jokerman 3", "Lucida Console", "Lucida Sans Unicode", "Matura MT Script Capitals", "Mistral", "Old English Text MT", "Parisian", "Parisian Caps", "Parisian Havana"})
+        Me._fontSize.Properties.Items.AddRange(New Object() {"8", "9", "10", "11", "12", "14", "16", "18", "20", "22", "24", "26", "28", "36", "48", "72"})
         Me._fontSize.Size = New System.Drawing.Size(61, 20)
         toolTipTitleItem2.Text = "Font Size"
         toolTipItem2.LeftIndent = 6
@@ -581,7 +581,7 @@ Partial Public Class ReportViewer
         charStyle1.Strikeout = False
         charStyle1.Underline = False
         Me._rtb.SelectionCharStyle = charStyle1
-        Me._rtb.SelectionFont2 = New System.Drawing.Font("Tahoma", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Inch)
+        Me._rtb.SelectionFont2 = New System.Drawing.Font("Tahoma", 8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
         paraLineSpacing1.ExactSpacing = 0
         paraLineSpacing1.SpacingStyle = ExtRTB.AdvRTB.ParaLineSpacing.LineSpacingStyle.Exact
         Me._rtb.SelectionLineSpacing = paraLineSpacing1
