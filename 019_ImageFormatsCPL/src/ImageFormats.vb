@@ -136,7 +136,9 @@ Public Class ImageFormats
                 Case "BMP (.bmp)"
                     image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Bmp)
                 Case "EXIF (.exif)"
-                    image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Exif)
+                    ' An EXIF file is JPEG data; there is no encoder for ImageFormat.Exif, and Save
+                    ' would write PNG data in its place.
+                    image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Jpeg)
                 Case "GIF (.gif)"
                     image.Save(saveFile.FileName, Drawing.Imaging.ImageFormat.Gif)
                 Case "ICO (.ico)"

@@ -106,7 +106,9 @@ Namespace Conversions
                         Case "BMP"
                             PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Bmp)
                         Case "EXIF"
-                            PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Exif)
+                            ' An EXIF file is JPEG data; there is no encoder for ImageFormat.Exif,
+                            ' and Save would write PNG data in its place.
+                            PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Jpeg)
                         Case "GIF"
                             PreviousImage.Save(sfd.FileName, System.Drawing.Imaging.ImageFormat.Gif)
                         Case "ICO"
