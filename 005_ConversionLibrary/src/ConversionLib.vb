@@ -177,10 +177,10 @@ Public MustInherit Class ConversionLib
 
             ' The last five characters are split off before trimming, so zeros inside them are
             ' kept. Only the part before them loses trailing zeros. For "1.2300E+003", r1 "1.2300"
-            ' becomes "1.23", giving "1.23E+003".
+            ' becomes "1.23", giving "1.23E+003". A zero amount keeps its single "0" ("0E+000").
             Dim r2 As String = res.Substring(res.Length - 5, 5)
             Dim r1 As String = res.Substring(0, res.Length - 5)
-            r1 = r1.TrimEnd(New Char() {"0"c, "."c})
+            r1 = If(amount = 0, "0", r1.TrimEnd(New Char() {"0"c, "."c}))
             res = r1 & r2
             ' Removes a decimal point left with no digits after it once the two parts are joined
             ' again.
@@ -454,7 +454,7 @@ Public MustInherit Class ConversionLib
 
             Dim r2 As String = res.Substring(res.Length - 5, 5)
             Dim r1 As String = res.Substring(0, res.Length - 5)
-            r1 = r1.TrimEnd(New Char() {"0"c, "."c})
+            r1 = If(amount = 0, "0", r1.TrimEnd(New Char() {"0"c, "."c}))
             res = r1 & r2
             res = res.TrimEnd(New Char() {"."c})
             Result = res
