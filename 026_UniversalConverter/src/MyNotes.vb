@@ -83,8 +83,17 @@ Public Class MyNotes
             ' one.
             lastSelected = String.Empty
             Me.tbNotes.Text = String.Empty
+            ' Text the form puts in is no edit, so choosing a note next does not ask to save it.
+            Me.tbNotes.IsModified = False
             Me.tsbDelete.Enabled = False
             Me.tsbRename.Enabled = False
+        ElseIf Me.tbNotes.IsModified AndAlso lstNotes.SelectedItem.ToString <> lastSelected AndAlso XtraMessageBox.Show("Do you want to save the changes to this note?", "My Notes", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+            ' Another note was chosen over unsaved edits. They are saved first (a new note asks for
+            ' its name), which reselects this note, and then the chosen one is opened. If the save
+            ' does not happen, the edits stay in the editor.
+            Dim chosen As String = lstNotes.SelectedItem.ToString
+            tsbSave.PerformClick()
+            If Not Me.tbNotes.IsModified Then lstNotes.SelectedItem = chosen
         Else
             Dim fileName As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, String.Concat("My Notes\", lstNotes.SelectedItem.ToString, ".txt"))
             Dim swFile As New IO.FileInfo(fileName)
@@ -97,6 +106,7 @@ Public Class MyNotes
             End If
             lastSelected = lstNotes.SelectedItem.ToString
             Me.tbNotes.Text = My.Computer.FileSystem.ReadAllText(IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, String.Concat("My Notes\", lastSelected, ".txt")))
+            Me.tbNotes.IsModified = False
             Me.tsbDelete.Enabled = True
             Me.tsbRename.Enabled = True
         End If

@@ -70,8 +70,17 @@ Public Class frmMyNotes
         If lstNotes.SelectedIndex = -1 Then
             currentNoteName = String.Empty
             tbNotes.Text = String.Empty
+            ' Text the form puts in is no edit, so choosing a note next does not ask to save it.
+            tbNotes.IsModified = False
             tsbDelete.Enabled = False
             tsbRename.Enabled = False
+        ElseIf tbNotes.IsModified AndAlso lstNotes.SelectedItem.ToString <> currentNoteName AndAlso DevExpress.XtraEditors.XtraMessageBox.Show("Do you want to save changes to this note?", "My Notes", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+            ' Another note was chosen over unsaved edits. They are saved first (a new note asks for
+            ' its name), which reselects this note, and then the chosen one is opened. If the save
+            ' does not happen, the edits stay in the editor.
+            Dim chosen As String = lstNotes.SelectedItem.ToString
+            tsbSave.PerformClick()
+            If Not tbNotes.IsModified Then lstNotes.SelectedItem = chosen
         Else
             'lets make sure this item still exists.
             Dim filePath As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "UC-Notes\" & lstNotes.SelectedItem.ToString & ".txt")
@@ -85,6 +94,7 @@ Public Class frmMyNotes
             Else 'get the items text and load it. 
                 currentNoteName = lstNotes.SelectedItem.ToString
                 tbNotes.Text = My.Computer.FileSystem.ReadAllText(Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "UC-Notes\" & currentNoteName & ".txt"))
+                tbNotes.IsModified = False
                 tsbDelete.Enabled = True
                 tsbRename.Enabled = True
             End If
