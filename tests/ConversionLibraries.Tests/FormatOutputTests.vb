@@ -40,9 +40,10 @@ Public Class FormatOutputTests
     End Sub
 
     ' Scientific: 12345 at 2 places is 1.23E+004; zeros before the exponent are trimmed (1.500 -> 1.5, 1.00 -> 1);
-    ' ShowAsE picks the capital E; the separator setting makes no difference.
+    ' ShowAsE picks the capital E; the separator setting makes no difference; zero keeps its 0.
     <Theory>
     <InlineData(12345.0, 2, True, False, "{0} 1.23E+004 m")>
+    <InlineData(0.0, 2, True, False, "{0} 0E+000 m")>
     <InlineData(1500.0, 3, False, False, "{0} 1.5e+003 m")>
     <InlineData(1000.0, 2, False, True, "{0} 1e+003 m")>
     Public Sub ScientificFormatsAndTrims(amount As Double, rounding As Integer, showAsE As Boolean, thousandSeparator As Boolean, expected As String)

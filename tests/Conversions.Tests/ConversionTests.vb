@@ -52,7 +52,10 @@ Public Class ConversionTests
     <InlineData("LinearCurrentDensity", 0, 1, "100", 1.0)>     ' A/m to A/cm
     <InlineData("LinearCurrentDensity", 4, 0, "1000", 1.0)>    ' A/km to A/m
     <InlineData("Luminance", 3, 4, "144", 1.0)>                ' cd/ft2 to cd/in2
-    <InlineData("MagnetomotiveForce", 1, 2, "2", 2000000.0)>   ' the code's own example: 2 Gilbert to Biot
+    <InlineData("Luminance", 13, 0, "5", 5.0)>                 ' cd/m2 and candela per square metre are one unit
+    <InlineData("Luminance", 5, 13, "1", 3183.0989)>           ' lambert to cd/m2: 10000/pi
+    <InlineData("MagnetomotiveForce", 1, 2, "2", 0.159154943)> ' the code's own example: 2 Gilbert to Biot
+    <InlineData("MagnetomotiveForce", 4, 0, "1", 1.0)>         ' ampere to ampere-turns
     <InlineData("Permeability", 0, 1, "1", 17478392340.0)>     ' 1 / 5.72135E-11
     <InlineData("Pressure", 5, 6, "1", 1000.0)>                ' megapascal to kilopascals
     <InlineData("Pressure", 0, 6, "1", 101.325)>               ' atmosphere to kilopascals
@@ -60,6 +63,7 @@ Public Class ConversionTests
     <InlineData("Sound", 0, 1, "1", 10.0)>                     ' bel to decibels
     <InlineData("Speed", 3, 7, "36", 10.0)>                    ' km/h to m/s
     <InlineData("Speed", 7, 2, "1", 3.280839895)>              ' m/s to ft/s
+    <InlineData("Speed", 7, 0, "1", 10000000000.0)>            ' m/s to angstroms per second
     <InlineData("SurfaceTension", 0, 4, "1", 1000.0)>          ' N/m to dyn/cm
     <InlineData("Temperature", 0, 1, "100", 212.0)>            ' Celsius to Fahrenheit
     <InlineData("ThermalExpansion", 4, 4, "3", 3.0)>

@@ -16,9 +16,11 @@ Public Class ImageFormatsTests
         Directory.Delete(folder, True)
     End Sub
 
-    ' A PNG file starts with the bytes 89 "PNG", a GIF file with "GIF8"; the picture keeps its 3 x 2 size.
+    ' A PNG file starts with the bytes 89 "PNG", a GIF file with "GIF8", a JPEG (EXIF) file with FF D8 FF;
+    ' the picture keeps its 3 x 2 size.
     <Theory>
     <InlineData("PNG (.png)", "new.png", "89-50-4E-47")>
+    <InlineData("EXIF (.exif)", "new.exif", "FF-D8-FF")>
     <InlineData("GIF (.gif)", "new.gif", "47-49-46-38")>
     Public Sub Convert_saves_the_picture_in_the_chosen_format(format As String, name As String, signature As String)
         Dim target As String = Path.Combine(folder, name)
@@ -26,7 +28,7 @@ Public Class ImageFormatsTests
         Dim boxes = Dialogs.Answer(DialogResult.OK, Sub() result = ImageFormatsCPL.ImageFormats.Convert(source, format), target)
         Assert.Equal("Conversion Result:" & vbNewLine & vbNewLine & "Image converted. Location:" & vbNewLine & target, result)
         Assert.Equal("Information", boxes.Last())
-        Assert.Equal(signature, BitConverter.ToString(File.ReadAllBytes(target), 0, 4))
+        Assert.Equal(signature, BitConverter.ToString(File.ReadAllBytes(target), 0, signature.Length \ 3 + 1))
         Using saved = Drawing.Image.FromFile(target)
             Assert.Equal(New Drawing.Size(3, 2), saved.Size)
         End Using

@@ -52,6 +52,45 @@ Public Class MenuWindowJobTests
     End Sub
 
     ''' <summary>
+    ''' Choosing another note while the open one has unsaved edits asks to save them; Yes writes
+    ''' them to the open note's file, and the chosen note opens.
+    ''' </summary>
+    <Fact>
+    Public Sub ChoosingAnotherNoteSavesTheEdits()
+        Dim main As frmMainScreen = ConvertJobTests.OpenMainScreen("Length")
+        Dim folder As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "UC-Notes")
+        Dim first As String = "Note " & Guid.NewGuid().ToString("N"), second As String = "Note " & Guid.NewGuid().ToString("N")
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllText(IO.Path.Combine(folder, first & ".txt"), "Buy milk")
+        IO.File.WriteAllText(IO.Path.Combine(folder, second & ".txt"), "Call Bob")
+        Dim opened As String = Nothing
+        Try
+            ConvertJobTests.WhileClosingOtherWindows(main, Sub() main.MenuItem7.PerformClick(),
+                Function(f As Form)
+                    Dim notes As frmMyNotes = TryCast(f, frmMyNotes)
+                    If notes Is Nothing Then
+                        ' The message boxes: the question to save, then the saved note's notice.
+                        f.DialogResult = DialogResult.Yes
+                        Return True
+                    End If
+                    notes.lstNotes.SelectedItem = first
+                    notes.tbNotes.Text = "Buy bread"
+                    notes.tbNotes.IsModified = True
+                    notes.lstNotes.SelectedItem = second
+                    opened = notes.tbNotes.Text
+                    notes.Close()
+                    Return True
+                End Function)
+            Assert.Equal("Buy bread", IO.File.ReadAllText(IO.Path.Combine(folder, first & ".txt")))
+            Assert.Equal("Call Bob", opened)
+        Finally
+            IO.File.Delete(IO.Path.Combine(folder, first & ".txt"))
+            IO.File.Delete(IO.Path.Combine(folder, second & ".txt"))
+            AppInstances.GetFormInstances().SetMainScreenForm(Nothing)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The online search window, pointed at the web service stand-in (stubs/UCServices) started
     ''' on a free port as in Services.Tests, lists the themes matching a query. An empty query is
     ''' refused with a message and sends nothing: the search button is not disabled to wait for

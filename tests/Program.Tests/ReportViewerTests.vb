@@ -41,4 +41,14 @@ Public Class ReportViewerTests
             Assert.True(viewer._button_AlignLeft.Checked)
         End Using
     End Sub
+
+    ''' <summary>
+    ''' The font size box offers sizes.
+    ''' </summary>
+    <Fact>
+    Public Sub SizeBoxOffersSizes()
+        Using viewer As New ReportViewer
+            Assert.All(viewer._fontSize.Items.Cast(Of Object)(), Sub(size) Single.Parse(size.ToString()))
+        End Using
+    End Sub
 End Class
