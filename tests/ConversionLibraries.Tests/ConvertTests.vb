@@ -42,12 +42,20 @@ Public Class ConvertTests
     End Sub
 
     ' 8 x 1.609344 = 12.874752; 30 x 1.2009499 = 36.028497; between fuel per distance and distance per fuel the
-    ' factor is divided by the amount: 235.2145833 / 8 = 29.4018229125, 235.2145833 / 30 = 7.84048611.
+    ' factor is divided by the amount: 235.2145833 / 8 = 29.4018229125, 235.2145833 / 30 = 7.84048611,
+    ' 62.1371192 / 2 = 31.0685596, 100 / 10 = 10, 100 / 2 = 50.
     <Theory>
     <InlineData(8.0, "Litres/100 km", "Litres/100 miles", "{0} 12.874752 L/100 mi")>
     <InlineData(30.0, "Miles/Gallon (US)", "Miles/Gallon (UK)", "{0} 36.028497 Mi/Gal (UK)")>
     <InlineData(8.0, "Litres/100 km", "Miles/Gallon (US)", "{0} 29.4018229125 Mi/Gal (US)")>
     <InlineData(30.0, "Miles/Gallon (US)", "Litres/100 km", "{0} 7.84048611 L/100 km")>
+    <InlineData(2.0, "Miles/Litre", "Litres/100 km", "{0} 31.0685596 L/100 km")>
+    <InlineData(10.0, "Km/Litre", "Litres/100 km", "{0} 10 L/100 km")>
+    <InlineData(2.0, "Gallons (US)/100 miles", "Miles/Gallon (US)", "{0} 50 Mi/Gal (US)")>
+    <InlineData(2.0, "Gallons (US)/100 km", "Km/Gallon (US)", "{0} 50 Km/Gal (US)")>
+    <InlineData(2.0, "Gallons (UK)/100 miles", "Miles/Gallon (UK)", "{0} 50 Mi/Gal (UK)")>
+    <InlineData(2.0, "Gallons (UK)/100 km", "Km/Gallon (UK)", "{0} 50 Km/Gal (UK)")>
+    <InlineData(2.0, "Litres/100 miles", "Miles/Litre", "{0} 50 Mi/L")>
     Public Sub FuelConsumption(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, FuelConsumptionCPL.FuelConsumption.Convert(amount, FuelConsumptionCPL.FuelConsumption.GetConv(fromUnit), FuelConsumptionCPL.FuelConsumption.GetConv(toUnit)))
@@ -74,11 +82,16 @@ Public Class ConvertTests
         Assert.Equal(expected, SpeedCPL.Speed.Convert(amount, SpeedCPL.Speed.GetConv(fromUnit), SpeedCPL.Speed.GetConv(toUnit)))
     End Sub
 
-    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g; 10 kg / 6.35029318 = 1.5747304442 st.
+    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g; 10 kg / 6.35029318 = 1.5747304442 st; 10 lb / 14 st;
+    ' 16000 oz = 1000 lb = 0.45359237 t; 2 st x 6350.29318 g; 2 t x 1000 kg.
     <Theory>
     <InlineData(10.0, "Pounds", "Kilograms", "{0} 4.5359237 Kilogram(s)")>
     <InlineData(2.5, "Kilograms", "Grams", "{0} 2500 Gram(s)")>
     <InlineData(10.0, "Kilograms", "Stones", "{0} 1.5747304442 Stone(s)")>
+    <InlineData(10.0, "Pounds", "Stones", "{0} 0.714285714 Stone(s)")>
+    <InlineData(16000.0, "Ounces", "Tonnes", "{0} 0.45359237 Tonne(s)")>
+    <InlineData(2.0, "Stones", "Grams", "{0} 12700.58636 Gram(s)")>
+    <InlineData(2.0, "Tonnes", "Kilograms", "{0} 2000 Kilogram(s)")>
     Public Sub Weight(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, WeightCPL.Weight.Convert(amount, WeightCPL.Weight.GetConv(fromUnit), WeightCPL.Weight.GetConv(toUnit)))

@@ -46,6 +46,7 @@ Public Class FormatOutputTests
     <InlineData(0.0, 2, True, False, "{0} 0E+000 m")>
     <InlineData(1500.0, 3, False, False, "{0} 1.5e+003 m")>
     <InlineData(1000.0, 2, False, True, "{0} 1e+003 m")>
+    <InlineData(0.0, 2, False, True, "{0} 0e+000 m")>
     Public Sub ScientificFormatsAndTrims(amount As Double, rounding As Integer, showAsE As Boolean, thousandSeparator As Boolean, expected As String)
         UseFormat(True, thousandSeparator, rounding, showAsE)
         Assert.Equal(expected, ConversionLib.FormatOutput(amount, "m"))

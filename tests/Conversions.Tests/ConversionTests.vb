@@ -44,6 +44,7 @@ Public Class ConversionTests
     <InlineData("Frequency", 0, 8, "5", 5E-09)>                ' hertz to gigahertz
     <InlineData("FuelConsumption", 0, 1, "30", 9.41603121)>    ' UK mpg to l/100km: 282.4809363 / 30
     <InlineData("FuelConsumption", 0, 2, "30", 24.980226)>     ' UK mpg to US mpg: 30 x 0.8326742
+    <InlineData("FuelConsumption", 2, 1, "30", 7.84048611)>    ' US mpg to l/100km: 235.2145833 / 30
     <InlineData("HeatDensity", 1, 2, "1", 1.0)>                ' Btu and BThU are one unit
     <InlineData("Illuminance", 0, 3, "1", 1.0)>                ' foot-candle to foot-lambert
     <InlineData("ImageResolution", 0, 1, "1", 1000.0)>         ' pixels per metre to per kilometre
@@ -81,6 +82,12 @@ Public Class ConversionTests
     <InlineData(8, 0, "1.5", 90.0)>  ' min to s
     <InlineData(32, 14, "1", 4.0)>   ' olympiad to year
     <InlineData(24, 0, "1", 5.39116E-44)>  ' Planck time to s
+    <InlineData(23, 10, "1", 29.5304)>     ' synodic month to d
+    <InlineData(13, 0, "1", 2629746.0)>    ' gregorian month to s
+    <InlineData(29, 14, "1", 15.0)>        ' indiction to year
+    <InlineData(16, 16, "1", 1.0)>         ' leap year to leap year
+    <InlineData(27, 27, "1", 1.0)>         ' millenium to millenium
+    <InlineData(31, 31, "1", 1.0)>         ' generation to generation
     Public Sub Time(fromIndex As Integer, toIndex As Integer, value As String, expected As Double)
         AssertNumber(expected, Run("Time", fromIndex, toIndex, value))
     End Sub
