@@ -82,8 +82,8 @@ Public Class ConvertTests
         Assert.Equal(expected, SpeedCPL.Speed.Convert(amount, SpeedCPL.Speed.GetConv(fromUnit), SpeedCPL.Speed.GetConv(toUnit)))
     End Sub
 
-    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g; 10 kg / 6.35029318 = 1.5747304442 st; 10 lb / 14 st;
-    ' 16000 oz = 1000 lb = 0.45359237 t; 2 st x 6350.29318 g; 2 t x 1000 kg.
+    ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g; 10 kg / 6.35029318 = 1.5747304442 st;
+    ' 10 lb / 14 = 0.714285714 st; 16000 oz = 1000 lb = 0.45359237 t; 2 st x 6350.29318 g; 2 t x 1000 kg.
     <Theory>
     <InlineData(10.0, "Pounds", "Kilograms", "{0} 4.5359237 Kilogram(s)")>
     <InlineData(2.5, "Kilograms", "Grams", "{0} 2500 Gram(s)")>
