@@ -83,7 +83,8 @@ Public Class ConvertTests
     End Sub
 
     ' 10 lb x 0.45359237 = 4.5359237 kg; 2.5 kg x 1000 = 2500 g; 10 kg / 6.35029318 = 1.5747304442 st;
-    ' 10 lb / 14 = 0.714285714 st; 16000 oz = 1000 lb = 0.45359237 t; 2 st x 6350.29318 g; 2 t x 1000 kg.
+    ' 10 lb / 14 = 0.714285714 st; 16000 oz = 1000 lb = 0.45359237 t; 2 st x 6350.29318 g; 2 t x 1000 kg;
+    ' a ton here is 1000 kg, like the tonne: 2 ton x 157.47304442 st; 3 ton x 1 t.
     <Theory>
     <InlineData(10.0, "Pounds", "Kilograms", "{0} 4.5359237 Kilogram(s)")>
     <InlineData(2.5, "Kilograms", "Grams", "{0} 2500 Gram(s)")>
@@ -92,6 +93,8 @@ Public Class ConvertTests
     <InlineData(16000.0, "Ounces", "Tonnes", "{0} 0.45359237 Tonne(s)")>
     <InlineData(2.0, "Stones", "Grams", "{0} 12700.58636 Gram(s)")>
     <InlineData(2.0, "Tonnes", "Kilograms", "{0} 2000 Kilogram(s)")>
+    <InlineData(2.0, "Tons", "Stones", "{0} 314.94608884 Stone(s)")>
+    <InlineData(3.0, "Tons", "Tonnes", "{0} 3 Tonne(s)")>
     Public Sub Weight(amount As Double, fromUnit As String, toUnit As String, expected As String)
         UseFormat(False, False, 10)
         Assert.Equal(expected, WeightCPL.Weight.Convert(amount, WeightCPL.Weight.GetConv(fromUnit), WeightCPL.Weight.GetConv(toUnit)))
